@@ -1,0 +1,4 @@
+Partial Class frmAjusteInventario
+    Inherits System.Windows.Forms.Form
+
+End Class

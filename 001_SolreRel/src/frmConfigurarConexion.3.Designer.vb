@@ -1,0 +1,70 @@
+Partial Class frmConfigurarConexion
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chkIva As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents btnCerrar As System.Windows.Forms.PictureBox
+    Friend WithEvents btnEditar As System.Windows.Forms.Button
+    Friend WithEvents btnLimpiar As System.Windows.Forms.Button
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents cmbConexion As System.Windows.Forms.ComboBox
+    Friend WithEvents chkCostoPro As System.Windows.Forms.CheckBox
+    Friend WithEvents chkCostoAnt As System.Windows.Forms.CheckBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents cmbTipoBalanza As System.Windows.Forms.ComboBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents chkProdImp As System.Windows.Forms.CheckBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents cmbSeparadorDecimal As System.Windows.Forms.ComboBox
+
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents cmbMoneda As System.Windows.Forms.ComboBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents chkProrrateo As System.Windows.Forms.CheckBox
+    Friend WithEvents chkVerModuloPrecios As System.Windows.Forms.CheckBox
+    Friend WithEvents cmbConexiones As System.Windows.Forms.ComboBox
+    Friend WithEvents btnNewConexion As System.Windows.Forms.Button
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents chkAuditoriaPrecios As System.Windows.Forms.CheckBox
+    Friend WithEvents chkCostoCompraRef As System.Windows.Forms.CheckBox
+
+    Friend WithEvents chkCompraInternacionalLibroIva As System.Windows.Forms.CheckBox
+    Friend WithEvents chkComprasTesoroLibroIva As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFactorCxC As System.Windows.Forms.CheckBox
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents rbSinIvaPvp As System.Windows.Forms.RadioButton
+    Friend WithEvents rbConIvaPvp As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkOcultarRef As System.Windows.Forms.CheckBox
+    Friend WithEvents lblOcultarRef As System.Windows.Forms.Label
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents btnEjecutarCambio As System.Windows.Forms.Button
+    Friend WithEvents Panel13 As System.Windows.Forms.Panel
+    Friend WithEvents btnConsultarCompras As System.Windows.Forms.Button
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents dtpFechaHastaCompra As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpFechaDesdeCompra As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblCxP As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmEditSaacxp
+    Inherits System.Windows.Forms.Form
+
+End Class
