@@ -1,0 +1,14 @@
+Public Class ModuloTests
+
+    <Fact>
+    Public Sub FechaMysqlAceptaAmbosOrdenes()
+        Assert.Equal("2025-03-07", SolreRel.ModulePrincipal.FechaMysql("07/03/2025"))
+        Assert.Equal("2025-03-07", SolreRel.ModulePrincipal.FechaMysql("2025/03/07"))
+    End Sub
+
+    <Fact>
+    Public Sub ParseStringSyncEscapaLoQueNoEsLetraNiDigito()
+        Assert.Equal("a%20b%2Fc", SolreRelServices.SyncherInc.parseStringSync("a b/c"))
+    End Sub
+
+End Class
