@@ -33,7 +33,7 @@ Module ModulePrincipal
     Public CadenaConex = ""
     Public CadenaConexSucursales = ""
     Public CadenaConexBDSyncher = ""
-    Public wrapper As New Simple3Des("CLAVE_CIFRADO")
+    Public wrapper As New Simple3Des("SU_CLAVE_DE_CIFRADO")
     Public MensajeError As String = ""
     Public varUrl As String = ""
     Public varTiempo As String = ""
@@ -72,7 +72,7 @@ Module ModulePrincipal
     ''' still built from the fields read so far.
     ''' </summary>
     Public Sub LeerArchivoConfiguracionBD()
-        Dim wrapper As New Simple3Des("CLAVE_CIFRADO")
+        Dim wrapper As New Simple3Des("SU_CLAVE_DE_CIFRADO")
         Dim ruta_archivoConfig As String
         ruta_archivoConfig = "C:\SolreRel\configuracion.ini"
 

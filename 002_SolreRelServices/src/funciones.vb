@@ -37,7 +37,7 @@ Module funciones
     ''' </summary>
     Public Function VerificarSerialLocal() As Integer
         Try
-            Dim wrapper As New Simple3Des("CLAVE_CIFRADO")
+            Dim wrapper As New Simple3Des("SU_CLAVE_DE_CIFRADO")
             Dim dt As New DataTable
             dt = BaseDatos.HacerQuery("SELECT TOP 1 * FROM SolreRelCon ", CadenaConex).Copy
             If dt.Rows.Count > 0 Then
