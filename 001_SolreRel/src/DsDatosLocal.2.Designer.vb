@@ -6,7 +6,7 @@ Partial Public Class DsDatosLocal
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableFacturasNotas = CType(MyBase.Tables("FacturasNotas"),FacturasNotasDataTable)
         If (initTable = true) Then
             If (Not (Me.tableFacturasNotas) Is Nothing) Then
