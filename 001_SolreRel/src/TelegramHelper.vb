@@ -77,7 +77,7 @@ Public Class TelegramHelper
     ''' <summary>Envía un mensaje de Telegram a un chat_id específico.</summary>
     Public Shared Sub EnviarMensaje(token As String, chatId As String, mensaje As String)
         Try
-            Dim url As String = $"https://api.telegram.org/bot{token}/sendMessage"
+            Dim url As String = $"{My.Settings.UrlApiTelegram}bot{token}/sendMessage"
             Dim parametros As New Dictionary(Of String, String) From {
                 {"chat_id",    chatId},
                 {"text",       mensaje},

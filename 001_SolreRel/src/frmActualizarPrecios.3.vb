@@ -90,7 +90,7 @@ Partial Public Class frmActualizarPrecios
         ' These decimals apply only to the on-screen factors. The stored rates always use 4
         ' decimals.
         Dim Decimales As Integer = Convert.ToInt32(numericDecimal.Value)
-        Dim urlAddress As String = "https://tasas.example/getTasaBCVWs"
+        Dim urlAddress As String = My.Settings.UrlTasaBcv
         Dim CodigoRespuesta As String = ""
         Dim MensajeRespuesta As String = ""
         Dim DatosBcv As String = ""

@@ -10,7 +10,7 @@ Partial Public Class frmActualizarPrecios
     ''' filled. At the end the grid is cleared and the optional quote, CxC and CxP passes run in
     ''' that order.
     ''' </summary>
-    Private Sub cmdActualizar_Click(sender As Object, e As EventArgs)
+    Private Sub cmdActualizar_Click(sender As Object, e As EventArgs) Handles btnActualizar.Click
         ' Answering No leaves everything untouched.
         If MessageBox.Show("Esta seguro de actualizar?", "Sistema", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             Dim costoAnt As Double = 0
@@ -72,6 +72,7 @@ Partial Public Class frmActualizarPrecios
 
                 ' A zero or negative rate writes nothing and shows the warning below.
                 If factor > 0 Then
+                    Dim tasaAnterior As Double = BuscarFactorSaint(CadenaConexSucursal)
 
                     If SiglasIsoBase <> "VES" And SiglasIsoRef <> "VES" Then
                         ' Replace(factor, ",", ".") recurs in every statement. The Double is
@@ -103,6 +104,7 @@ Partial Public Class frmActualizarPrecios
                     ' CadenaConexSucursal. Quotes in the company name are doubled the same way
                     ' TextoSql does.
                     BaseDatos.NonQuery("INSERT INTO DS_HISTORY (Empresa,Usuario,Dolar,Fecha) VALUES ('" & Replace(cmbEmpresa.Text, "'", "''") & "','" & TextoSql(UsuarioSaint) & "','" & Replace(factor, ",", ".") & "',GETDATE())", CadenaConex)
+                    If _notificarFactor Then TelegramHelper.NotificarCambioDolar(_tokenTelegram, chatIdAdmTelegram, CadenaConexSucursal, tasaAnterior, factor, UsuarioSaint)
 
                     If chkTasaSimplyDolar.Checked Then
                         ' round(...,2) runs in SQL Server on the quoted literal, so 36.4567 is

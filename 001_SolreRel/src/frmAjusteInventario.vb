@@ -1,7 +1,7 @@
 Partial Public Class frmAjusteInventario
     Inherits System.Windows.Forms.Form
 
-    Private Sub btnProcesar_Click(sender As Object, e As EventArgs)
+    Private Sub btnProcesar_Click(sender As Object, e As EventArgs) Handles btnProcesar.Click
 
         If DataGridView1.Rows.Count = 0 Then
             MessageBox.Show("Debe seleccionar los productos o servicios a actualizar.", "Sistema", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -25,14 +25,14 @@ Partial Public Class frmAjusteInventario
             Exit Sub
         End If
 
-        If Not EsPorcentajeValido(txtPrecio1.Text) Then
+        If Not EsPorcentajeValido(txtPrecio2.Text) Then
             MessageBox.Show("El rango de utilidad es del 1 al 99 en Precio 2.", "Sistema", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtPrecio2.SelectAll()
             txtPrecio2.Focus()
             Exit Sub
         End If
 
-        If Not EsPorcentajeValido(txtPrecio1.Text) Then
+        If Not EsPorcentajeValido(txtPrecio3.Text) Then
             MessageBox.Show("El rango de utilidad es del 1 al 99 en Precio 3.", "Sistema", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtPrecio3.SelectAll()
             txtPrecio3.Focus()

@@ -93,6 +93,24 @@ Namespace My
                 Return CType(Me("ServerDesarrolloConex"),String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://tasas.example/getTasaBCVWs")>  _
+        Public ReadOnly Property UrlTasaBcv() As String
+            Get
+                Return CType(Me("UrlTasaBcv"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://api.telegram.org/")>  _
+        Public ReadOnly Property UrlApiTelegram() As String
+            Get
+                Return CType(Me("UrlApiTelegram"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
