@@ -55,7 +55,7 @@ Module ModulePrincipal
     Public FechaDiaWEB As Date
 
     'datos usuario de base de datos
-    Public CodUsuarioWEB As Integer = 0
+    Public CodUsuarioWEB As String = ""
 
     Public UrlWeb As String = "https://licencias-api.example/api/"
 
