@@ -7,7 +7,7 @@ Imports ClosedXML.Excel
 Partial Public Class mdiSolreRel
     Inherits System.Windows.Forms.Form
 
-    Private Sub MdiSolreRel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MdiSolreRel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         dfrm = True
 

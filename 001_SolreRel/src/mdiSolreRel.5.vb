@@ -41,7 +41,7 @@ Partial Public Class mdiSolreRel
     End Function
 
 
-    Private Sub mdiSolreRel_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub mdiSolreRel_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         ' Cancel is reset first, so answering No is the only path that keeps the window open.
         e.Cancel = False
@@ -374,7 +374,7 @@ Partial Public Class mdiSolreRel
         frm.ShowDialog()
     End Sub
 
-    Private Sub mdiSolreRel_Resize(sender As Object, e As EventArgs)
+    Private Sub mdiSolreRel_Resize(sender As Object, e As EventArgs) Handles Me.Resize
 
         If dfrm = True Then
 
