@@ -1,0 +1,451 @@
+' Stand-in for Microsoft SQL Server: the T-SQL statements, run one by one. Control flow and variables
+' are run here; each other statement is rewritten (Traductor) and sent to PostgreSQL.
+
+Partial Public Class Sesion
+
+    Private Function NuevoTraductor(f As TSqlFragment, m As Marco) As Traductor
+        Dim tr As New Traductor(f.ScriptTokenStream) With {.Insertados = m.Ins, .Borrados = m.Del}
+        tr.Preparar(f)
+        Return tr
+    End Function
+
+    Private Sub Ejecutar(st As TSqlStatement, m As Marco)
+        Select Case True
+            Case TypeOf st Is BeginEndBlockStatement
+                EjecutarLista(CType(st, BeginEndBlockStatement).StatementList.Statements, m)
+            Case TypeOf st Is DeclareVariableStatement
+                For Each d In CType(st, DeclareVariableStatement).Declarations
+                    Dim v = NuevaVariable(d.DataType)
+                    m.Vars(d.VariableName.Value.Substring(1)) = v
+                    If d.Value IsNot Nothing Then v.Valor = Convertir(Evaluar(d.Value, m), v)
+                Next
+            Case TypeOf st Is SetVariableStatement
+                Dim s = CType(st, SetVariableStatement)
+                Dim v = BuscarVar(s.Variable.Name, m)
+                Dim valor = Evaluar(s.Expression, m)
+                If s.AssignmentKind <> AssignmentKind.Equals Then
+                    valor = Evaluar(s.Expression, m, "@v_" & s.Variable.Name.Substring(1).ToLowerInvariant() & " " & Operador(s.AssignmentKind) & " ")
+                End If
+                v.Valor = Convertir(valor, v)
+            Case TypeOf st Is IfStatement
+                Dim s = CType(st, IfStatement)
+                If Condicion(s.Predicate, m) Then
+                    Ejecutar(s.ThenStatement, m)
+                ElseIf s.ElseStatement IsNot Nothing Then
+                    Ejecutar(s.ElseStatement, m)
+                End If
+            Case TypeOf st Is WhileStatement
+                Dim s = CType(st, WhileStatement)
+                While Condicion(s.Predicate, m)
+                    Try
+                        Ejecutar(s.Statement, m)
+                    Catch ex As BreakExc
+                        Exit While
+                    Catch ex As ContinueExc
+                    End Try
+                End While
+            Case TypeOf st Is BreakStatement : Throw New BreakExc
+            Case TypeOf st Is ContinueStatement : Throw New ContinueExc
+            Case TypeOf st Is ReturnStatement
+                Dim s = CType(st, ReturnStatement)
+                Throw New RetornoExc With {.Valor = If(s.Expression Is Nothing, 0, CInt(Convertir(Evaluar(s.Expression, m), New Variable With {.Tipo = "int"})))}
+            Case TypeOf st Is TryCatchStatement
+                Dim s = CType(st, TryCatchStatement)
+                m.EnTry += 1
+                Try
+                    EjecutarLista(s.TryStatements.Statements, m)
+                    m.EnTry -= 1
+                Catch ex As ErrorSql
+                    m.EnTry -= 1
+                    m.ErrNum = ex.Numero : m.ErrMsg = ex.Message
+                    EjecutarLista(s.CatchStatements.Statements, m)
+                End Try
+            Case TypeOf st Is PrintStatement
+                Salida.Mensaje(False, 0, 0, Convert.ToString(Evaluar(CType(st, PrintStatement).Expression, m)), "", 1)
+            Case TypeOf st Is PredicateSetStatement
+                Dim s = CType(st, PredicateSetStatement)
+                If (s.Options And SetOptions.NoCount) <> 0 Then NoCount = s.IsOn
+            Case TypeOf st Is SetTransactionIsolationLevelStatement, TypeOf st Is SetIdentityInsertStatement, TypeOf st Is SetOnOffStatement
+            Case TypeOf st Is SetCommandStatement
+                For Each c In CType(st, SetCommandStatement).Commands
+                    If TypeOf c Is GeneralSetCommand AndAlso CType(c, GeneralSetCommand).CommandType = GeneralSetCommandType.DateFormat Then
+                        Dim p = CType(c, GeneralSetCommand).Parameter
+                        Dim f = Convert.ToString(If(TypeOf p Is Literal, CType(p, Literal).Value, Evaluar(p, m))).ToUpperInvariant()
+                        Pgx($"SET DateStyle = 'ISO, {If(f.StartsWith("D"), "DMY", If(f.StartsWith("Y"), "YMD", "MDY"))}'")
+                    End If
+                Next
+            Case TypeOf st Is BeginTransactionStatement
+                If TranCount = 0 Then Pgx("BEGIN") : EnvTransaccion(True)
+                TranCount += 1
+            Case TypeOf st Is CommitTransactionStatement
+                If TranCount = 0 Then Throw New ErrorSql(3902, "The COMMIT TRANSACTION request has no corresponding BEGIN TRANSACTION.")
+                TranCount -= 1
+                If TranCount = 0 Then Pgx("COMMIT") : EnvTransaccion(False, 9)
+            Case TypeOf st Is RollbackTransactionStatement
+                If TranCount = 0 Then Throw New ErrorSql(3903, "The ROLLBACK TRANSACTION request has no corresponding BEGIN TRANSACTION.")
+                TranCount = 0
+                Pgx("ROLLBACK") : EnvTransaccion(False, 10)
+            Case TypeOf st Is SaveTransactionStatement
+            Case TypeOf st Is UseStatement
+                Dim n = CType(st, UseStatement).DatabaseName.Value
+                If Not BasesPg.Existe(n) Then Throw New ErrorSql(911, $"Database '{n}' does not exist. Make sure that the name is entered correctly.")
+                Dim viejo = Base
+                Abrir(n)
+                Salida.EnvChange(1, n, viejo)
+            Case TypeOf st Is CreateDatabaseStatement
+                Dim n = CType(st, CreateDatabaseStatement).DatabaseName.Value
+                If BasesPg.Existe(n) Then Throw New ErrorSql(1801, $"Database '{n}' already exists. Choose a different database name.")
+                BasesPg.Crear(n)
+            Case TypeOf st Is DropDatabaseStatement
+                Dim s = CType(st, DropDatabaseStatement)
+                For Each d In s.Databases
+                    If Not BasesPg.Existe(d.Value) Then
+                        If s.IsIfExists Then Continue For
+                        Throw New ErrorSql(3701, $"Cannot drop the database '{d.Value}', because it does not exist or you do not have permission.")
+                    End If
+                    If d.Value.Equals(Base, StringComparison.OrdinalIgnoreCase) Then Throw New ErrorSql(3702, $"Cannot drop database ""{d.Value}"" because it is currently in use.")
+                    BasesPg.Borrar(d.Value)
+                Next
+            Case TypeOf st Is ExecuteStatement
+                EjecutarExec(CType(st, ExecuteStatement), m)
+            Case TypeOf st Is DeclareCursorStatement
+                Dim s = CType(st, DeclareCursorStatement)
+                m.Cursores(s.Name.Value) = New Cursor With {.Consulta = s.CursorDefinition.Select}
+            Case TypeOf st Is OpenCursorStatement
+                Dim c = m.Cursores(CType(st, OpenCursorStatement).Cursor.Name.Value)
+                Dim tr = NuevoTraductor(c.Consulta, m)
+                c.Filas = If(Correr(tr.Texto(c.Consulta), tr, m, False), New List(Of Object()))
+                c.Pos = 0
+            Case TypeOf st Is FetchCursorStatement
+                Dim s = CType(st, FetchCursorStatement)
+                Dim c = m.Cursores(s.Cursor.Name.Value)
+                If c.Pos < c.Filas.Count Then
+                    Dim f = c.Filas(c.Pos)
+                    c.Pos += 1
+                    For i = 0 To s.IntoVariables.Count - 1
+                        Dim v = BuscarVar(s.IntoVariables(i).Name, m)
+                        v.Valor = Convertir(f(i), v)
+                    Next
+                    FetchStatus = 0
+                Else
+                    FetchStatus = -1
+                End If
+            Case TypeOf st Is CloseCursorStatement
+            Case TypeOf st Is DeallocateCursorStatement
+                m.Cursores.Remove(CType(st, DeallocateCursorStatement).Cursor.Name.Value)
+            Case TypeOf st Is RaiseErrorStatement
+                Dim s = CType(st, RaiseErrorStatement)
+                Throw New ErrorSql(50000, Convert.ToString(Evaluar(s.FirstParameter, m)))
+            Case TypeOf st Is ThrowStatement
+                Dim s = CType(st, ThrowStatement)
+                If s.ErrorNumber Is Nothing Then Throw New ErrorSql(CInt(If(TypeOf m.ErrNum Is DBNull, 50000, m.ErrNum)), Convert.ToString(m.ErrMsg))
+                Throw New ErrorSql(CInt(Evaluar(s.ErrorNumber, m)), Convert.ToString(Evaluar(s.Message, m)))
+            Case TypeOf st Is ProcedureStatementBody
+                GuardarProcedimiento(CType(st, ProcedureStatementBody))
+                Done(m, 0, 0)
+            Case TypeOf st Is TriggerStatementBody
+                GuardarDisparador(CType(st, TriggerStatementBody))
+                Done(m, 0, 0)
+            Case TypeOf st Is DropProcedureStatement
+                Dim s = CType(st, DropProcedureStatement)
+                For Each o In s.Objects
+                    If Modificar("DELETE FROM sys.tsql_modules WHERE lower(name::text) = lower(@n) AND type = 'P'", o.BaseIdentifier.Value) = 0 AndAlso Not s.IsIfExists Then
+                        Throw New ErrorSql(3701, $"Cannot drop the procedure '{o.BaseIdentifier.Value}', because it does not exist or you do not have permission.", 11)
+                    End If
+                Next
+            Case TypeOf st Is DropTriggerStatement
+                Dim s = CType(st, DropTriggerStatement)
+                For Each o In s.Objects
+                    If Not BorrarDisparador(o.BaseIdentifier.Value) AndAlso Not s.IsIfExists Then
+                        Throw New ErrorSql(3701, $"Cannot drop the trigger '{o.BaseIdentifier.Value}', because it does not exist or you do not have permission.", 11)
+                    End If
+                Next
+            Case TypeOf st Is EnableDisableTriggerStatement
+                Dim s = CType(st, EnableDisableTriggerStatement)
+                Dim activar = s.TriggerEnforcement = TriggerEnforcement.Enable
+                For Each t In s.TriggerNames
+                    ActivarDisparador(t.BaseIdentifier.Value, activar)
+                Next
+            Case TypeOf st Is SelectStatement AndAlso TypeOf CType(st, SelectStatement).QueryExpression Is QuerySpecification AndAlso
+                 CType(CType(st, SelectStatement).QueryExpression, QuerySpecification).SelectElements.Any(Function(e) TypeOf e Is SelectSetVariable)
+                AsignarSelect(CType(st, SelectStatement), m)
+            Case Else
+                EjecutarSql(st, m)
+        End Select
+    End Sub
+
+    Private Shared Function Operador(k As AssignmentKind) As String
+        Select Case k
+            Case AssignmentKind.AddEquals : Return "+"
+            Case AssignmentKind.SubtractEquals : Return "-"
+            Case AssignmentKind.MultiplyEquals : Return "*"
+            Case AssignmentKind.DivideEquals : Return "/"
+            Case Else : Return "+"
+        End Select
+    End Function
+
+    Private Sub EnvTransaccion(empieza As Boolean, Optional tipo As Integer = 8)
+        If empieza Then
+            descriptor += 1
+            Salida.EnvChangeBytes(8, BitConverter.GetBytes(descriptor), {})
+        Else
+            Salida.EnvChangeBytes(tipo, {}, BitConverter.GetBytes(descriptor))
+        End If
+    End Sub
+
+    ' ---------- variables and expressions ----------
+
+    Private Function BuscarVar(nombre As String, m As Marco) As Variable
+        Dim v As Variable = Nothing
+        If Not m.Vars.TryGetValue(nombre.Substring(1), v) Then Throw New ErrorSql(137, $"Must declare the scalar variable ""{nombre}"".", 15)
+        Return v
+    End Function
+
+    Public Shared Function NuevaVariable(dt As DataTypeReference) As Variable
+        Dim v As New Variable With {.Tipo = dt.Name.BaseIdentifier.Value.ToLowerInvariant()}
+        Dim p = TryCast(dt, ParameterizedDataTypeReference)
+        If p IsNot Nothing Then
+            If (v.Tipo = "decimal" OrElse v.Tipo = "numeric") Then v.Escala = If(p.Parameters.Count > 1, CInt(p.Parameters(1).Value), 0)
+            If p.Parameters.Count > 0 AndAlso Not TypeOf p.Parameters(0) Is MaxLiteral AndAlso v.Tipo.Contains("char") Then v.Largo = CInt(p.Parameters(0).Value)
+        End If
+        If v.Tipo = "money" Then v.Escala = 4
+        Return v
+    End Function
+
+    Public Shared Function Convertir(valor As Object, v As Variable) As Object
+        If valor Is Nothing OrElse TypeOf valor Is DBNull Then Return DBNull.Value
+        Dim ci = Globalization.CultureInfo.InvariantCulture
+        Try
+            Select Case v.Tipo
+                Case "int", "integer" : Return CInt(Math.Truncate(Convert.ToDecimal(valor, ci)))
+                Case "bigint" : Return CLng(Math.Truncate(Convert.ToDecimal(valor, ci)))
+                Case "smallint", "tinyint" : Return CShort(Math.Truncate(Convert.ToDecimal(valor, ci)))
+                Case "bit" : Return CShort(If(TypeOf valor Is Boolean, If(CBool(valor), 1, 0), If(Convert.ToDecimal(valor, ci) <> 0, 1, 0)))
+                Case "decimal", "numeric", "money", "smallmoney", "dec"
+                    Dim d = Convert.ToDecimal(valor, ci)
+                    Return If(v.Escala >= 0, Math.Round(d, Math.Min(v.Escala, 28), MidpointRounding.AwayFromZero), d)
+                Case "float" : Return Convert.ToDouble(valor, ci)
+                Case "real" : Return Convert.ToSingle(valor, ci)
+                Case "varchar", "nvarchar", "char", "nchar", "text", "ntext", "sysname"
+                    Dim s = If(TypeOf valor Is DateTime, CDate(valor).ToString("MMM d yyyy h:mmtt", ci), Convert.ToString(valor, ci))
+                    If v.Largo > 0 AndAlso s.Length > v.Largo Then s = s.Substring(0, v.Largo)
+                    Return s
+                Case "datetime", "datetime2", "smalldatetime", "date"
+                    If TypeOf valor Is DateTime Then Return valor
+                    Return DateTime.Parse(Convert.ToString(valor, ci), ci)
+                Case Else : Return valor
+            End Select
+        Catch ex As Exception When Not TypeOf ex Is ErrorSql
+            Throw New ErrorSql(245, $"Conversion failed when converting the value '{valor}' to data type {v.Tipo}.")
+        End Try
+    End Function
+
+    Private Function Evaluar(e As ScalarExpression, m As Marco, Optional prefijo As String = "") As Object
+        If TypeOf e Is IntegerLiteral Then Return CInt(CType(e, IntegerLiteral).Value)
+        If TypeOf e Is StringLiteral AndAlso prefijo = "" Then Return CType(e, StringLiteral).Value
+        If TypeOf e Is NullLiteral Then Return DBNull.Value
+        If TypeOf e Is VariableReference AndAlso prefijo = "" Then Return BuscarVar(CType(e, VariableReference).Name, m).Valor
+        Dim tr = NuevoTraductor(e, m)
+        Dim filas = Correr("SELECT " & prefijo & "(" & tr.Texto(e) & ")", tr, m, False)
+        Return If(filas Is Nothing OrElse filas.Count = 0, DBNull.Value, filas(0)(0))
+    End Function
+
+    Private Function Condicion(p As BooleanExpression, m As Marco) As Boolean
+        Dim tr = NuevoTraductor(p, m)
+        Dim filas = Correr("SELECT CASE WHEN " & tr.Texto(p) & " THEN 1 ELSE 0 END", tr, m, False)
+        Return CInt(filas(0)(0)) = 1
+    End Function
+
+    Private Sub AsignarSelect(st As SelectStatement, m As Marco)
+        Dim q = CType(st.QueryExpression, QuerySpecification)
+        Dim tr = NuevoTraductor(st, m)
+        Dim filas = Correr(tr.Texto(st), tr, m, False)
+        If filas Is Nothing OrElse filas.Count = 0 Then Return
+        Dim ultima = filas(filas.Count - 1)
+        For i = 0 To q.SelectElements.Count - 1
+            Dim sv = TryCast(q.SelectElements(i), SelectSetVariable)
+            If sv Is Nothing Then Continue For
+            Dim v = BuscarVar(sv.Variable.Name, m)
+            v.Valor = Convertir(ultima(i), v)
+        Next
+    End Sub
+
+    ' ---------- statements for PostgreSQL ----------
+
+    Private Shared Function EsDml(st As TSqlStatement) As Boolean
+        Return TypeOf st Is InsertStatement OrElse TypeOf st Is UpdateStatement OrElse TypeOf st Is DeleteStatement OrElse TypeOf st Is MergeStatement
+    End Function
+
+    Private Sub EjecutarSql(st As TSqlStatement, m As Marco)
+        Dim tr = NuevoTraductor(st, m)
+        Dim nombres As Dictionary(Of String, String) = Nothing
+        Dim sql = Reescribir(st, tr, m, nombres)
+        If sql Is Nothing Then Return
+        Dim dml = EsDml(st)
+        Dim abrir = dml AndAlso Not EnTransaccion()
+        If abrir Then Pgx("BEGIN") : implicita = True
+        Try
+            Correr(sql, tr, m, True, nombres)
+            Dim filasSt = Filas
+            If dml Then ProcesarDisparadores(m)
+            Filas = filasSt
+            If abrir Then implicita = False : Pgx("COMMIT")
+            If dml Then
+                Done(m, If(NoCount, 0, &H10), filasSt)
+            ElseIf Not TypeOf st Is SelectStatement OrElse CType(st, SelectStatement).Into IsNot Nothing Then
+                EsquemaCambiado()
+                Done(m, 0, 0)
+            End If
+        Catch ex As Exception
+            If abrir Then implicita = False : Pgx("ROLLBACK")
+            Throw
+        End Try
+    End Sub
+
+    ''' <summary>The PostgreSQL text of a statement, or Nothing when it was carried out here.</summary>
+    Private Function Reescribir(st As TSqlStatement, tr As Traductor, m As Marco, ByRef nombres As Dictionary(Of String, String)) As String
+        Select Case True
+            Case TypeOf st Is SelectStatement
+                Return SqlSelect(CType(st, SelectStatement), tr, nombres)
+            Case TypeOf st Is InsertStatement
+                Dim s = CType(st, InsertStatement).InsertSpecification
+                Dim texto = tr.Texto(st)
+                If s.InsertOption <> InsertOption.Into Then
+                    Return tr.Texto(st.FirstTokenIndex, s.Target.FirstTokenIndex - 1) & "INTO " & tr.Texto(s.Target.FirstTokenIndex, st.LastTokenIndex)
+                End If
+                Return texto
+            Case TypeOf st Is UpdateStatement
+                Return SqlUpdate(CType(st, UpdateStatement), tr)
+            Case TypeOf st Is DeleteStatement
+                Return SqlDelete(CType(st, DeleteStatement), tr)
+            Case TypeOf st Is TruncateTableStatement
+                Return tr.Texto(st).TrimEnd(";"c, " "c) & " RESTART IDENTITY"
+            Case TypeOf st Is CreateTableStatement
+                Return SqlCreateTable(CType(st, CreateTableStatement), tr)
+            Case TypeOf st Is AlterTableAddTableElementStatement
+                Return SqlAlterAdd(CType(st, AlterTableAddTableElementStatement), tr)
+            Case TypeOf st Is AlterTableAlterColumnStatement
+                Return SqlAlterColumn(CType(st, AlterTableAlterColumnStatement), tr)
+            Case TypeOf st Is ViewStatementBody
+                CrearVista(CType(st, ViewStatementBody), tr, m)
+                Return Nothing
+            Case TypeOf st Is CreateIndexStatement
+                Dim t = tr.Texto(st)
+                t = Text.RegularExpressions.Regex.Replace(t, "\bWITH\s*\([^)]*\)", "", Text.RegularExpressions.RegexOptions.IgnoreCase)
+                t = Text.RegularExpressions.Regex.Replace(t, "\bON\s+""?primary""?\s*;?\s*$", "", Text.RegularExpressions.RegexOptions.IgnoreCase)
+                Return t
+            Case TypeOf st Is DropTableStatement
+                Return tr.Texto(st).TrimEnd(";"c, " "c) & " CASCADE"
+            Case Else
+                Return tr.Texto(st)
+        End Select
+    End Function
+
+    Private Function SqlSelect(st As SelectStatement, tr As Traductor, ByRef nombres As Dictionary(Of String, String)) As String
+        Dim q = st.QueryExpression
+        While TypeOf q Is BinaryQueryExpression
+            q = CType(q, BinaryQueryExpression).FirstQueryExpression
+        End While
+        While TypeOf q Is QueryParenthesisExpression
+            q = CType(q, QueryParenthesisExpression).QueryExpression
+        End While
+        Dim spec = TryCast(q, QuerySpecification)
+        nombres = New Dictionary(Of String, String)
+        Dim extra As New Dictionary(Of Integer, String)
+        If spec IsNot Nothing Then
+            For Each e In spec.SelectElements
+                For i = e.FirstTokenIndex To e.LastTokenIndex
+                    Dim t = st.ScriptTokenStream(i)
+                    If t.TokenType = TSqlTokenType.Identifier OrElse t.TokenType = TSqlTokenType.QuotedIdentifier OrElse t.TokenType = TSqlTokenType.AsciiStringLiteral Then
+                        Dim n = If(t.TokenType = TSqlTokenType.AsciiStringLiteral, t.Text.Trim("'"c), Traductor.SinComillas(t.Text))
+                        If Not nombres.ContainsKey(n.ToLowerInvariant()) Then nombres(n.ToLowerInvariant()) = n
+                    End If
+                Next
+                Dim se = TryCast(e, SelectScalarExpression)
+                If se IsNot Nothing AndAlso se.ColumnName Is Nothing AndAlso Not TypeOf se.Expression Is ColumnReferenceExpression Then
+                    extra(se.LastTokenIndex) = " AS ""?column?"""
+                End If
+            Next
+        End If
+        Dim sb As New StringBuilder
+        For i = st.FirstTokenIndex To st.LastTokenIndex
+            If st.Into IsNot Nothing AndAlso i >= st.Into.FirstTokenIndex - 2 AndAlso i <= st.Into.LastTokenIndex Then
+                If st.ScriptTokenStream(i).TokenType = TSqlTokenType.Into OrElse i >= st.Into.FirstTokenIndex Then Continue For
+            End If
+            sb.Append(tr.Texto(i, i))
+            If st.Into Is Nothing AndAlso extra.ContainsKey(i) Then sb.Append(extra(i))
+        Next
+        If st.Into IsNot Nothing Then
+            Dim nombre = st.Into.BaseIdentifier.Value
+            RegistrarNombres(nombres.Values)
+            Return $"CREATE {If(nombre.StartsWith("#"), "TEMP ", "")}TABLE {Traductor.Nombre(nombre)} AS {sb}"
+        End If
+        Return sb.ToString()
+    End Function
+
+    ''' <summary>UPDATE t SET ... FROM t JOIN ... becomes UPDATE t AS ss_u ... FROM (the same FROM) WHERE ss_u.ctid = alias.ctid.</summary>
+    Private Function SqlUpdate(st As UpdateStatement, tr As Traductor) As String
+        Dim u = st.UpdateSpecification
+        Dim sets = String.Join(", ", u.SetClauses.Select(Function(c)
+                                                             Dim a = TryCast(c, AssignmentSetClause)
+                                                             If a Is Nothing OrElse a.Column Is Nothing Then Throw New ErrorSql(50000, "UPDATE SET form not supported by the stand-in")
+                                                             Dim col = a.Column.MultiPartIdentifier.Identifiers.Last().Value
+                                                             Dim valor = tr.Texto(a.NewValue)
+                                                             If a.AssignmentKind <> AssignmentKind.Equals Then valor = Traductor.Nombre(col) & " " & Operador(a.AssignmentKind) & " (" & valor & ")"
+                                                             Return Traductor.Nombre(col) & " = " & valor
+                                                         End Function))
+        Dim destino = TryCast(u.Target, NamedTableReference)
+        Dim where = If(u.WhereClause Is Nothing, "", tr.Texto(u.WhereClause.SearchCondition))
+        If u.FromClause Is Nothing Then
+            Return $"UPDATE {tr.Texto(u.Target)} SET {sets}{If(where <> "", " WHERE " & where, "")}"
+        End If
+        Dim tabla As String = Nothing, alias_ As String = Nothing
+        ResolverDestino(destino, u.FromClause, tr, tabla, alias_)
+        If alias_ Is Nothing Then
+            Return $"UPDATE {tr.Texto(u.Target)} SET {sets} FROM {tr.Texto(u.FromClause.TableReferences(0).FirstTokenIndex, u.FromClause.LastTokenIndex)}{If(where <> "", " WHERE " & where, "")}"
+        End If
+        Return $"UPDATE {tabla} AS ss_u SET {sets} FROM {tr.Texto(u.FromClause.TableReferences(0).FirstTokenIndex, u.FromClause.LastTokenIndex)} WHERE ss_u.ctid = {alias_}.ctid{If(where <> "", " AND (" & where & ")", "")}"
+    End Function
+
+    Private Function SqlDelete(st As DeleteStatement, tr As Traductor) As String
+        Dim d = st.DeleteSpecification
+        Dim destino = TryCast(d.Target, NamedTableReference)
+        Dim where = If(d.WhereClause Is Nothing, "", tr.Texto(d.WhereClause.SearchCondition))
+        If d.FromClause Is Nothing Then
+            Return $"DELETE FROM {tr.Texto(d.Target)}{If(where <> "", " WHERE " & where, "")}"
+        End If
+        Dim tabla As String = Nothing, alias_ As String = Nothing
+        ResolverDestino(destino, d.FromClause, tr, tabla, alias_)
+        If alias_ Is Nothing Then
+            Return $"DELETE FROM {tr.Texto(d.Target)} USING {tr.Texto(d.FromClause.TableReferences(0).FirstTokenIndex, d.FromClause.LastTokenIndex)}{If(where <> "", " WHERE " & where, "")}"
+        End If
+        Return $"DELETE FROM {tabla} AS ss_u USING {tr.Texto(d.FromClause.TableReferences(0).FirstTokenIndex, d.FromClause.LastTokenIndex)} WHERE ss_u.ctid = {alias_}.ctid{If(where <> "", " AND (" & where & ")", "")}"
+    End Function
+
+    ''' <summary>Finds the table reference in FROM that the UPDATE/DELETE target names (by alias or table name).</summary>
+    Private Sub ResolverDestino(destino As NamedTableReference, from As FromClause, tr As Traductor, ByRef tabla As String, ByRef alias_ As String)
+        If destino Is Nothing Then Return
+        Dim nombre = destino.SchemaObject.BaseIdentifier.Value
+        Dim encontrado As NamedTableReference = Nothing
+        Dim buscar As Action(Of TableReference) = Nothing
+        buscar = Sub(t)
+                     If encontrado IsNot Nothing Then Return
+                     If TypeOf t Is NamedTableReference Then
+                         Dim n = CType(t, NamedTableReference)
+                         If (n.Alias IsNot Nothing AndAlso n.Alias.Value.Equals(nombre, StringComparison.OrdinalIgnoreCase)) OrElse
+                            (n.Alias Is Nothing AndAlso n.SchemaObject.BaseIdentifier.Value.Equals(nombre, StringComparison.OrdinalIgnoreCase)) Then encontrado = n
+                     ElseIf TypeOf t Is JoinTableReference Then
+                         buscar(CType(t, JoinTableReference).FirstTableReference)
+                         buscar(CType(t, JoinTableReference).SecondTableReference)
+                     ElseIf TypeOf t Is JoinParenthesisTableReference Then
+                         buscar(CType(t, JoinParenthesisTableReference).Join)
+                     End If
+                 End Sub
+        For Each t In from.TableReferences
+            buscar(t)
+        Next
+        If encontrado Is Nothing Then Return
+        tabla = Traductor.Nombre(encontrado.SchemaObject.BaseIdentifier.Value)
+        alias_ = Traductor.Nombre(If(encontrado.Alias IsNot Nothing, encontrado.Alias.Value, encontrado.SchemaObject.BaseIdentifier.Value))
+    End Sub
+End Class
