@@ -15,6 +15,7 @@ Module Programa
         DirSql = BuscarDirSql()
         For i = 0 To args.Length - 2
             Select Case args(i)
+                Case "--run", "--db" : i += 1
                 Case "--port" : Puerto = CInt(args(i + 1))
                 Case "--pg" : CadenaPg = args(i + 1)
                 Case "--sql" : DirSql = args(i + 1)
@@ -26,6 +27,7 @@ Module Programa
             Console.Error.WriteLine("PostgreSQL: " & ex.Message)
             Return 1
         End Try
+        If args.Contains("--run") Then Return Cargar(args(Array.IndexOf(args, "--run") + 1), If(args.Contains("--db"), args(Array.IndexOf(args, "--db") + 1), "master"))
         Dim oyente As New TcpListener(IPAddress.Loopback, Puerto)
         oyente.Start()
         Console.WriteLine($"SQL Server stand-in listening on 127.0.0.1,{Puerto} (PostgreSQL databases p{Puerto}_*)")
@@ -35,6 +37,34 @@ Module Programa
             Dim hilo As New Threading.Thread(Sub() Call New Conexion(cliente).Atender()) With {.IsBackground = True}
             hilo.Start()
         Loop
+    End Function
+
+    ''' <summary>Loader for T-SQL files (start.sh): batches split on GO lines, $(VAR) from the environment,
+    ''' run in one session as client batches are. Prints FILE:LINE: message and stops at the first failure.</summary>
+    Private Function Cargar(archivo As String, base As String) As Integer
+        Dim sesion As New Sesion(Nothing, base)
+        Dim lineas = File.ReadAllLines(archivo)
+        Dim lote As New StringBuilder, inicio = 1
+        For n = 0 To lineas.Length
+            If n = lineas.Length OrElse Text.RegularExpressions.Regex.IsMatch(lineas(n), "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.IgnoreCase) Then
+                Dim sql = Text.RegularExpressions.Regex.Replace(lote.ToString(), "\$\((\w+)\)", Function(mm) If(Environment.GetEnvironmentVariable(mm.Groups(1).Value), ""))
+                If sql.Trim() <> "" Then
+                    Dim errores = sesion.EjecutarSuelto(sql)
+                    If errores.Count > 0 Then
+                        For Each e In errores
+                            Console.Error.WriteLine($"{archivo}:{inicio + e.Item1 - 1}: {e.Item2}")
+                        Next
+                        sesion.Cerrar()
+                        Return 1
+                    End If
+                End If
+                lote.Clear() : inicio = n + 2
+            Else
+                lote.AppendLine(lineas(n))
+            End If
+        Next
+        sesion.Cerrar()
+        Return 0
     End Function
 
     ''' <summary>The folder sql/ beside the .vbproj (walking up from the binary), for the compatibility SQL.</summary>

@@ -118,8 +118,27 @@ Partial Public Class Sesion
         canal.Enviar(4, b)
     End Sub
 
+    Private Shared ReadOnly Traza As Boolean = Environment.GetEnvironmentVariable("SOLREREL_SQL_TRACE") = "1"
+    Private lineaActual As Integer = 1
+    Private errores As List(Of (Integer, String))
+
+    ''' <summary>Runs a batch without a client (the loader); returns the errors with their lines.</summary>
+    Public Function EjecutarSuelto(sql As String) As List(Of (Integer, String))
+        Empezar()
+        errores = New List(Of (Integer, String))
+        Try
+            EjecutarTexto(sql, New Marco)
+        Catch ex As ErrorSql
+            Informar(ex, Nothing)
+        Catch ex As Exception
+            Informar(New ErrorSql(50000, ex.ToString()), Nothing)
+        End Try
+        Return errores
+    End Function
+
     Private Sub Informar(ex As ErrorSql, m As Marco)
-        Salida.Mensaje(True, ex.Numero, ex.Clase, ex.Message, "", 1)
+        errores?.Add((lineaActual, $"Msg {ex.Numero}: {ex.Message}"))
+        Salida.Mensaje(True, ex.Numero, ex.Clase, ex.Message, "", lineaActual)
         UltError = ex.Numero
         Done(New Marco With {.EnProc = m IsNot Nothing AndAlso m.EnProc}, 2, 0)
     End Sub
@@ -163,6 +182,7 @@ Partial Public Class Sesion
     Public Sub EjecutarLista(sts As IEnumerable(Of TSqlStatement), m As Marco)
         For Each st In sts
             If cancelado Then Throw New ErrorSql(3617, "Operation cancelled by user.", 11)
+            lineaActual = st.StartLine
             Try
                 Ejecutar(st, m)
             Catch ex As ErrorSql When m.EnTry = 0 AndAlso Not m.Silencio
@@ -225,6 +245,7 @@ Partial Public Class Sesion
     ''' the last result set are returned. Errors come back as SQL Server errors.</summary>
     Private Function Correr(sql As String, tr As Traductor, m As Marco, enviar As Boolean, Optional nombres As Dictionary(Of String, String) = Nothing) As List(Of Object())
         Dim filasRes As List(Of Object()) = Nothing
+        If Traza Then Console.Error.WriteLine("PG> " & sql)
         Dim punto = EnTransaccion()
         If punto Then Pgx("SAVEPOINT ss_p")
         Try

@@ -113,6 +113,7 @@ Public Class Traductor
                 End If
                 If Insertados IsNot Nothing AndAlso n.Equals("inserted", StringComparison.OrdinalIgnoreCase) Then Return Insertados
                 If Borrados IsNot Nothing AndAlso n.Equals("deleted", StringComparison.OrdinalIgnoreCase) Then Return Borrados
+                If t.TokenType = TSqlTokenType.Identifier AndAlso sig < Tokens.Count AndAlso Tokens(sig).TokenType = TSqlTokenType.LeftParenthesis Then Return n.ToLowerInvariant()
                 Return Nombre(n)
             Case TSqlTokenType.Dot
                 Dim ant = AnteriorUtil(i)
@@ -260,7 +261,6 @@ Public Class Traductor
         Dim n = node.FunctionName.Value.ToLowerInvariant()
         Dim i = node.FunctionName.FirstTokenIndex
         Select Case n
-            Case "isnull" : Reemplazar(i, "coalesce")
             Case "dateadd", "datediff", "datepart", "datename"
                 If node.Parameters.Count > 0 AndAlso TypeOf node.Parameters(0) Is ColumnReferenceExpression Then
                     Dim p = node.Parameters(0)
