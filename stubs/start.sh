@@ -104,7 +104,8 @@ elif ! dotnet build "$PROJ" -nologo -v q >"$RUN/sqlserver-build.log" 2>&1; then
     warn "the SQL Server stand-in does not build (see $RUN/sqlserver-build.log)"
     grep -E "error" "$RUN/sqlserver-build.log" | head -n 5 >&2
 elif (exec 3<>"/dev/tcp/127.0.0.1/$SOLREREL_SQL_PORT") 2>/dev/null; then
-    warn "port $SOLREREL_SQL_PORT is taken by a process this script did not start"
+    warn "port $SOLREREL_SQL_PORT is taken by a process this script did not start; using it as the stand-in"
+    sql_up=1
 else
     nohup dotnet "$DLL" --port "$SOLREREL_SQL_PORT" >"$RUN/sqlserver.log" 2>&1 </dev/null &
     echo $! >"$RUN/sqlserver.pid"

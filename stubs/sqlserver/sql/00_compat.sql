@@ -11,6 +11,8 @@
 
 CREATE EXTENSION IF NOT EXISTS citext;
 CREATE SCHEMA IF NOT EXISTS sys;
+-- Case-insensitive comparison for catalog names (the stand-in gives text columns the same one).
+CREATE COLLATION IF NOT EXISTS ci (provider = icu, locale = 'und-u-ks-level2', deterministic = false);
 
 -- ---------------------------------------------------------------------------------------------
 -- Dates
@@ -341,10 +343,10 @@ CREATE OR REPLACE FUNCTION sys.bare_name(n text) RETURNS text
     SELECT replace(replace(regexp_replace(n, '^.*\.', ''), '[', ''), ']', '') $$;
 
 CREATE OR REPLACE VIEW sys.objects AS
-    SELECT c.relname::citext AS name,
+    SELECT c.relname::text COLLATE ci AS name,
            c.oid::bigint::integer AS object_id,
-           (CASE WHEN c.relkind = 'v' THEN 'V' ELSE 'U' END)::citext AS type,
-           (CASE WHEN c.relkind = 'v' THEN 'VIEW' ELSE 'USER_TABLE' END)::citext AS type_desc,
+           (CASE WHEN c.relkind = 'v' THEN 'V' ELSE 'U' END)::text COLLATE ci AS type,
+           (CASE WHEN c.relkind = 'v' THEN 'VIEW' ELSE 'USER_TABLE' END)::text COLLATE ci AS type_desc,
            0 AS parent_object_id,
            1 AS schema_id,
            localtimestamp AS create_date,
@@ -353,8 +355,8 @@ CREATE OR REPLACE VIEW sys.objects AS
      WHERE c.relkind IN ('r', 'p', 'v', 'm')
        AND (s.nspname = 'public' OR s.oid = pg_my_temp_schema())
     UNION ALL
-    SELECT m.name, -m.id, m.type,
-           (CASE upper(m.type) WHEN 'P' THEN 'SQL_STORED_PROCEDURE' WHEN 'TR' THEN 'SQL_TRIGGER' ELSE 'SQL_SCALAR_FUNCTION' END)::citext,
+    SELECT m.name::text COLLATE ci, -m.id, m.type::text COLLATE ci,
+           (CASE upper(m.type) WHEN 'P' THEN 'SQL_STORED_PROCEDURE' WHEN 'TR' THEN 'SQL_TRIGGER' ELSE 'SQL_SCALAR_FUNCTION' END)::text COLLATE ci,
            coalesce((SELECT c.oid::bigint::integer FROM pg_class c JOIN pg_namespace s ON s.oid = c.relnamespace
                       WHERE lower(c.relname) = lower(m.parent_table) AND s.nspname = 'public' LIMIT 1), 0),
            1, m.created, m.created
@@ -370,7 +372,7 @@ CREATE OR REPLACE VIEW sys.views AS
 
 CREATE OR REPLACE VIEW sys.columns AS
     SELECT a.attrelid::bigint::integer AS object_id,
-           a.attname::citext AS name,
+           a.attname::text COLLATE ci AS name,
            a.attnum::integer AS column_id,
            a.atttypid::bigint::integer AS system_type_id,
            (NOT a.attnotnull) AS is_nullable,
