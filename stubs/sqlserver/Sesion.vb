@@ -120,6 +120,7 @@ Partial Public Class Sesion
 
     Private Shared ReadOnly Traza As Boolean = Environment.GetEnvironmentVariable("SOLREREL_SQL_TRACE") = "1"
     Private lineaActual As Integer = 1
+    Private sentenciaActual As String = ""
     Private errores As List(Of (Integer, String))
 
     ''' <summary>Runs a batch without a client (the loader); returns the errors with their lines.</summary>
@@ -138,6 +139,7 @@ Partial Public Class Sesion
 
     Private Sub Informar(ex As ErrorSql, m As Marco)
         errores?.Add((lineaActual, $"Msg {ex.Numero}: {ex.Message}"))
+        If errores Is Nothing Then Console.Error.WriteLine($"[{Base}] Msg {ex.Numero}: {ex.Message}{vbLf}    in: {Left(sentenciaActual, 400)}")
         Salida.Mensaje(True, ex.Numero, ex.Clase, ex.Message, "", lineaActual)
         UltError = ex.Numero
         Done(New Marco With {.EnProc = m IsNot Nothing AndAlso m.EnProc}, 2, 0)
@@ -183,6 +185,7 @@ Partial Public Class Sesion
         For Each st In sts
             If cancelado Then Throw New ErrorSql(3617, "Operation cancelled by user.", 11)
             lineaActual = st.StartLine
+            If Not m.Silencio AndAlso Not m.EnProc OrElse sentenciaActual = "" Then sentenciaActual = Traductor.TextoDe(st)
             Try
                 Ejecutar(st, m)
             Catch ex As ErrorSql When m.EnTry = 0 AndAlso Not m.Silencio

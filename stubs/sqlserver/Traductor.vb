@@ -95,6 +95,14 @@ Public Class Traductor
         Return s
     End Function
 
+    Public Shared Function TextoDe(f As TSqlFragment) As String
+        Dim sb As New StringBuilder
+        For i = f.FirstTokenIndex To Math.Min(f.LastTokenIndex, f.FirstTokenIndex + 400)
+            sb.Append(f.ScriptTokenStream(i).Text)
+        Next
+        Return sb.ToString().Replace(vbCr, " ").Replace(vbLf, " ")
+    End Function
+
     Public Shared Function SinComillas(t As String) As String
         If t.StartsWith("[") Then Return t.Substring(1, t.Length - 2).Replace("]]", "]")
         If t.StartsWith("""") Then Return t.Substring(1, t.Length - 2).Replace("""""", """")
