@@ -130,12 +130,14 @@ CREATE OR REPLACE FUNCTION len(s text) RETURNS integer
 CREATE OR REPLACE FUNCTION replicate(s text, n integer) RETURNS text
     LANGUAGE sql IMMUTABLE AS $$ SELECT CASE WHEN n < 0 THEN NULL ELSE repeat(s, n) END $$;
 
--- CHARINDEX(find, in [, start]): 1-based position, 0 when absent; case-insensitive.
+-- CHARINDEX(find, in [, start]): 1-based position, 0 when absent; case-insensitive. The search
+-- runs under the deterministic collation "C" on lowered text, since PostgreSQL refuses strpos
+-- under the stand-in's nondeterministic collation of text columns.
 CREATE OR REPLACE FUNCTION charindex(f text, s text, st integer DEFAULT 1) RETURNS integer
     LANGUAGE sql IMMUTABLE AS $$
     SELECT CASE WHEN f IS NULL OR s IS NULL THEN NULL
-                WHEN strpos(lower(substr(s, greatest(st, 1))), lower(f)) = 0 THEN 0
-                ELSE strpos(lower(substr(s, greatest(st, 1))), lower(f)) + greatest(st, 1) - 1 END $$;
+                WHEN strpos(lower(substr(s, greatest(st, 1))) COLLATE "C", lower(f) COLLATE "C") = 0 THEN 0
+                ELSE strpos(lower(substr(s, greatest(st, 1))) COLLATE "C", lower(f) COLLATE "C") + greatest(st, 1) - 1 END $$;
 
 -- String "+": 'A' + B joins the two strings; NULL on either side gives NULL, as in SQL Server.
 CREATE OR REPLACE FUNCTION sys.text_plus(a text, b text) RETURNS text
@@ -190,7 +192,7 @@ BEGIN
         ELSIF c = '\' AND i < n THEN
             r := r || substr(f, i + 1, 1); k := 2;
         ELSIF c = '''' OR c = '"' THEN
-            k := strpos(substr(f, i + 1), c);
+            k := strpos(substr(f, i + 1) COLLATE "C", c COLLATE "C");
             IF k = 0 THEN k := n - i + 1; r := r || substr(f, i + 1);
             ELSE r := r || substr(f, i + 1, k - 1); k := k + 1; END IF;
         ELSE
@@ -221,16 +223,17 @@ BEGIN
     RETURN v::text;
 END $$;
 
+-- The pattern is read under collation "C" (the stand-in's text collation would make 'M' = 'm').
 -- The pattern and culture are polymorphic, as in PostgreSQL's own format(text, VARIADIC "any"),
 -- so that format('%s ...', ...) with a string first argument still resolves to PostgreSQL's.
 CREATE OR REPLACE FUNCTION format(d timestamp, f anycompatible) RETURNS text
-    LANGUAGE sql IMMUTABLE AS $$ SELECT sys.net_date_format(d, f::text) $$;
+    LANGUAGE sql IMMUTABLE AS $$ SELECT sys.net_date_format(d, f::text COLLATE "C") $$;
 CREATE OR REPLACE FUNCTION format(d timestamp, f anycompatible, culture anycompatible) RETURNS text
-    LANGUAGE sql IMMUTABLE AS $$ SELECT sys.net_date_format(d, f::text) $$;
+    LANGUAGE sql IMMUTABLE AS $$ SELECT sys.net_date_format(d, f::text COLLATE "C") $$;
 CREATE OR REPLACE FUNCTION format(v numeric, f anycompatible) RETURNS text
-    LANGUAGE sql IMMUTABLE AS $$ SELECT sys.net_number_format(v, f::text) $$;
+    LANGUAGE sql IMMUTABLE AS $$ SELECT sys.net_number_format(v, f::text COLLATE "C") $$;
 CREATE OR REPLACE FUNCTION format(v integer, f anycompatible) RETURNS text
-    LANGUAGE sql IMMUTABLE AS $$ SELECT sys.net_number_format(v::numeric, f::text) $$;
+    LANGUAGE sql IMMUTABLE AS $$ SELECT sys.net_number_format(v::numeric, f::text COLLATE "C") $$;
 
 -- CONVERT(varchar, date, style) for the styles the project passes: 23 (yyyy-mm-dd), 103
 -- (dd/mm/yyyy), 120 (yyyy-mm-dd hh:mi:ss) and 121; any other style gives the ODBC form (120).
@@ -340,7 +343,7 @@ CREATE TABLE IF NOT EXISTS sys.tsql_modules (
 -- 'tempdb..#t' -> '#t'.
 CREATE OR REPLACE FUNCTION sys.bare_name(n text) RETURNS text
     LANGUAGE sql IMMUTABLE AS $$
-    SELECT replace(replace(regexp_replace(n, '^.*\.', ''), '[', ''), ']', '') $$;
+    SELECT replace(replace(regexp_replace(n COLLATE "C", '^.*\.', ''), '[', ''), ']', '') $$;
 
 CREATE OR REPLACE VIEW sys.objects AS
     SELECT c.relname::text COLLATE ci AS name,
