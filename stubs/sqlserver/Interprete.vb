@@ -291,7 +291,7 @@ Partial Public Class Sesion
             Filas = filasSt
             If abrir Then implicita = False : Pgx("COMMIT")
             If dml Then
-                Done(m, If(NoCount, 0, &H10), filasSt)
+                Done(m, If(NoCount, 0, &H10), filasSt, If(TypeOf st Is InsertStatement, &HC3, If(TypeOf st Is DeleteStatement, &HC4, &HC5)))
             ElseIf Not TypeOf st Is SelectStatement OrElse CType(st, SelectStatement).Into IsNot Nothing Then
                 EsquemaCambiado()
                 Done(m, 0, 0)

@@ -100,10 +100,10 @@ Partial Public Class Sesion
         cancelado = False
     End Sub
 
-    Private Sub Done(m As Marco, estado As Integer, filas As Long)
+    Private Sub Done(m As Marco, estado As Integer, filas As Long, Optional orden As Integer = &HC1)
         If m IsNot Nothing AndAlso m.Silencio Then Return
         ultimoDonePos = Salida.Ms.Length
-        Salida.Done(If(m IsNot Nothing AndAlso m.EnProc, &HFF, &HFD), estado Or 1, filas)
+        Salida.Done(If(m IsNot Nothing AndAlso m.EnProc, &HFF, &HFD), estado Or 1, filas, orden)
         ultimoDoneFin = Salida.Ms.Length
     End Sub
 
@@ -185,7 +185,7 @@ Partial Public Class Sesion
         For Each st In sts
             If cancelado Then Throw New ErrorSql(3617, "Operation cancelled by user.", 11)
             lineaActual = st.StartLine
-            If Not m.Silencio AndAlso Not m.EnProc OrElse sentenciaActual = "" Then sentenciaActual = Traductor.TextoDe(st)
+            If Not m.Silencio Then sentenciaActual = Traductor.TextoDe(st)
             Try
                 Ejecutar(st, m)
             Catch ex As ErrorSql When m.EnTry = 0 AndAlso Not m.Silencio

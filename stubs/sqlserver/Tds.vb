@@ -144,8 +144,8 @@ Public Class EscritorTds
     End Sub
 
     ''' <summary>DONE (&HFD), DONEPROC (&HFE) or DONEINPROC (&HFF).</summary>
-    Public Sub Done(token As Integer, estado As Integer, filas As Long)
-        Byte1(token) : U16(estado) : U16(&HC1) : I64(filas)
+    Public Sub Done(token As Integer, estado As Integer, filas As Long, Optional orden As Integer = &HC1)
+        Byte1(token) : U16(estado) : U16(orden) : I64(filas)
     End Sub
 
     Public Sub ReturnStatus(v As Integer)

@@ -337,18 +337,37 @@ Public Class Traductor
 
     Private Sub Convertir(node As TSqlFragment, dt As DataTypeReference, p As ScalarExpression, estilo As ScalarExpression)
         ' CONVERT(type, x [, style]) -> CAST((x) AS type), or the date text of that style
+        Dim textoEstilo = If(estilo Is Nothing, "", Texto(estilo))
         Borrar(node.FirstTokenIndex, p.FirstTokenIndex - 1)
         Borrar(p.LastTokenIndex + 1, node.LastTokenIndex)
         Dim tipo = TipoPg(dt)
         If estilo IsNot Nothing AndAlso EsTipoTexto(dt) Then
             Reemplazar(node.FirstTokenIndex, "CAST(sys.convert_date_text((")
-            Reemplazar(node.LastTokenIndex, ")::timestamp, " & Texto(estilo) & ") AS " & tipo & ")")
+            Reemplazar(node.LastTokenIndex, ")::timestamp, " & textoEstilo & ") AS " & tipo & ")")
         Else
             Reemplazar(node.FirstTokenIndex, "CAST((")
             Reemplazar(node.LastTokenIndex, ") AS " & tipo & ")")
         End If
         Bloquear(node.FirstTokenIndex, p.FirstTokenIndex - 1)
         Bloquear(p.LastTokenIndex + 1, node.LastTokenIndex)
+    End Sub
+
+    ''' <summary>CASE with one branch cast to a number and others not: SQL Server converts the others
+    ''' (type precedence), PostgreSQL refuses; cast them too.</summary>
+    Public Overrides Sub Visit(node As SearchedCaseExpression)
+        Dim ramas As New List(Of ScalarExpression)(node.WhenClauses.Select(Function(w) w.ThenExpression))
+        If node.ElseExpression IsNot Nothing Then ramas.Add(node.ElseExpression)
+        Dim tipo As DataTypeReference = Nothing
+        For Each r In ramas
+            Dim dt = If(TypeOf r Is CastCall, CType(r, CastCall).DataType, If(TypeOf r Is ConvertCall, CType(r, ConvertCall).DataType, Nothing))
+            If dt IsNot Nothing AndAlso {"int", "bigint", "smallint", "decimal", "numeric"}.Contains(dt.Name.BaseIdentifier.Value.ToLowerInvariant()) Then tipo = dt
+        Next
+        If tipo Is Nothing Then Return
+        For Each r In ramas
+            If TypeOf r Is CastCall OrElse TypeOf r Is ConvertCall OrElse TypeOf r Is Literal Then Continue For
+            Antes(r.FirstTokenIndex, "CAST((")
+            Despues(r.LastTokenIndex, ") AS " & TipoPg(tipo) & ")")
+        Next
     End Sub
 
     Public Overrides Sub Visit(node As WithCtesAndXmlNamespaces)
