@@ -270,7 +270,7 @@ Public Class Traductor
         Dim i = node.FunctionName.FirstTokenIndex
         Select Case n
             Case "dateadd", "datediff", "datepart", "datename"
-                If node.Parameters.Count > 0 AndAlso TypeOf node.Parameters(0) Is ColumnReferenceExpression Then
+                If node.Parameters.Count > 0 AndAlso Not TypeOf node.Parameters(0) Is StringLiteral AndAlso node.Parameters(0).FirstTokenIndex = node.Parameters(0).LastTokenIndex Then
                     Dim p = node.Parameters(0)
                     Borrar(p.FirstTokenIndex, p.LastTokenIndex)
                     Reemplazar(p.FirstTokenIndex, "'" & Tokens(p.FirstTokenIndex).Text.ToLowerInvariant() & "'")
@@ -306,6 +306,14 @@ Public Class Traductor
     Private Sub Envolver(e As ScalarExpression)
         Antes(e.FirstTokenIndex, "(")
         Despues(e.LastTokenIndex, ")::text COLLATE ""und-x-icu""")
+    End Sub
+
+    Public Overrides Sub Visit(node As ExistsPredicate)
+        ' ScriptDom starts the predicate at the subquery's parenthesis, after EXISTS
+        If Tokens(node.FirstTokenIndex).Text.Equals("exists", StringComparison.OrdinalIgnoreCase) Then Return
+        Dim ant = AnteriorUtil(node.FirstTokenIndex)
+        If ant >= 0 AndAlso Tokens(ant).Text.Equals("exists", StringComparison.OrdinalIgnoreCase) Then Borrar(ant, ant)
+        Antes(node.FirstTokenIndex, "EXISTS ")
     End Sub
 
     Public Overrides Sub Visit(node As LikePredicate)
