@@ -77,6 +77,7 @@ after_migration() {
 }
 
 if [ "${1:-}" = "--after-migration" ]; then
+    : >"$RUN/seed.log"
     after_migration
     exit $failed
 fi

@@ -322,6 +322,28 @@ BEGIN
 END $$;
 
 -- ---------------------------------------------------------------------------------------------
+-- Strings stored into number and date columns (INSERT ... SELECT @v where @v is nvarchar, SET
+-- Precio1 = @p with a string parameter): SQL Server converts them implicitly, so these casts are
+-- allowed on assignment. Needs the superuser the stand-in connects as; a string that is no
+-- number or date raises an error, as in SQL Server.
+-- ---------------------------------------------------------------------------------------------
+DO $$
+DECLARE
+    src text;
+    dst text;
+BEGIN
+    IF (SELECT rolsuper FROM pg_roles WHERE rolname = current_user) THEN
+        FOREACH src IN ARRAY ARRAY['text', 'varchar'] LOOP
+            FOREACH dst IN ARRAY ARRAY['smallint', 'integer', 'bigint', 'numeric', 'double precision', 'timestamp', 'date'] LOOP
+                IF NOT EXISTS (SELECT 1 FROM pg_cast WHERE castsource = src::regtype AND casttarget = dst::regtype) THEN
+                    EXECUTE pg_catalog.format('CREATE CAST (%s AS %s) WITH INOUT AS ASSIGNMENT', src, dst);
+                END IF;
+            END LOOP;
+        END LOOP;
+    END IF;
+END $$;
+
+-- ---------------------------------------------------------------------------------------------
 -- Catalog: sys.objects, sys.tables, sys.columns, sysobjects, OBJECT_ID, IDENT_CURRENT.
 -- Tables and views come from pg_class (schema public and this session's temp schema).
 -- Procedures and triggers, which the stand-in keeps as T-SQL text, come from sys.tsql_modules.
