@@ -54,9 +54,10 @@ Public Class ServicioBalanzas
     End Sub
 
     ''' <summary>
-    ''' Writes ruta\balanza{codbalanza}.txt for the host's DS_Balanza_Conf row, one line per product
-    ''' "CodProd;Descrip;Precio" with the price tipopvp picks, in the row's moneda and with its
-    ''' separador_decimal. Returns False when the host has no row.
+    ''' Writes ruta\balanza{codbalanza}.txt for the host's DS_Balanza_Conf row, one line per active
+    ''' product of the principal branch, "CodProd;Descrip;Precio": tipopvp picks price 1 to 3, moneda USD
+    ''' takes it from SAPROD_10 (Pvpdolar) and any other from SAPROD, written with separador_decimal.
+    ''' Returns False when the host has no row.
     ''' </summary>
     Public Shared Function GenerarArchivoBalanza(ByVal hostname As String) As Boolean
         Dim conf As DataTable = Consultar("SELECT * FROM DS_Balanza_Conf WHERE hostname = @hostname", "@hostname", hostname)
@@ -65,26 +66,25 @@ Public Class ServicioBalanzas
             Return False
         End If
         Dim fila As DataRow = conf.Rows(0)
-        Dim campoPrecio As String = "Precio" & CInt(fila("tipopvp"))
-        Dim moneda As String = fila("moneda").ToString
+        Dim sucursal As DataTable = BaseDatos.HacerQuery("SELECT * FROM sucursales WHERE principal = 'S'", CadenaConex)
+        If sucursal.Rows.Count = 0 Then
+            RegistrarLog(Now & " No hay sucursal principal en sucursales")
+            Return False
+        End If
+        With sucursal.Rows(0)
+            CadenaConexSucursales = "Data Source=" & .Item("servidor") & ";Initial Catalog=" & .Item("basededatos") & ";User ID =" & .Item("usuario") & ";Password=" & .Item("clave") & ""
+        End With
+
+        Dim n As Integer = CInt(fila("tipopvp"))
+        Dim sql As String = "SELECT p.CodProd, p.Descrip, p.Precio" & n & " AS Precio FROM SAPROD p WHERE p.Activo = 1 ORDER BY p.CodProd"
+        If fila("moneda").ToString = "USD" Then
+            sql = "SELECT p.CodProd, p.Descrip, d.Pvpdolar" & n & " AS Precio FROM SAPROD p INNER JOIN SAPROD_10 d ON d.CodProd = p.CodProd WHERE p.Activo = 1 ORDER BY p.CodProd"
+        End If
+        Dim productos As DataTable = BaseDatos.HacerQuery(sql, CadenaConexSucursales)
         Dim separador As String = fila("separador_decimal").ToString
-
-        BuscarDatosSaint(CadenaConex)
-        Dim sucursal As DataTable = Consultar("SELECT CodTipoBd FROM sucursales WHERE basededatos = @bd", "@bd", BDNameGranGardano)
-        If sucursal.Rows.Count > 0 Then CodigoMoneda = sucursal.Rows(0)("CodTipoBd").ToString
-        SiglasIsoBase = BuscarTipoMonedaBd("SiglasIsoBase", CodigoMoneda).ToString
-        SiglasIsoRef = BuscarTipoMonedaBd("SiglasIsoRef", CodigoMoneda).ToString
-        TipoRep = BuscarTipoMonedaBd("TipoRep", CodigoMoneda).ToString
-
-        Dim productos As DataTable = BaseDatos.HacerQuery("SELECT CodProd, Descrip, " & campoPrecio & " AS Precio FROM SAPROD ORDER BY CodProd", CadenaConex)
         Using sw As New StreamWriter(fila("ruta").ToString & "\balanza" & fila("codbalanza").ToString & ".txt", False)
             For Each p As DataRow In productos.Rows
-                Dim precio As Double = CDbl(p("Precio"))
-                ' The ERP keeps prices in the base currency; the reference currency goes through the rate.
-                If moneda = SiglasIsoRef And moneda <> SiglasIsoBase And Factor > 0 Then
-                    precio = If(TipoRep = "/", precio / Factor, precio * Factor)
-                End If
-                sw.WriteLine(p("CodProd").ToString.Trim & ";" & p("Descrip").ToString.Trim & ";" & precio.ToString("0.00", CultureInfo.InvariantCulture).Replace(".", separador))
+                sw.WriteLine(p("CodProd").ToString.Trim & ";" & p("Descrip").ToString.Trim & ";" & CDbl(p("Precio")).ToString("0.00", CultureInfo.InvariantCulture).Replace(".", separador))
             Next
         End Using
         Return True
