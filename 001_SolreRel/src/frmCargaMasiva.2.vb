@@ -50,16 +50,16 @@ Partial Public Class frmCargaMasiva
     End Sub
 
 
-    Private Sub cmdExportar_MouseHover(sender As Object, e As EventArgs)
+    Private Sub cmdExportar_MouseHover(sender As Object, e As EventArgs) Handles cmdExportar.MouseHover
         cmdExportar.BackColor = Color.Orange
     End Sub
 
-    Private Sub cmdExportar_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub cmdExportar_MouseLeave(sender As Object, e As EventArgs) Handles cmdExportar.MouseLeave
         cmdExportar.BackColor = Color.FromArgb(71, 122, 229)
     End Sub
 
 
-    Private Sub cmdExportar_Click(sender As Object, e As EventArgs)
+    Private Sub cmdExportar_Click(sender As Object, e As EventArgs) Handles cmdExportar.Click
         Try
             Cursor.Current = Cursors.WaitCursor
             ' Data starts on row 2 because row 1 holds the column headers.
@@ -113,16 +113,16 @@ Partial Public Class frmCargaMasiva
         ' and failure alike.
         Cursor.Current = Cursors.Default
     End Sub
-    Private Sub btnCerrar_Click(sender As Object, e As EventArgs)
+    Private Sub btnCerrar_Click(sender As Object, e As EventArgs) Handles btnCerrar.Click
         ' Abort tells the caller that the form was closed without completing a load.
         Me.DialogResult = DialogResult.Abort
     End Sub
 
-    Private Sub btnProcesar_MouseHover(sender As Object, e As EventArgs)
+    Private Sub btnProcesar_MouseHover(sender As Object, e As EventArgs) Handles btnProcesar.MouseHover
         btnProcesar.BackColor = Color.Orange
     End Sub
 
-    Private Sub btnProcesar_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub btnProcesar_MouseLeave(sender As Object, e As EventArgs) Handles btnProcesar.MouseLeave
         btnProcesar.BackColor = Color.FromArgb(71, 122, 229)
     End Sub
 

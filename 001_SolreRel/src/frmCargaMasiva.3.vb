@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public Class frmCargaMasiva
     Inherits Form
 
-    Private Sub btnProcesar_Click(sender As Object, e As EventArgs)
+    Private Sub btnProcesar_Click(sender As Object, e As EventArgs) Handles btnProcesar.Click
         Cursor.Current = Cursors.WaitCursor
 
         If DataGridView1.Rows.Count > 0 Then
