@@ -1,50 +1,215 @@
 Imports System.Windows.Forms
+Imports SolreRel
 
+''' <summary>
+''' One test per report form: each opens as its menu handler does, picks SUCURSAL UNO (seq 1) and January
+''' 2025, and checks the seeded documents (stubs/sqlserver/sql/31_seed_sucursal1.sql) in the table frmReporte binds.
+''' </summary>
 Public Class ReportesFormsTests
 
+    Private Shared ReadOnly Desde As New Date(2025, 1, 1), Hasta As New Date(2025, 1, 31)
+
     ''' <summary>
-    ''' Opens the form as its menu handler does (New, then ShowDialog), picks the branch seq (0 leaves the
-    ''' combo as it loads) and the dates, clicks Procesar and closes whatever window that opens. Returns the
-    ''' table frmReporte bound (Nothing when no report opened) and the text of any message shown.
+    ''' Opens a T (New, then ShowDialog), picks the branch seq (0 leaves the combo as it loads) and the dates,
+    ''' runs ajuste, clicks Procesar, then Cerrar. Returns the table frmReporte bound (Nothing when none
+    ''' opened); the messages shown go to mensajes.
     ''' </summary>
-    Private Shared Function Procesar(frm As Form, seq As Integer, Optional desde As Date = Nothing, Optional hasta As Date = Nothing) As Tuple(Of DataTable, String)
-        Dim tabla As DataTable = Nothing, mensaje As String = ""
-        Dim control = Function(nombre As String) frm.Controls.Find(nombre, True).FirstOrDefault()
-        Dim abierto As New Timer With {.Interval = 50}
-        AddHandler abierto.Tick,
-            Sub()
-                abierto.Stop()
-                If seq > 0 Then CType(control("cmbEmpresa"), ComboBox).SelectedValue = seq
-                If desde <> Nothing Then CType(control("dtpFechaInicial"), DateTimePicker).Value = desde
-                If hasta <> Nothing Then CType(control("dtpFechaFinal"), DateTimePicker).Value = hasta
-                Dim ventana As New Timer With {.Interval = 50}
-                AddHandler ventana.Tick,
-                    Sub()
-                        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot frm).ToList()
-                            If TypeOf f Is SolreRel.frmReporte Then
-                                tabla = CType(CType(f, SolreRel.frmReporte).ReportViewer1.LocalReport.DataSources(0).Value, DataTable)
-                            Else
-                                Dim campo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                mensaje &= If(campo Is Nothing, f.Text, CStr(campo.GetValue(f)))
-                            End If
-                            f.Close()
-                        Next
-                    End Sub
-                ventana.Start()
-                CType(control("cmdProcesar"), Button).PerformClick()
-                ventana.Stop()
-                CType(control("cmdCerrar"), Button).PerformClick()
-            End Sub
-        abierto.Start()
-        frm.ShowDialog()
-        Return Tuple.Create(tabla, mensaje)
+    Private Shared Function Reporte(Of T As {Form, New})(Optional ByVal seq As Integer = 1, Optional ByVal ajuste As Action(Of T) = Nothing,
+                                                         Optional ByVal mensajes As List(Of String) = Nothing) As DataTable
+        Entorno.Preparar()
+        Dim tabla As DataTable = Nothing
+        Using v = New Ventanas().Al(Of T)(
+                Sub(f)
+                    Dim c = Function(n As String) f.Controls.Find(n, True).FirstOrDefault()
+                    If seq > 0 Then CType(c("cmbEmpresa"), ComboBox).SelectedValue = seq
+                    If c("dtpFechaInicial") IsNot Nothing Then CType(c("dtpFechaInicial"), DateTimePicker).Value = Desde
+                    If c("dtpFechaFinal") IsNot Nothing Then CType(c("dtpFechaFinal"), DateTimePicker).Value = Hasta
+                    ajuste?.Invoke(f)
+                    CType(c("cmdProcesar"), Button).PerformClick()
+                    CType(c("cmdCerrar"), Button).PerformClick()
+                End Sub).Al(Of frmReporte)(
+                Sub(r)
+                    tabla = CType(r.ReportViewer1.LocalReport.DataSources.FirstOrDefault()?.Value, DataTable)
+                    r.Close()
+                End Sub)
+            Dim frm As New T
+            frm.ShowDialog()
+            mensajes?.AddRange(v.Mensajes)
+        End Using
+        Return tabla
+    End Function
+
+    Private Shared Function Suma(ByVal t As DataTable, ByVal columna As String) As Decimal
+        Return CDec(t.Compute("SUM(" & columna & ")", ""))
     End Function
 
     <Fact>
     Public Sub SinSucursalPideEmpresa()
-        Dim r = Procesar(New SolreRel.frmReporteIGTF, 0)
-        Assert.Null(r.Item1)
-        Assert.Equal("Debe seleccionar una empresa. Verifique.", r.Item2)
+        Dim mensajes As New List(Of String)
+        Assert.Null(Reporte(Of frmReporteIGTF)(0, Nothing, mensajes))
+        Assert.Equal({"Debe seleccionar una empresa. Verifique."}, mensajes)
+    End Sub
+
+    <Fact>
+    Public Sub Facturas()
+        Dim t = Reporte(Of frmReporteFacturas)(1, Sub(f) f.chkNev.Checked = False)
+        Assert.Equal({"FACF0000001", "FACF0000002", "DEVD0000001"}, t.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("NumeroD"))))
+        Assert.Equal(974.4D, Suma(t, "MtoTotal"))
+    End Sub
+
+    <Fact>
+    Public Sub ProductosFac()
+        Dim t = Reporte(Of frmReporteProductosFac)()
+        Assert.Equal(4, t.Rows.Count)
+        Assert.Equal(3D, Suma(t, "Cantidad"))
+        Assert.Equal(840D, Suma(t, "SubTotal"))
+    End Sub
+
+    <Fact>
+    Public Sub ProductosFacturados()
+        Dim t = Reporte(Of frmReporteProductosFacturados)()
+        Assert.Equal(5, t.Rows.Count)
+        Assert.Equal(5D, Suma(t, "Cantidad"))
+        Dim jamon = t.Select("Sku = 'P003'").Single()
+        Assert.Equal("CHARCUTERIA", jamon("Familia"))
+        Assert.Equal(15D, CDec(jamon("PrecioSkuREF")))
+    End Sub
+
+    <Fact>
+    Public Sub FormasPago()
+        Dim t = Reporte(Of frmReporteFormasPago)()
+        Assert.Equal(3, t.Rows.Count)
+        Assert.Equal(458.4D, CDec(t.Select("Descrip = 'EFECTIVO'").Single()("TotalBs")))
+        Assert.Equal(696D, CDec(t.Select("Descrip = 'VENTAS A CREDITO'").Single()("TotalUsd")))
+    End Sub
+
+    <Fact>
+    Public Sub LibroVentaIva()
+        Dim t = Reporte(Of frmReporteLibroVentaIva)()
+        Assert.Equal(2, t.Rows.Count)
+        Assert.Equal(38.4D, CDec(t.Select("Numero = 'F0000001'").Single()("ImpuestoC")))
+        Assert.Equal(96D, CDec(t.Select("Numero = 'F0000002'").Single()("ImpuestoNC")))
+    End Sub
+
+    <Fact>
+    Public Sub ComisionVendedor()
+        Dim t = Reporte(Of frmReporteComisionVendedor)()
+        Assert.Equal(3, t.Rows.Count)
+        Assert.Equal(18D, Suma(t, "Comision"))
+        Assert.Equal(840D, Suma(t, "MontoNeto"))
+    End Sub
+
+    <Fact>
+    Public Sub TransaccionesContado()
+        Dim t = Reporte(Of frmReporteTransaccionesContado)()
+        Assert.Equal({"F0000001", "N0000001"}, t.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("NumeroD"))))
+        Assert.Equal(458.4D, Suma(t, "TotalBs"))
+    End Sub
+
+    <Fact>
+    Public Sub TransaccionesCredito()
+        Dim t = Reporte(Of frmReporteTransaccionesCredito)()
+        Assert.Equal("F0000002", t.Rows.Cast(Of DataRow).Single()("NumeroD"))
+        Assert.Equal(17.4D, CDec(t.Rows(0)("CreditoUsd")))
+    End Sub
+
+    <Fact>
+    Public Sub CuentasXCobrar()
+        Dim t = Reporte(Of frmReporteCuentasXCobrar)()
+        Assert.Equal("MARIA PEREZ", t.Rows.Cast(Of DataRow).Single()("Cliente"))
+        Assert.Equal(696D, CDec(t.Rows(0)("Saldo")))
+    End Sub
+
+    <Fact>
+    Public Sub Productos()
+        Dim t = Reporte(Of frmReporteProductos)()
+        Assert.Equal({"ARROZ 1KG", "HARINA 1KG", "JAMON 1KG"}, t.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Descrip"))))
+        Assert.Equal(160D, Suma(t, "Existen"))
+    End Sub
+
+    <Fact>
+    Public Sub ListadePrecios()
+        Dim t = Reporte(Of frmReporteListadePrecios)()
+        Assert.Equal(3, t.Rows.Count)
+        Assert.Equal(15D, CDec(t.Select("CodProd = 'P003'").Single()("Pvpdolar1")))
+    End Sub
+
+    <Fact>
+    Public Sub MovUnidades()
+        Dim t = Reporte(Of frmReporteMovUnidades)()
+        Assert.Equal(6, t.Rows.Count)
+        Assert.Equal(10D, Suma(t, "Entrada"))
+        Assert.Equal(-5D, Suma(t, "Salida"))
+    End Sub
+
+    <Fact>
+    Public Sub CostoExistencias()
+        Dim t = Reporte(Of frmReporteCostoExistencias)()
+        Assert.Equal(3, t.Rows.Count)
+        Assert.Equal(12000D, Suma(t, "CostoExistencias"))
+        Assert.Equal(300D, Suma(t, "CostoExistenciasUsd"))
+    End Sub
+
+    <Fact>
+    Public Sub ReposicionQuincenal()
+        Dim t = Reporte(Of frmReporteReposicionQuincenal)()
+        Assert.Equal(3, t.Rows.Count)
+        Assert.Equal(2D, CDec(t.Select("CodItem = 'P002'").Single()("Cantidad")))
+        Assert.Equal(2D, CDec(t.Select("CodItem = 'P001'").Single()("UtilidadUsd")))
+    End Sub
+
+    <Fact>
+    Public Sub ProductosLote()
+        Dim t = Reporte(Of frmReporteProductosLote)()
+        Dim lote = t.Rows.Cast(Of DataRow).Single()
+        Assert.Equal("L0001", lote("NroLote"))
+        Assert.Equal("CHARCUTERIA", lote("Instancia"))
+    End Sub
+
+    <Fact>
+    Public Sub ProductoSinMov()
+        ' On 20/01/2025 only P003 was sold.
+        Dim t = Reporte(Of frmReporteProductoSinMov)(1, Sub(f)
+                                                             f.dtpFechaInicial.Value = New Date(2025, 1, 20)
+                                                             f.dtpFechaFinal.Value = New Date(2025, 1, 20)
+                                                         End Sub)
+        Assert.Equal({"P001", "P002"}, t.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("CodProd"))))
+    End Sub
+
+    <Fact>
+    Public Sub Compras()
+        Dim t = Reporte(Of frmReporteCompras)()
+        Assert.Equal("C0000001", t.Rows.Cast(Of DataRow).Single()("NumeroD"))
+        Assert.Equal(928D, CDec(t.Rows(0)("Total")))
+    End Sub
+
+    <Fact>
+    Public Sub CompraPen()
+        Dim t = Reporte(Of frmReporteCompraPen)()
+        Assert.Equal("OC000001", t.Rows.Cast(Of DataRow).Single()("NumeroD"))
+        Assert.Equal(200D, CDec(t.Rows(0)("Total")))
+    End Sub
+
+    <Fact>
+    Public Sub ProductosComprados()
+        Dim t = Reporte(Of frmReporteProductosComprados)()
+        Dim arroz = t.Rows.Cast(Of DataRow).Single()
+        Assert.Equal(10D, CDec(arroz("Cantidad")))
+        Assert.Equal(20D, CDec(arroz("TotalUsd")))
+    End Sub
+
+    <Fact>
+    Public Sub CuentasXPagar()
+        Dim t = Reporte(Of frmReporteCuentasXPagar)()
+        Assert.Equal("DISTRIBUIDORA UNO C.A.", t.Rows.Cast(Of DataRow).Single()("Proveedor"))
+        Assert.Equal(928D, CDec(t.Rows(0)("Saldo")))
+    End Sub
+
+    <Fact>
+    Public Sub CierreSimplitPOS()
+        Dim t = Reporte(Of frmCierreSimplitPOS)()
+        Assert.Equal(4, t.Rows.Count)
+        Assert.Equal(5D, Suma(t, "Cantidad"))
     End Sub
 
 End Class
