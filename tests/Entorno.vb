@@ -1,3 +1,4 @@
+Imports System.Diagnostics
 Imports System.IO
 Imports System.Reflection
 Imports System.Windows.Forms
@@ -33,11 +34,18 @@ Public Module Entorno
         ModulePrincipal.LeerArchivoConfiguracionBD()
     End Sub
 
-    ''' <summary>Configurar, then (once per test run) the splash and its migration.</summary>
+    ''' <summary>Configurar, then (once per test run) the splash and its migration, then the seed's rows that
+    ''' need SolreRel's own tables (stubs/start.sh --after-migration).</summary>
     Public Sub Preparar()
         Configurar()
         If preparado Then Return
         Application.Run(New SplashPreciosDs())
+        Dim raiz = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", ".."))
+        If File.Exists(Path.Combine(raiz, "stubs", "start.sh")) Then
+            Dim p = Process.Start(New ProcessStartInfo("bash", "stubs/start.sh --after-migration") With {.WorkingDirectory = raiz, .UseShellExecute = False})
+            p.WaitForExit()
+            If p.ExitCode <> 0 Then Throw New InvalidOperationException("stubs/start.sh --after-migration failed")
+        End If
         preparado = True
     End Sub
 
