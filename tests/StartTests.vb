@@ -1,0 +1,83 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports SolreRel
+
+Public Class StartTests
+
+    Private Shared Function Filas(sql As String, Optional bd As String = Entorno.BaseDatosPrincipal) As DataTable
+        Return BaseDatos.HacerQuery(sql, Entorno.Conexion(bd))
+    End Function
+
+    <Fact>
+    Public Sub LaMigracionDelSplashCreaLasTablasDeLaPrincipalYDeLasSucursales()
+        Entorno.Preparar()
+        Assert.Equal(66, Filas("SELECT CodMenu FROM SolreRelMenu").Rows.Count)
+        Assert.NotEqual(0, Filas("SELECT Resp FROM DsPermisoMenu").Rows.Count)
+        Assert.Equal(1, Filas("SELECT COUNT(1) FROM sys.objects WHERE object_id=OBJECT_ID('SP_DsPermisoMenu')").Rows(0)(0))
+        Assert.Equal(1, Filas("SELECT COUNT(1) FROM sys.objects WHERE object_id=OBJECT_ID('SolreRelCon') AND type='U'").Rows(0)(0))
+        Assert.Equal({124, 124}, Filas("SELECT Revision FROM sucursales ORDER BY seq").AsEnumerable().Select(Function(r) CInt(r(0))))
+        For Each sucursal In {"Sucursal1", "Sucursal2"}
+            Assert.Equal(12, Filas("SELECT CodTipoBd FROM SolreRelMoneda", sucursal).Rows.Count)
+            Assert.Equal(Filas("SELECT CodProd FROM SAPROD", sucursal).Rows.Count, Filas("SELECT CodProd FROM SAPROD_10", sucursal).Rows.Count)
+            Assert.Equal(1, Filas("SELECT COUNT(1) FROM sys.objects WHERE object_id=OBJECT_ID('VW_ADM_SAACXP_DS') AND type='V'", sucursal).Rows(0)(0))
+            Assert.Equal(1, Filas("SELECT COUNT(1) FROM sys.objects WHERE object_id=OBJECT_ID('SP_SolreRel_Qry')", sucursal).Rows(0)(0))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub LaClaveViajaCifradaEnConfiguracionIni()
+        Entorno.Configurar()
+        Try
+            ModulePrincipal.CrearArchivoConfiguracionBD("srv", "bd", "usr", "Clave.Ñ 2024")
+            Dim lineas = File.ReadAllLines(Path.Combine(Environment.CurrentDirectory, "configuracion.ini"))
+            Assert.Equal({"srv", "bd", "usr"}, lineas.Take(3))
+            Assert.NotEqual("Clave.Ñ 2024", lineas(3))
+            ModulePrincipal.LeerArchivoConfiguracionBD()
+            Assert.Equal("Clave.Ñ 2024", ModulePrincipal.BDpass)
+            Assert.Equal("Data Source=srv;Initial Catalog=bd;User ID =usr;Password=Clave.Ñ 2024", ModulePrincipal.CadenaConex)
+        Finally
+            Entorno.Configurar()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SinConfiguracionIniAbreFrmBdConexYSuArchivoSirveAlSiguienteInicio()
+        Entorno.Configurar()
+        Dim ini = Path.Combine(Environment.CurrentDirectory, "configuracion.ini")
+        Try
+            File.Delete(ini)
+            Dim claves As New Queue(Of String)({"mala", Entorno.Clave})
+            Using v As New Ventanas()
+                v.Al(Of frmBdConex)(Sub(f)
+                                        f.txtServidor.Text = Entorno.Servidor
+                                        f.txtBaseDatos.Text = "Sucursal1"
+                                        f.txtUsuario.Text = Entorno.Usuario
+                                        While Not f.IsDisposed AndAlso claves.Count > 0
+                                            f.txtClave.Text = claves.Dequeue()
+                                            f.btnGuardar.PerformClick()
+                                        End While
+                                    End Sub)
+                ModulePrincipal.LeerArchivoConfiguracionBD()
+                Assert.Equal({"No se pudo conectar con la base de datos"}, v.Mensajes)
+            End Using
+            ModulePrincipal.LeerArchivoConfiguracionBD()
+            Assert.Equal("Sucursal1", ModulePrincipal.BDName)
+            Assert.True(BaseDatos.ProbarConexion(ModulePrincipal.CadenaConex))
+        Finally
+            Entorno.Configurar()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ElServicioDeLicenciasRechazaYNoQuedaLicenciaGuardada()
+        Entorno.Preparar()
+        ModulePrincipal.UrlWeb = ModulePrincipal.BuscarUrlConex()
+        Assert.StartsWith("http://127.0.0.1:" & Entorno.PuertoWeb, ModulePrincipal.UrlWeb)
+        Using v As New Ventanas()
+            ModulePrincipal.VerificarSerial()
+            Assert.Contains("Problemas al VALIDAR LICENCIA", Assert.Single(v.Mensajes))
+        End Using
+        Assert.Equal(0, Filas("SELECT Id FROM SolreRelCon").Rows.Count)
+    End Sub
+
+End Class
