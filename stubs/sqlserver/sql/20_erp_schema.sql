@@ -42,10 +42,12 @@ CREATE TABLE SSNIVL (
     CONSTRAINT PK_SSNIVL PRIMARY KEY (CodNivl)
 )
 GO
--- A user's level is read from SData2 (character 193) and SData1 (character 77).
+-- A user's level is read from SData2 (character 193) and SData1 (character 77); frmLoginPermiso
+-- compares Password as stored.
 CREATE TABLE SSUSRS (
     CodUsua varchar(10) NOT NULL,
     Descrip varchar(40) NULL,
+    Password varchar(20) NULL,
     SData1 varchar(255) NULL,
     SData2 varchar(255) NULL,
     CONSTRAINT PK_SSUSRS PRIMARY KEY (CodUsua)
@@ -188,7 +190,9 @@ CREATE TABLE SAPROD (
     Existen decimal(28,4) NOT NULL DEFAULT 0,
     ExUnidad decimal(28,4) NOT NULL DEFAULT 0,
     Minimo decimal(28,4) NOT NULL DEFAULT 0,
+    Maximo decimal(28,4) NOT NULL DEFAULT 0,
     Pedido decimal(28,4) NOT NULL DEFAULT 0,
+    Compro decimal(28,4) NOT NULL DEFAULT 0,
     EsExento smallint NOT NULL DEFAULT 0,
     EsImport smallint NOT NULL DEFAULT 0,
     EsPesa smallint NOT NULL DEFAULT 0,
@@ -500,6 +504,7 @@ CREATE TABLE SAITEMFAC (
 )
 GO
 CREATE TABLE SATAXVTA (
+    CodSucu varchar(5) NOT NULL DEFAULT '00000',
     TipoFac varchar(1) NOT NULL,
     NumeroD varchar(20) NOT NULL,
     CodTaxs varchar(5) NOT NULL,

@@ -10,14 +10,14 @@ INSERT INTO SACONF (CodSucu, Descrip, RIF, NroSerial, KeySerial, IdVersion, Fact
 VALUES ('00000', 'SOLREREL PRINCIPAL C.A.', 'J-00000000-0', 'SR-PPAL-0001', 'KS-PPAL-0001', 9070300, 40.00, 40.00, 1, 1, '$', '202501')
 GO
 
--- Levels and users. A user's level is CONVERT(INT, SData2[193] + SData1[77]): '0' + '1' is level
+-- Levels and users (passwords 1234 and 5678, for frmLoginPermiso). A user's level is CONVERT(INT, SData2[193] + SData1[77]): '0' + '1' is level
 -- 1, '0' + '2' is level 2. SolreRel's migration gives level 1 every menu (DsPermisoMenu Resp 1)
 -- and every other level none.
 INSERT INTO SSNIVL (CodNivl, Descrip) VALUES (1, 'ADMINISTRADOR')
 INSERT INTO SSNIVL (CodNivl, Descrip) VALUES (2, 'VENDEDOR')
 GO
-INSERT INTO SSUSRS (CodUsua, Descrip, SData1, SData2) VALUES ('001', 'ADMINISTRADOR', REPLICATE('0', 76) + '1', REPLICATE('0', 193))
-INSERT INTO SSUSRS (CodUsua, Descrip, SData1, SData2) VALUES ('VEND01', 'VENDEDOR UNO', REPLICATE('0', 76) + '2', REPLICATE('0', 193))
+INSERT INTO SSUSRS (CodUsua, Descrip, Password, SData1, SData2) VALUES ('001', 'ADMINISTRADOR', '1234', REPLICATE('0', 76) + '1', REPLICATE('0', 193))
+INSERT INTO SSUSRS (CodUsua, Descrip, Password, SData1, SData2) VALUES ('VEND01', 'VENDEDOR UNO', '5678', REPLICATE('0', 76) + '2', REPLICATE('0', 193))
 GO
 
 -- SolreRel's own table of branch connections. It is not created by the migration, which only adds
