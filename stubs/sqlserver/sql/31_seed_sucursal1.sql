@@ -7,13 +7,12 @@
 --   P003 JAMON 1KG    cost 400 prices 600 / 560 / 520   USD 10   -> 15 / 14 / 13        stock 10
 --   P004 (inactive), S001 ENTREGA A DOMICILIO (service) cost 40, prices 80, USD 1.00 -> 2.00
 --   sales:     F0000001 cash 338.40 (2 x P001 + 1 x P002; IVA 38.40, IGTF 10.15),
---              F0000002 credit 788.80 (1 x P003 + 1 x S001 by M01, 10 % commission = 8.00),
---              D0000001 return of 60.00 (1 x P002),
+--              F0000002 credit 696.00 (1 x P003), D0000001 return of 60.00 (1 x P002),
 --              N0000001 delivery note 120.00 (2 x P002), E0000001 open ticket 139.20 (1 x P001)
 --   stock limits (Minimo/Maximo): P001 10/60, P002 20/150, P003 5/15
 --   users 001 (level 1, password 1234) and VEND01 (level 2, password 5678)
 --   purchases: C0000001 invoice 928.00 (10 x P001 at 80 + IVA), OC000001 order 200.00 (5 x P002)
---   receivable F0000002 balance 788.80 (USD 19.72), payable C0000001 balance 928.00 (USD 23.20)
+--   receivable F0000002 balance 696.00 (USD 17.40), payable C0000001 balance 928.00 (USD 23.20)
 
 INSERT INTO SACONF (CodSucu, Descrip, RIF, NroSerial, KeySerial, IdVersion, Factor, FactorM, UsaFactorM, EsMoneda, SimbFac, MesCurso)
 VALUES ('00000', 'SUCURSAL UNO C.A.', 'J-00000001-1', 'SR-SUC1-0001', 'KS-SUC1-0001', 9070300, 40.00, 40.00, 1, 1, '$', '202501')
@@ -113,19 +112,17 @@ INSERT INTO SATAXVTA (TipoFac, NumeroD, CodTaxs, TGravable, MtoTax, Monto, Fecha
 INSERT INTO SAIPAVTA (TipoFac, NumeroD, CodPago, Descrip, Monto) VALUES ('A', 'F0000001', '01', 'EFECTIVO', 338.40)
 INSERT INTO TaSpIPaVtaV2 (TipoFac, NumeroD, Descrip, Monto, NroLote, FechaE) VALUES ('A', 'F0000001', 'EFECTIVO', 338.40, '', '2025-01-15 10:30:00')
 GO
--- F0000002: credit invoice, 1 x P003 at 600 and 1 x S001 at 80 done by M01 (both taxed).
+-- F0000002: credit invoice, 1 x P003 at 600 (taxed).
 INSERT INTO SAFACT (CodSucu, TipoFac, NumeroD, NroCtrol, CodClie, Descrip, ID3, CodVend, CodUbic, CodUsua, CodEsta, Signo, Factor, FechaE, FechaI, FechaT, FechaV,
-    Monto, MtoTax, MtoTotal, TGravable, TExento, TotalPrd, TotalSrv, CostoPrd, CostoSrv, Contado, Credito, MtoComiVta)
+    Monto, MtoTax, MtoTotal, TGravable, TExento, TotalPrd, CostoPrd, Contado, Credito, MtoComiVta)
 VALUES ('00000', 'A', 'F0000002', '00-0000002', 'C002', 'MARIA PEREZ', 'V-22222222', 'V01', '01', '001', 'CAJA01', 1, 40.00,
     '2025-01-20 15:00:00', '2025-01-20 15:00:00', '2025-01-20 15:00:00', '2025-02-19 00:00:00',
-    680.00, 108.80, 788.80, 680.00, 0, 600.00, 80.00, 400.00, 40.00, 0, 788.80, 13.60)
+    600.00, 96.00, 696.00, 600.00, 0, 600.00, 400.00, 0, 696.00, 12.00)
 INSERT INTO SAITEMFAC (CodSucu, TipoFac, NumeroD, NroLinea, CodItem, CodUbic, CodVend, Descrip1, Signo, Cantidad, Precio, PriceO, TotalItem, Costo, MtoTax, EsExento, EsServ, FechaE)
 VALUES ('00000', 'A', 'F0000002', 1, 'P003', '01', 'V01', 'JAMON 1KG', 1, 1, 600.00, 600.00, 600.00, 400.00, 96.00, 0, 0, '2025-01-20 15:00:00')
-INSERT INTO SAITEMFAC (CodSucu, TipoFac, NumeroD, NroLinea, CodItem, CodUbic, CodVend, CodMeca, Descrip1, Signo, Cantidad, Precio, PriceO, TotalItem, Costo, MtoTax, EsExento, EsServ, FechaE)
-VALUES ('00000', 'A', 'F0000002', 2, 'S001', '01', 'V01', 'M01', 'ENTREGA A DOMICILIO', 1, 1, 80.00, 80.00, 80.00, 40.00, 12.80, 0, 1, '2025-01-20 15:00:00')
-INSERT INTO SATAXVTA (TipoFac, NumeroD, CodTaxs, TGravable, MtoTax, Monto, FechaE) VALUES ('A', 'F0000002', 'IVA', 680.00, 16.00, 108.80, '2025-01-20 15:00:00')
-INSERT INTO SAIPAVTA (TipoFac, NumeroD, CodPago, Descrip, Monto) VALUES ('A', 'F0000002', '99', 'CREDITO', 788.80)
-INSERT INTO TaSpIPaVtaV2 (TipoFac, NumeroD, Descrip, Monto, NroLote, FechaE) VALUES ('A', 'F0000002', 'CREDITO', 788.80, '', '2025-01-20 15:00:00')
+INSERT INTO SATAXVTA (TipoFac, NumeroD, CodTaxs, TGravable, MtoTax, Monto, FechaE) VALUES ('A', 'F0000002', 'IVA', 600.00, 16.00, 96.00, '2025-01-20 15:00:00')
+INSERT INTO SAIPAVTA (TipoFac, NumeroD, CodPago, Descrip, Monto) VALUES ('A', 'F0000002', '99', 'CREDITO', 696.00)
+INSERT INTO TaSpIPaVtaV2 (TipoFac, NumeroD, Descrip, Monto, NroLote, FechaE) VALUES ('A', 'F0000002', 'CREDITO', 696.00, '', '2025-01-20 15:00:00')
 GO
 -- D0000001: return of 1 x P002 from F0000001.
 INSERT INTO SAFACT (CodSucu, TipoFac, NumeroD, NumeroR, NroCtrol, CodClie, Descrip, ID3, CodVend, CodUbic, CodUsua, CodEsta, Signo, Factor, FechaE, FechaI, FechaT, FechaV,
@@ -160,8 +157,8 @@ INSERT INTO SAACXC (CodSucu, CodClie, TipoCxC, NumeroD, NroCtrol, Document, CodV
     Monto, MontoNeto, MtoTax, BaseImpo, Saldo, MontoMEx, SaldoMEx, EsLibroI)
 VALUES ('00000', 'C002', '10', 'F0000002', '00-0000002', 'FACTURA F0000002', 'V01', '001', 'CAJA01', 40.00,
     '2025-01-20 15:00:00', '2025-01-20 15:00:00', '2025-01-20 15:00:00', '2025-02-19 00:00:00',
-    788.80, 680.00, 108.80, 680.00, 788.80, 19.72, 19.72, 1)
-INSERT INTO SATAXCXC (NroPpal, CodSucu, CodTaxs, TGravable, MtoTax, Monto) VALUES (1, '00000', 'IVA', 680.00, 16.00, 108.80)
+    696.00, 600.00, 96.00, 600.00, 696.00, 17.40, 17.40, 1)
+INSERT INTO SATAXCXC (NroPpal, CodSucu, CodTaxs, TGravable, MtoTax, Monto) VALUES (1, '00000', 'IVA', 600.00, 16.00, 96.00)
 GO
 
 -- Purchases --------------------------------------------------------------------------------
