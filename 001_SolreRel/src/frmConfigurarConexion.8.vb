@@ -490,6 +490,10 @@ Partial Public Class frmConfigurarConexion
                         rbSinIvaPvp.Checked = True
                     End If
 
+                    ' The currency types are the chosen branch's own SolreRelMoneda rows.
+                    cmbTipoMoneda.DataSource = BaseDatos.HacerQuery("SELECT CodTipoBd,Descrip FROM SolreRelMoneda ORDER BY CodTipoBd", CadenaConexSucursal)
+                    cmbTipoMoneda.DisplayMember = "Descrip"
+                    cmbTipoMoneda.ValueMember = "CodTipoBd"
                     cmbTipoMoneda.SelectedValue = dt.Rows(0).Item("CodTipoBd")
                     'textBoxes
                     txtMonedaBase.Text = BuscarTipoMonedaBd("CodIsoBase", dt.Rows(0).Item("CodTipoBd"))
