@@ -62,11 +62,10 @@ Public Class frmTomaInventario
                 For Each fila As DataGridViewRow In contados
                     Dim codigo As String = fila.Cells(0).Value
                     Dim conteo As Decimal = CDec(fila.Cells(3).Value)
-                    If NonQueryParam("UPDATE SAEXIS SET Existen=@Existen WHERE CodProd=@CodProd AND CodUbic=@CodUbic", cn, tr,
-                                     New SqlParameter("@Existen", conteo), New SqlParameter("@CodProd", codigo), New SqlParameter("@CodUbic", deposito)) = 0 Then
-                        NonQueryParam("INSERT INTO SAEXIS (CodProd,CodUbic,Existen) VALUES (@CodProd,@CodUbic,@Existen)", cn, tr,
-                                      New SqlParameter("@CodProd", codigo), New SqlParameter("@CodUbic", deposito), New SqlParameter("@Existen", conteo))
-                    End If
+                    NonQueryParam("IF EXISTS (SELECT 1 FROM SAEXIS WHERE CodProd=@CodProd AND CodUbic=@CodUbic) " &
+                                  "UPDATE SAEXIS SET Existen=@Existen WHERE CodProd=@CodProd AND CodUbic=@CodUbic " &
+                                  "ELSE INSERT INTO SAEXIS (CodProd,CodUbic,Existen) VALUES (@CodProd,@CodUbic,@Existen)", cn, tr,
+                                  New SqlParameter("@Existen", conteo), New SqlParameter("@CodProd", codigo), New SqlParameter("@CodUbic", deposito))
                     NonQueryParam("UPDATE SAPROD SET Existen=(SELECT SUM(Existen) FROM SAEXIS WHERE CodProd=@CodProd) WHERE CodProd=@CodProd", cn, tr, New SqlParameter("@CodProd", codigo))
                 Next
                 NonQueryParam("INSERT INTO DsAuditoria (Usuario,Estacion,FechaCaso,Caso,NroDocument,NroDocAfect,FechaDoc,Modulo,Empresa) VALUES (@Usuario,@Estacion,GETDATE(),@Caso,'0','0',GETDATE(),'PROCESOS / INVENTARIO / TOMA DE INVENTARIO',@Empresa)", cn, tr,
