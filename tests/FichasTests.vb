@@ -218,9 +218,6 @@ Public Class FichasTests
     Public Sub ExportarCargaLosPreciosDeUnaHojaEnLosCodigosQueLaSucursalTiene()
         Entorno.Preparar()
         Dim r = Hoja("importar", 6, {"P002", "HARINA 1KG", 1.1, 1.6, 1.5, 1.4}, {"NOEXISTE", "X", 1, 1, 1, 1})
-        ' The SQL Server stand-in keeps a trigger's SET NOCOUNT ON on the session, pooled connections included
-        ' (an UPDATE then counts -1); a fresh connection counts as SQL Server does.
-        SqlConnection.ClearAllPools()
         Try
             Dim mensajes = Abrir(New frmExportar, Sub(f)
                                                       f.cmbEmpresa.SelectedValue = 2

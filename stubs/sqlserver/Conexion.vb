@@ -6,7 +6,7 @@ Public Class Conexion
     Private ReadOnly cliente As TcpClient
     Private ReadOnly canal As CanalTds
     Private sesion As Sesion
-    Private ReadOnly cola As New BlockingCollection(Of Tuple(Of Byte, Byte()))
+    Private ReadOnly cola As New BlockingCollection(Of Tuple(Of Byte, Byte(), Boolean))
 
     Public Sub New(c As TcpClient)
         cliente = c
@@ -25,6 +25,7 @@ Public Class Conexion
             Dim lector As New Threading.Thread(AddressOf Leer) With {.IsBackground = True}
             lector.Start()
             For Each m In cola.GetConsumingEnumerable()
+                If m.Item3 Then sesion.Reiniciar()
                 Select Case m.Item1
                     Case &H1 : sesion.Lote(m.Item2)
                     Case &H3 : sesion.Rpc(m.Item2)
@@ -46,11 +47,11 @@ Public Class Conexion
     Private Sub Leer()
         Try
             Do
-                Dim tipo As Byte
-                Dim datos = canal.LeerMensaje(tipo)
+                Dim tipo As Byte, reinicio As Boolean
+                Dim datos = canal.LeerMensaje(tipo, reinicio)
                 If datos Is Nothing Then Exit Do
                 If tipo = &H6 Then sesion.Cancelar()
-                cola.Add(Tuple.Create(tipo, datos))
+                cola.Add(Tuple.Create(tipo, datos, reinicio))
             Loop
         Catch
         End Try

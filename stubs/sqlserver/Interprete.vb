@@ -71,7 +71,7 @@ Partial Public Class Sesion
                     If TypeOf c Is GeneralSetCommand AndAlso CType(c, GeneralSetCommand).CommandType = GeneralSetCommandType.DateFormat Then
                         Dim p = CType(c, GeneralSetCommand).Parameter
                         Dim f = Convert.ToString(If(TypeOf p Is Literal, CType(p, Literal).Value, Evaluar(p, m))).ToUpperInvariant()
-                        Pgx($"SET DateStyle = 'ISO, {If(f.StartsWith("D"), "DMY", If(f.StartsWith("Y"), "YMD", "MDY"))}'")
+                        FijarFormatoFecha(If(f.StartsWith("D"), "DMY", If(f.StartsWith("Y"), "YMD", "MDY")))
                     End If
                 Next
             Case TypeOf st Is BeginTransactionStatement

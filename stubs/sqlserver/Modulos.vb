@@ -237,6 +237,7 @@ Partial Public Class Sesion
     Private Sub EjecutarDisparador(nombre As String, ins As String, del As String)
         Dim tabla As String = Nothing
         Dim def = Definicion(nombre, "TR", tabla)
+        Dim opc = Opciones()
         Try
             If def Is Nothing Then Return
             Dim cuerpo = CType(Analizar(def).Batches(0).Statements(0), TriggerStatementBody)
@@ -250,6 +251,7 @@ Partial Public Class Sesion
             End Try
             Me.Filas = filas
         Finally
+            Restaurar(opc)
             activos.Remove(nombre.ToLowerInvariant())
             Pgx($"SELECT set_config('ss.activos', '{String.Join(",", activos)}', false); DROP TABLE IF EXISTS {ins}, {del}")
         End Try
@@ -271,7 +273,12 @@ Partial Public Class Sesion
             For Each s In CType(spec.ExecutableEntity, ExecutableStringList).Strings
                 sb.Append(Convert.ToString(Evaluar(s, m)))
             Next
-            EjecutarTexto(sb.ToString(), New Marco With {.EnProc = m.EnProc, .Silencio = m.Silencio})
+            Dim opc = Opciones()
+            Try
+                EjecutarTexto(sb.ToString(), New Marco With {.EnProc = m.EnProc, .Silencio = m.Silencio})
+            Finally
+                Restaurar(opc)
+            End Try
             Return
         End If
         Dim pr = CType(spec.ExecutableEntity, ExecutableProcedureReference)
@@ -319,11 +326,13 @@ Partial Public Class Sesion
             mp.Vars(p.VariableName.Value.Substring(1)) = v
             If a IsNot Nothing Then enlace(p.VariableName.Value) = a
         Next
-        Dim estado = 0
+        Dim estado = 0, opc = Opciones()
         Try
             EjecutarLista(cuerpo.StatementList.Statements, mp)
         Catch ex As RetornoExc
             estado = ex.Valor
+        Finally
+            Restaurar(opc)
         End Try
         For Each par In enlace
             If par.Value.Salida Then par.Value.Valor = mp.Vars(par.Key.Substring(1)).Valor

@@ -192,7 +192,12 @@ Partial Public Class Sesion
                 For Each p In ps.Skip(2)
                     m.Vars(p.Nombre.TrimStart("@"c)) = p.Var
                 Next
-                If ps.Count > 0 Then EjecutarTexto(Convert.ToString(ps(0).Var.Valor), m)
+                Dim opc = Opciones()
+                Try
+                    If ps.Count > 0 Then EjecutarTexto(Convert.ToString(ps(0).Var.Valor), m)
+                Finally
+                    Restaurar(opc)
+                End Try
             Else
                 Dim args = ps.Select(Function(p) New Argumento With {.Nombre = If(p.Nombre = "", Nothing, p.Nombre), .Valor = p.Var.Valor, .Salida = p.Salida}).ToList()
                 estado = LlamarProcedimiento(nombre.Split("."c).Last().Trim("["c, "]"c), args, False)

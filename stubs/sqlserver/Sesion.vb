@@ -55,6 +55,7 @@ Partial Public Class Sesion
     Private implicita As Boolean
     Public Filas As Long, UltError As Integer, FetchStatus As Integer = -1
     Public NoCount As Boolean
+    Private FormatoFecha As String = "MDY"
     Private comando As NpgsqlCommand
     Private cancelado As Boolean
     Private ReadOnly activos As New List(Of String)
@@ -68,7 +69,7 @@ Partial Public Class Sesion
     Private Sub Abrir(base As String)
         Dim c As New NpgsqlConnection(BasesPg.Cadena(base))
         c.Open()
-        Using cm As New NpgsqlCommand("CREATE TEMP TABLE IF NOT EXISTS ss_cola(n bigint, nombre text, ins text, del text); SET DateStyle = 'ISO, MDY'", c)
+        Using cm As New NpgsqlCommand($"CREATE TEMP TABLE IF NOT EXISTS ss_cola(n bigint, nombre text, ins text, del text); SET DateStyle = 'ISO, {FormatoFecha}'", c)
             cm.ExecuteNonQuery()
         End Using
         Pg?.Dispose()
@@ -90,6 +91,26 @@ Partial Public Class Sesion
             comando?.Cancel()
         Catch
         End Try
+    End Sub
+
+    ''' <summary>SET NOCOUNT / DATEFORMAT run inside a procedure, trigger or dynamic SQL revert when it
+    ''' ends, as in SQL Server: save them before the body, put them back after.</summary>
+    Private Function Opciones() As (Boolean, String)
+        Return (NoCount, FormatoFecha)
+    End Function
+    Private Sub Restaurar(o As (Boolean, String))
+        NoCount = o.Item1
+        If FormatoFecha <> o.Item2 Then FijarFormatoFecha(o.Item2)
+    End Sub
+    Private Sub FijarFormatoFecha(f As String)
+        Pgx($"SET DateStyle = 'ISO, {f}'")
+        FormatoFecha = f
+    End Sub
+
+    ''' <summary>A pooled connection taken again (the reset flag of the client's packet): the session's
+    ''' SET options go back to their defaults, as sp_reset_connection does.</summary>
+    Public Sub Reiniciar()
+        Restaurar((False, "MDY"))
     End Sub
 
     ' ---------- response ----------

@@ -42,12 +42,14 @@ Public Class CanalTds
         Return b
     End Function
 
-    ''' <summary>Returns Nothing when the client has gone.</summary>
-    Public Function LeerMensaje(ByRef tipo As Byte) As Byte()
+    ''' <summary>Returns Nothing when the client has gone. reinicio: the first packet asks to reset the
+    ''' connection (status 0x08 / 0x10, a pooled connection taken again).</summary>
+    Public Function LeerMensaje(ByRef tipo As Byte, Optional ByRef reinicio As Boolean = False) As Byte()
         Dim ms As New MemoryStream
         Do
             Dim cab = LeerExacto(8)
             If cab Is Nothing Then Return Nothing
+            If ms.Length = 0 Then reinicio = (cab(1) And &H18) <> 0
             tipo = cab(0)
             Dim largo = cab(2) * 256 + cab(3)
             Dim cuerpo = LeerExacto(largo - 8)
