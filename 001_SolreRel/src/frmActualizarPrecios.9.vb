@@ -1,3 +1,5 @@
+Imports System.Data.SqlClient
+
 Partial Public Class frmActualizarPrecios
     Inherits System.Windows.Forms.Form
 
@@ -55,7 +57,7 @@ Partial Public Class frmActualizarPrecios
         If cmbEmpresa.SelectedValue > 0 Then
             Cursor.Current = Cursors.WaitCursor
             ConfiguracionEmpresasBD(cmbEmpresa.SelectedValue)
-            Dim dt As DataTable = BaseDatos.HacerQuery("SELECT * FROM sucursales WHERE seq='" & CInt(cmbEmpresa.SelectedValue) & "' ", CadenaConex)
+            Dim dt As DataTable = HacerQueryParam("SELECT * FROM sucursales WHERE seq=@Seq", CadenaConex, New SqlParameter("@Seq", CInt(cmbEmpresa.SelectedValue)))
             If dt.Rows.Count > 0 Then
                 Dim fila As DataRow = dt.Rows(0)
                 var_chkPrecio1 = CBool(fila("precio1"))
@@ -105,7 +107,7 @@ Partial Public Class frmActualizarPrecios
     Private Sub cmbTipo_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cmbTipo.SelectionChangeCommitted
         If cmbTipo.SelectedValue > 0 Then
             Dim tipoIns As Integer = IIf(cmbTipo.SelectedValue = 1, 0, 1)
-            cmbInstancia.DataSource = BaseDatos.HacerQuery("SELECT CodInst,Descrip FROM VW_ADM_INSTANCIAS WHERE TipoIns=" & tipoIns & " ORDER BY OrderByField", CadenaConexSucursal)
+            cmbInstancia.DataSource = HacerQueryParam("SELECT CodInst,Descrip FROM VW_ADM_INSTANCIAS WHERE TipoIns=@TipoIns ORDER BY OrderByField", CadenaConexSucursal, New SqlParameter("@TipoIns", tipoIns))
             cmbInstancia.DisplayMember = "Descrip"
             cmbInstancia.ValueMember = "CodInst"
             cmbInstancia.SelectedValue = 0

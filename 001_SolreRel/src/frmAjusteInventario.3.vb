@@ -79,7 +79,7 @@ Partial Public Class frmAjusteInventario
         End If
         If cmbEmpresa.SelectedValue > 0 Then
             ConfiguracionEmpresasBD(cmbEmpresa.SelectedValue)
-            Dim dt As DataTable = BaseDatos.HacerQuery("SELECT * FROM sucursales WHERE seq='" & CInt(cmbEmpresa.SelectedValue) & "' ", CadenaConex)
+            Dim dt As DataTable = HacerQueryParam("SELECT * FROM sucursales WHERE seq=@Seq", CadenaConex, New SqlParameter("@Seq", CInt(cmbEmpresa.SelectedValue)))
             If dt.Rows.Count > 0 Then
                 cmbPrecio1.SelectedValue = dt.Rows(0)("p1")
                 cmbPrecio2.SelectedValue = dt.Rows(0)("p2")

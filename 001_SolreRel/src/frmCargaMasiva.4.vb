@@ -1,3 +1,5 @@
+Imports System.Data.SqlClient
+
 Partial Public Class frmCargaMasiva
     Inherits System.Windows.Forms.Form
 
@@ -33,7 +35,7 @@ Partial Public Class frmCargaMasiva
         End If
         If cmbEmpresa.SelectedValue > 0 Then
             ConfiguracionEmpresasBD(cmbEmpresa.SelectedValue)
-            Dim dt As DataTable = BaseDatos.HacerQuery("SELECT * FROM sucursales WHERE seq='" & CInt(cmbEmpresa.SelectedValue) & "' ", CadenaConex)
+            Dim dt As DataTable = HacerQueryParam("SELECT * FROM sucursales WHERE seq=@Seq", CadenaConex, New SqlParameter("@Seq", CInt(cmbEmpresa.SelectedValue)))
             If dt.Rows.Count > 0 Then
                 SiglasIsoBase = BuscarTipoMonedaBd("SiglasIsoBase", dt.Rows(0)("CodTipoBd"))
                 lblTipoBd.Text = BuscarTipoMonedaBd("Descrip", dt.Rows(0)("CodTipoBd"))
