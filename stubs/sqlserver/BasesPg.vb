@@ -60,10 +60,11 @@ Public Module BasesPg
     End Sub
 
     ''' <summary>The stand-in's own objects: the case-insensitive collation for text columns, the bit
-    ''' domain, the spellings of names, SCOPE_IDENTITY and the queue of AFTER triggers.</summary>
+    ''' domain, the text domain of variables (compared as text columns are), the spellings of names, SCOPE_IDENTITY and the queue of AFTER triggers.</summary>
     Private Const Preparacion As String = "
 CREATE COLLATION IF NOT EXISTS ci (provider = icu, locale = 'und-u-ks-level2', deterministic = false);
 CREATE DOMAIN tbit AS smallint;
+CREATE DOMAIN tci AS text COLLATE ci;
 CREATE TABLE ss_nombres (clave text PRIMARY KEY, nombre text NOT NULL);
 CREATE SEQUENCE ss_disparos;
 CREATE FUNCTION ss_lastval() RETURNS bigint LANGUAGE plpgsql AS $$

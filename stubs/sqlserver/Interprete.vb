@@ -4,7 +4,7 @@
 Partial Public Class Sesion
 
     Private Function NuevoTraductor(f As TSqlFragment, m As Marco) As Traductor
-        Dim tr As New Traductor(f.ScriptTokenStream) With {.Insertados = m.Ins, .Borrados = m.Del}
+        Dim tr As New Traductor(f.ScriptTokenStream) With {.Insertados = m.Ins, .Borrados = m.Del, .Variables = m.Vars}
         tr.Preparar(f)
         Return tr
     End Function

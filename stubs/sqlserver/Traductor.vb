@@ -13,6 +13,9 @@ Public Class Traductor
     Public ReadOnly Parametros As New HashSet(Of String)
     ''' <summary>Table names that stand for INSERTED and DELETED inside a trigger body.</summary>
     Public Insertados, Borrados As String
+    ''' <summary>The declared variables in scope: text ones are read as the domain tci, so they compare
+    ''' case-insensitively as text columns do.</summary>
+    Public Variables As Dictionary(Of String, Variable)
 
     Private Shared ReadOnly Reservadas As New HashSet(Of String)(("all analyse analyze and any array as asc asymmetric both case cast check collate column constraint create " &
         "current_catalog current_date current_role current_time current_timestamp current_user default deferrable desc distinct do else end except false fetch for " &
@@ -154,6 +157,8 @@ Public Class Traductor
         End If
         Dim n = "v_" & texto.Substring(1).ToLowerInvariant()
         Parametros.Add(n)
+        Dim v As Variable = Nothing
+        If Variables IsNot Nothing AndAlso Variables.TryGetValue(texto.Substring(1), v) AndAlso Sesion.TipoNpgsql(v.Tipo) = NpgsqlTypes.NpgsqlDbType.Text Then Return "(@" & n & "::tci)"
         Return "@" & n
     End Function
 
