@@ -39,15 +39,16 @@ Module Programa
         Loop
     End Function
 
-    ''' <summary>Loader for T-SQL files (start.sh): batches split on GO lines, $(VAR) from the environment,
-    ''' run in one session as client batches are. Prints FILE:LINE: message and stops at the first failure.</summary>
+    ''' <summary>Loader for T-SQL files (start.sh): batches split on GO lines, $(VAR) from the environment
+    ''' (an unset or empty VAR stops the load), run in one session as client batches are. Prints
+    ''' FILE:LINE: message and stops at the first failure.</summary>
     Private Function Cargar(archivo As String, base As String) As Integer
         Dim sesion As New Sesion(Nothing, base)
         Dim lineas = File.ReadAllLines(archivo)
         Dim lote As New StringBuilder, inicio = 1
         For n = 0 To lineas.Length
             If n = lineas.Length OrElse Text.RegularExpressions.Regex.IsMatch(lineas(n), "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.IgnoreCase) Then
-                Dim sql = Text.RegularExpressions.Regex.Replace(lote.ToString(), "\$\((\w+)\)", Function(mm) If(Environment.GetEnvironmentVariable(mm.Groups(1).Value), ""))
+                Dim sql = Text.RegularExpressions.Regex.Replace(lote.ToString(), "\$\((\w+)\)", Function(mm) Environment.GetEnvironmentVariable(mm.Groups(1).Value))
                 If sql.Trim() <> "" Then
                     Dim errores = sesion.EjecutarSuelto(sql)
                     If errores.Count > 0 Then
@@ -60,6 +61,13 @@ Module Programa
                 End If
                 lote.Clear() : inicio = n + 2
             Else
+                For Each v As Text.RegularExpressions.Match In Text.RegularExpressions.Regex.Matches(lineas(n).Split({"--"}, StringSplitOptions.None)(0), "\$\((\w+)\)")
+                    If String.IsNullOrEmpty(Environment.GetEnvironmentVariable(v.Groups(1).Value)) Then
+                        Console.Error.WriteLine($"{archivo}:{n + 1}: '{v.Groups(1).Value}' scripting variable not defined: set {v.Groups(1).Value} in the environment.")
+                        sesion.Cerrar()
+                        Return 1
+                    End If
+                Next
                 lote.AppendLine(lineas(n))
             End If
         Next
