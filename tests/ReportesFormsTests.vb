@@ -92,6 +92,43 @@ Public Class ReportesFormsTests
     End Sub
 
     <Fact>
+    Public Sub IGTF()
+        Dim t = Reporte(Of frmReporteIGTF)()
+        Dim igtf = t.Rows.Cast(Of DataRow).Single()
+        Assert.Equal("F0000001", igtf("NumeroD"))
+        Assert.Equal(10.15D, CDec(igtf("MontoBs")))
+        Assert.Equal(338.4D, CDec(igtf("BaseImponibleBs")))
+    End Sub
+
+    <Fact>
+    Public Sub FichasAbiertas()
+        Dim t = Reporte(Of frmReporteFichasAbiertas)()
+        Dim ficha = t.Rows.Cast(Of DataRow).Single()
+        Assert.Equal("E0000001", ficha("NumeroD"))
+        Assert.Equal(139.2D, CDec(ficha("TotalBs")))
+        Assert.Equal(3.48D, CDec(ficha("TotalUsd")))
+    End Sub
+
+    <Fact>
+    Public Sub ReposicionInventario()
+        ' Sold since 01/01/2025: P001 2, P002 2 (1 - 1 + 2), P003 1; missing up to Maximo: 10, 50, 5.
+        Dim t = Reporte(Of frmReporteReposicionInventario)()
+        Assert.Equal({2D, 2D, 1D}, t.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("DSM"))))
+        Assert.Equal({10D, 50D, 5D}, t.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("Faltante"))))
+        Assert.Equal(4800D, Suma(t, "CostoPedido"))
+    End Sub
+
+    <Fact>
+    Public Sub ReposicionInventarioAnual()
+        Dim t = Reporte(Of frmReporteReposicionInventarioAnual)()
+        Assert.Equal(3, t.Rows.Count)
+        Dim jamon = t.Select("CodProd = 'P003'").Single()
+        Assert.Equal("CHARCUTERIA", jamon("Categoria"))
+        Assert.Equal(15D, CDec(jamon("stockMax")))
+        Assert.Equal(0.17D, CDec(t.Select("CodProd = 'P001'").Single()("stockIdeal")))
+    End Sub
+
+    <Fact>
     Public Sub ComisionVendedor()
         Dim t = Reporte(Of frmReporteComisionVendedor)()
         Assert.Equal(3, t.Rows.Count)
