@@ -383,43 +383,45 @@ Partial Public Class Sesion
         Return sb.ToString()
     End Function
 
-    ''' <summary>UPDATE t SET ... FROM t JOIN ... becomes UPDATE t AS ss_u ... FROM (the same FROM) WHERE ss_u.ctid = alias.ctid.</summary>
+    ''' <summary>UPDATE t SET ... FROM t JOIN ... becomes UPDATE t AS ss_u SET c = ss_q.ss_vN FROM (SELECT alias.ctid
+    ''' and the SET values FROM (the same FROM) WHERE ...) AS ss_q WHERE ss_u.ctid = ss_q.ss_ctid: the values and
+    ''' the WHERE see that FROM alone, so unqualified columns resolve as in SQL Server.</summary>
     Private Function SqlUpdate(st As UpdateStatement, tr As Traductor) As String
         Dim u = st.UpdateSpecification
-        Dim sets = String.Join(", ", u.SetClauses.Select(Function(c)
+        Dim destino = TryCast(u.Target, NamedTableReference)
+        Dim where = If(u.WhereClause Is Nothing, "", " WHERE " & tr.Texto(u.WhereClause.SearchCondition))
+        Dim tabla As String = Nothing, alias_ As String = Nothing
+        If u.FromClause IsNot Nothing Then ResolverDestino(destino, u.FromClause, tr, tabla, alias_)
+        Dim valores As New StringBuilder
+        Dim sets = String.Join(", ", u.SetClauses.Select(Function(c, i)
                                                              Dim a = TryCast(c, AssignmentSetClause)
                                                              If a Is Nothing OrElse a.Column Is Nothing Then Throw New ErrorSql(50000, "UPDATE SET form not supported by the stand-in")
-                                                             Dim col = a.Column.MultiPartIdentifier.Identifiers.Last().Value
+                                                             Dim col = Traductor.Nombre(a.Column.MultiPartIdentifier.Identifiers.Last().Value)
                                                              Dim valor = tr.Texto(a.NewValue)
-                                                             If a.AssignmentKind <> AssignmentKind.Equals Then valor = Traductor.Nombre(col) & " " & Operador(a.AssignmentKind) & " (" & valor & ")"
-                                                             Return Traductor.Nombre(col) & " = " & valor
+                                                             If alias_ IsNot Nothing AndAlso Not TypeOf a.NewValue Is Literal Then
+                                                                 valores.Append($", ({valor}) AS ss_v{i}")
+                                                                 valor = "ss_q.ss_v" & i
+                                                             End If
+                                                             If a.AssignmentKind <> AssignmentKind.Equals Then valor = If(alias_ IsNot Nothing, "ss_u.", "") & col & " " & Operador(a.AssignmentKind) & " (" & valor & ")"
+                                                             Return col & " = " & valor
                                                          End Function))
-        Dim destino = TryCast(u.Target, NamedTableReference)
-        Dim where = If(u.WhereClause Is Nothing, "", tr.Texto(u.WhereClause.SearchCondition))
-        If u.FromClause Is Nothing Then
-            Return $"UPDATE {tr.Texto(u.Target)} SET {sets}{If(where <> "", " WHERE " & where, "")}"
-        End If
-        Dim tabla As String = Nothing, alias_ As String = Nothing
-        ResolverDestino(destino, u.FromClause, tr, tabla, alias_)
-        If alias_ Is Nothing Then
-            Return $"UPDATE {tr.Texto(u.Target)} SET {sets} FROM {tr.Texto(u.FromClause.TableReferences(0).FirstTokenIndex, u.FromClause.LastTokenIndex)}{If(where <> "", " WHERE " & where, "")}"
-        End If
-        Return $"UPDATE {tabla} AS ss_u SET {sets} FROM {tr.Texto(u.FromClause.TableReferences(0).FirstTokenIndex, u.FromClause.LastTokenIndex)} WHERE ss_u.ctid = {alias_}.ctid{If(where <> "", " AND (" & where & ")", "")}"
+        If u.FromClause Is Nothing Then Return $"UPDATE {tr.Texto(u.Target)} SET {sets}{where}"
+        Dim desde = tr.Texto(u.FromClause.TableReferences(0).FirstTokenIndex, u.FromClause.LastTokenIndex)
+        If alias_ Is Nothing Then Return $"UPDATE {tr.Texto(u.Target)} SET {sets} FROM {desde}{where}"
+        Return $"UPDATE {tabla} AS ss_u SET {sets} FROM (SELECT {alias_}.ctid AS ss_ctid{valores} FROM {desde}{where}) AS ss_q WHERE ss_u.ctid = ss_q.ss_ctid"
     End Function
 
+    ''' <summary>DELETE t FROM t JOIN ...: as UPDATE above, the rows go by a query on that FROM alone.</summary>
     Private Function SqlDelete(st As DeleteStatement, tr As Traductor) As String
         Dim d = st.DeleteSpecification
         Dim destino = TryCast(d.Target, NamedTableReference)
-        Dim where = If(d.WhereClause Is Nothing, "", tr.Texto(d.WhereClause.SearchCondition))
-        If d.FromClause Is Nothing Then
-            Return $"DELETE FROM {tr.Texto(d.Target)}{If(where <> "", " WHERE " & where, "")}"
-        End If
+        Dim where = If(d.WhereClause Is Nothing, "", " WHERE " & tr.Texto(d.WhereClause.SearchCondition))
+        If d.FromClause Is Nothing Then Return $"DELETE FROM {tr.Texto(d.Target)}{where}"
         Dim tabla As String = Nothing, alias_ As String = Nothing
         ResolverDestino(destino, d.FromClause, tr, tabla, alias_)
-        If alias_ Is Nothing Then
-            Return $"DELETE FROM {tr.Texto(d.Target)} USING {tr.Texto(d.FromClause.TableReferences(0).FirstTokenIndex, d.FromClause.LastTokenIndex)}{If(where <> "", " WHERE " & where, "")}"
-        End If
-        Return $"DELETE FROM {tabla} AS ss_u USING {tr.Texto(d.FromClause.TableReferences(0).FirstTokenIndex, d.FromClause.LastTokenIndex)} WHERE ss_u.ctid = {alias_}.ctid{If(where <> "", " AND (" & where & ")", "")}"
+        Dim desde = tr.Texto(d.FromClause.TableReferences(0).FirstTokenIndex, d.FromClause.LastTokenIndex)
+        If alias_ Is Nothing Then Return $"DELETE FROM {tr.Texto(d.Target)} USING {desde}{where}"
+        Return $"DELETE FROM {tabla} AS ss_u USING (SELECT {alias_}.ctid AS ss_ctid FROM {desde}{where}) AS ss_q WHERE ss_u.ctid = ss_q.ss_ctid"
     End Function
 
     ''' <summary>Finds the table reference in FROM that the UPDATE/DELETE target names (by alias or table name).</summary>
