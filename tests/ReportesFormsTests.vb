@@ -137,6 +137,29 @@ Public Class ReportesFormsTests
     End Sub
 
     <Fact>
+    Public Sub ComisionServidor()
+        ' The seed has no service done by a server, so this test puts one in Sucursal2 (factor 38.50) and takes it out again:
+        ' 1 x S001 at 80 by M01, commission 10 % of the line.
+        Entorno.Preparar()
+        Dim suc2 = Entorno.Conexion("Sucursal2")
+        Dim borrar = "DELETE FROM SAITEMFAC WHERE NumeroD='FS000001' DELETE FROM SAFACT WHERE NumeroD='FS000001' DELETE FROM SASERV WHERE CodServ='S001' DELETE FROM SAMECA WHERE CodMeca='M01'"
+        BaseDatos.NonQuery(borrar, suc2)
+        Try
+            Assert.False(BaseDatos.NonQuery("INSERT INTO SAMECA (CodMeca, Descrip) VALUES ('M01', 'SERVIDOR UNO') " &
+                "INSERT INTO SASERV (CodServ, Descrip, Activo, Costo, Comision, EsPorComi) VALUES ('S001', 'ENTREGA A DOMICILIO', 1, 40, 10, 1) " &
+                "INSERT INTO SAFACT (TipoFac, NumeroD, CodClie, Descrip, Signo, Factor, FechaE, Monto, MtoTotal) VALUES ('A', 'FS000001', 'C001', 'COMERCIAL UNO C.A.', 1, 38.5, '2025-01-25 10:00:00', 80, 80) " &
+                "INSERT INTO SAITEMFAC (TipoFac, NumeroD, NroLinea, CodItem, CodMeca, Descrip1, Cantidad, Precio, TotalItem, Costo, EsServ, FechaE) " &
+                "VALUES ('A', 'FS000001', 1, 'S001', 'M01', 'ENTREGA A DOMICILIO', 1, 80, 80, 40, 1, '2025-01-25 10:00:00')", suc2))
+            Dim linea = Reporte(Of frmReporteComisionServidor)(2).Rows.Cast(Of DataRow).Single()
+            Assert.Equal("SERVIDOR UNO", linea("Descrip"))
+            Assert.Equal(8D, CDec(linea("ComisionBs")))
+            Assert.Equal(0.21D, CDec(linea("ComisionUsd")))
+        Finally
+            BaseDatos.NonQuery(borrar, suc2)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TransaccionesContado()
         Dim t = Reporte(Of frmReporteTransaccionesContado)()
         Assert.Equal({"F0000001", "N0000001"}, t.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("NumeroD"))))
