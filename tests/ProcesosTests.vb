@@ -34,6 +34,15 @@ Public Class ProcesosTests
                         f.Close()
                     End Try
                 End Sub)
+            ' frmEspera stays open when its pass fails (it shows the error): closed here so the test fails instead of hanging.
+            v.Al(Of frmEspera)(Sub(e)
+                                   Dim reloj As New Timer With {.Interval = 30000}
+                                   AddHandler reloj.Tick, Sub()
+                                                              reloj.Stop()
+                                                              If Not e.IsDisposed Then e.Close()
+                                                          End Sub
+                                   reloj.Start()
+                               End Sub)
             Dim frm As New T
             frm.ShowDialog()
             If fallo IsNot Nothing Then Throw New Exception(GetType(T).Name, fallo)
@@ -55,6 +64,47 @@ Public Class ProcesosTests
             Assert.Equal({870D, 50D, 17.4D}, {CDec(Valor("SELECT Saldo FROM SAACXC WHERE NumeroD='F0000002'")), CDec(Valor("SELECT Factor FROM SAACXC WHERE NumeroD='F0000002'")), CDec(Valor("SELECT SaldoMEx FROM SAACXC WHERE NumeroD='F0000002'"))})
         Finally
             Ejecutar("UPDATE SAACXC SET Saldo=696, Factor=40 WHERE NumeroD='F0000002'")
+        End Try
+    End Sub
+
+    ''' <summary>C0000001's payable (928.00 at 40, supplier PR01 of TipoPrv 0) goes to 50: balance 1160.00, Factor 50.</summary>
+    <Fact(Skip:="stubs/sqlserver: frmEspera's 4th payables statement (UPDATE SAACXP ... FROM SAACXP INNER JOIN SAPROV ... WHERE TipoCxp = 10) fails there: column reference ""tipocxp"" is ambiguous")>
+    Public Sub RecalculaCxPALaTasa()
+        Entorno.Preparar()
+        Try
+            Dim m = Abrir(Of frmRecalculaCxP)(Sub(f)
+                                                  f.txtTasa.Text = "50"
+                                                  f.btnProcesar.PerformClick()
+                                              End Sub)
+            Assert.Contains("Cuentas por Pagar recalculadas a la tasa 50.", m)
+            Assert.Equal({1160D, 50D, 23.2D}, {CDec(Valor("SELECT Saldo FROM SAACXP WHERE NumeroD='C0000001'")), CDec(Valor("SELECT Factor FROM SAACXP WHERE NumeroD='C0000001'")), CDec(Valor("SELECT SaldoMEx FROM SAACXP WHERE NumeroD='C0000001'"))})
+        Finally
+            Ejecutar("UPDATE SAACXP SET Saldo=928, Factor=40 WHERE NumeroD='C0000001'")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' N0000001 (2 x P002 at 60, Factor 40) at 50: the note's amounts and its line go up by 50/40, its Factor
+    ''' becomes 50; the invoice F0000001 stays.
+    ''' </summary>
+    <Fact>
+    Public Sub RecalculaLaNotaDeEntregaALaTasa()
+        Entorno.Preparar()
+        Try
+            Dim m = Abrir(Of frmRecalculaNota)(Sub(f)
+                                                   Assert.Equal("N0000001", f.cmbNota.SelectedValue)
+                                                   f.txtTasa.Text = "50"
+                                                   f.btnProcesar.PerformClick()
+                                               End Sub)
+            Assert.Contains("Nota de entrega N0000001 recalculada a la tasa 50.", m)
+            Dim nota = BaseDatos.HacerQuery("SELECT Monto,MtoTotal,TExento,TotalPrd,CostoPrd,Contado,Factor FROM SAFACT WHERE NumeroD='N0000001'", Entorno.Conexion("Sucursal1")).Rows(0)
+            Assert.Equal({150D, 150D, 150D, 150D, 100D, 150D, 50D}, nota.ItemArray.Select(Function(x) CDec(x)))
+            Dim linea = BaseDatos.HacerQuery("SELECT Precio,PriceO,TotalItem,Costo,Cantidad FROM SAITEMFAC WHERE NumeroD='N0000001'", Entorno.Conexion("Sucursal1")).Rows(0)
+            Assert.Equal({75D, 75D, 150D, 50D, 2D}, linea.ItemArray.Select(Function(x) CDec(x)))
+            Assert.Equal({300D, 40D}, {CDec(Valor("SELECT Monto FROM SAFACT WHERE NumeroD='F0000001'")), CDec(Valor("SELECT Factor FROM SAFACT WHERE NumeroD='F0000001'"))})
+        Finally
+            Ejecutar("UPDATE SAFACT SET Monto=120, MtoTotal=120, TExento=120, TotalPrd=120, CostoPrd=80, Contado=120, Factor=40 WHERE NumeroD='N0000001'")
+            Ejecutar("UPDATE SAITEMFAC SET Precio=60, PriceO=60, TotalItem=120, Costo=40 WHERE NumeroD='N0000001'")
         End Try
     End Sub
 
