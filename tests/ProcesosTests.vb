@@ -108,4 +108,32 @@ Public Class ProcesosTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' C0000001 (10 x P001 at cost 80) with Factor 32, costs and Bolívares: P001 costs $2.50, its Dolar and
+    ''' its SAPROD costs follow the rate of the day; P002 and the dollar prices stay.
+    ''' </summary>
+    <Fact>
+    Public Sub ActualizaLosCostosDeLaCompra()
+        Entorno.Preparar()
+        Dim antes = BaseDatos.HacerQuery("SELECT D.Costodolar,D.Dolar,D.Pvpdolar1,P.CostAct,P.CostAnt,P.CostPro FROM SAPROD_10 D INNER JOIN SAPROD P ON P.CodProd=D.CodProd WHERE D.CodProd='P001'", Entorno.Conexion("Sucursal1")).Rows(0).ItemArray.Select(Function(x) CDec(x)).ToArray()
+        Dim p002 = CDec(Valor("SELECT Costodolar FROM SAPROD_10 WHERE CodProd='P002'")), dia = CDec(Valor("SELECT Factor FROM SACONF"))
+        Try
+            Dim m = Abrir(Of frmActualizaCompra)(Sub(f)
+                                                     Assert.Equal("C0000001", f.DataGridView1.CurrentRow.Cells("NumeroD").Value)
+                                                     Assert.Equal(40D, CDec(f.txtFactor.Text))
+                                                     f.txtFactor.Text = "32"
+                                                     f.chkCostos.Checked = True
+                                                     f.chkPrecioBs.Checked = True
+                                                     f.btnActualizar.PerformClick()
+                                                 End Sub)
+            Assert.Contains("Compra C0000001 actualizada.", m)
+            Dim costo = Math.Round(2.5D * dia, 2)
+            Assert.Equal({2.5D, dia, antes(2), costo, costo, costo}, BaseDatos.HacerQuery("SELECT D.Costodolar,D.Dolar,D.Pvpdolar1,P.CostAct,P.CostAnt,P.CostPro FROM SAPROD_10 D INNER JOIN SAPROD P ON P.CodProd=D.CodProd WHERE D.CodProd='P001'", Entorno.Conexion("Sucursal1")).Rows(0).ItemArray.Select(Function(x) CDec(x)))
+            Assert.Equal(p002, CDec(Valor("SELECT Costodolar FROM SAPROD_10 WHERE CodProd='P002'")))
+        Finally
+            Ejecutar("UPDATE SAPROD_10 SET Costodolar=" & Str(antes(0)) & ", Dolar=" & Str(antes(1)) & " WHERE CodProd='P001'")
+            Ejecutar("UPDATE SAPROD SET CostAct=" & Str(antes(3)) & ", CostAnt=" & Str(antes(4)) & ", CostPro=" & Str(antes(5)) & " WHERE CodProd='P001'")
+        End Try
+    End Sub
+
 End Class
