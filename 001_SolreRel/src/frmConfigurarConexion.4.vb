@@ -60,7 +60,7 @@ Partial Public Class frmConfigurarConexion
       ModulePrincipal.ConfiguracionEmpresasBD(cmbConexiones.SelectedValue)
       Dim TablaDatos As New DataTable
       TablaDatos = New DataTable
-      TablaDatos = BaseDatos.HacerQuery("SELECT * FROM sucursales WHERE seq='" & cmbConexiones.SelectedValue & "' ", ModulePrincipal.CadenaConex())
+      TablaDatos = BaseDatos.HacerQuery("SELECT * FROM sucursales WHERE seq='" & cmbConexiones.SelectedValue & "' ", ModulePrincipal.CadenaConex)
       If TablaDatos.Rows.Count > 0 Then
         strDirectorio = System.Environment.CurrentDirectory & "\"
         ' NeVisible decides the direction: when set, types C and D are renamed to X and Y and the
@@ -72,7 +72,7 @@ Partial Public Class frmConfigurarConexion
           ' the main connection.
           BaseDatos.NonQuery("UPDATE SAFACT SET TipoFac = 'X' WHERE TipoFac = 'C' ", ModulePrincipal.CadenaConexSucursal)
           BaseDatos.NonQuery("UPDATE SAFACT SET TipoFac = 'Y' WHERE TipoFac = 'D' ", ModulePrincipal.CadenaConexSucursal)
-          BaseDatos.HacerQuery("UPDATE sucursales SET NeVisible=0 WHERE seq='" & cmbConexiones.SelectedValue & "' ", ModulePrincipal.CadenaConex())
+          BaseDatos.HacerQuery("UPDATE sucursales SET NeVisible=0 WHERE seq='" & cmbConexiones.SelectedValue & "' ", ModulePrincipal.CadenaConex)
           ' The image is loaded from the working directory. A missing file raises an error after
           ' the database changes are already done.
           PictureBox1.Image = System.Drawing.Bitmap.FromFile(strDirectorio & "ZorroDown.png")
@@ -80,7 +80,7 @@ Partial Public Class frmConfigurarConexion
           PictureBox1.Image = Nothing
           BaseDatos.NonQuery("UPDATE SAFACT SET TipoFac = 'C' WHERE TipoFac = 'X' ", ModulePrincipal.CadenaConexSucursal)
           BaseDatos.NonQuery("UPDATE SAFACT SET TipoFac = 'D' WHERE TipoFac = 'Y' ", ModulePrincipal.CadenaConexSucursal)
-          BaseDatos.HacerQuery("UPDATE sucursales SET NeVisible=1 WHERE seq='" & cmbConexiones.SelectedValue & "' ", ModulePrincipal.CadenaConex())
+          BaseDatos.HacerQuery("UPDATE sucursales SET NeVisible=1 WHERE seq='" & cmbConexiones.SelectedValue & "' ", ModulePrincipal.CadenaConex)
           PictureBox1.Image = System.Drawing.Bitmap.FromFile(strDirectorio & "Zorro.png")
         End If
         PictureBox1.Refresh()
@@ -275,9 +275,9 @@ Partial Public Class frmConfigurarConexion
                   Dim sBalanza As String = "SELECT * FROM DS_Balanza_Conf WHERE hostname='" + txtHostNameBalanza.Text.Replace("'", "''") + "' "
                   tBalanza = BaseDatos.HacerQuery(sBalanza, ModulePrincipal.CadenaConex).Copy
                   If tBalanza.Rows.Count > 0 Then
-                    mOk = BaseDatos.NonQuery("UPDATE DS_Balanza_Conf SET ruta = '" + txtRutaArchivo.Text.Replace("'", "''") + "',hostname='" + txtHostNameBalanza.Text.Replace("'", "''") + "',mac='" + txtDireccionMACBalanza.Text.Replace("'", "''") + "',tipopvp='" & cmbPrecio.SelectedValue & "',codbalanza='" & cmbTipoBalanza.SelectedValue.ToString() & "',balanza='" + cmbTipoBalanza.Text.Replace("'", "''") + "',separador_decimal='" + cmbSeparadorDecimal.SelectedValue.ToString() + "', moneda = '" + cmbMoneda.SelectedValue.ToString() + "' WHERE hostname='" + txtHostNameBalanza.Text.Replace("'", "''") + "' ", ModulePrincipal.CadenaConex())
+                    mOk = BaseDatos.NonQuery("UPDATE DS_Balanza_Conf SET ruta = '" + txtRutaArchivo.Text.Replace("'", "''") + "',hostname='" + txtHostNameBalanza.Text.Replace("'", "''") + "',mac='" + txtDireccionMACBalanza.Text.Replace("'", "''") + "',tipopvp='" & cmbPrecio.SelectedValue & "',codbalanza='" & cmbTipoBalanza.SelectedValue.ToString() & "',balanza='" + cmbTipoBalanza.Text.Replace("'", "''") + "',separador_decimal='" + cmbSeparadorDecimal.SelectedValue.ToString() + "', moneda = '" + cmbMoneda.SelectedValue.ToString() + "' WHERE hostname='" + txtHostNameBalanza.Text.Replace("'", "''") + "' ", ModulePrincipal.CadenaConex)
                   Else
-                    mOk = BaseDatos.NonQuery("INSERT INTO DS_Balanza_Conf (ruta,hostname,mac,tipopvp,codbalanza,balanza,separador_decimal,moneda) VALUES ('" + txtRutaArchivo.Text.Replace("'", "''") + "','" + txtHostNameBalanza.Text.Replace("'", "''") + "','" + txtDireccionMACBalanza.Text.Replace("'", "''") + "','" & cmbPrecio.SelectedValue & "','" & cmbTipoBalanza.SelectedValue.ToString() & "','" & cmbTipoBalanza.Text.Replace("'", "''") & "','" & cmbSeparadorDecimal.SelectedValue.ToString() & "','" & cmbMoneda.SelectedValue.ToString() & "') ", ModulePrincipal.CadenaConex())
+                    mOk = BaseDatos.NonQuery("INSERT INTO DS_Balanza_Conf (ruta,hostname,mac,tipopvp,codbalanza,balanza,separador_decimal,moneda) VALUES ('" + txtRutaArchivo.Text.Replace("'", "''") + "','" + txtHostNameBalanza.Text.Replace("'", "''") + "','" + txtDireccionMACBalanza.Text.Replace("'", "''") + "','" & cmbPrecio.SelectedValue & "','" & cmbTipoBalanza.SelectedValue.ToString() & "','" & cmbTipoBalanza.Text.Replace("'", "''") & "','" & cmbSeparadorDecimal.SelectedValue.ToString() & "','" & cmbMoneda.SelectedValue.ToString() & "') ", ModulePrincipal.CadenaConex)
                   End If
 
                   ' NonQuery's result is read as an error flag here: False shows the success

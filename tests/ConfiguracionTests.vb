@@ -1,0 +1,179 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports SolreRel
+
+''' <summary>
+''' frmConfigurarConexion behind frmLoginPermiso, opened as mdiSolreRel's "Configuración estación"
+''' does; the options go to SUCURSAL DOS (seq 2), which no other test reads.
+''' </summary>
+Public Class ConfiguracionTests
+
+    ''' <summary>Answers the login with user 001 and the password (then Cancelar if it stays open) and runs the menu entry.</summary>
+    Private Shared Function Configuracion(ByVal v As Ventanas, ByVal accion As Action(Of frmConfigurarConexion), Optional ByVal clave As String = "1234") As Integer
+        Entorno.Preparar()
+        ' libgdiplus opens Image.FromFile's "<dir>\Zorro.png" as written (MONO_IOMAP maps managed file access only).
+        For Each imagen In {"Zorro.png", "ZorroDown.png"}
+            Process.Start("ln", "-sf """ & Path.GetFullPath(imagen) & """ """ & Environment.CurrentDirectory & "\" & imagen & """").WaitForExit()
+        Next
+        Dim abiertas As Integer = 0, fallo As Exception = Nothing
+        v.Al(Of frmLoginPermiso)(Sub(l)
+                                     l.txtUsuario.Text = "001"
+                                     l.txtClave.Text = clave
+                                     l.btnAceptar.PerformClick()
+                                     If l.DialogResult <> DialogResult.OK Then l.btnCancelar.PerformClick()
+                                 End Sub).Al(Of frmConfigurarConexion)(Sub(f)
+                                                                          abiertas += 1
+                                                                          Try
+                                                                              accion(f)
+                                                                          Catch ex As Exception
+                                                                              fallo = ex
+                                                                          Finally
+                                                                              f.Close()
+                                                                          End Try
+                                                                      End Sub)
+        Dim frmLogin As New frmLoginPermiso
+        frmLogin.ShowDialog()
+        If frmLogin.DialogResult = DialogResult.OK Then
+            Dim Frm As New frmConfigurarConexion
+            Frm.ShowDialog()
+        End If
+        ' An assertion inside the window fails the test here, not in the message loop.
+        If fallo IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(fallo).Throw()
+        Return abiertas
+    End Function
+
+    ''' <summary>Chooses a value and raises SelectionChangeCommitted, as a pick in the list does.</summary>
+    Friend Shared Sub Elegir(ByVal combo As ComboBox, ByVal valor As Object)
+        If combo.DataSource Is Nothing Then combo.SelectedItem = valor Else combo.SelectedValue = valor
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(combo, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>A click on a control with no PerformClick (the PictureBox buttons).</summary>
+    Friend Shared Sub Clic(ByVal control As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Sucursal(ByVal columna As String) As Object
+        Return BaseDatos.HacerQuery("SELECT " & columna & " FROM sucursales WHERE seq = 2", Entorno.Conexion(Entorno.BaseDatosPrincipal)).Rows(0)(0)
+    End Function
+
+    <Fact>
+    Public Sub SoloLaClaveDelUsuarioAbreLaConfiguracion()
+        Using v As New Ventanas()
+            Assert.Equal(0, Configuracion(v, Sub(f)
+                                              End Sub, "mala"))
+            Assert.Equal({"Usuario o clave incorrectos."}, v.Mensajes)
+            Assert.Equal(1, Configuracion(v, Sub(f) Assert.Equal("", f.cmbConexiones.Text)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LasOpcionesYLaBalanzaGuardadasSeLeenAlVolverAAbrir()
+        Dim ruta = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "balanza-config")
+        Using v As New Ventanas(DialogResult.Yes)
+            Configuracion(v, Sub(f)
+                                 Elegir(f.cmbConexiones, 2)
+                                 f.chkAuditoriaPrecios.Checked = True
+                                 f.chkFactorCxC.Checked = False
+                                 f.chkPrecio2.Checked = False
+                                 f.chkDeposito.Checked = True
+                                 f.cmbDeposito.SelectedValue = "01"
+                                 f.btnEditar.PerformClick()
+                                 Assert.Equal("", f.cmbConexiones.Text)
+                                 f.TabControl1.SelectedTab = f.TabPage2
+                                 f.txtRutaArchivo.Text = ruta
+                                 f.cmbPrecio.SelectedValue = "2"
+                                 f.cmbTipoBalanza.SelectedValue = "01"
+                                 f.cmbSeparadorDecimal.SelectedValue = ","
+                                 f.cmbMoneda.SelectedValue = "USD"
+                                 f.cmdGuardar.PerformClick()
+                             End Sub)
+            Assert.True(CBool(Sucursal("audPrecio10")))
+            Assert.False(CBool(Sucursal("precio2")))
+            Assert.Equal("01", Sucursal("CodDepo"))
+            Configuracion(v, Sub(f)
+                                 Assert.Equal({ruta, "2", "01", ",", "USD"}, {f.txtRutaArchivo.Text, f.cmbPrecio.SelectedValue, f.cmbTipoBalanza.SelectedValue, f.cmbSeparadorDecimal.SelectedValue, f.cmbMoneda.SelectedValue})
+                                 Elegir(f.cmbConexiones, 2)
+                                 Assert.Equal({True, False, False, True}, {f.chkAuditoriaPrecios.Checked, f.chkFactorCxC.Checked, f.chkPrecio2.Checked, f.chkDeposito.Checked})
+                                 Assert.Equal("01", f.cmbDeposito.SelectedValue)
+                             End Sub)
+            Assert.Equal({"Registro actualizado con exito...", "Registro actualizado con exito..."}, v.Mensajes)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnaConexionProbadaSeAgregaYSeBorraYUnaMalaSeRechaza()
+        Dim filas = Function() BaseDatos.HacerQuery("SELECT seq FROM sucursales WHERE sucursal = 'SUCURSAL PRUEBA'", Entorno.Conexion(Entorno.BaseDatosPrincipal)).Rows.Count
+        Dim agregada As Integer = -1, rechazada As Boolean, fallo As Exception = Nothing
+        Try
+            Using v As New Ventanas()
+                v.Al(Of frmConfigurarConexionesDet)(
+                    Sub(d)
+                        Try
+                            d.txtServer.Text = Entorno.Servidor
+                            d.txtBd.Text = "NoExiste"
+                            d.txtUser.Text = Entorno.Usuario
+                            d.txtPassword.Text = Entorno.Clave
+                            d.btnProbar.PerformClick()
+                            rechazada = Not d.btnAgregar.Enabled
+                            d.txtBd.Text = "Sucursal2"
+                            d.btnProbar.PerformClick()
+                            d.txtEmpresa.Text = "SUCURSAL PRUEBA"
+                            d.btnAgregar.PerformClick()
+                            agregada = filas()
+                            Dim fila = d.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(1).Value) = "SUCURSAL PRUEBA")
+                            d.DataGridView1.CurrentCell = fila.Cells(1)
+                            fila.Selected = True
+                            GetType(DataGridView).GetMethod("OnCellContentDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d.DataGridView1, {New DataGridViewCellEventArgs(1, fila.Index)})
+                            d.btnEliminar.PerformClick()
+                        Catch ex As Exception
+                            fallo = ex
+                        End Try
+                        Clic(d.btnCerrar)
+                    End Sub)
+                Configuracion(v, Sub(f) f.btnNewConexion.PerformClick())
+                If fallo IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(fallo).Throw()
+                Assert.Equal({"ERROR: conectando con la base de datos. Verifique.", "CONEXION: éxitosa con la base de datos.", "Registro ingresado con exito...", "Registro actualizado con exito..."}, v.Mensajes)
+            End Using
+            Assert.True(rechazada)
+            Assert.Equal(1, agregada)
+            Assert.Equal(0, filas())
+        Finally
+            BaseDatos.NonQuery("DELETE FROM sucursales WHERE sucursal = 'SUCURSAL PRUEBA'", Entorno.Conexion(Entorno.BaseDatosPrincipal))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PlayArrancaElServicioYStopLoDetiene()
+        Dim bloqueo = Path.Combine(Environment.CurrentDirectory, "SolreRelServices.lock")
+        Dim vivo = Function()
+                       Dim pid As Integer
+                       Return File.Exists(bloqueo) AndAlso Integer.TryParse(File.ReadAllText(bloqueo).Trim(), pid) AndAlso Directory.Exists("/proc/" & pid)
+                   End Function
+        Try
+            Using v As New Ventanas()
+                Configuracion(v, Sub(f)
+                                     f.TabControl1.SelectedTab = f.TabPage2
+                                     f.cmdPlay.PerformClick()
+                                     Assert.True(f.cmdStop.Enabled)
+                                 End Sub)
+                Assert.True(vivo())
+                Configuracion(v, Sub(f)
+                                     f.TabControl1.SelectedTab = f.TabPage2
+                                     Assert.False(f.cmdPlay.Enabled)
+                                     f.cmdStop.PerformClick()
+                                     Assert.True(f.cmdPlay.Enabled)
+                                 End Sub)
+            End Using
+            Dim limite = Now.AddSeconds(20)
+            While vivo() AndAlso Now < limite
+                Threading.Thread.Sleep(250)
+            End While
+            Assert.False(vivo())
+        Finally
+            If vivo() Then Process.Start("kill", File.ReadAllText(bloqueo).Trim()).WaitForExit()
+        End Try
+    End Sub
+
+End Class
