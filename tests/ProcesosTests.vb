@@ -17,8 +17,11 @@ Public Class ProcesosTests
         Assert.True(BaseDatos.NonQuery(sql, Entorno.Conexion("Sucursal1")) = False, sql)
     End Sub
 
-    ''' <summary>Opens a T (New, ShowDialog), picks branch 1 as the user does, runs pasos, closes it; returns the messages shown (answered Yes).</summary>
-    Private Shared Function Abrir(Of T As {Form, New})(ByVal pasos As Action(Of T)) As List(Of String)
+    ''' <summary>
+    ''' Opens a T (New, ShowDialog; with conLogin only after frmLoginPermiso accepts user 001), picks branch 1
+    ''' as the user does, runs pasos, closes it; returns the messages shown (answered Yes).
+    ''' </summary>
+    Private Shared Function Abrir(Of T As {Form, New})(ByVal pasos As Action(Of T), Optional ByVal conLogin As Boolean = False) As List(Of String)
         Entorno.Preparar()
         Dim fallo As Exception = Nothing
         Using v = New Ventanas(DialogResult.Yes).Al(Of T)(
@@ -44,6 +47,16 @@ Public Class ProcesosTests
                                    reloj.Start()
                                End Sub)
             Dim frm As New T
+            If conLogin Then
+                v.Al(Of frmLoginPermiso)(Sub(l)
+                                             l.txtUsuario.Text = "001"
+                                             l.txtClave.Text = "1234"
+                                             l.btnAceptar.PerformClick()
+                                         End Sub)
+                Dim frmLogin As New frmLoginPermiso
+                frmLogin.ShowDialog()
+                Assert.Equal(DialogResult.OK, frmLogin.DialogResult)
+            End If
             frm.ShowDialog()
             If fallo IsNot Nothing Then Throw New Exception(GetType(T).Name, fallo)
             Return v.Mensajes
@@ -134,6 +147,80 @@ Public Class ProcesosTests
             Ejecutar("UPDATE SAPROD_10 SET Costodolar=" & Str(antes(0)) & ", Dolar=" & Str(antes(1)) & " WHERE CodProd='P001'")
             Ejecutar("UPDATE SAPROD SET CostAct=" & Str(antes(3)) & ", CostAnt=" & Str(antes(4)) & ", CostPro=" & Str(antes(5)) & " WHERE CodProd='P001'")
         End Try
+    End Sub
+
+    Private Shared Function Cuenta(ByVal tablas As String, ByVal codigo As String) As Integer()
+        Return tablas.Split(" "c).Select(Function(t) CInt(Valor("SELECT COUNT(*) FROM " & t.Split("."c)(0) & " WHERE " & t.Split("."c)(1) & "='" & codigo & "'"))).ToArray()
+    End Function
+
+    ''' <summary>Gives the record chosen by buscar the code nuevo (after trying the taken code ocupado) on form T; returns the messages.</summary>
+    Private Shared Function Cambiar(Of T As {Form, New})(ByVal buscar As String, ByVal nuevo As String, Optional ByVal ocupado As String = Nothing) As List(Of String)
+        Return Abrir(Of T)(Sub(f)
+                               Dim c = Function(n As String) f.Controls.Find(n, True)(0)
+                               c("txtBuscar").Text = buscar
+                               Assert.Equal(buscar, CType(c("DataGridView1"), DataGridView).CurrentRow.Cells(0).Value)
+                               For Each codigo In {ocupado, nuevo}.Where(Function(x) x IsNot Nothing)
+                                   c("txtCodigoNuevo").Text = codigo
+                                   CType(c("btnCambiar"), Button).PerformClick()
+                               Next
+                           End Sub, conLogin:=True)
+    End Function
+
+    ''' <summary>P003 (its dollar, tax, stock and lot rows, and its document lines such as F0000002's) becomes P903; P001, taken, is refused.</summary>
+    <Fact>
+    Public Sub CambiaElCodigoDeUnProducto()
+        Entorno.Preparar()
+        Const tablas = "SAPROD.CodProd SAPROD_10.CodProd SATAXPRD.CodProd SAEXIS.CodProd SALOTE.CodProd SAITEMFAC.CodItem SAITEMCOM.CodItem"
+        Dim antes = Cuenta(tablas, "P003"), p001 = Cuenta(tablas, "P001")
+        Try
+            Dim m = Cambiar(Of frmBuscarArticulos)("P003", "P903", "P001")
+            Assert.Equal({"El código P001 ya existe. Verifique.", "Esta seguro de cambiar el código del producto P003 JAMON 1KG a P903?", "Se cambió el código del producto P003 a P903."}, m)
+            Assert.Equal({1, 1, 1, 1, 1}, antes.Take(5))
+            Assert.Equal(antes, Cuenta(tablas, "P903"))
+            Assert.All(Cuenta(tablas, "P003"), Sub(n) Assert.Equal(0, n))
+            Assert.Equal("P903", Valor("SELECT CodItem FROM SAITEMFAC WHERE NumeroD='F0000002'"))
+            Assert.Equal(p001, Cuenta(tablas, "P001"))
+        Finally
+            Cambiar(Of frmBuscarArticulos)("P903", "P003")
+        End Try
+        Assert.Equal(antes, Cuenta(tablas, "P003"))
+    End Sub
+
+    ''' <summary>C002 (its documents such as F0000002, and its receivable) becomes C902; C001, taken, is refused.</summary>
+    <Fact>
+    Public Sub CambiaElCodigoDeUnCliente()
+        Entorno.Preparar()
+        Const tablas = "SACLIE.CodClie SAFACT.CodClie SAACXC.CodClie"
+        Dim antes = Cuenta(tablas, "C002"), c001 = Cuenta(tablas, "C001")
+        Try
+            Dim m = Cambiar(Of frmEditCliente)("C002", "C902", "C001")
+            Assert.Equal({"El código C001 ya existe. Verifique.", "Esta seguro de cambiar el código del cliente C002 MARIA PEREZ a C902?", "Se cambió el código del cliente C002 a C902."}, m)
+            Assert.Equal(antes, Cuenta(tablas, "C902"))
+            Assert.Equal({0, 0, 0}, Cuenta(tablas, "C002"))
+            Assert.Equal({"C902", "C902"}, {Valor("SELECT CodClie FROM SAFACT WHERE NumeroD='F0000002'"), Valor("SELECT CodClie FROM SAACXC WHERE NumeroD='F0000002'")})
+            Assert.Equal(c001, Cuenta(tablas, "C001"))
+        Finally
+            Cambiar(Of frmEditCliente)("C902", "C002")
+        End Try
+        Assert.Equal(antes, Cuenta(tablas, "C002"))
+    End Sub
+
+    ''' <summary>PR01 (its purchases such as C0000001, their lines and its payable) becomes PR91; its own code, taken, is refused.</summary>
+    <Fact>
+    Public Sub CambiaElCodigoDeUnProveedor()
+        Entorno.Preparar()
+        Const tablas = "SAPROV.CodProv SACOMP.CodProv SAITEMCOM.CodProv SAACXP.CodProv"
+        Dim antes = Cuenta(tablas, "PR01")
+        Try
+            Dim m = Cambiar(Of frmEditProveedor)("PR01", "PR91", "PR01")
+            Assert.Equal({"El código PR01 ya existe. Verifique.", "Esta seguro de cambiar el código del proveedor PR01 DISTRIBUIDORA UNO C.A. a PR91?", "Se cambió el código del proveedor PR01 a PR91."}, m)
+            Assert.Equal(antes, Cuenta(tablas, "PR91"))
+            Assert.Equal({0, 0, 0, 0}, Cuenta(tablas, "PR01"))
+            Assert.Equal({"PR91", "PR91"}, {Valor("SELECT CodProv FROM SACOMP WHERE NumeroD='C0000001'"), Valor("SELECT CodProv FROM SAACXP WHERE NumeroD='C0000001'")})
+        Finally
+            Cambiar(Of frmEditProveedor)("PR91", "PR01")
+        End Try
+        Assert.Equal(antes, Cuenta(tablas, "PR01"))
     End Sub
 
 End Class
