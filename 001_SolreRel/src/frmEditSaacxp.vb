@@ -65,10 +65,10 @@ Partial Public Class frmEditSaacxp
             txtOrdenCompraO.Text = newOC
             txtCodOperO.Text = newCO
             txtCodUsuaO.Text = newCU
-            ' DateTimePicker parses this text with the current culture; text that is not a date
-            ' throws.
-            dtpFechaDoc.Text = newFD
-            dtpFechaPosteo.Text = newFP
+            ' CDate parses this text with the current culture (Mono's DateTimePicker.Text would
+            ' parse it with the picker's dd/MM/yyyy format); text that is not a date throws.
+            dtpFechaDoc.Value = CDate(newFD)
+            dtpFechaPosteo.Value = CDate(newFP)
             txtTipoDoc.Text = newTD
             txtNroDoc.Text = newND
             txtDescripcion.Text = newDes

@@ -1,0 +1,182 @@
+Imports System.Runtime.ExceptionServices
+Imports System.Windows.Forms
+Imports SolreRel
+
+''' <summary>
+''' frmEditSaComp and frmEditSaacxp on SUCURSAL UNO, opened as mdiUtilitario's entries do. Each test
+''' works on its own copy of the seeded purchase order OC000001 and payable C0000001 (supplier PRT1,
+''' December 2024, payables paid), so the report tests' January documents stay as seeded.
+''' </summary>
+Public Class ComprasTests
+
+    Private Shared preparado As Boolean
+
+    Private Shared Function Tabla(ByVal sql As String) As DataTable
+        Return BaseDatos.HacerQuery(sql, Entorno.Conexion("Sucursal1"))
+    End Function
+
+    Private Shared Sub Preparar()
+        Entorno.Preparar()
+        If preparado Then Return
+        Dim sql As New List(Of String) From {
+            "DELETE FROM SAITEMCOM WHERE CodProv IN ('PRT1','PRT2')", "DELETE FROM SACOMP WHERE CodProv IN ('PRT1','PRT2')",
+            "DELETE FROM SAACXP WHERE CodProv IN ('PRT1','PRT2')", "DELETE FROM SAPROV WHERE CodProv IN ('PRT1','PRT2')", "DELETE FROM SAOPER WHERE CodOper = 'OPT1'",
+            "INSERT INTO SAPROV (CodProv, Descrip) VALUES ('PRT1', 'PROVEEDOR PRUEBA UNO')", "INSERT INTO SAPROV (CodProv, Descrip) VALUES ('PRT2', 'PROVEEDOR PRUEBA DOS')",
+            "INSERT INTO SAOPER (CodOper, Descrip) VALUES ('OPT1', 'OPERACION PRUEBA')",
+            "IF NOT EXISTS (SELECT 1 FROM sys.columns WHERE object_id = OBJECT_ID('SAITEMCOM') AND name = 'FechaV') ALTER TABLE SAITEMCOM ADD FechaV datetime NULL"}
+        For n As Integer = 1 To 4
+            sql.Add("INSERT INTO SACOMP (CodSucu, TipoCom, NumeroD, CodProv, Descrip, CodUsua, Signo, Factor, FechaE, FechaI, FechaT, FechaV, Monto, MtoTotal, TExento, EsLibroI) " &
+                    "SELECT CodSucu, TipoCom, 'OCT0000" & n & "', 'PRT1', 'PROVEEDOR PRUEBA UNO', CodUsua, Signo, Factor, '2024-12-10', '2024-12-10', '2024-12-10', '2024-12-17', Monto, MtoTotal, TExento, EsLibroI FROM SACOMP WHERE NumeroD = 'OC000001'")
+            sql.Add("INSERT INTO SAITEMCOM (CodSucu, TipoCom, NumeroD, CodProv, NroLinea, CodItem, CodUbic, Descrip1, Cantidad, Costo, Precio, TotalItem, MtoTax, EsServ, FechaE) " &
+                    "SELECT CodSucu, TipoCom, 'OCT0000" & n & "', 'PRT1', NroLinea + L.N, CodItem, CodUbic, Descrip1, Cantidad, Costo, Precio, TotalItem, MtoTax, EsServ, '2024-12-10' FROM SAITEMCOM, (SELECT 0 AS N UNION ALL SELECT 1) L WHERE NumeroD = 'OC000001'")
+            sql.Add("INSERT INTO SAACXP (CodProv, TipoCxP, NumeroD, NroCtrol, Document, CodUsua, Factor, FechaE, FechaI, FechaV, Monto, MontoNeto, MtoTax, BaseImpo, Saldo, SaldoMEx, EsLibroI) " &
+                    "SELECT 'PRT1', TipoCxP, 'CXT0000" & n & "', NroCtrol, Document, CodUsua, Factor, '2024-12-10', '2024-12-10', '2025-01-09', Monto, MontoNeto, MtoTax, BaseImpo, 0, 0, 0 FROM SAACXP WHERE NumeroD = 'C0000001'")
+        Next
+        For Each s In sql
+            Assert.False(BaseDatos.NonQuery(s, Entorno.Conexion("Sucursal1")), s)
+        Next
+        preparado = True
+    End Sub
+
+    ''' <summary>
+    ''' Opens T as the utilities menu does, picks SUCURSAL UNO, the type, December 2024, supplier PRT1
+    ''' and the number, enters the document's row, runs the action and closes the window.
+    ''' </summary>
+    Private Shared Sub Documento(Of T As {Form, New})(ByVal v As Ventanas, ByVal tipo As String, ByVal numero As String, ByVal accion As Action(Of T))
+        Preparar()
+        Dim fallo As Exception = Nothing
+        v.Al(Of T)(Sub(f)
+                       Try
+                           Dim c = Function(nombre As String) f.Controls.Find(nombre, True).Single()
+                           ConfiguracionTests.Elegir(CType(c("cmbEmpresa"), ComboBox), 1)
+                           ConfiguracionTests.Elegir(CType(c("cmbTipoDocumento"), ComboBox), tipo)
+                           CType(c("dtpFechaInicial"), DateTimePicker).Value = New Date(2024, 12, 1)
+                           CType(c("dtpFechaFinal"), DateTimePicker).Value = New Date(2024, 12, 31)
+                           c("txtBusqueda").Text = "PRT1"
+                           c("txtNroDocumento").Text = numero
+                           Dim grid = CType(c("DataGridView1"), DataGridView)
+                           grid.CurrentCell = grid.Rows(0).Cells(1)
+                           accion(f)
+                       Catch ex As Exception
+                           fallo = ex
+                       End Try
+                       ConfiguracionTests.Clic(f.Controls.Find("btnCerrar", True).Single())
+                   End Sub)
+        Dim frm As New T
+        frm.ShowDialog()
+        If fallo IsNot Nothing Then ExceptionDispatchInfo.Capture(fallo).Throw()
+    End Sub
+
+    ''' <summary>Picks the look-up's first row for the text, as a click on it and Aceptar do.</summary>
+    Private Shared Sub Buscar(ByVal texto As String, ByVal txtBusqueda As TextBox, ByVal grid As DataGridView, ByVal btnAceptar As Button)
+        txtBusqueda.Text = texto
+        grid.CurrentCell = grid.Rows(0).Cells(0)
+        btnAceptar.PerformClick()
+    End Sub
+
+    Private Shared Function ConBusquedas() As Ventanas
+        Return New Ventanas(DialogResult.Yes).Al(Of frmBuscarOperaciones)(Sub(b) Buscar("OPT1", b.txtBusqueda, b.DataGridView1, b.btnAceptar)) _
+            .Al(Of frmBuscarUsuarios)(Sub(b) Buscar("VEND01", b.txtBusqueda, b.DataGridView1, b.btnAceptar)) _
+            .Al(Of frmBuscarProveedores)(Sub(b) Buscar("PRT2", b.txtBusqueda, b.DataGridView1, b.btnAceptar))
+    End Function
+
+    Private Shared Function Auditoria(ByVal numero As String) As String
+        Return String.Join(" | ", Tabla("SELECT Caso FROM DsAuditoria WHERE NroDocument = '" & numero & "'").AsEnumerable().Select(Function(r) CStr(r(0))))
+    End Function
+
+    <Fact>
+    Public Sub UnaCompraEditadaSeGuardaConSusItemsYSuAuditoria()
+        Using v = ConBusquedas()
+            Documento(Of frmEditSaComp)(v, "O/C", "OCT00001", Sub(f)
+                                                                  f.btnEditar.PerformClick()
+                                                                  f.txtNroDoc.Text = "OCT00091"
+                                                                  f.txtNroControl.Text = "00-0009191"
+                                                                  ' btnGuardar's audit rows send the date as dd/MM/yyyy text, which a
+                                                                  ' server in us_english (as the stand-in) reads as MM/dd: day 12 reads alike.
+                                                                  f.dtpFechaDoc.Value = New Date(2024, 12, 12)
+                                                                  f.dtpFechaPosteo.Value = New Date(2024, 12, 22)
+                                                                  f.btnCodOper.PerformClick()
+                                                                  f.btnCodUsua.PerformClick()
+                                                                  f.btnGuardar.PerformClick()
+                                                              End Sub)
+            Assert.Equal("Documento Orden de Compra actualizado con exito", v.Mensajes.Last())
+        End Using
+        Dim doc = Tabla("SELECT NroCtrol, CodOper, CodUsua, FechaE, FechaV FROM SACOMP WHERE NumeroD = 'OCT00091'").Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"00-0009191", "OPT1", "VEND01"}, {doc("NroCtrol"), doc("CodOper"), doc("CodUsua")})
+        Assert.Equal({New Date(2024, 12, 12), New Date(2024, 12, 22)}, {CDate(doc("FechaE")).Date, CDate(doc("FechaV")).Date})
+        Assert.Equal(2, Tabla("SELECT NroLinea FROM SAITEMCOM WHERE NumeroD = 'OCT00091' AND CodProv = 'PRT1'").Rows.Count)
+        Assert.Equal(0, Tabla("SELECT NroLinea FROM SAITEMCOM WHERE NumeroD = 'OCT00001'").Rows.Count)
+        Assert.Contains("NroDoc Ant: OCT00001-> Nuevo: OCT00091", Auditoria("OCT00001").Replace("Nro. Doc", "NroDoc"))
+    End Sub
+
+    <Fact>
+    Public Sub UnaCompraCambiaDeProveedorConSusItemsYOtraSeBorra()
+        Using v = ConBusquedas()
+            Documento(Of frmEditSaComp)(v, "O/C", "OCT00002", Sub(f) f.btnCambiarProv.PerformClick())
+            Documento(Of frmEditSaComp)(v, "O/C", "OCT00003", Sub(f) f.btnBorra.PerformClick())
+        End Using
+        Assert.Equal("PRT2 PROVEEDOR PRUEBA DOS", Tabla("SELECT CodProv + ' ' + Descrip FROM SACOMP WHERE NumeroD = 'OCT00002'").Rows(0)(0))
+        Assert.Equal({"PRT2", "PRT2"}, Tabla("SELECT CodProv FROM SAITEMCOM WHERE NumeroD = 'OCT00002'").AsEnumerable().Select(Function(r) CStr(r(0))))
+        Assert.Equal(0, Tabla("SELECT NroUnico FROM SACOMP WHERE NumeroD = 'OCT00003'").Rows.Count + Tabla("SELECT NroLinea FROM SAITEMCOM WHERE NumeroD = 'OCT00003'").Rows.Count)
+        Assert.Contains("Proveedor Ant: PRT1-> Nuevo: PRT2", Auditoria("OCT00002"))
+        Assert.Contains("Se elimino documento: O/C Nro.: OCT00003", Auditoria("OCT00003"))
+    End Sub
+
+    <Fact>
+    Public Sub UnaCuentaPorPagarEditadaSeGuardaConSuAuditoria()
+        Using v = ConBusquedas()
+            Documento(Of frmEditSaacxp)(v, "FAC", "CXT00001", Sub(f)
+                                                                  f.btnEditar.PerformClick()
+                                                                  f.txtNroDoc.Text = "CXT00091"
+                                                                  f.txtNroControl.Text = "00-0009191"
+                                                                  f.dtpFechaDoc.Value = New Date(2024, 12, 15)
+                                                                  f.dtpFechaPosteo.Value = New Date(2024, 12, 22)
+                                                                  f.chkEsLibroI.Checked = True
+                                                                  f.btnCodOper.PerformClick()
+                                                                  f.btnCodUsua.PerformClick()
+                                                                  f.btnGuardar.PerformClick()
+                                                              End Sub)
+        End Using
+        Dim doc = Tabla("SELECT NroCtrol, CodOper, CodUsua, FechaI, FechaE, EsLibroI FROM SAACXP WHERE NumeroD = 'CXT00091'").Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"00-0009191", "OPT1", "VEND01"}, {doc("NroCtrol"), doc("CodOper"), doc("CodUsua")})
+        Assert.Equal({New Date(2024, 12, 15), New Date(2024, 12, 22)}, {CDate(doc("FechaI")).Date, CDate(doc("FechaE")).Date})
+        Assert.Equal(1, CInt(doc("EsLibroI")))
+        Assert.Contains("NroDoc Ant: CXT00001-> Nuevo: CXT00091", Auditoria("CXT00001"))
+    End Sub
+
+    <Fact>
+    Public Sub UnaCuentaPorPagarCambiaDeProveedorYOtraSeBorra()
+        Using v = ConBusquedas()
+            Documento(Of frmEditSaacxp)(v, "FAC", "CXT00002", Sub(f) f.btnCambiarProv.PerformClick())
+            Documento(Of frmEditSaacxp)(v, "FAC", "CXT00003", Sub(f) f.btnBorra.PerformClick())
+        End Using
+        Assert.Equal("PRT2", Tabla("SELECT CodProv FROM SAACXP WHERE NumeroD = 'CXT00002'").Rows(0)(0))
+        Assert.Equal(0, Tabla("SELECT NroUnico FROM SAACXP WHERE NumeroD = 'CXT00003'").Rows.Count)
+        Assert.Contains("Proveedor Ant: PRT1-> Nuevo: PRT2", Auditoria("CXT00002"))
+        Assert.Contains("Se elimino documento: FAC Nro.: CXT00003", Auditoria("CXT00003"))
+    End Sub
+
+    ''' <summary>Editar, then a number that finds no document: Guardar has nothing loaded and does nothing.</summary>
+    <Fact>
+    Public Sub GuardarSinDocumentoCargadoNoHaceNada()
+        Dim habilitado As New List(Of Boolean)
+        Using v = ConBusquedas()
+            Documento(Of frmEditSaComp)(v, "O/C", "OCT00004", Sub(f)
+                                                                  f.btnEditar.PerformClick()
+                                                                  f.txtNroDocumento.Text = "NOEXISTE"
+                                                                  habilitado.Add(f.btnGuardar.Enabled)
+                                                                  f.btnGuardar.PerformClick()
+                                                              End Sub)
+            Documento(Of frmEditSaacxp)(v, "FAC", "CXT00004", Sub(f)
+                                                                  f.btnEditar.PerformClick()
+                                                                  f.txtNroDocumento.Text = "NOEXISTE"
+                                                                  habilitado.Add(f.btnGuardar.Enabled)
+                                                                  f.btnGuardar.PerformClick()
+                                                              End Sub)
+            Assert.Empty(v.Mensajes)
+        End Using
+        Assert.Equal({True, True}, habilitado)
+        Assert.Equal("", Auditoria("OCT00004") & Auditoria("CXT00004"))
+    End Sub
+
+End Class
