@@ -46,7 +46,6 @@ Public Class ProcesosTests
                                                           End Sub
                                    reloj.Start()
                                End Sub)
-            Dim frm As New T
             If conLogin Then
                 v.Al(Of frmLoginPermiso)(Sub(l)
                                              l.txtUsuario.Text = "001"
@@ -57,6 +56,7 @@ Public Class ProcesosTests
                 frmLogin.ShowDialog()
                 Assert.Equal(DialogResult.OK, frmLogin.DialogResult)
             End If
+            Dim frm As New T
             frm.ShowDialog()
             If fallo IsNot Nothing Then Throw New Exception(GetType(T).Name, fallo)
             Return v.Mensajes
@@ -69,7 +69,7 @@ Public Class ProcesosTests
         Entorno.Preparar()
         Try
             Dim m = Abrir(Of frmRecalculaCxC)(Sub(f)
-                                                  Assert.Equal(40D, CDec(f.txtTasa.Text))
+                                                  Assert.Equal(CDec(Valor("SELECT Factor FROM SACONF")), CDec(f.txtTasa.Text))
                                                   f.txtTasa.Text = "50"
                                                   f.btnProcesar.PerformClick()
                                               End Sub)
