@@ -408,7 +408,7 @@ Partial Public Class Sesion
             End If
             c.Nombre = n
             Dim tipo = rd.GetDataTypeName(i)
-            Dim base = tipo.Split("("c)(0).Trim()
+            Dim base = Text.RegularExpressions.Regex.Replace(tipo, "\(.*?\)", "").Trim()
             Dim mods = Text.RegularExpressions.Regex.Match(tipo, "\((\d+)(?:,\s*(\d+))?\)")
             Select Case base
                 Case "smallint"
