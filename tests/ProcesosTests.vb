@@ -81,7 +81,7 @@ Public Class ProcesosTests
     End Sub
 
     ''' <summary>C0000001's payable (928.00 at 40, supplier PR01 of TipoPrv 0) goes to 50: balance 1160.00, Factor 50.</summary>
-    <Fact(Skip:="stubs/sqlserver: frmEspera's 4th payables statement (UPDATE SAACXP ... FROM SAACXP INNER JOIN SAPROV ... WHERE TipoCxp = 10) fails there: column reference ""tipocxp"" is ambiguous")>
+    <Fact>
     Public Sub RecalculaCxPALaTasa()
         Entorno.Preparar()
         Try
