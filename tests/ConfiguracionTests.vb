@@ -176,4 +176,34 @@ Public Class ConfiguracionTests
         End Try
     End Sub
 
+    ''' <summary>Procesos: a purchase and a payable of November whose document date FechaI came after the posting date.</summary>
+    <Fact>
+    Public Sub LasFechasInvertidasDeComprasSeCuentanYSeIntercambian()
+        Entorno.Preparar()
+        Dim sucursal2 = Entorno.Conexion("Sucursal2")
+        For Each s In {"DELETE FROM SACOMP WHERE NumeroD = 'FEC00001'", "DELETE FROM SAACXP WHERE NumeroD = 'FEC00001'",
+                       "INSERT INTO SACOMP (TipoCom, NumeroD, CodProv, FechaE, FechaI, FechaV) VALUES ('H', 'FEC00001', 'PR01', '2024-11-05', '2024-11-05', '2024-11-05')",
+                       "INSERT INTO SAACXP (CodProv, TipoCxP, NumeroD, FechaE, FechaI, FechaV) VALUES ('PR01', '10', 'FEC00001', '2024-11-05', '2024-11-05', '2024-11-05')",
+                       "UPDATE SACOMP SET FechaI = '2024-11-08' WHERE NumeroD = 'FEC00001'", "UPDATE SAACXP SET FechaI = '2024-11-08' WHERE NumeroD = 'FEC00001'"}
+            Assert.False(BaseDatos.NonQuery(s, sucursal2), s)
+        Next
+        Dim contadas As String = ""
+        Using v As New Ventanas(DialogResult.Yes)
+            Configuracion(v, Sub(f)
+                                 Elegir(f.cmbConexiones, 2)
+                                 f.TabControl1.SelectedTab = f.TabPage4
+                                 f.dtpFechaDesdeCompra.Value = New Date(2024, 11, 1)
+                                 f.dtpFechaHastaCompra.Value = New Date(2024, 11, 30)
+                                 f.btnConsultarCompras.PerformClick()
+                                 contadas = f.lblCompras.Text & "/" & f.lblCxP.Text
+                                 f.btnEjecutarCambio.PerformClick()
+                             End Sub)
+        End Using
+        Assert.Equal("1/1", contadas)
+        For Each tabla In {"SACOMP", "SAACXP"}
+            Dim fila = BaseDatos.HacerQuery("SELECT FechaE, FechaI FROM " & tabla & " WHERE NumeroD = 'FEC00001'", sucursal2).Rows(0)
+            Assert.Equal({New Date(2024, 11, 8), New Date(2024, 11, 5)}, {CDate(fila("FechaE")).Date, CDate(fila("FechaI")).Date})
+        Next
+    End Sub
+
 End Class
