@@ -118,7 +118,7 @@ Public Class Conexion
         End Try
         w.EnvChange(1, baseDatos, "master")
         w.EnvChangeBytes(7, EscritorTds.Colacion, {})
-        w.EnvChange(2, "us_english", "")
+        w.EnvChange(2, "Español", "")
         w.LoginAck(If(version >= &H74000004UI, &H74000004UI, version))
         w.EnvChange(4, canal.TamPaquete.ToString(), "4096")
         w.Done(&HFD, 0, 0)

@@ -55,7 +55,10 @@ Partial Public Class Sesion
     Private implicita As Boolean
     Public Filas As Long, UltError As Integer, FetchStatus As Integer = -1
     Public NoCount As Boolean
-    Private FormatoFecha As String = "MDY"
+    ''' <summary>The login's DATEFORMAT: dmy, as with a Spanish-language login; the program writes dates
+    ''' to datetime columns as dd/MM/yyyy text (DsAuditoria.FechaDoc in frmMesTrabajo, frmEditSaComp).</summary>
+    Public Const FormatoLogin As String = "DMY"
+    Private FormatoFecha As String = FormatoLogin
     Private comando As NpgsqlCommand
     Private cancelado As Boolean
     Private ReadOnly activos As New List(Of String)
@@ -110,7 +113,7 @@ Partial Public Class Sesion
     ''' <summary>A pooled connection taken again (the reset flag of the client's packet): the session's
     ''' SET options go back to their defaults, as sp_reset_connection does.</summary>
     Public Sub Reiniciar()
-        Restaurar((False, "MDY"))
+        Restaurar((False, FormatoLogin))
     End Sub
 
     ' ---------- response ----------
