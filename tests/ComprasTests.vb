@@ -179,4 +179,17 @@ Public Class ComprasTests
         Assert.Equal("", Auditoria("OCT00004") & Auditoria("CXT00004"))
     End Sub
 
+    <Fact>
+    Public Sub ImprimirAbreElReporteConElDocumento()
+        Dim numeros As New List(Of String)
+        Using v = ConBusquedas().Al(Of frmReporte)(Sub(r)
+                                                       numeros.Add(CStr(CType(r.ReportViewer1.LocalReport.DataSources(0).Value, DataTable).Rows(0)("NumeroD")))
+                                                       r.Close()
+                                                   End Sub)
+            Documento(Of frmEditSaComp)(v, "O/C", "OCT00004", Sub(f) f.btnImprimir.PerformClick())
+            Documento(Of frmEditSaacxp)(v, "FAC", "CXT00004", Sub(f) f.btnImprimir.PerformClick())
+        End Using
+        Assert.Equal({"OCT00004", "CXT00004"}, numeros)
+    End Sub
+
 End Class
