@@ -347,7 +347,7 @@ CadenaConex)
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim host As String = "192.168.50.70"
+        Dim host As String = My.Settings.HostBalanzaRed
         Dim port As Integer = 33581
         Dim command As String = "0d0a"
 

@@ -111,6 +111,15 @@ Namespace My
                 Return CType(Me("UrlApiTelegram"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("192.168.50.70")>  _
+        Public ReadOnly Property HostBalanzaRed() As String
+            Get
+                Return CType(Me("HostBalanzaRed"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
