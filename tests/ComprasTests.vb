@@ -22,8 +22,7 @@ Public Class ComprasTests
             "DELETE FROM SAITEMCOM WHERE CodProv IN ('PRT1','PRT2')", "DELETE FROM SACOMP WHERE CodProv IN ('PRT1','PRT2')",
             "DELETE FROM SAACXP WHERE CodProv IN ('PRT1','PRT2')", "DELETE FROM SAPROV WHERE CodProv IN ('PRT1','PRT2')", "DELETE FROM SAOPER WHERE CodOper = 'OPT1'",
             "INSERT INTO SAPROV (CodProv, Descrip) VALUES ('PRT1', 'PROVEEDOR PRUEBA UNO')", "INSERT INTO SAPROV (CodProv, Descrip) VALUES ('PRT2', 'PROVEEDOR PRUEBA DOS')",
-            "INSERT INTO SAOPER (CodOper, Descrip) VALUES ('OPT1', 'OPERACION PRUEBA')",
-            "IF NOT EXISTS (SELECT 1 FROM sys.columns WHERE object_id = OBJECT_ID('SAITEMCOM') AND name = 'FechaV') ALTER TABLE SAITEMCOM ADD FechaV datetime NULL"}
+            "INSERT INTO SAOPER (CodOper, Descrip) VALUES ('OPT1', 'OPERACION PRUEBA')"}
         For n As Integer = 1 To 4
             sql.Add("INSERT INTO SACOMP (CodSucu, TipoCom, NumeroD, CodProv, Descrip, CodUsua, Signo, Factor, FechaE, FechaI, FechaT, FechaV, Monto, MtoTotal, TExento, EsLibroI) " &
                     "SELECT CodSucu, TipoCom, 'OCT0000" & n & "', 'PRT1', 'PROVEEDOR PRUEBA UNO', CodUsua, Signo, Factor, '2024-12-10', '2024-12-10', '2024-12-10', '2024-12-17', Monto, MtoTotal, TExento, EsLibroI FROM SACOMP WHERE NumeroD = 'OC000001'")

@@ -604,7 +604,11 @@ CREATE TABLE SAITEMCOM (
     MtoTax decimal(28,4) NOT NULL DEFAULT 0,
     EsServ smallint NOT NULL DEFAULT 0,
     EsUnid smallint NOT NULL DEFAULT 0,
+    Precio1 decimal(28,4) NOT NULL DEFAULT 0,
+    Precio2 decimal(28,4) NOT NULL DEFAULT 0,
+    Precio3 decimal(28,4) NOT NULL DEFAULT 0,
     FechaE datetime NULL,
+    FechaV datetime NULL,
     CONSTRAINT PK_SAITEMCOM PRIMARY KEY (CodSucu, TipoCom, NumeroD, CodProv, NroLinea)
 )
 GO
