@@ -536,6 +536,7 @@ Module ModulePrincipal
             Dim dataJson
 
             myobjectRegistro_licencia = objReaderMREC.ReadLine()
+            objReaderMREC.Close()
             dataJson = JsonConvert.DeserializeObject(Of Object)(myobjectRegistro_licencia)
             Dim objLicencia As JObject
             Dim fechaActivacion As String = ""

@@ -15,6 +15,7 @@ Public Class frmNewVersion
     End Sub
 
     Private Sub frmNewVersion_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        NumVersionNew = BuscarVersion()
         lblNumVersion.Text = NumVersionNew
     End Sub
 
@@ -25,7 +26,7 @@ Public Class frmNewVersion
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 
-        Dim FileUrl As String = "https://mirror.example/descargas/ActualizadorSolreRel.exe"
+        Dim FileUrl As String = My.Settings.UrlActualizador
         Dim DirectoryPath As String = System.Environment.CurrentDirectory & "\"
 
         If Descargar_Archivo(FileUrl, DirectoryPath & "ActualizadorSolreRel.exe") = True Then

@@ -120,6 +120,15 @@ Namespace My
                 Return CType(Me("HostBalanzaRed"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://mirror.example/descargas/ActualizadorSolreRel.exe")>  _
+        Public ReadOnly Property UrlActualizador() As String
+            Get
+                Return CType(Me("UrlActualizador"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
