@@ -1,0 +1,184 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports SolreRel
+
+''' <summary>
+''' Users and housekeeping behind the licence wall, each form opened as its menu handler does: user control
+''' and the work month after frmLoginPermiso, the roles window from the utilities' "Menu de Sistema", the
+''' version check from "Buscar actualización". Each test puts back the rows it changes.
+''' </summary>
+Public Class UsuariosTests
+
+    Private Shared Function Filas(ByVal sql As String, Optional ByVal bd As String = Entorno.BaseDatosPrincipal) As DataTable
+        Return BaseDatos.HacerQuery(sql, Entorno.Conexion(bd))
+    End Function
+
+    ''' <summary>Opens a T (after frmLoginPermiso as 001 when login), runs pasos in it, closes it; returns the messages shown.</summary>
+    Private Shared Function Abrir(Of T As {Form, New})(ByVal pasos As Action(Of T), Optional ByVal login As Boolean = True) As List(Of String)
+        Entorno.Preparar()
+        Dim fallo As Exception = Nothing
+        Using v = New Ventanas(DialogResult.Yes)
+            If login Then
+                Dim frmLogin As New frmLoginPermiso
+                v.Al(Of frmLoginPermiso)(Sub(f)
+                                             f.txtUsuario.Text = "001"
+                                             f.txtClave.Text = "1234"
+                                             f.btnAceptar.PerformClick()
+                                         End Sub)
+                frmLogin.ShowDialog()
+                Assert.Equal(DialogResult.OK, frmLogin.DialogResult)
+            End If
+            v.Al(Of T)(Sub(f)
+                           Try
+                               pasos(f)
+                           Catch ex As Exception
+                               fallo = ex
+                           Finally
+                               f.Close()
+                           End Try
+                       End Sub)
+            Dim frm As New T
+            frm.ShowDialog()
+            If fallo IsNot Nothing Then Throw New Exception(GetType(T).Name, fallo)
+            Return v.Mensajes
+        End Using
+    End Function
+
+    ''' <summary>Picks a value in a combo as the user does (SelectionChangeCommitted).</summary>
+    Private Shared Sub Elegir(ByVal cmb As ComboBox, ByVal valor As Object)
+        cmb.SelectedValue = valor
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cmb, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>VEND01 loses Archivo (1), Cambiar Mes (21) and Fichas (57): the rows mdiSolreRel's load reads say so, and only so.</summary>
+    <Fact>
+    Public Sub LosPermisosMarcadosSonLosQueLeeElMenu()
+        Try
+            Abrir(Of frmPermisoUser)(Sub(f)
+                                         Elegir(f.cmbUsuario, "VEND01")
+                                         f.chkArchivo.Checked = False
+                                         f.chk_Pro_Mes_CambiarMes.Checked = False
+                                         f.chk_Rep_Fichas.Checked = False
+                                     End Sub)
+            ' mdiSolreRel's load: SELECT * FROM DS_MENU_USER_P WHERE CodUsua=..., IdMnu and Enable of each row.
+            Dim dt = Filas("SELECT * FROM DS_MENU_USER_P WHERE CodUsua='VEND01'  ")
+            Assert.Equal(Enumerable.Range(1, 57), dt.AsEnumerable().Select(Function(r) CInt(r("IdMnu"))).OrderBy(Function(i) i))
+            Assert.Equal({1, 21, 57}, dt.AsEnumerable().Where(Function(r) r("Enable") = False).Select(Function(r) CInt(r("IdMnu"))).OrderBy(Function(i) i))
+            Assert.Equal(0, Filas("SELECT * FROM DS_MENU_USER_P WHERE CodUsua<>'VEND01'").Rows.Count)
+        Finally
+            Filas("DELETE FROM DS_MENU_USER_P")
+        End Try
+    End Sub
+
+    ''' <summary>A parent box left off turns its boxes off; the saved boxes come back on the next opening; 001 is not offered.</summary>
+    <Fact>
+    Public Sub LosPermisosGuardadosSeVuelvenALeer()
+        Try
+            Abrir(Of frmPermisoUser)(Sub(f)
+                                         Assert.DoesNotContain("001", CType(f.cmbUsuario.DataSource, DataTable).AsEnumerable().Select(Function(r) CStr(r("CodUsua"))))
+                                         Elegir(f.cmbUsuario, "VEND01")
+                                         f.chk_Rep_Impuesto.Checked = False
+                                         Assert.Equal({False, False, True}, {f.chk_Rep_Imp_LibroVta.Enabled, f.chk_Rep_Imp_Igtf.Enabled, f.chk_Rep_Comision.Enabled})
+                                     End Sub)
+            Abrir(Of frmPermisoUser)(Sub(f)
+                                         Assert.False(f.GroupBox1.Enabled)
+                                         Elegir(f.cmbUsuario, "VEND01")
+                                         Assert.True(f.GroupBox1.Enabled)
+                                         Assert.Equal({False, True, True}, {f.chk_Rep_Impuesto.Checked, f.chk_Rep_Imp_LibroVta.Checked, f.chkArchivo.Checked})
+                                     End Sub)
+        Finally
+            Filas("DELETE FROM DS_MENU_USER_P")
+        End Try
+    End Sub
+
+    ''' <summary>The level node and the module node under it, as the user clicks them.</summary>
+    Private Shared Function Modulo(ByVal f As frmRolesUser, ByVal nivel As Integer, ByVal texto As String) As TreeNode
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes(0).Nodes.Cast(Of TreeNode)().First(Function(n) CStr(n.Tag) = CStr(nivel))
+        Dim nodo = f.TreeView2.Nodes(0).Nodes.Cast(Of TreeNode)().SelectMany(Function(n) {n}.Concat(n.Nodes.Cast(Of TreeNode)())).First(Function(n) n.Text = texto)
+        f.TreeView2.SelectedNode = nodo
+        Return nodo
+    End Function
+
+    ''' <summary>Level 2 (VENDEDOR) is permitted Procesos (1) with its entries, then denied Toma de Inventario (11): permisoMenu follows, the parent stays.</summary>
+    <Fact>
+    Public Sub ElPermisoDelNivelCambiaLoQueRespondePermisoMenu()
+        Try
+            Abrir(Of frmRolesUser)(Sub(f)
+                                       Assert.False(ModulePrincipal.permisoMenu("2", "1"))
+                                       Modulo(f, 2, "Procesos")
+                                       f.ToolStripMenuItemPermitir.PerformClick()
+                                       Assert.Equal({True, True, True}, {ModulePrincipal.permisoMenu("2", "1"), ModulePrincipal.permisoMenu("2", "11"), ModulePrincipal.permisoMenu("2", "18")})
+                                       Assert.Equal(2, Modulo(f, 2, "Toma de Inventario").ImageIndex)
+                                       f.ToolStripMenuItemNoPermitir.PerformClick()
+                                       Assert.Equal({True, False}, {ModulePrincipal.permisoMenu("2", "1"), ModulePrincipal.permisoMenu("2", "11")})
+                                       Assert.Equal(3, Modulo(f, 2, "Toma de Inventario").ImageIndex)
+                                       Assert.False(ModulePrincipal.permisoMenu("2", "19"))
+                                   End Sub, login:=False)
+        Finally
+            Filas("UPDATE DsPermisoMenu SET Resp=0 WHERE CodNivel=2")
+        End Try
+    End Sub
+
+    ''' <summary>Level 1's "Configurar" cannot be changed: a right click refuses instead of offering permit/deny.</summary>
+    <Fact>
+    Public Sub ElModuloConfigurarDelNivelUnoNoSeModifica()
+        Dim m = Abrir(Of frmRolesUser)(Sub(f)
+                                           Dim nodo = Modulo(f, 1, "Configurar")
+                                           Dim clic As New MouseEventArgs(MouseButtons.Right, 1, nodo.Bounds.X + 2, nodo.Bounds.Y + 2, 0)
+                                           GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.TreeView2, {clic})
+                                           Assert.False(f.ContextMenuStrip1.Visible)
+                                       End Sub, login:=False)
+        Assert.Equal({"No se puede modificar el permiso de este módulo"}, m)
+        Assert.True(ModulePrincipal.permisoMenu("1", "5"))
+    End Sub
+
+    ''' <summary>SUCURSAL UNO's work month goes from 202501 to 202403 and reads back; SUCURSAL DOS keeps its own.</summary>
+    <Fact>
+    Public Sub ElMesDeTrabajoDeLaSucursalSeGuardaYSeLee()
+        Try
+            Dim m = Abrir(Of frmMesTrabajo)(Sub(f)
+                                                Elegir(f.cmbEmpresa, 1)
+                                                Assert.Equal(New Date(2025, 1, 1), f.dtpMesTrabajo.Value.Date)
+                                                f.dtpMesTrabajo.Value = New Date(2024, 3, 15)
+                                                f.btnActualizar.PerformClick()
+                                            End Sub)
+            Assert.Equal({"Mes en curso actualizado"}, m)
+            Abrir(Of frmMesTrabajo)(Sub(f)
+                                        Elegir(f.cmbEmpresa, 1)
+                                        Assert.Equal(New Date(2024, 3, 1), f.dtpMesTrabajo.Value.Date)
+                                    End Sub)
+            Assert.Equal("202403", Filas("SELECT MesCurso FROM SACONF", "Sucursal1").Rows(0)(0))
+            Assert.Equal("202501", Filas("SELECT MesCurso FROM SACONF", "Sucursal2").Rows(0)(0))
+        Finally
+            Filas("UPDATE SACONF SET MesCurso='202501'", "Sucursal1")
+            Filas("DELETE FROM DsAuditoria WHERE Caso LIKE '%Mes de Trabajo%'", "Sucursal1")
+        End Try
+    End Sub
+
+    ''' <summary>The window shows the version the web stand-in answers and its button downloads the stand-in's updater.</summary>
+    <Fact>
+    Public Sub LaNuevaVersionSeMuestraYSeDescarga()
+        Entorno.Preparar()
+        ModulePrincipal.UrlWeb = ModulePrincipal.BuscarUrlConex()
+        SolreRel.My.MySettings.Default("UrlActualizador") = ModulePrincipal.UrlWeb & "descargas/ActualizadorSolreRel.exe"
+        Dim datos = If(Environment.GetEnvironmentVariable("SOLREREL_WEB_DATA"), Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "web", "data")))
+        Dim destino = Path.Combine(Environment.CurrentDirectory, "ActualizadorSolreRel.exe")
+        File.Delete(destino)
+        File.WriteAllText(Path.Combine(datos, "ActualizadorSolreRel.exe"), "actualizador de prueba")
+        Try
+            Abrir(Of frmNewVersion)(Sub(f)
+                                        Assert.Equal(File.ReadAllText(Path.Combine(datos, "version.txt")).Trim(), f.lblNumVersion.Text)
+                                        Try
+                                            f.Button1.PerformClick()
+                                        Catch ex As System.ComponentModel.Win32Exception
+                                            ' The downloaded updater is a Windows program: starting it fails here.
+                                        End Try
+                                    End Sub, login:=False)
+            Assert.Equal("actualizador de prueba", File.ReadAllText(destino))
+        Finally
+            File.Delete(Path.Combine(datos, "ActualizadorSolreRel.exe"))
+        End Try
+    End Sub
+
+End Class
