@@ -4,9 +4,9 @@ Imports System.Windows.Forms
 Imports SolreRel
 
 ''' <summary>
-''' Users and housekeeping behind the licence wall, each form opened as its menu handler does: user control
-''' and the work month after frmLoginPermiso, the roles window from the utilities' "Menu de Sistema", the
-''' version check from "Buscar actualización". Each test puts back the rows it changes.
+''' Users and housekeeping behind the licence wall, each form opened through its menu entry: the main
+''' window's "Control de usuarios" and "Cambiar mes" (after frmLoginPermiso) and "Buscar actualización", the
+''' utilities' "Menu de Sistema". Each test puts back the rows it changes.
 ''' </summary>
 Public Class UsuariosTests
 
@@ -14,22 +14,41 @@ Public Class UsuariosTests
         Return BaseDatos.HacerQuery(sql, Entorno.Conexion(bd))
     End Function
 
-    ''' <summary>Opens a T (after frmLoginPermiso as 001 when login), runs pasos in it, closes it; returns the messages shown.</summary>
-    Private Shared Function Abrir(Of T As {Form, New})(ByVal pasos As Action(Of T), Optional ByVal login As Boolean = True) As List(Of String)
+    ''' <summary>A main-window menu entry (the window is not shown: its Load is the licence wall).</summary>
+    Private Shared Function Menu(ByVal entrada As Func(Of mdiSolreRel, ToolStripMenuItem)) As Action
+        Return Sub()
+                   Using m As New mdiSolreRel
+                       Dim h = m.Handle
+                       entrada(m).PerformClick()
+                   End Using
+               End Sub
+    End Function
+
+    Private Shared ReadOnly ControlDeUsuarios As Action = Menu(Function(m) m.ControlDeUsuariosToolStripMenuItem)
+    Private Shared ReadOnly CambiarMes As Action = Menu(Function(m) m.CambiarMesToolStripMenuItem)
+    Private Shared ReadOnly BuscarActualizacion As Action = Menu(Function(m) m.BuscarActualizaciónToolStripMenuItem)
+
+    ''' <summary>The utilities window's "Menu de Sistema" entry.</summary>
+    Private Shared Sub MenuDeSistema()
+        Using u As New mdiUtilitario
+            u.Show()
+            u.MenuDeSistemaToolStripMenuItem.PerformClick()
+        End Using
+    End Sub
+
+    ''' <summary>Runs an entry that opens a T (frmLoginPermiso answered as 001), runs pasos in it, closes it; returns the messages shown.</summary>
+    Private Shared Function Abrir(Of T As Form)(ByVal entrada As Action, ByVal pasos As Action(Of T)) As List(Of String)
         Entorno.Preparar()
         Dim fallo As Exception = Nothing
+        Dim abierta As Boolean = False
         Using v = New Ventanas(DialogResult.Yes)
-            If login Then
-                Dim frmLogin As New frmLoginPermiso
-                v.Al(Of frmLoginPermiso)(Sub(f)
-                                             f.txtUsuario.Text = "001"
-                                             f.txtClave.Text = "1234"
-                                             f.btnAceptar.PerformClick()
-                                         End Sub)
-                frmLogin.ShowDialog()
-                Assert.Equal(DialogResult.OK, frmLogin.DialogResult)
-            End If
+            v.Al(Of frmLoginPermiso)(Sub(f)
+                                         f.txtUsuario.Text = "001"
+                                         f.txtClave.Text = "1234"
+                                         f.btnAceptar.PerformClick()
+                                     End Sub)
             v.Al(Of T)(Sub(f)
+                           abierta = True
                            Try
                                pasos(f)
                            Catch ex As Exception
@@ -38,9 +57,9 @@ Public Class UsuariosTests
                                f.Close()
                            End Try
                        End Sub)
-            Dim frm As New T
-            frm.ShowDialog()
+            entrada()
             If fallo IsNot Nothing Then Throw New Exception(GetType(T).Name, fallo)
+            Assert.True(abierta, GetType(T).Name)
             Return v.Mensajes
         End Using
     End Function
@@ -55,12 +74,12 @@ Public Class UsuariosTests
     <Fact>
     Public Sub LosPermisosMarcadosSonLosQueLeeElMenu()
         Try
-            Abrir(Of frmPermisoUser)(Sub(f)
-                                         Elegir(f.cmbUsuario, "VEND01")
-                                         f.chkArchivo.Checked = False
-                                         f.chk_Pro_Mes_CambiarMes.Checked = False
-                                         f.chk_Rep_Fichas.Checked = False
-                                     End Sub)
+            Abrir(Of frmPermisoUser)(ControlDeUsuarios, Sub(f)
+                                                            Elegir(f.cmbUsuario, "VEND01")
+                                                            f.chkArchivo.Checked = False
+                                                            f.chk_Pro_Mes_CambiarMes.Checked = False
+                                                            f.chk_Rep_Fichas.Checked = False
+                                                        End Sub)
             ' mdiSolreRel's load: SELECT * FROM DS_MENU_USER_P WHERE CodUsua=..., IdMnu and Enable of each row.
             Dim dt = Filas("SELECT * FROM DS_MENU_USER_P WHERE CodUsua='VEND01'  ")
             Assert.Equal(Enumerable.Range(1, 57), dt.AsEnumerable().Select(Function(r) CInt(r("IdMnu"))).OrderBy(Function(i) i))
@@ -75,18 +94,18 @@ Public Class UsuariosTests
     <Fact>
     Public Sub LosPermisosGuardadosSeVuelvenALeer()
         Try
-            Abrir(Of frmPermisoUser)(Sub(f)
-                                         Assert.DoesNotContain("001", CType(f.cmbUsuario.DataSource, DataTable).AsEnumerable().Select(Function(r) CStr(r("CodUsua"))))
-                                         Elegir(f.cmbUsuario, "VEND01")
-                                         f.chk_Rep_Impuesto.Checked = False
-                                         Assert.Equal({False, False, True}, {f.chk_Rep_Imp_LibroVta.Enabled, f.chk_Rep_Imp_Igtf.Enabled, f.chk_Rep_Comision.Enabled})
-                                     End Sub)
-            Abrir(Of frmPermisoUser)(Sub(f)
-                                         Assert.False(f.GroupBox1.Enabled)
-                                         Elegir(f.cmbUsuario, "VEND01")
-                                         Assert.True(f.GroupBox1.Enabled)
-                                         Assert.Equal({False, True, True}, {f.chk_Rep_Impuesto.Checked, f.chk_Rep_Imp_LibroVta.Checked, f.chkArchivo.Checked})
-                                     End Sub)
+            Abrir(Of frmPermisoUser)(ControlDeUsuarios, Sub(f)
+                                                            Assert.DoesNotContain("001", CType(f.cmbUsuario.DataSource, DataTable).AsEnumerable().Select(Function(r) CStr(r("CodUsua"))))
+                                                            Elegir(f.cmbUsuario, "VEND01")
+                                                            f.chk_Rep_Impuesto.Checked = False
+                                                            Assert.Equal({False, False, True}, {f.chk_Rep_Imp_LibroVta.Enabled, f.chk_Rep_Imp_Igtf.Enabled, f.chk_Rep_Comision.Enabled})
+                                                        End Sub)
+            Abrir(Of frmPermisoUser)(ControlDeUsuarios, Sub(f)
+                                                            Assert.False(f.GroupBox1.Enabled)
+                                                            Elegir(f.cmbUsuario, "VEND01")
+                                                            Assert.True(f.GroupBox1.Enabled)
+                                                            Assert.Equal({False, True, True}, {f.chk_Rep_Impuesto.Checked, f.chk_Rep_Imp_LibroVta.Checked, f.chkArchivo.Checked})
+                                                        End Sub)
         Finally
             Filas("DELETE FROM DS_MENU_USER_P")
         End Try
@@ -104,17 +123,17 @@ Public Class UsuariosTests
     <Fact>
     Public Sub ElPermisoDelNivelCambiaLoQueRespondePermisoMenu()
         Try
-            Abrir(Of frmRolesUser)(Sub(f)
-                                       Assert.False(ModulePrincipal.permisoMenu("2", "1"))
-                                       Modulo(f, 2, "Procesos")
-                                       f.ToolStripMenuItemPermitir.PerformClick()
-                                       Assert.Equal({True, True, True}, {ModulePrincipal.permisoMenu("2", "1"), ModulePrincipal.permisoMenu("2", "11"), ModulePrincipal.permisoMenu("2", "18")})
-                                       Assert.Equal(2, Modulo(f, 2, "Toma de Inventario").ImageIndex)
-                                       f.ToolStripMenuItemNoPermitir.PerformClick()
-                                       Assert.Equal({True, False}, {ModulePrincipal.permisoMenu("2", "1"), ModulePrincipal.permisoMenu("2", "11")})
-                                       Assert.Equal(3, Modulo(f, 2, "Toma de Inventario").ImageIndex)
-                                       Assert.False(ModulePrincipal.permisoMenu("2", "19"))
-                                   End Sub, login:=False)
+            Abrir(Of frmRolesUser)(AddressOf MenuDeSistema, Sub(f)
+                                                                Assert.False(ModulePrincipal.permisoMenu("2", "1"))
+                                                                Modulo(f, 2, "Procesos")
+                                                                f.ToolStripMenuItemPermitir.PerformClick()
+                                                                Assert.Equal({True, True, True}, {ModulePrincipal.permisoMenu("2", "1"), ModulePrincipal.permisoMenu("2", "11"), ModulePrincipal.permisoMenu("2", "18")})
+                                                                Assert.Equal(2, Modulo(f, 2, "Toma de Inventario").ImageIndex)
+                                                                f.ToolStripMenuItemNoPermitir.PerformClick()
+                                                                Assert.Equal({True, False}, {ModulePrincipal.permisoMenu("2", "1"), ModulePrincipal.permisoMenu("2", "11")})
+                                                                Assert.Equal(3, Modulo(f, 2, "Toma de Inventario").ImageIndex)
+                                                                Assert.False(ModulePrincipal.permisoMenu("2", "19"))
+                                                            End Sub)
         Finally
             Filas("UPDATE DsPermisoMenu SET Resp=0 WHERE CodNivel=2")
         End Try
@@ -123,33 +142,34 @@ Public Class UsuariosTests
     ''' <summary>Level 1's "Configurar" cannot be changed: a right click refuses instead of offering permit/deny.</summary>
     <Fact>
     Public Sub ElModuloConfigurarDelNivelUnoNoSeModifica()
-        Dim m = Abrir(Of frmRolesUser)(Sub(f)
-                                           Dim nodo = Modulo(f, 1, "Configurar")
-                                           Dim clic As New MouseEventArgs(MouseButtons.Right, 1, nodo.Bounds.X + 2, nodo.Bounds.Y + 2, 0)
-                                           GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.TreeView2, {clic})
-                                           Assert.False(f.ContextMenuStrip1.Visible)
-                                       End Sub, login:=False)
+        Dim m = Abrir(Of frmRolesUser)(AddressOf MenuDeSistema, Sub(f)
+                                                                    Dim nodo = Modulo(f, 1, "Configurar")
+                                                                    Dim clic As New MouseEventArgs(MouseButtons.Right, 1, nodo.Bounds.X + 2, nodo.Bounds.Y + 2, 0)
+                                                                    GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.TreeView2, {clic})
+                                                                    Assert.False(f.ContextMenuStrip1.Visible)
+                                                                End Sub)
         Assert.Equal({"No se puede modificar el permiso de este módulo"}, m)
         Assert.True(ModulePrincipal.permisoMenu("1", "5"))
     End Sub
 
-    ''' <summary>SUCURSAL UNO's work month goes from 202501 to 202403 and reads back; SUCURSAL DOS keeps its own.</summary>
+    ''' <summary>SUCURSAL UNO's work month goes from 202501 to 202403 and reads back (and is audited); SUCURSAL DOS keeps its own.</summary>
     <Fact>
     Public Sub ElMesDeTrabajoDeLaSucursalSeGuardaYSeLee()
         Try
-            Dim m = Abrir(Of frmMesTrabajo)(Sub(f)
-                                                Elegir(f.cmbEmpresa, 1)
-                                                Assert.Equal(New Date(2025, 1, 1), f.dtpMesTrabajo.Value.Date)
-                                                f.dtpMesTrabajo.Value = New Date(2024, 3, 15)
-                                                f.btnActualizar.PerformClick()
-                                            End Sub)
+            Dim m = Abrir(Of frmMesTrabajo)(CambiarMes, Sub(f)
+                                                            Elegir(f.cmbEmpresa, 1)
+                                                            Assert.Equal(New Date(2025, 1, 1), f.dtpMesTrabajo.Value.Date)
+                                                            f.dtpMesTrabajo.Value = New Date(2024, 3, 15)
+                                                            f.btnActualizar.PerformClick()
+                                                        End Sub)
             Assert.Equal({"Mes en curso actualizado"}, m)
-            Abrir(Of frmMesTrabajo)(Sub(f)
-                                        Elegir(f.cmbEmpresa, 1)
-                                        Assert.Equal(New Date(2024, 3, 1), f.dtpMesTrabajo.Value.Date)
-                                    End Sub)
+            Abrir(Of frmMesTrabajo)(CambiarMes, Sub(f)
+                                                    Elegir(f.cmbEmpresa, 1)
+                                                    Assert.Equal(New Date(2024, 3, 1), f.dtpMesTrabajo.Value.Date)
+                                                End Sub)
             Assert.Equal("202403", Filas("SELECT MesCurso FROM SACONF", "Sucursal1").Rows(0)(0))
             Assert.Equal("202501", Filas("SELECT MesCurso FROM SACONF", "Sucursal2").Rows(0)(0))
+            Assert.Equal(1, Filas("SELECT Usuario FROM DsAuditoria WHERE Usuario='001' AND Caso LIKE '%Mes: 202403%'", "Sucursal1").Rows.Count)
         Finally
             Filas("UPDATE SACONF SET MesCurso='202501'", "Sucursal1")
             Filas("DELETE FROM DsAuditoria WHERE Caso LIKE '%Mes de Trabajo%'", "Sucursal1")
@@ -162,19 +182,22 @@ Public Class UsuariosTests
         Entorno.Preparar()
         ModulePrincipal.UrlWeb = ModulePrincipal.BuscarUrlConex()
         SolreRel.My.MySettings.Default("UrlActualizador") = ModulePrincipal.UrlWeb & "descargas/ActualizadorSolreRel.exe"
+        ' The licence and BCV requests of other tests leave their responses open on this same host (the
+        ' mirror is another host in use), which would hold both of its default two connections.
+        Net.ServicePointManager.FindServicePoint(New Uri(ModulePrincipal.UrlWeb)).ConnectionLimit = 10
         Dim datos = If(Environment.GetEnvironmentVariable("SOLREREL_WEB_DATA"), Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "web", "data")))
         Dim destino = Path.Combine(Environment.CurrentDirectory, "ActualizadorSolreRel.exe")
         File.Delete(destino)
         File.WriteAllText(Path.Combine(datos, "ActualizadorSolreRel.exe"), "actualizador de prueba")
         Try
-            Abrir(Of frmNewVersion)(Sub(f)
-                                        Assert.Equal(File.ReadAllText(Path.Combine(datos, "version.txt")).Trim(), f.lblNumVersion.Text)
-                                        Try
-                                            f.Button1.PerformClick()
-                                        Catch ex As System.ComponentModel.Win32Exception
-                                            ' The downloaded updater is a Windows program: starting it fails here.
-                                        End Try
-                                    End Sub, login:=False)
+            Abrir(Of frmNewVersion)(BuscarActualizacion, Sub(f)
+                                                             Assert.Equal(File.ReadAllText(Path.Combine(datos, "version.txt")).Trim(), f.lblNumVersion.Text)
+                                                             Try
+                                                                 f.Button1.PerformClick()
+                                                             Catch ex As System.ComponentModel.Win32Exception
+                                                                 ' The downloaded updater is a Windows program: starting it fails here.
+                                                             End Try
+                                                         End Sub)
             Assert.Equal("actualizador de prueba", File.ReadAllText(destino))
         Finally
             File.Delete(Path.Combine(datos, "ActualizadorSolreRel.exe"))
