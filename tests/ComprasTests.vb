@@ -90,9 +90,7 @@ Public Class ComprasTests
                                                                   f.btnEditar.PerformClick()
                                                                   f.txtNroDoc.Text = "OCT00091"
                                                                   f.txtNroControl.Text = "00-0009191"
-                                                                  ' btnGuardar's audit rows send the date as dd/MM/yyyy text, which a
-                                                                  ' server in us_english (as the stand-in) reads as MM/dd: day 12 reads alike.
-                                                                  f.dtpFechaDoc.Value = New Date(2024, 12, 12)
+                                                                  f.dtpFechaDoc.Value = New Date(2024, 12, 13)
                                                                   f.dtpFechaPosteo.Value = New Date(2024, 12, 22)
                                                                   f.btnCodOper.PerformClick()
                                                                   f.btnCodUsua.PerformClick()
@@ -102,7 +100,7 @@ Public Class ComprasTests
         End Using
         Dim doc = Tabla("SELECT NroCtrol, CodOper, CodUsua, FechaE, FechaV FROM SACOMP WHERE NumeroD = 'OCT00091'").Rows.Cast(Of DataRow).Single()
         Assert.Equal({"00-0009191", "OPT1", "VEND01"}, {doc("NroCtrol"), doc("CodOper"), doc("CodUsua")})
-        Assert.Equal({New Date(2024, 12, 12), New Date(2024, 12, 22)}, {CDate(doc("FechaE")).Date, CDate(doc("FechaV")).Date})
+        Assert.Equal({New Date(2024, 12, 13), New Date(2024, 12, 22)}, {CDate(doc("FechaE")).Date, CDate(doc("FechaV")).Date})
         Assert.Equal(2, Tabla("SELECT NroLinea FROM SAITEMCOM WHERE NumeroD = 'OCT00091' AND CodProv = 'PRT1'").Rows.Count)
         Assert.Equal(0, Tabla("SELECT NroLinea FROM SAITEMCOM WHERE NumeroD = 'OCT00001'").Rows.Count)
         Assert.Contains("NroDoc Ant: OCT00001-> Nuevo: OCT00091", Auditoria("OCT00001").Replace("Nro. Doc", "NroDoc"))

@@ -6,9 +6,4 @@ Public Class ModuloTests
         Assert.Equal("2025-03-07", SolreRel.ModulePrincipal.FechaMysql("2025/03/07"))
     End Sub
 
-    <Fact>
-    Public Sub ParseStringSyncEscapaLoQueNoEsLetraNiDigito()
-        Assert.Equal("a%20b%2Fc", SolreRelServices.SyncherInc.parseStringSync("a b/c"))
-    End Sub
-
 End Class

@@ -53,6 +53,7 @@ Public Class ServicioTests
     Public Sub SinLicenciaElTickNoEscribeNadaYDicePorQue()
         Preparar("BALANZA-USD", "1", "USD", ".")
         BaseDatos.NonQuery("DELETE FROM SolreRelCon", Entorno.Conexion(Entorno.BaseDatosPrincipal))
+        File.Delete("C:\SolreRel\Log_Licencia_Services.txt")
         SolreRelServices.ServicioBalanzas.ProcesarBalanza("BALANZA-USD")
         Assert.False(File.Exists(Path.Combine(Ruta, "balanza01.txt")))
         Assert.Contains("Licencia no activa", File.ReadAllText("C:\SolreRel\Log_Licencia_Services.txt"))

@@ -1,8 +1,8 @@
 Imports System.Data.SqlClient
 
 ''' <summary>
-''' HacerQuery and NonQuery with the values passed as SqlParameter (for the SQL that the inventory
-''' and rate forms add). Errors reach the caller.
+''' HacerQuery and NonQuery with the values passed as SqlParameter (for the SQL that SolreRel's
+''' newer forms add). Errors reach the caller.
 ''' </summary>
 Module ModuloParametros
 

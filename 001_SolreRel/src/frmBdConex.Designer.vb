@@ -25,7 +25,6 @@ Partial Class frmBdConex
         Me.txtBaseDatos = New System.Windows.Forms.TextBox()
         Me.txtUsuario = New System.Windows.Forms.TextBox()
         Me.txtClave = New System.Windows.Forms.TextBox()
-        Me.btnProbar = New System.Windows.Forms.Button()
         Me.btnGuardar = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
@@ -50,9 +49,6 @@ Partial Class frmBdConex
         Me.txtClave.Location = New System.Drawing.Point(110, 102)
         Me.txtClave.Size = New System.Drawing.Size(200, 20)
         Me.txtClave.UseSystemPasswordChar = True
-        Me.btnProbar.Location = New System.Drawing.Point(110, 135)
-        Me.btnProbar.Size = New System.Drawing.Size(95, 25)
-        Me.btnProbar.Text = "Probar"
         Me.btnGuardar.Location = New System.Drawing.Point(215, 135)
         Me.btnGuardar.Size = New System.Drawing.Size(95, 25)
         Me.btnGuardar.Text = "Guardar"
@@ -60,7 +56,7 @@ Partial Class frmBdConex
         'frmBdConex
         '
         Me.ClientSize = New System.Drawing.Size(325, 175)
-        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label1, Me.Label2, Me.Label3, Me.Label4, Me.txtServidor, Me.txtBaseDatos, Me.txtUsuario, Me.txtClave, Me.btnProbar, Me.btnGuardar})
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label1, Me.Label2, Me.Label3, Me.Label4, Me.txtServidor, Me.txtBaseDatos, Me.txtUsuario, Me.txtClave, Me.btnGuardar})
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Conexión a base de datos"
@@ -76,6 +72,5 @@ Partial Class frmBdConex
     Friend WithEvents txtBaseDatos As System.Windows.Forms.TextBox
     Friend WithEvents txtUsuario As System.Windows.Forms.TextBox
     Friend WithEvents txtClave As System.Windows.Forms.TextBox
-    Friend WithEvents btnProbar As System.Windows.Forms.Button
     Friend WithEvents btnGuardar As System.Windows.Forms.Button
 End Class

@@ -8,14 +8,6 @@ Public Class frmBdConex
         Return "Data Source=" & txtServidor.Text & ";Initial Catalog=" & txtBaseDatos.Text & ";User ID =" & txtUsuario.Text & ";Password=" & txtClave.Text & ""
     End Function
 
-    Private Sub btnProbar_Click(sender As Object, e As EventArgs) Handles btnProbar.Click
-        If BaseDatos.ProbarConexion(CadenaFormulario()) Then
-            MsgBox("Conexión exitosa", MsgBoxStyle.Information)
-        Else
-            MsgBox("No se pudo conectar con la base de datos", MsgBoxStyle.Critical)
-        End If
-    End Sub
-
     Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click
         If Not BaseDatos.ProbarConexion(CadenaFormulario()) Then
             MsgBox("No se pudo conectar con la base de datos", MsgBoxStyle.Critical)

@@ -1,3 +1,5 @@
+Imports System.Data.SqlClient
+
 Public Class frmCierreSimplitPOS
 
     Private Sub frmCierreSimplitPOS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -32,10 +34,11 @@ Public Class frmCierreSimplitPOS
             Dim rango As String = "cast(SAFACT.FechaE as Date) BETWEEN cast('" & FechaMysql(dtpFechaInicial.Text) & "' as Date) AND cast('" & FechaMysql(dtpFechaFinal.Text) & "' as Date)"
 
             ' The payment totals of the range go to the report as three parallel lists, one line per payment method.
-            Dim dttpagos As DataTable = BaseDatos.HacerQuery("SELECT TaSpIPaVtaV2.Descrip, ROUND(IsNull(SUM(TaSpIPaVtaV2.Monto * SAFACT.Signo),0),2) AS TotalBs, " & _
+            Dim dttpagos As DataTable = HacerQueryParam("SELECT TaSpIPaVtaV2.Descrip, ROUND(IsNull(SUM(TaSpIPaVtaV2.Monto * SAFACT.Signo),0),2) AS TotalBs, " & _
                 "ROUND(IsNull(SUM(COALESCE(TaSpIPaVtaV2.Monto / NULLIF(SAFACT.Factor, 0), 0) * SAFACT.Signo),0),2) AS TotalUsd FROM TaSpIPaVtaV2 INNER JOIN SAFACT ON " & _
-                "SAFACT.TipoFac = TaSpIPaVtaV2.TipoFac AND SAFACT.NumeroD = TaSpIPaVtaV2.NumeroD WHERE " & rango & " AND TaSpIPaVtaV2.TipoFac IN ('A','B','C','D') " & _
-                "GROUP BY TaSpIPaVtaV2.Descrip ORDER BY TaSpIPaVtaV2.Descrip", CadenaConexSucursal)
+                "SAFACT.TipoFac = TaSpIPaVtaV2.TipoFac AND SAFACT.NumeroD = TaSpIPaVtaV2.NumeroD WHERE cast(SAFACT.FechaE as Date) BETWEEN @Desde AND @Hasta " & _
+                "AND TaSpIPaVtaV2.TipoFac IN ('A','B','C','D') GROUP BY TaSpIPaVtaV2.Descrip ORDER BY TaSpIPaVtaV2.Descrip", CadenaConexSucursal,
+                New SqlParameter("@Desde", dtpFechaInicial.Value.Date), New SqlParameter("@Hasta", dtpFechaFinal.Value.Date))
             For Each fila As DataRow In dttpagos.Rows
                 frm.varFormasPago &= fila("Descrip") & vbCrLf
                 frm.varFormasPagoBs &= Format(fila("TotalBs"), "N2") & vbCrLf

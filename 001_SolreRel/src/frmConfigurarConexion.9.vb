@@ -111,7 +111,7 @@ Partial Public Class frmConfigurarConexion
     End Sub
 
     Private Sub chkOcultarRef_CheckedChanged(sender As Object, e As EventArgs) Handles chkOcultarRef.CheckedChanged
-        ' Below Saint 9.7.5.0 the box is locked and cleared on load, and the stored value stays.
+        ' Below version 9.7.5.0 the box is locked and cleared on load, and the stored value stays.
         If chkOcultarRef.Enabled Then GuardarOpcion("ocultarRef", chkOcultarRef.Checked)
     End Sub
 

@@ -33,7 +33,7 @@ Module ModulePrincipal
     Public CadenaConex = ""
     Public CadenaConexSucursales = ""
     Public CadenaConexBDSyncher = ""
-    Public wrapper As New Simple3Des("SU_CLAVE_DE_CIFRADO")
+    Public wrapper As New Simple3Des("CLAVE_CIFRADO")
     Public MensajeError As String = ""
     Public varUrl As String = ""
     Public varTiempo As String = ""

@@ -1,4 +1,4 @@
--- Stand-in data for SolreRel: the SQL Server databases the ERP (Saint) would hold.
+-- Stand-in data for SolreRel: the SQL Server databases the ERP would hold.
 -- Run through the SQL Server stand-in against the "master" database (T-SQL).
 --
 --   SolreRelPpal  the main database, the one configuracion.ini names (users, SACONF, sucursales)

@@ -1,4 +1,4 @@
--- Stand-in for the ERP's (Saint's) database schema, as far as SolreRel uses it.
+-- Stand-in for the ERP's database schema, as far as SolreRel uses it.
 -- T-SQL, run through the SQL Server stand-in in each database: SolreRelPpal, Sucursal1, Sucursal2.
 --
 -- Each table holds ONLY the columns that SolreRel's own SQL reads or writes (ModulePrincipal,
