@@ -5,7 +5,8 @@ Namespace Global.SpPrecios.Sp
 
     ''' <summary>
     ''' Runs the SQL batch that a price or rate pass puts in Sp_SQLQry on the branch database
-    ''' (CadenaConexSucursal), in one transaction: either every statement stays or none does.
+    ''' (CadenaConexSucursal) through the migration's procedure SP_SolreRel_Qry, in one transaction:
+    ''' either every statement stays or none does.
     ''' </summary>
     Public Class SP_Ds_UpdateSaprodSaserv
         Public Sp_SQLQry As String = ""
@@ -18,22 +19,19 @@ Namespace Global.SpPrecios.Sp
                 Using cn As New SqlConnection(SolreRel.ModulePrincipal.CadenaConexSucursal)
                     cn.Open()
                     Using tr As SqlTransaction = cn.BeginTransaction()
-                        Try
-                            Using cmd As New SqlCommand(Sp_SQLQry, cn, tr)
-                                cmd.ExecuteNonQuery()
-                            End Using
-                            tr.Commit()
-                        Catch
-                            tr.Rollback()
-                            Throw
-                        End Try
+                        Dim cmd As New SqlCommand("SP_SolreRel_Qry", cn, tr) With {.CommandType = CommandType.StoredProcedure}
+                        cmd.Parameters.AddWithValue("@SQLQry", Sp_SQLQry)
+                        ' The procedure answers a row (number, message) only when the batch failed.
+                        Using rd As SqlDataReader = cmd.ExecuteReader()
+                            If rd.Read() Then errormensaje = rd(1).ToString()
+                        End Using
+                        If errormensaje = "" Then tr.Commit() Else tr.Rollback()
                     End Using
                 End Using
-                Return True
             Catch ex As Exception
                 errormensaje = ex.Message
-                Return False
             End Try
+            Return errormensaje = ""
         End Function
     End Class
 
