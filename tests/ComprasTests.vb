@@ -1,4 +1,3 @@
-Imports System.Runtime.ExceptionServices
 Imports System.Windows.Forms
 Imports SolreRel
 
@@ -10,10 +9,6 @@ Imports SolreRel
 Public Class ComprasTests
 
     Private Shared preparado As Boolean
-
-    Private Shared Function Tabla(ByVal sql As String) As DataTable
-        Return BaseDatos.HacerQuery(sql, Entorno.Conexion("Sucursal1"))
-    End Function
 
     Private Shared Sub Preparar()
         Entorno.Preparar()
@@ -32,7 +27,7 @@ Public Class ComprasTests
                     "SELECT 'PRT1', TipoCxP, 'CXT0000" & n & "', NroCtrol, Document, CodUsua, Factor, '2024-12-10', '2024-12-10', '2025-01-09', Monto, MontoNeto, MtoTax, BaseImpo, 0, 0, 0 FROM SAACXP WHERE NumeroD = 'C0000001'")
         Next
         For Each s In sql
-            Assert.False(BaseDatos.NonQuery(s, Entorno.Conexion("Sucursal1")), s)
+            Entorno.Ejecutar("Sucursal1", s)
         Next
         preparado = True
     End Sub
@@ -41,29 +36,21 @@ Public Class ComprasTests
     ''' Opens T as the utilities menu does, picks SUCURSAL UNO, the type, December 2024, supplier PRT1
     ''' and the number, enters the document's row, runs the action and closes the window.
     ''' </summary>
-    Private Shared Sub Documento(Of T As {Form, New})(ByVal v As Ventanas, ByVal tipo As String, ByVal numero As String, ByVal accion As Action(Of T))
+    Private Shared Sub Documento(Of T As Form)(ByVal v As Ventanas, ByVal tipo As String, ByVal numero As String, ByVal accion As Action(Of T))
         Preparar()
-        Dim fallo As Exception = Nothing
-        v.Al(Of T)(Sub(f)
-                       Try
-                           Dim c = Function(nombre As String) f.Controls.Find(nombre, True).Single()
-                           ConfiguracionTests.Elegir(CType(c("cmbEmpresa"), ComboBox), 1)
-                           ConfiguracionTests.Elegir(CType(c("cmbTipoDocumento"), ComboBox), tipo)
-                           CType(c("dtpFechaInicial"), DateTimePicker).Value = New Date(2024, 12, 1)
-                           CType(c("dtpFechaFinal"), DateTimePicker).Value = New Date(2024, 12, 31)
-                           c("txtBusqueda").Text = "PRT1"
-                           c("txtNroDocumento").Text = numero
-                           Dim grid = CType(c("DataGridView1"), DataGridView)
-                           grid.CurrentCell = grid.Rows(0).Cells(1)
-                           accion(f)
-                       Catch ex As Exception
-                           fallo = ex
-                       End Try
-                       ConfiguracionTests.Clic(f.Controls.Find("btnCerrar", True).Single())
-                   End Sub)
-        Dim frm As New T
-        frm.ShowDialog()
-        If fallo IsNot Nothing Then ExceptionDispatchInfo.Capture(fallo).Throw()
+        Entorno.Abrir(Of T)(v, Sub(f)
+                                   Dim c = Function(nombre As String) f.Controls.Find(nombre, True).Single()
+                                   Entorno.Elegir(CType(c("cmbEmpresa"), ComboBox), 1)
+                                   Entorno.Elegir(CType(c("cmbTipoDocumento"), ComboBox), tipo)
+                                   CType(c("dtpFechaInicial"), DateTimePicker).Value = New Date(2024, 12, 1)
+                                   CType(c("dtpFechaFinal"), DateTimePicker).Value = New Date(2024, 12, 31)
+                                   c("txtBusqueda").Text = "PRT1"
+                                   c("txtNroDocumento").Text = numero
+                                   Dim grid = CType(c("DataGridView1"), DataGridView)
+                                   grid.CurrentCell = grid.Rows(0).Cells(1)
+                                   accion(f)
+                                   Entorno.Clic(c("btnCerrar"))
+                               End Sub)
     End Sub
 
     ''' <summary>Picks the look-up's first row for the text, as a click on it and Aceptar do.</summary>
@@ -80,7 +67,7 @@ Public Class ComprasTests
     End Function
 
     Private Shared Function Auditoria(ByVal numero As String) As String
-        Return String.Join(" | ", Tabla("SELECT Caso FROM DsAuditoria WHERE NroDocument = '" & numero & "'").AsEnumerable().Select(Function(r) CStr(r(0))))
+        Return String.Join(" | ", Entorno.Consultar("Sucursal1", "SELECT Caso FROM DsAuditoria WHERE NroDocument = '" & numero & "'").AsEnumerable().Select(Function(r) CStr(r(0))))
     End Function
 
     <Fact>
@@ -98,11 +85,11 @@ Public Class ComprasTests
                                                               End Sub)
             Assert.Equal("Documento Orden de Compra actualizado con exito", v.Mensajes.Last())
         End Using
-        Dim doc = Tabla("SELECT NroCtrol, CodOper, CodUsua, FechaE, FechaV FROM SACOMP WHERE NumeroD = 'OCT00091'").Rows.Cast(Of DataRow).Single()
+        Dim doc = Entorno.Consultar("Sucursal1", "SELECT NroCtrol, CodOper, CodUsua, FechaE, FechaV FROM SACOMP WHERE NumeroD = 'OCT00091'").Rows.Cast(Of DataRow).Single()
         Assert.Equal({"00-0009191", "OPT1", "VEND01"}, {doc("NroCtrol"), doc("CodOper"), doc("CodUsua")})
         Assert.Equal({New Date(2024, 12, 13), New Date(2024, 12, 22)}, {CDate(doc("FechaE")).Date, CDate(doc("FechaV")).Date})
-        Assert.Equal(2, Tabla("SELECT NroLinea FROM SAITEMCOM WHERE NumeroD = 'OCT00091' AND CodProv = 'PRT1'").Rows.Count)
-        Assert.Equal(0, Tabla("SELECT NroLinea FROM SAITEMCOM WHERE NumeroD = 'OCT00001'").Rows.Count)
+        Assert.Equal(2, Entorno.Consultar("Sucursal1", "SELECT NroLinea FROM SAITEMCOM WHERE NumeroD = 'OCT00091' AND CodProv = 'PRT1'").Rows.Count)
+        Assert.Equal(0, Entorno.Consultar("Sucursal1", "SELECT NroLinea FROM SAITEMCOM WHERE NumeroD = 'OCT00001'").Rows.Count)
         Assert.Contains("NroDoc Ant: OCT00001-> Nuevo: OCT00091", Auditoria("OCT00001").Replace("Nro. Doc", "NroDoc"))
     End Sub
 
@@ -112,9 +99,9 @@ Public Class ComprasTests
             Documento(Of frmEditSaComp)(v, "O/C", "OCT00002", Sub(f) f.btnCambiarProv.PerformClick())
             Documento(Of frmEditSaComp)(v, "O/C", "OCT00003", Sub(f) f.btnBorra.PerformClick())
         End Using
-        Assert.Equal("PRT2 PROVEEDOR PRUEBA DOS", Tabla("SELECT CodProv + ' ' + Descrip FROM SACOMP WHERE NumeroD = 'OCT00002'").Rows(0)(0))
-        Assert.Equal({"PRT2", "PRT2"}, Tabla("SELECT CodProv FROM SAITEMCOM WHERE NumeroD = 'OCT00002'").AsEnumerable().Select(Function(r) CStr(r(0))))
-        Assert.Equal(0, Tabla("SELECT NroUnico FROM SACOMP WHERE NumeroD = 'OCT00003'").Rows.Count + Tabla("SELECT NroLinea FROM SAITEMCOM WHERE NumeroD = 'OCT00003'").Rows.Count)
+        Assert.Equal("PRT2 PROVEEDOR PRUEBA DOS", Entorno.Valor("Sucursal1", "SELECT CodProv + ' ' + Descrip FROM SACOMP WHERE NumeroD = 'OCT00002'"))
+        Assert.Equal({"PRT2", "PRT2"}, Entorno.Consultar("Sucursal1", "SELECT CodProv FROM SAITEMCOM WHERE NumeroD = 'OCT00002'").AsEnumerable().Select(Function(r) CStr(r(0))))
+        Assert.Equal(0, Entorno.Consultar("Sucursal1", "SELECT NroUnico FROM SACOMP WHERE NumeroD = 'OCT00003'").Rows.Count + Entorno.Consultar("Sucursal1", "SELECT NroLinea FROM SAITEMCOM WHERE NumeroD = 'OCT00003'").Rows.Count)
         Assert.Contains("Proveedor Ant: PRT1-> Nuevo: PRT2", Auditoria("OCT00002"))
         Assert.Contains("Se elimino documento: O/C Nro.: OCT00003", Auditoria("OCT00003"))
     End Sub
@@ -134,7 +121,7 @@ Public Class ComprasTests
                                                                   f.btnGuardar.PerformClick()
                                                               End Sub)
         End Using
-        Dim doc = Tabla("SELECT NroCtrol, CodOper, CodUsua, FechaI, FechaE, EsLibroI FROM SAACXP WHERE NumeroD = 'CXT00091'").Rows.Cast(Of DataRow).Single()
+        Dim doc = Entorno.Consultar("Sucursal1", "SELECT NroCtrol, CodOper, CodUsua, FechaI, FechaE, EsLibroI FROM SAACXP WHERE NumeroD = 'CXT00091'").Rows.Cast(Of DataRow).Single()
         Assert.Equal({"00-0009191", "OPT1", "VEND01"}, {doc("NroCtrol"), doc("CodOper"), doc("CodUsua")})
         Assert.Equal({New Date(2024, 12, 15), New Date(2024, 12, 22)}, {CDate(doc("FechaI")).Date, CDate(doc("FechaE")).Date})
         Assert.Equal(1, CInt(doc("EsLibroI")))
@@ -147,8 +134,8 @@ Public Class ComprasTests
             Documento(Of frmEditSaacxp)(v, "FAC", "CXT00002", Sub(f) f.btnCambiarProv.PerformClick())
             Documento(Of frmEditSaacxp)(v, "FAC", "CXT00003", Sub(f) f.btnBorra.PerformClick())
         End Using
-        Assert.Equal("PRT2", Tabla("SELECT CodProv FROM SAACXP WHERE NumeroD = 'CXT00002'").Rows(0)(0))
-        Assert.Equal(0, Tabla("SELECT NroUnico FROM SAACXP WHERE NumeroD = 'CXT00003'").Rows.Count)
+        Assert.Equal("PRT2", Entorno.Valor("Sucursal1", "SELECT CodProv FROM SAACXP WHERE NumeroD = 'CXT00002'"))
+        Assert.Equal(0, Entorno.Consultar("Sucursal1", "SELECT NroUnico FROM SAACXP WHERE NumeroD = 'CXT00003'").Rows.Count)
         Assert.Contains("Proveedor Ant: PRT1-> Nuevo: PRT2", Auditoria("CXT00002"))
         Assert.Contains("Se elimino documento: FAC Nro.: CXT00003", Auditoria("CXT00003"))
     End Sub

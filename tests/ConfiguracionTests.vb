@@ -9,53 +9,19 @@ Imports SolreRel
 ''' </summary>
 Public Class ConfiguracionTests
 
-    ''' <summary>Answers the login with user 001 and the password (then Cancelar if it stays open) and runs the menu entry.</summary>
+    ''' <summary>Answers the login with user 001 and the password (then Cancelar if it stays open) and runs the menu entry; returns how many frmConfigurarConexion opened.</summary>
     Private Shared Function Configuracion(ByVal v As Ventanas, ByVal accion As Action(Of frmConfigurarConexion), Optional ByVal clave As String = "1234") As Integer
         Entorno.Preparar()
         ' libgdiplus opens Image.FromFile's "<dir>\Zorro.png" as written (MONO_IOMAP maps managed file access only).
         For Each imagen In {"Zorro.png", "ZorroDown.png"}
             Process.Start("ln", "-sf """ & Path.GetFullPath(imagen) & """ """ & Environment.CurrentDirectory & "\" & imagen & """").WaitForExit()
         Next
-        Dim abiertas As Integer = 0, fallo As Exception = Nothing
-        v.Al(Of frmLoginPermiso)(Sub(l)
-                                     l.txtUsuario.Text = "001"
-                                     l.txtClave.Text = clave
-                                     l.btnAceptar.PerformClick()
-                                     If l.DialogResult <> DialogResult.OK Then l.btnCancelar.PerformClick()
-                                 End Sub).Al(Of frmConfigurarConexion)(Sub(f)
-                                                                          abiertas += 1
-                                                                          Try
-                                                                              accion(f)
-                                                                          Catch ex As Exception
-                                                                              fallo = ex
-                                                                          Finally
-                                                                              f.Close()
-                                                                          End Try
-                                                                      End Sub)
-        Dim frmLogin As New frmLoginPermiso
-        frmLogin.ShowDialog()
-        If frmLogin.DialogResult = DialogResult.OK Then
-            Dim Frm As New frmConfigurarConexion
-            Frm.ShowDialog()
-        End If
-        ' An assertion inside the window fails the test here, not in the message loop.
-        If fallo IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(fallo).Throw()
-        Return abiertas
+        v.Al(Of frmLoginPermiso)(Sub(l) Entorno.Entrar(l, clave))
+        Return Entorno.Abrir(Of frmConfigurarConexion)(v, accion, AddressOf Entorno.TrasLogin(Of frmConfigurarConexion))
     End Function
 
-    ''' <summary>Chooses a value and raises SelectionChangeCommitted, as a pick in the list does.</summary>
-    Friend Shared Sub Elegir(ByVal combo As ComboBox, ByVal valor As Object)
-        If combo.DataSource Is Nothing Then combo.SelectedItem = valor Else combo.SelectedValue = valor
-        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(combo, {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>A click on a control with no PerformClick (the PictureBox buttons).</summary>
-    Friend Shared Sub Clic(ByVal control As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
-    End Sub
-
     Private Shared Function Sucursal(ByVal columna As String) As Object
-        Return BaseDatos.HacerQuery("SELECT " & columna & " FROM sucursales WHERE seq = 2", Entorno.Conexion(Entorno.BaseDatosPrincipal)).Rows(0)(0)
+        Return Entorno.Valor(Entorno.BaseDatosPrincipal, "SELECT " & columna & " FROM sucursales WHERE seq = 2")
     End Function
 
     <Fact>
@@ -73,7 +39,7 @@ Public Class ConfiguracionTests
         Dim ruta = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "balanza-config")
         Using v As New Ventanas(DialogResult.Yes)
             Configuracion(v, Sub(f)
-                                 Elegir(f.cmbConexiones, 2)
+                                 Entorno.Elegir(f.cmbConexiones, 2)
                                  f.chkAuditoriaPrecios.Checked = True
                                  f.chkFactorCxC.Checked = False
                                  f.chkPrecio2.Checked = False
@@ -94,7 +60,7 @@ Public Class ConfiguracionTests
             Assert.Equal("01", Sucursal("CodDepo"))
             Configuracion(v, Sub(f)
                                  Assert.Equal({ruta, "2", "01", ",", "USD"}, {f.txtRutaArchivo.Text, f.cmbPrecio.SelectedValue, f.cmbTipoBalanza.SelectedValue, f.cmbSeparadorDecimal.SelectedValue, f.cmbMoneda.SelectedValue})
-                                 Elegir(f.cmbConexiones, 2)
+                                 Entorno.Elegir(f.cmbConexiones, 2)
                                  Assert.Equal({True, False, False, True}, {f.chkAuditoriaPrecios.Checked, f.chkFactorCxC.Checked, f.chkPrecio2.Checked, f.chkDeposito.Checked})
                                  Assert.Equal("01", f.cmbDeposito.SelectedValue)
                              End Sub)
@@ -104,7 +70,7 @@ Public Class ConfiguracionTests
 
     <Fact>
     Public Sub UnaConexionProbadaSeAgregaYSeBorraYUnaMalaSeRechaza()
-        Dim filas = Function() BaseDatos.HacerQuery("SELECT seq FROM sucursales WHERE sucursal = 'SUCURSAL PRUEBA'", Entorno.Conexion(Entorno.BaseDatosPrincipal)).Rows.Count
+        Dim filas = Function() Entorno.Consultar(Entorno.BaseDatosPrincipal, "SELECT seq FROM sucursales WHERE sucursal = 'SUCURSAL PRUEBA'").Rows.Count
         Dim agregada As Integer = -1, rechazada As Boolean, fallo As Exception = Nothing
         Try
             Using v As New Ventanas()
@@ -130,7 +96,7 @@ Public Class ConfiguracionTests
                         Catch ex As Exception
                             fallo = ex
                         End Try
-                        Clic(d.btnCerrar)
+                        Entorno.Clic(d.btnCerrar)
                     End Sub)
                 Configuracion(v, Sub(f) f.btnNewConexion.PerformClick())
                 If fallo IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(fallo).Throw()
@@ -140,7 +106,7 @@ Public Class ConfiguracionTests
             Assert.Equal(1, agregada)
             Assert.Equal(0, filas())
         Finally
-            BaseDatos.NonQuery("DELETE FROM sucursales WHERE sucursal = 'SUCURSAL PRUEBA'", Entorno.Conexion(Entorno.BaseDatosPrincipal))
+            Entorno.Ejecutar(Entorno.BaseDatosPrincipal, "DELETE FROM sucursales WHERE sucursal = 'SUCURSAL PRUEBA'")
         End Try
     End Sub
 
@@ -180,17 +146,16 @@ Public Class ConfiguracionTests
     <Fact>
     Public Sub LasFechasInvertidasDeComprasSeCuentanYSeIntercambian()
         Entorno.Preparar()
-        Dim sucursal2 = Entorno.Conexion("Sucursal2")
         For Each s In {"DELETE FROM SACOMP WHERE NumeroD = 'FEC00001'", "DELETE FROM SAACXP WHERE NumeroD = 'FEC00001'",
                        "INSERT INTO SACOMP (TipoCom, NumeroD, CodProv, FechaE, FechaI, FechaV) VALUES ('H', 'FEC00001', 'PR01', '2024-11-05', '2024-11-05', '2024-11-05')",
                        "INSERT INTO SAACXP (CodProv, TipoCxP, NumeroD, FechaE, FechaI, FechaV) VALUES ('PR01', '10', 'FEC00001', '2024-11-05', '2024-11-05', '2024-11-05')",
                        "UPDATE SACOMP SET FechaI = '2024-11-08' WHERE NumeroD = 'FEC00001'", "UPDATE SAACXP SET FechaI = '2024-11-08' WHERE NumeroD = 'FEC00001'"}
-            Assert.False(BaseDatos.NonQuery(s, sucursal2), s)
+            Entorno.Ejecutar("Sucursal2", s)
         Next
         Dim contadas As String = ""
         Using v As New Ventanas(DialogResult.Yes)
             Configuracion(v, Sub(f)
-                                 Elegir(f.cmbConexiones, 2)
+                                 Entorno.Elegir(f.cmbConexiones, 2)
                                  f.TabControl1.SelectedTab = f.TabPage4
                                  f.dtpFechaDesdeCompra.Value = New Date(2024, 11, 1)
                                  f.dtpFechaHastaCompra.Value = New Date(2024, 11, 30)
@@ -201,7 +166,7 @@ Public Class ConfiguracionTests
         End Using
         Assert.Equal("1/1", contadas)
         For Each tabla In {"SACOMP", "SAACXP"}
-            Dim fila = BaseDatos.HacerQuery("SELECT FechaE, FechaI FROM " & tabla & " WHERE NumeroD = 'FEC00001'", sucursal2).Rows(0)
+            Dim fila = Entorno.Consultar("Sucursal2", "SELECT FechaE, FechaI FROM " & tabla & " WHERE NumeroD = 'FEC00001'").Rows(0)
             Assert.Equal({New Date(2024, 11, 8), New Date(2024, 11, 5)}, {CDate(fila("FechaE")).Date, CDate(fila("FechaI")).Date})
         Next
     End Sub

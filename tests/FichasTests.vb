@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Reflection
 Imports System.Windows.Forms
@@ -11,32 +10,6 @@ Imports SolreRel
 ''' Sucursal2 or are put back, so the seeded numbers other tests read stay as they are.
 ''' </summary>
 Public Class FichasTests
-
-    Private Shared Function Valor(bd As String, sql As String, ParamArray p() As SqlParameter) As Object
-        Using cn As New SqlConnection(Entorno.Conexion(bd)), cmd As New SqlCommand(sql, cn)
-            cmd.Parameters.AddRange(p)
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
-    ''' <summary>Shows frm modally, runs accion on it once it is up, then closes it; returns the messages shown.</summary>
-    Private Shared Function Abrir(Of T As Form)(frm As T, accion As Action(Of T), Optional respuesta As DialogResult = DialogResult.OK) As List(Of String)
-        Using v As New Ventanas(respuesta)
-            v.Al(Of T)(Sub(f)
-                           accion(f)
-                           f.Close()
-                       End Sub)
-            frm.ShowDialog()
-            Return v.Mensajes
-        End Using
-    End Function
-
-    ''' <summary>A user's choice in a combo (SelectionChangeCommitted follows it).</summary>
-    Private Shared Sub Elegir(cmb As ComboBox, valor As Object)
-        cmb.SelectedValue = valor
-        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cmb, {EventArgs.Empty})
-    End Sub
 
     ''' <summary>Answers the next Open/Save file dialog (Mono's) with ruta, as typed into it and accepted.</summary>
     Private Shared Sub ElegirArchivo(ruta As String)
@@ -83,24 +56,24 @@ Public Class FichasTests
     End Function
 
     ''' <summary>frmCargaMasiva on seq, products, warehouse 01: loads the sheet, then processes it when asked.</summary>
-    Private Shared Function Cargar(frm As frmCargaMasiva, seq As Integer, hojaRuta As String, Optional procesar As Boolean = True, Optional conIva As Boolean = False) As Tuple(Of Integer, List(Of String))
+    Private Shared Function Cargar(seq As Integer, hojaRuta As String, Optional procesar As Boolean = True, Optional conIva As Boolean = False) As Tuple(Of Integer, List(Of String))
         Dim filas As Integer
-        Dim mensajes = Abrir(frm, Sub(f)
-                                      Elegir(f.cmbEmpresa, seq)
-                                      f.cmbDeposito.SelectedValue = "01"
-                                      f.cmbTipo.SelectedValue = 1
-                                      f.chkIva.Checked = conIva
-                                      ElegirArchivo(hojaRuta)
-                                      f.btnBuscarArchivo.PerformClick()
-                                      filas = f.DataGridView1.Rows.Count
-                                      If procesar Then f.btnProcesar.PerformClick()
-                                  End Sub)
+        Dim mensajes = Entorno.Abrir(Of frmCargaMasiva)(Sub(f)
+                                                            Entorno.Elegir(f.cmbEmpresa, seq)
+                                                            f.cmbDeposito.SelectedValue = "01"
+                                                            f.cmbTipo.SelectedValue = 1
+                                                            f.chkIva.Checked = conIva
+                                                            ElegirArchivo(hojaRuta)
+                                                            f.btnBuscarArchivo.PerformClick()
+                                                            filas = f.DataGridView1.Rows.Count
+                                                            If procesar Then f.btnProcesar.PerformClick()
+                                                        End Sub)
         Return Tuple.Create(filas, mensajes)
     End Function
 
     Private Shared Sub BorrarProductos(bd As String, patron As String)
         For Each tabla In {"SATAXPRD", "SAEXIS", "SAPROD_10", "SAPROD"}
-            Valor(bd, "DELETE FROM " & tabla & " WHERE CodProd LIKE @p", New SqlParameter("@p", patron))
+            Entorno.Ejecutar(bd, "DELETE FROM " & tabla & " WHERE CodProd LIKE @p", "@p", patron)
         Next
     End Sub
 
@@ -110,24 +83,21 @@ Public Class FichasTests
         Dim r = Hoja("carga", 20, Producto("HJ001", "IVA", 2, 3), Producto("HJ002", "EXENTO", 1, 1.5))
         Try
             ' The menu entry asks frmLoginPermiso first.
-            Dim login As New frmLoginPermiso
-            Abrir(login, Sub(f)
-                             f.txtUsuario.Text = "001"
-                             f.txtClave.Text = "1234"
-                             f.btnAceptar.PerformClick()
-                         End Sub)
-            Assert.Equal(DialogResult.OK, login.DialogResult)
-            Dim c = Cargar(New frmCargaMasiva, 2, r)
+            Entorno.Abrir(Of frmLoginPermiso)(Sub(f)
+                                                  Entorno.Entrar(f)
+                                                  Assert.Equal(DialogResult.OK, f.DialogResult)
+                                              End Sub)
+            Dim c = Cargar(2, r)
             Assert.Equal(2, c.Item1)
             Assert.Contains("Total Procesados: 2 de 2", c.Item2)
             ' Sucursal2 is a bolivar branch at factor 38.50: local prices are the dollar ones times the factor.
-            Assert.Equal(115.5D, CDec(Valor("Sucursal2", "SELECT Precio1 FROM SAPROD WHERE CodProd='HJ001'")))
-            Assert.Equal(77D, CDec(Valor("Sucursal2", "SELECT CostAct FROM SAPROD WHERE CodProd='HJ001'")))
-            Assert.Equal(3D, CDec(Valor("Sucursal2", "SELECT Pvpdolar1 FROM SAPROD_10 WHERE CodProd='HJ001'")))
-            Assert.Equal(0D, CDec(Valor("Sucursal2", "SELECT Existen FROM SAEXIS WHERE CodProd='HJ001' AND CodUbic='01'")))
-            Assert.Equal("IVA", Valor("Sucursal2", "SELECT CodTaxs FROM SATAXPRD WHERE CodProd='HJ001'"))
-            Assert.Equal(1, CInt(Valor("Sucursal2", "SELECT EsExento FROM SAPROD WHERE CodProd='HJ002'")))
-            Assert.Null(Valor("Sucursal2", "SELECT CodTaxs FROM SATAXPRD WHERE CodProd='HJ002'"))
+            Assert.Equal(115.5D, CDec(Entorno.Valor("Sucursal2", "SELECT Precio1 FROM SAPROD WHERE CodProd='HJ001'")))
+            Assert.Equal(77D, CDec(Entorno.Valor("Sucursal2", "SELECT CostAct FROM SAPROD WHERE CodProd='HJ001'")))
+            Assert.Equal(3D, CDec(Entorno.Valor("Sucursal2", "SELECT Pvpdolar1 FROM SAPROD_10 WHERE CodProd='HJ001'")))
+            Assert.Equal(0D, CDec(Entorno.Valor("Sucursal2", "SELECT Existen FROM SAEXIS WHERE CodProd='HJ001' AND CodUbic='01'")))
+            Assert.Equal("IVA", Entorno.Valor("Sucursal2", "SELECT CodTaxs FROM SATAXPRD WHERE CodProd='HJ001'"))
+            Assert.Equal(1, CInt(Entorno.Valor("Sucursal2", "SELECT EsExento FROM SAPROD WHERE CodProd='HJ002'")))
+            Assert.Empty(Entorno.Consultar("Sucursal2", "SELECT CodTaxs FROM SATAXPRD WHERE CodProd='HJ002'").Rows)
         Finally
             BorrarProductos("Sucursal2", "HJ%")
         End Try
@@ -137,13 +107,13 @@ Public Class FichasTests
     Public Sub CargaMasivaActualizaElProductoExistenteYQuitaElIvaIncluido()
         Entorno.Preparar()
         Try
-            Cargar(New frmCargaMasiva, 2, Hoja("nuevo", 20, Producto("HJ010", "IVA", 2, 3)))
-            Dim c = Cargar(New frmCargaMasiva, 2, Hoja("cambio", 20, Producto("HJ010", "IVA", 2.32, 4.64)), conIva:=True)
+            Cargar(2, Hoja("nuevo", 20, Producto("HJ010", "IVA", 2, 3)))
+            Dim c = Cargar(2, Hoja("cambio", 20, Producto("HJ010", "IVA", 2.32, 4.64)), conIva:=True)
             Assert.Contains("Total Procesados: 1 de 1", c.Item2)
-            Assert.Equal(1, CInt(Valor("Sucursal2", "SELECT COUNT(*) FROM SAPROD WHERE CodProd='HJ010'")))
+            Assert.Equal(1, CInt(Entorno.Valor("Sucursal2", "SELECT COUNT(*) FROM SAPROD WHERE CodProd='HJ010'")))
             ' 4.64 with 16 % included: 4.00 in dollars, 154.00 at 38.50.
-            Assert.Equal(154D, Math.Round(CDec(Valor("Sucursal2", "SELECT Precio1 FROM SAPROD WHERE CodProd='HJ010'")), 2))
-            Assert.Equal(4.64D, CDec(Valor("Sucursal2", "SELECT Pvpdolar1 FROM SAPROD_10 WHERE CodProd='HJ010'")))
+            Assert.Equal(154D, Math.Round(CDec(Entorno.Valor("Sucursal2", "SELECT Precio1 FROM SAPROD WHERE CodProd='HJ010'")), 2))
+            Assert.Equal(4.64D, CDec(Entorno.Valor("Sucursal2", "SELECT Pvpdolar1 FROM SAPROD_10 WHERE CodProd='HJ010'")))
         Finally
             BorrarProductos("Sucursal2", "HJ%")
         End Try
@@ -152,7 +122,7 @@ Public Class FichasTests
     <Fact>
     Public Sub CargaMasivaRechazaUnaHojaSinSusColumnas()
         Entorno.Preparar()
-        Dim c = Cargar(New frmCargaMasiva, 2, Hoja("corta", 5, {"HJ020", "REF", 1, "CORTA", ""}), procesar:=False)
+        Dim c = Cargar(2, Hoja("corta", 5, {"HJ020", "REF", 1, "CORTA", ""}), procesar:=False)
         Assert.Equal(0, c.Item1)
         Assert.Contains("El archivo no coincide con la estructura esperada." & Environment.NewLine & "Columnas en Excel: 5" & Environment.NewLine & "Columnas requeridas: 20", c.Item2)
     End Sub
@@ -161,11 +131,11 @@ Public Class FichasTests
     Public Sub CargaMasivaExportaLasInstanciasDeProductos()
         Entorno.Preparar()
         Dim r = Ruta("instancias")
-        Dim mensajes = Abrir(New frmCargaMasiva, Sub(f)
-                                                     Elegir(f.cmbEmpresa, 1)
-                                                     ElegirArchivo(r)
-                                                     f.cmdExportar.PerformClick()
-                                                 End Sub)
+        Dim mensajes = Entorno.Abrir(Of frmCargaMasiva)(Sub(f)
+                                                            Entorno.Elegir(f.cmbEmpresa, 1)
+                                                            ElegirArchivo(r)
+                                                            f.cmdExportar.PerformClick()
+                                                        End Sub)
         Assert.Contains("El Archivo se Guardo Correctamente.", mensajes)
         Using wb As New XLWorkbook(r)
             Dim ws = wb.Worksheet(1)
@@ -182,11 +152,11 @@ Public Class FichasTests
     Public Sub ExportarFichaDeProductosEscribeLaHojaQueLeeCargaMasiva()
         Entorno.Preparar()
         Dim r = Ruta("ficha")
-        Abrir(New frmExportarFichaDeProductos, Sub(f)
-                                                   f.cmbEmpresa.SelectedValue = 1
-                                                   ElegirArchivo(r)
-                                                   f.cmdProcesar.PerformClick()
-                                               End Sub)
+        Entorno.Abrir(Of frmExportarFichaDeProductos)(Sub(f)
+                                                          f.cmbEmpresa.SelectedValue = 1
+                                                          ElegirArchivo(r)
+                                                          f.cmdProcesar.PerformClick()
+                                                      End Sub)
         Dim grid = New frmCargaMasiva().DataGridView1
         Using wb As New XLWorkbook(r)
             Dim ws = wb.Worksheet(1)
@@ -201,11 +171,11 @@ Public Class FichasTests
     Public Sub ExportarSacaLosPreciosEnDivisasDeLaSucursal()
         Entorno.Preparar()
         Dim r = Ruta("precios")
-        Abrir(New frmExportar, Sub(f)
-                                   f.cmbEmpresa.SelectedValue = 1
-                                   ElegirArchivo(r)
-                                   f.cmdExportar.PerformClick()
-                               End Sub)
+        Entorno.Abrir(Of frmExportar)(Sub(f)
+                                          f.cmbEmpresa.SelectedValue = 1
+                                          ElegirArchivo(r)
+                                          f.cmdExportar.PerformClick()
+                                      End Sub)
         Using wb As New XLWorkbook(r)
             Dim ws = wb.Worksheet(1)
             Assert.Equal(4, ws.RowsUsed().Count())
@@ -219,15 +189,15 @@ Public Class FichasTests
         Entorno.Preparar()
         Dim r = Hoja("importar", 6, {"P002", "HARINA 1KG", 1.1, 1.6, 1.5, 1.4}, {"NOEXISTE", "X", 1, 1, 1, 1})
         Try
-            Dim mensajes = Abrir(New frmExportar, Sub(f)
-                                                      f.cmbEmpresa.SelectedValue = 2
-                                                      ElegirArchivo(r)
-                                                      f.cmdImportar.PerformClick()
-                                                  End Sub)
+            Dim mensajes = Entorno.Abrir(Of frmExportar)(Sub(f)
+                                                             f.cmbEmpresa.SelectedValue = 2
+                                                             ElegirArchivo(r)
+                                                             f.cmdImportar.PerformClick()
+                                                         End Sub)
             Assert.Contains("Total Procesados: 1 de 2", mensajes)
-            Assert.Equal({1.1D, 1.6D, 1.5D, 1.4D}, {"Costodolar", "Pvpdolar1", "Pvpdolar2", "Pvpdolar3"}.Select(Function(c) CDec(Valor("Sucursal2", "SELECT " & c & " FROM SAPROD_10 WHERE CodProd='P002'"))))
+            Assert.Equal({1.1D, 1.6D, 1.5D, 1.4D}, {"Costodolar", "Pvpdolar1", "Pvpdolar2", "Pvpdolar3"}.Select(Function(c) CDec(Entorno.Valor("Sucursal2", "SELECT " & c & " FROM SAPROD_10 WHERE CodProd='P002'"))))
         Finally
-            Valor("Sucursal2", "UPDATE SAPROD_10 SET Costodolar=1,Pvpdolar1=1.5,Pvpdolar2=1.4,Pvpdolar3=1.3 WHERE CodProd='P002'")
+            Entorno.Ejecutar("Sucursal2", "UPDATE SAPROD_10 SET Costodolar=1,Pvpdolar1=1.5,Pvpdolar2=1.4,Pvpdolar3=1.3 WHERE CodProd='P002'")
         End Try
     End Sub
 
@@ -235,26 +205,25 @@ Public Class FichasTests
     <Fact>
     Public Sub BorraFichasBorraLasFichasAbiertasDeLaSucursal()
         Entorno.Preparar()
-        Dim cn = Entorno.Conexion("Sucursal1")
-        Dim fact = BaseDatos.HacerQuery("SELECT * FROM SAFACT WHERE TipoFac='S'", cn)
-        Dim items = BaseDatos.HacerQuery("SELECT * FROM SAITEMFAC WHERE TipoFac='S'", cn)
-        Dim otros = Valor("Sucursal1", "SELECT COUNT(*) FROM SAFACT WHERE TipoFac<>'S'")
+        Dim fact = Entorno.Consultar("Sucursal1", "SELECT * FROM SAFACT WHERE TipoFac='S'")
+        Dim items = Entorno.Consultar("Sucursal1", "SELECT * FROM SAITEMFAC WHERE TipoFac='S'")
+        Dim otros = Entorno.Valor("Sucursal1", "SELECT COUNT(*) FROM SAFACT WHERE TipoFac<>'S'")
         Assert.Equal(1, fact.Rows.Count)
         Try
-            Dim mensajes = Abrir(New frmBorraFichas, Sub(f)
-                                                         f.cmbEmpresa.SelectedValue = 1
-                                                         f.cmdProcesar.PerformClick()
-                                                     End Sub, DialogResult.Yes)
+            Dim mensajes = Entorno.Abrir(Of frmBorraFichas)(Sub(f)
+                                                                f.cmbEmpresa.SelectedValue = 1
+                                                                f.cmdProcesar.PerformClick()
+                                                            End Sub, DialogResult.Yes)
             Assert.Equal({"Se borrarán 1 fichas abiertas de SUCURSAL UNO. ¿Desea continuar?", "Fichas borradas: 1"}, mensajes)
-            Assert.Equal(0, CInt(Valor("Sucursal1", "SELECT COUNT(*) FROM SAFACT WHERE TipoFac='S'")))
-            Assert.Equal(0, CInt(Valor("Sucursal1", "SELECT COUNT(*) FROM SAITEMFAC WHERE TipoFac='S'")))
-            Assert.Equal(otros, Valor("Sucursal1", "SELECT COUNT(*) FROM SAFACT WHERE TipoFac<>'S'"))
+            Assert.Equal(0, CInt(Entorno.Valor("Sucursal1", "SELECT COUNT(*) FROM SAFACT WHERE TipoFac='S'")))
+            Assert.Equal(0, CInt(Entorno.Valor("Sucursal1", "SELECT COUNT(*) FROM SAITEMFAC WHERE TipoFac='S'")))
+            Assert.Equal(otros, Entorno.Valor("Sucursal1", "SELECT COUNT(*) FROM SAFACT WHERE TipoFac<>'S'"))
         Finally
             For Each t In {fact, items}
                 For Each fila As DataRow In t.Rows
                     Dim cols = t.Columns.Cast(Of DataColumn).Where(Function(c) c.ColumnName <> "NroUnico" AndAlso Not IsDBNull(fila(c))).ToList()
-                    Valor("Sucursal1", "INSERT INTO " & If(t Is fact, "SAFACT", "SAITEMFAC") & " (" & String.Join(",", cols.Select(Function(c) c.ColumnName)) & ") VALUES (" & String.Join(",", cols.Select(Function(c) "@" & c.ColumnName)) & ")",
-                          cols.Select(Function(c) New SqlParameter("@" & c.ColumnName, fila(c))).ToArray())
+                    Entorno.Ejecutar("Sucursal1", "INSERT INTO " & If(t Is fact, "SAFACT", "SAITEMFAC") & " (" & String.Join(",", cols.Select(Function(c) c.ColumnName)) & ") VALUES (" & String.Join(",", cols.Select(Function(c) "@" & c.ColumnName)) & ")",
+                                     cols.SelectMany(Function(c) New Object() {"@" & c.ColumnName, fila(c)}).ToArray())
                 Next
             Next
         End Try
@@ -263,12 +232,12 @@ Public Class FichasTests
     <Fact>
     Public Sub BorraFichasNoBorraSiElUsuarioNoConfirma()
         Entorno.Preparar()
-        Dim mensajes = Abrir(New frmBorraFichas, Sub(f)
-                                                     f.cmbEmpresa.SelectedValue = 1
-                                                     f.cmdProcesar.PerformClick()
-                                                 End Sub, DialogResult.No)
+        Dim mensajes = Entorno.Abrir(Of frmBorraFichas)(Sub(f)
+                                                            f.cmbEmpresa.SelectedValue = 1
+                                                            f.cmdProcesar.PerformClick()
+                                                        End Sub, DialogResult.No)
         Assert.Single(mensajes)
-        Assert.Equal(1, CInt(Valor("Sucursal1", "SELECT COUNT(*) FROM SAFACT WHERE TipoFac='S'")))
+        Assert.Equal(1, CInt(Entorno.Valor("Sucursal1", "SELECT COUNT(*) FROM SAFACT WHERE TipoFac='S'")))
     End Sub
 
 End Class

@@ -15,7 +15,7 @@ Public Class InventarioTests
     End Sub
 
     Private Shared Function Dolares(columna As String) As Dictionary(Of String, Double)
-        Return PreciosTests.Filas("SELECT CodProd," & columna & " FROM SAPROD_10 WHERE CodProd IN ('P001','P002','P003') ORDER BY CodProd").Rows.Cast(Of DataRow).ToDictionary(Function(r) CStr(r(0)), Function(r) CDbl(r(1)))
+        Return Entorno.Consultar("Sucursal1", "SELECT CodProd," & columna & " FROM SAPROD_10 WHERE CodProd IN ('P001','P002','P003') ORDER BY CodProd").Rows.Cast(Of DataRow).ToDictionary(Function(r) CStr(r(0)), Function(r) CDbl(r(1)))
     End Function
 
     ''' <summary>
@@ -24,12 +24,12 @@ Public Class InventarioTests
     ''' </summary>
     Private Shared Function Ajustar(ajuste As Integer, p1 As String, Optional p2 As String = "0", Optional sobre As Integer = 0) As Tuple(Of List(Of String), List(Of Double))
         Dim vista As New List(Of Double)
-        Dim mensajes = PreciosTests.Abrir(Of frmAjusteInventario)(
+        Dim mensajes = Entorno.Abrir(Of frmAjusteInventario)(
             Sub(f)
-                PreciosTests.Elegir(f.cmbEmpresa, 1)
-                PreciosTests.Elegir(f.cmbTipo, 1)
+                Entorno.Elegir(f.cmbEmpresa, 1)
+                Entorno.Elegir(f.cmbTipo, 1)
                 f.btnConsultar.PerformClick()
-                PreciosTests.Elegir(f.cmbAjuste, ajuste)
+                Entorno.Elegir(f.cmbAjuste, ajuste)
                 If sobre > 0 Then f.cmbPrecio1.SelectedValue = sobre
                 f.txtPrecio1.Text = p1
                 f.txtPrecio2.Text = p2
@@ -51,7 +51,7 @@ Public Class InventarioTests
         Assert.Equal(esperado.Values, r.Item2.Select(Function(x) Math.Round(x, 4)))
         Assert.Equal(esperado, Dolares("Pvpdolar1").ToDictionary(Function(kv) kv.Key, Function(kv) Math.Round(kv.Value, 4)))
         Assert.Equal(pvp2, Dolares("Pvpdolar2"))
-        Assert.Equal(esperado("P001"), Math.Round(CDbl(PreciosTests.Valor("SELECT PrecioI1 FROM SAPROD WHERE CodProd='P001'")), 4))
+        Assert.Equal(esperado("P001"), Math.Round(CDbl(Entorno.Valor("Sucursal1", "SELECT PrecioI1 FROM SAPROD WHERE CodProd='P001'")), 4))
     End Sub
 
     <Fact>
@@ -72,10 +72,10 @@ Public Class InventarioTests
 
     <Fact>
     Public Sub LaTomaDeInventarioQuedaEnLaExistenciaDelProducto()
-        Dim otros = CDbl(PreciosTests.Valor("SELECT SUM(Existen) FROM SAEXIS WHERE CodProd='P001' AND CodUbic<>'02'"))
-        Dim mensajes = PreciosTests.Abrir(Of frmTomaInventario)(
+        Dim otros = CDbl(Entorno.Valor("Sucursal1", "SELECT SUM(Existen) FROM SAEXIS WHERE CodProd='P001' AND CodUbic<>'02'"))
+        Dim mensajes = Entorno.Abrir(Of frmTomaInventario)(
             Sub(f)
-                PreciosTests.Elegir(f.cmbEmpresa, 1)
+                Entorno.Elegir(f.cmbEmpresa, 1)
                 f.cmbDeposito.SelectedValue = "02"
                 f.btnConsultar.PerformClick()
                 f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "P001").Cells(3).Value = "7"
@@ -83,11 +83,11 @@ Public Class InventarioTests
             End Sub)
         Try
             Assert.Contains("Se actualizarón: 1 Registros.", mensajes)
-            Assert.Equal(7.0, CDbl(PreciosTests.Valor("SELECT Existen FROM SAEXIS WHERE CodProd='P001' AND CodUbic='02'")))
+            Assert.Equal(7.0, CDbl(Entorno.Valor("Sucursal1", "SELECT Existen FROM SAEXIS WHERE CodProd='P001' AND CodUbic='02'")))
             ModulePrincipal.CadenaConexSucursal = Entorno.Conexion("Sucursal1")
             Assert.Equal(otros + 7, ModulePrincipal.BuscarExistencia("P001"))
         Finally
-            PreciosTests.Ejecutar("DELETE FROM SAEXIS WHERE CodProd='P001' AND CodUbic='02'", "Sucursal1")
+            Entorno.Ejecutar("Sucursal1", "DELETE FROM SAEXIS WHERE CodProd='P001' AND CodUbic='02'")
         End Try
     End Sub
 

@@ -1,6 +1,4 @@
-Imports System.Data.SqlClient
 Imports System.IO
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports SolreRel
 
@@ -17,46 +15,6 @@ Public Class PreciosTests
         datos.Dispose()
     End Sub
 
-    Friend Shared Function Filas(sql As String, Optional bd As String = "Sucursal1") As DataTable
-        Return BaseDatos.HacerQuery(sql, Entorno.Conexion(bd))
-    End Function
-
-    Friend Shared Function Valor(sql As String, Optional bd As String = "Sucursal1") As Object
-        Return Filas(sql, bd).Rows(0)(0)
-    End Function
-
-    Friend Shared Sub Ejecutar(sql As String, Optional bd As String = Entorno.BaseDatosPrincipal)
-        Assert.False(BaseDatos.NonQuery(sql, Entorno.Conexion(bd)), sql)
-    End Sub
-
-    ''' <summary>Picks an item as the user does: the value, then the commit event the form handles.</summary>
-    Friend Shared Sub Elegir(cmb As ComboBox, valor As Object)
-        cmb.SelectedValue = valor
-        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cmb, {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>Opens a form as its menu handler does (New, ShowDialog), runs pasos on it, closes it; returns the messages shown.</summary>
-    Friend Shared Function Abrir(Of T As Form)(pasos As Action(Of T), Optional respuesta As DialogResult = DialogResult.Yes, Optional ventanas As Action(Of Ventanas) = Nothing) As List(Of String)
-        Entorno.Preparar()
-        Dim fallo As Exception = Nothing
-        Using v As New Ventanas(respuesta)
-            If ventanas IsNot Nothing Then ventanas(v)
-            v.Al(Of T)(Sub(f)
-                           Try
-                               pasos(f)
-                           Catch ex As Exception
-                               fallo = ex
-                           Finally
-                               f.Close()
-                           End Try
-                       End Sub)
-            Dim frm As T = Activator.CreateInstance(Of T)()
-            frm.ShowDialog()
-            If fallo IsNot Nothing Then Throw New Exception("En " & GetType(T).Name, fallo)
-            Return v.Mensajes
-        End Using
-    End Function
-
     ''' <summary>Branch 1's options (sucursales columns): these defaults, each replaced by a "column=value" given.</summary>
     Private Shared Sub Opciones(ParamArray cambios() As String)
         Entorno.Preparar()
@@ -67,39 +25,39 @@ Public Class PreciosTests
         For Each c In cambios
             valores(c.Split("="c)(0)) = c.Split("="c)(1)
         Next
-        Ejecutar("UPDATE sucursales SET " & String.Join(", ", valores.Select(Function(kv) kv.Key & "=" & kv.Value)) & " WHERE seq=1")
+        Entorno.Ejecutar(Entorno.BaseDatosPrincipal, "UPDATE sucursales SET " & String.Join(", ", valores.Select(Function(kv) kv.Key & "=" & kv.Value)) & " WHERE seq=1")
     End Sub
 
     ''' <summary>Lists branch 1's products, types the factor and clicks Actualizar.</summary>
     Private Shared Function Actualizar(factor As String, Optional antes As Action(Of frmActualizarPrecios) = Nothing) As List(Of String)
-        Return Abrir(Of frmActualizarPrecios)(Sub(f)
-                                                  Elegir(f.cmbEmpresa, 1)
-                                                  Elegir(f.cmbTipo, 1)
-                                                  f.btnConsultar.PerformClick()
-                                                  f.txtFactor.Text = factor
-                                                  If antes IsNot Nothing Then antes(f)
-                                                  f.btnActualizar.PerformClick()
-                                              End Sub)
+        Return Entorno.Abrir(Of frmActualizarPrecios)(Sub(f)
+                                                          Entorno.Elegir(f.cmbEmpresa, 1)
+                                                          Entorno.Elegir(f.cmbTipo, 1)
+                                                          f.btnConsultar.PerformClick()
+                                                          f.txtFactor.Text = factor
+                                                          If antes IsNot Nothing Then antes(f)
+                                                          f.btnActualizar.PerformClick()
+                                                      End Sub)
     End Function
 
     Private Shared Function Pvp(cod As String, n As Integer) As Double
-        Return Valor("SELECT Pvpdolar" & n & " FROM SAPROD_10 WHERE CodProd='" & cod & "'")
+        Return Entorno.Valor("Sucursal1", "SELECT Pvpdolar" & n & " FROM SAPROD_10 WHERE CodProd='" & cod & "'")
     End Function
 
     Private Shared Function Precio(cod As String, n As Integer) As Double
-        Return Valor("SELECT Precio" & n & " FROM SAPROD WHERE CodProd='" & cod & "'")
+        Return Entorno.Valor("Sucursal1", "SELECT Precio" & n & " FROM SAPROD WHERE CodProd='" & cod & "'")
     End Function
 
     <Fact>
     Public Sub ListaLosProductosActivosDeLaSucursal()
         Opciones()
         Dim codigos As New List(Of String)
-        Abrir(Of frmActualizarPrecios)(Sub(f)
-                                           Elegir(f.cmbEmpresa, 1)
-                                           Elegir(f.cmbTipo, 1)
-                                           f.btnConsultar.PerformClick()
-                                           codigos.AddRange(f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
-                                       End Sub)
+        Entorno.Abrir(Of frmActualizarPrecios)(Sub(f)
+                                                   Entorno.Elegir(f.cmbEmpresa, 1)
+                                                   Entorno.Elegir(f.cmbTipo, 1)
+                                                   f.btnConsultar.PerformClick()
+                                                   codigos.AddRange(f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
+                                               End Sub)
         Assert.Equal({"P001", "P002", "P003"}, codigos)
     End Sub
 
@@ -112,10 +70,10 @@ Public Class PreciosTests
         For n = 1 To 3
             Assert.Equal(Math.Round(dolares(n - 1) * 45, 2), Precio("P001", n))
         Next
-        Assert.Equal(dolares(0), CDbl(Valor("SELECT PrecioI1 FROM SAPROD WHERE CodProd='P001'")))
-        Assert.Equal(45.0, CDbl(Valor("SELECT Dolar FROM SAPROD_10 WHERE CodProd='P003'")))
-        Assert.Equal(45.0, CDbl(Valor("SELECT Factor FROM SACONF")))
-        Assert.Equal(45.0, CDbl(Valor("SELECT Monto FROM SATARJ WHERE CodTarj='T01'")))
+        Assert.Equal(dolares(0), CDbl(Entorno.Valor("Sucursal1", "SELECT PrecioI1 FROM SAPROD WHERE CodProd='P001'")))
+        Assert.Equal(45.0, CDbl(Entorno.Valor("Sucursal1", "SELECT Dolar FROM SAPROD_10 WHERE CodProd='P003'")))
+        Assert.Equal(45.0, CDbl(Entorno.Valor("Sucursal1", "SELECT Factor FROM SACONF")))
+        Assert.Equal(45.0, CDbl(Entorno.Valor("Sucursal1", "SELECT Monto FROM SATARJ WHERE CodTarj='T01'")))
     End Sub
 
     <Fact>
@@ -132,21 +90,21 @@ Public Class PreciosTests
     <Fact>
     Public Sub FactorVacioOCeroRecibeElAvisoDelFormulario()
         Opciones()
-        Dim factor = Valor("SELECT Factor FROM SACONF")
+        Dim factor = Entorno.Valor("Sucursal1", "SELECT Factor FROM SACONF")
         Assert.Contains("El valor de la Tasa debe ser Mayor a Cero (0). Verifique", Actualizar("0"))
         Dim mensajes = Actualizar("", Sub(f)
                                           f.txtFactor.Focus()
                                           f.btnActualizar.Focus()
                                       End Sub)
         Assert.Contains("El valor de la Tasa debe ser Mayor a Cero (0). Verifique", mensajes)
-        Assert.Equal(factor, Valor("SELECT Factor FROM SACONF"))
+        Assert.Equal(factor, Entorno.Valor("Sucursal1", "SELECT Factor FROM SACONF"))
     End Sub
 
     <Fact>
     Public Sub ConTokenDeTelegramElCambioDeTasaLlegaAlChat()
         Opciones("notificar_factor=1", "telegram_token='TOKEN-PRUEBA'", "telegram_chat_id_adm='555'")
         SolreRel.My.MySettings.Default("UrlApiTelegram") = "http://127.0.0.1:" & Entorno.PuertoWeb & "/"
-        Dim registro = Path.Combine(DatosWeb(), "telegram.jsonl")
+        Dim registro = Path.Combine(Entorno.DatosWeb(), "telegram.jsonl")
         Dim antes = If(File.Exists(registro), File.ReadAllLines(registro).Length, 0)
         Actualizar("46")
         Dim nuevas = File.ReadAllLines(registro).Skip(antes).Where(Function(l) l.Contains("""TOKEN-PRUEBA""")).ToList()
@@ -155,30 +113,24 @@ Public Class PreciosTests
         Opciones()
     End Sub
 
-    ''' <summary>The web stand-in's data folder (stubs/web/README.md).</summary>
-    Friend Shared Function DatosWeb() As String
-        Return If(Environment.GetEnvironmentVariable("SOLREREL_WEB_DATA"),
-                  Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "web", "data")))
-    End Function
-
     <Fact>
     Public Sub ElBotonBcvGuardaLaTasaDelServicioEnSolreRelTasas()
         Opciones()
-        Dim tasas = Path.Combine(DatosWeb(), "tasas.json")
+        Dim tasas = Path.Combine(Entorno.DatosWeb(), "tasas.json")
         File.WriteAllText(tasas, "{""USD"": 41.25, ""EUR"": 44.8}")
         SolreRel.My.MySettings.Default("UrlTasaBcv") = "http://127.0.0.1:" & Entorno.PuertoWeb & "/getTasaBCVWs"
         Dim factor As String = ""
-        Dim mensajes = Abrir(Of frmActualizarPrecios)(Sub(f)
-                                                          Elegir(f.cmbEmpresa, 1)
-                                                          Elegir(f.cmbTipo, 1)
-                                                          f.btnConsultar.PerformClick()
-                                                          f.cmdBcv.PerformClick()
-                                                          factor = f.txtFactor.Text
-                                                      End Sub, DialogResult.No)
+        Dim mensajes = Entorno.Abrir(Of frmActualizarPrecios)(Sub(f)
+                                                                  Entorno.Elegir(f.cmbEmpresa, 1)
+                                                                  Entorno.Elegir(f.cmbTipo, 1)
+                                                                  f.btnConsultar.PerformClick()
+                                                                  f.cmdBcv.PerformClick()
+                                                                  factor = f.txtFactor.Text
+                                                              End Sub, DialogResult.No)
         File.Delete(tasas)
         Assert.StartsWith("Tasa actualizada con valores del BCV.", Assert.Single(mensajes))
         Assert.Equal(FormatNumber(41.25, 2), factor)
-        Dim hoy = Filas("SELECT Usd,Eur FROM SolreRelTasas WHERE CAST(Fecha as Date) = CAST(GETDATE() As Date)")
+        Dim hoy = Entorno.Consultar("Sucursal1", "SELECT Usd,Eur FROM SolreRelTasas WHERE CAST(Fecha as Date) = CAST(GETDATE() As Date)")
         Assert.Equal(41.25, CDbl(Assert.Single(hoy.Rows.Cast(Of DataRow))("Usd")))
         Assert.Equal(44.8, CDbl(hoy.Rows(0)("Eur")))
     End Sub
@@ -186,13 +138,13 @@ Public Class PreciosTests
     <Fact>
     Public Sub ElHistorialMuestraLasTasasDeLaSucursal()
         Opciones()
-        Ejecutar("INSERT INTO SolreRelTasas (Usd,Eur,Fecha) VALUES (39.5,42.1,'2024-12-31 09:00:00')", "Sucursal1")
+        Entorno.Ejecutar("Sucursal1", "INSERT INTO SolreRelTasas (Usd,Eur,Fecha) VALUES (39.5,42.1,'2024-12-31 09:00:00')")
         Dim filas As New List(Of String)
-        Abrir(Of frmHistorialFactor)(Sub(f)
-                                         Elegir(f.cmbEmpresa, 1)
-                                         filas.AddRange(f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value) & " " & CStr(r.Cells(1).Value)))
-                                     End Sub)
-        Assert.Equal(CInt(Valor("SELECT COUNT(1) FROM SolreRelTasas")), filas.Count)
+        Entorno.Abrir(Of frmHistorialFactor)(Sub(f)
+                                                 Entorno.Elegir(f.cmbEmpresa, 1)
+                                                 filas.AddRange(f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value) & " " & CStr(r.Cells(1).Value)))
+                                             End Sub)
+        Assert.Equal(CInt(Entorno.Valor("Sucursal1", "SELECT COUNT(1) FROM SolreRelTasas")), filas.Count)
         Assert.Equal("31/12/2024 09:00 " & FormatNumber(39.5, 4), filas.Last())
     End Sub
 
@@ -200,30 +152,30 @@ Public Class PreciosTests
     Public Sub DiferenciasListaLosProductosConOtraTasa()
         Opciones()
         Actualizar("44")
-        Ejecutar("UPDATE SAPROD_10 SET Dolar=40 WHERE CodProd='P002'", "Sucursal1")
+        Entorno.Ejecutar("Sucursal1", "UPDATE SAPROD_10 SET Dolar=40 WHERE CodProd='P002'")
         Dim lista As New List(Of String)
-        Abrir(Of frmActualizarPrecios)(Sub(f)
-                                           Elegir(f.cmbEmpresa, 1)
-                                           f.txtFactor.Text = "44"
-                                           f.btnDiferencia.PerformClick()
-                                       End Sub, ventanas:=Sub(v) v.Al(Of frmProductosSinActualizar)(Sub(p)
-                                                                                                        lista.AddRange(p.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)))
-                                                                                                        p.Close()
-                                                                                                    End Sub))
+        Entorno.Abrir(Of frmActualizarPrecios)(Sub(f)
+                                                   Entorno.Elegir(f.cmbEmpresa, 1)
+                                                   f.txtFactor.Text = "44"
+                                                   f.btnDiferencia.PerformClick()
+                                               End Sub, ventanas:=Sub(v) v.Al(Of frmProductosSinActualizar)(Sub(p)
+                                                                                                                lista.AddRange(p.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)))
+                                                                                                                p.Close()
+                                                                                                            End Sub))
         Assert.Equal({"P002"}, lista)
     End Sub
 
     <Fact>
     Public Sub ConCuentasPorCobrarLaEsperaLasPasaALaNuevaTasa()
         Opciones("ActSAACXC=1")
-        Dim antes = Filas("SELECT Saldo,Factor FROM SAACXC WHERE NumeroD='F0000002'").Rows(0)
+        Dim antes = Entorno.Consultar("Sucursal1", "SELECT Saldo,Factor FROM SAACXC WHERE NumeroD='F0000002'").Rows(0)
         Try
             Actualizar("50")
-            Dim despues = Filas("SELECT Saldo,Factor FROM SAACXC WHERE NumeroD='F0000002'").Rows(0)
+            Dim despues = Entorno.Consultar("Sucursal1", "SELECT Saldo,Factor FROM SAACXC WHERE NumeroD='F0000002'").Rows(0)
             Assert.Equal(Math.Round(CDbl(antes("Saldo")) / CDbl(antes("Factor")) * 50, 2), CDbl(despues("Saldo")))
             Assert.Equal(50.0, CDbl(despues("Factor")))
         Finally
-            Ejecutar("UPDATE SAACXC SET Saldo=" & Str(antes("Saldo")) & ", Factor=" & Str(antes("Factor")) & " WHERE NumeroD='F0000002'", "Sucursal1")
+            Entorno.Ejecutar("Sucursal1", "UPDATE SAACXC SET Saldo=" & Str(antes("Saldo")) & ", Factor=" & Str(antes("Factor")) & " WHERE NumeroD='F0000002'")
             Opciones()
         End Try
     End Sub
@@ -249,10 +201,10 @@ Friend Class DatosSucursal1
     Public Sub New()
         Entorno.Preparar()
         For Each t In Tablas
-            guardado.Add(Tuple.Create(t, PreciosTests.Filas("SELECT " & t(1) & "," & t(2) & " FROM " & t(0), BaseDe(t))))
+            guardado.Add(Tuple.Create(t, Entorno.Consultar(BaseDe(t), "SELECT " & t(1) & "," & t(2) & " FROM " & t(0))))
         Next
-        ultimaTasa = PreciosTests.Valor("SELECT IsNull(MAX(Id),0) FROM SolreRelTasas")
-        ultimoHistorial = PreciosTests.Valor("SELECT IsNull(MAX(Id),0) FROM DS_HISTORY", Entorno.BaseDatosPrincipal)
+        ultimaTasa = Entorno.Valor("Sucursal1", "SELECT IsNull(MAX(Id),0) FROM SolreRelTasas")
+        ultimoHistorial = Entorno.Valor(Entorno.BaseDatosPrincipal, "SELECT IsNull(MAX(Id),0) FROM DS_HISTORY")
     End Sub
 
     Private Shared Function BaseDe(t As String()) As String
@@ -261,21 +213,13 @@ Friend Class DatosSucursal1
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each g In guardado
-            Using cn As New SqlConnection(Entorno.Conexion(BaseDe(g.Item1)))
-                cn.Open()
-                Dim columnas = g.Item1(2).Split(","c)
-                For Each fila As DataRow In g.Item2.Rows
-                    Using cmd As New SqlCommand("UPDATE " & g.Item1(0) & " SET " & String.Join(",", columnas.Select(Function(c) c & "=@" & c)) & " WHERE " & g.Item1(1) & "=@Clave", cn)
-                        cmd.Parameters.AddWithValue("@Clave", fila(0))
-                        For Each c In columnas
-                            cmd.Parameters.AddWithValue("@" & c, fila(c))
-                        Next
-                        cmd.ExecuteNonQuery()
-                    End Using
-                Next
-            End Using
+            Dim columnas = g.Item1(2).Split(","c)
+            For Each fila As DataRow In g.Item2.Rows
+                Entorno.Ejecutar(BaseDe(g.Item1), "UPDATE " & g.Item1(0) & " SET " & String.Join(",", columnas.Select(Function(c) c & "=@" & c)) & " WHERE " & g.Item1(1) & "=@Clave",
+                                 New Object() {"@Clave", fila(0)}.Concat(columnas.SelectMany(Function(c) New Object() {"@" & c, fila(c)})).ToArray())
+            Next
         Next
-        PreciosTests.Ejecutar("DELETE FROM SolreRelTasas WHERE Id > " & ultimaTasa, "Sucursal1")
-        PreciosTests.Ejecutar("DELETE FROM DS_HISTORY WHERE Id > " & ultimoHistorial)
+        Entorno.Ejecutar("Sucursal1", "DELETE FROM SolreRelTasas WHERE Id > " & ultimaTasa)
+        Entorno.Ejecutar(Entorno.BaseDatosPrincipal, "DELETE FROM DS_HISTORY WHERE Id > " & ultimoHistorial)
     End Sub
 End Class

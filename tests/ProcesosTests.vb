@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports SolreRel
 
@@ -9,58 +8,28 @@ Imports SolreRel
 ''' </summary>
 Public Class ProcesosTests
 
-    Private Shared Function Valor(ByVal sql As String) As Object
-        Return BaseDatos.HacerQuery(sql, Entorno.Conexion("Sucursal1")).Rows(0)(0)
-    End Function
-
-    Private Shared Sub Ejecutar(ByVal sql As String)
-        Assert.True(BaseDatos.NonQuery(sql, Entorno.Conexion("Sucursal1")) = False, sql)
-    End Sub
-
     ''' <summary>
-    ''' Opens a T (New, ShowDialog; with conLogin only after frmLoginPermiso accepts user 001), picks branch 1
-    ''' as the user does, runs pasos, closes it; returns the messages shown (answered Yes).
+    ''' Entorno.Abrir on T (with conLogin after frmLoginPermiso, as the code-change entries do), branch 1 picked
+    ''' first as the user does; messages answered Yes.
     ''' </summary>
     Private Shared Function Abrir(Of T As {Form, New})(ByVal pasos As Action(Of T), Optional ByVal conLogin As Boolean = False) As List(Of String)
-        Entorno.Preparar()
-        Dim fallo As Exception = Nothing
-        Using v = New Ventanas(DialogResult.Yes).Al(Of T)(
-                Sub(f)
-                    Try
-                        Dim cmb = CType(f.Controls.Find("cmbEmpresa", True)(0), ComboBox)
-                        cmb.SelectedValue = 1
-                        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cmb, {EventArgs.Empty})
-                        pasos(f)
-                    Catch ex As Exception
-                        fallo = ex
-                    Finally
-                        f.Close()
-                    End Try
-                End Sub)
-            ' frmEspera stays open when its pass fails (it shows the error): closed here so the test fails instead of hanging.
-            v.Al(Of frmEspera)(Sub(e)
-                                   Dim reloj As New Timer With {.Interval = 30000}
-                                   AddHandler reloj.Tick, Sub()
-                                                              reloj.Stop()
-                                                              If Not e.IsDisposed Then e.Close()
-                                                          End Sub
-                                   reloj.Start()
-                               End Sub)
-            If conLogin Then
-                v.Al(Of frmLoginPermiso)(Sub(l)
-                                             l.txtUsuario.Text = "001"
-                                             l.txtClave.Text = "1234"
-                                             l.btnAceptar.PerformClick()
-                                         End Sub)
-                Dim frmLogin As New frmLoginPermiso
-                frmLogin.ShowDialog()
-                Assert.Equal(DialogResult.OK, frmLogin.DialogResult)
-            End If
-            Dim frm As New T
-            frm.ShowDialog()
-            If fallo IsNot Nothing Then Throw New Exception(GetType(T).Name, fallo)
-            Return v.Mensajes
-        End Using
+        Return Entorno.Abrir(Of T)(
+            Sub(f)
+                Entorno.Elegir(CType(f.Controls.Find("cmbEmpresa", True)(0), ComboBox), 1)
+                pasos(f)
+            End Sub,
+            ventanas:=Sub(v)
+                          ' frmEspera stays open when its pass fails (it shows the error): closed here so the test fails instead of hanging.
+                          v.Al(Of frmEspera)(Sub(e)
+                                                 Dim reloj As New Timer With {.Interval = 30000}
+                                                 AddHandler reloj.Tick, Sub()
+                                                                            reloj.Stop()
+                                                                            If Not e.IsDisposed Then e.Close()
+                                                                        End Sub
+                                                 reloj.Start()
+                                             End Sub)
+                      End Sub,
+            entrada:=If(conLogin, New Action(AddressOf Entorno.TrasLogin(Of T)), Nothing))
     End Function
 
     ''' <summary>F0000002's receivable (696.00 at 40) goes to 50: balance 870.00, Factor 50; its SaldoMEx stays.</summary>
@@ -69,14 +38,14 @@ Public Class ProcesosTests
         Entorno.Preparar()
         Try
             Dim m = Abrir(Of frmRecalculaCxC)(Sub(f)
-                                                  Assert.Equal(CDec(Valor("SELECT Factor FROM SACONF")), CDec(f.txtTasa.Text))
+                                                  Assert.Equal(CDec(Entorno.Valor("Sucursal1", "SELECT Factor FROM SACONF")), CDec(f.txtTasa.Text))
                                                   f.txtTasa.Text = "50"
                                                   f.btnProcesar.PerformClick()
                                               End Sub)
             Assert.Contains("Cuentas por Cobrar recalculadas a la tasa 50.", m)
-            Assert.Equal({870D, 50D, 17.4D}, {CDec(Valor("SELECT Saldo FROM SAACXC WHERE NumeroD='F0000002'")), CDec(Valor("SELECT Factor FROM SAACXC WHERE NumeroD='F0000002'")), CDec(Valor("SELECT SaldoMEx FROM SAACXC WHERE NumeroD='F0000002'"))})
+            Assert.Equal({870D, 50D, 17.4D}, {CDec(Entorno.Valor("Sucursal1", "SELECT Saldo FROM SAACXC WHERE NumeroD='F0000002'")), CDec(Entorno.Valor("Sucursal1", "SELECT Factor FROM SAACXC WHERE NumeroD='F0000002'")), CDec(Entorno.Valor("Sucursal1", "SELECT SaldoMEx FROM SAACXC WHERE NumeroD='F0000002'"))})
         Finally
-            Ejecutar("UPDATE SAACXC SET Saldo=696, Factor=40 WHERE NumeroD='F0000002'")
+            Entorno.Ejecutar("Sucursal1", "UPDATE SAACXC SET Saldo=696, Factor=40 WHERE NumeroD='F0000002'")
         End Try
     End Sub
 
@@ -90,9 +59,9 @@ Public Class ProcesosTests
                                                   f.btnProcesar.PerformClick()
                                               End Sub)
             Assert.Contains("Cuentas por Pagar recalculadas a la tasa 50.", m)
-            Assert.Equal({1160D, 50D, 23.2D}, {CDec(Valor("SELECT Saldo FROM SAACXP WHERE NumeroD='C0000001'")), CDec(Valor("SELECT Factor FROM SAACXP WHERE NumeroD='C0000001'")), CDec(Valor("SELECT SaldoMEx FROM SAACXP WHERE NumeroD='C0000001'"))})
+            Assert.Equal({1160D, 50D, 23.2D}, {CDec(Entorno.Valor("Sucursal1", "SELECT Saldo FROM SAACXP WHERE NumeroD='C0000001'")), CDec(Entorno.Valor("Sucursal1", "SELECT Factor FROM SAACXP WHERE NumeroD='C0000001'")), CDec(Entorno.Valor("Sucursal1", "SELECT SaldoMEx FROM SAACXP WHERE NumeroD='C0000001'"))})
         Finally
-            Ejecutar("UPDATE SAACXP SET Saldo=928, Factor=40 WHERE NumeroD='C0000001'")
+            Entorno.Ejecutar("Sucursal1", "UPDATE SAACXP SET Saldo=928, Factor=40 WHERE NumeroD='C0000001'")
         End Try
     End Sub
 
@@ -110,14 +79,14 @@ Public Class ProcesosTests
                                                    f.btnProcesar.PerformClick()
                                                End Sub)
             Assert.Contains("Nota de entrega N0000001 recalculada a la tasa 50.", m)
-            Dim nota = BaseDatos.HacerQuery("SELECT Monto,MtoTotal,TExento,TotalPrd,CostoPrd,Contado,Factor FROM SAFACT WHERE NumeroD='N0000001'", Entorno.Conexion("Sucursal1")).Rows(0)
+            Dim nota = Entorno.Consultar("Sucursal1", "SELECT Monto,MtoTotal,TExento,TotalPrd,CostoPrd,Contado,Factor FROM SAFACT WHERE NumeroD='N0000001'").Rows(0)
             Assert.Equal({150D, 150D, 150D, 150D, 100D, 150D, 50D}, nota.ItemArray.Select(Function(x) CDec(x)))
-            Dim linea = BaseDatos.HacerQuery("SELECT Precio,PriceO,TotalItem,Costo,Cantidad FROM SAITEMFAC WHERE NumeroD='N0000001'", Entorno.Conexion("Sucursal1")).Rows(0)
+            Dim linea = Entorno.Consultar("Sucursal1", "SELECT Precio,PriceO,TotalItem,Costo,Cantidad FROM SAITEMFAC WHERE NumeroD='N0000001'").Rows(0)
             Assert.Equal({75D, 75D, 150D, 50D, 2D}, linea.ItemArray.Select(Function(x) CDec(x)))
-            Assert.Equal({300D, 40D}, {CDec(Valor("SELECT Monto FROM SAFACT WHERE NumeroD='F0000001'")), CDec(Valor("SELECT Factor FROM SAFACT WHERE NumeroD='F0000001'"))})
+            Assert.Equal({300D, 40D}, {CDec(Entorno.Valor("Sucursal1", "SELECT Monto FROM SAFACT WHERE NumeroD='F0000001'")), CDec(Entorno.Valor("Sucursal1", "SELECT Factor FROM SAFACT WHERE NumeroD='F0000001'"))})
         Finally
-            Ejecutar("UPDATE SAFACT SET Monto=120, MtoTotal=120, TExento=120, TotalPrd=120, CostoPrd=80, Contado=120, Factor=40 WHERE NumeroD='N0000001'")
-            Ejecutar("UPDATE SAITEMFAC SET Precio=60, PriceO=60, TotalItem=120, Costo=40 WHERE NumeroD='N0000001'")
+            Entorno.Ejecutar("Sucursal1", "UPDATE SAFACT SET Monto=120, MtoTotal=120, TExento=120, TotalPrd=120, CostoPrd=80, Contado=120, Factor=40 WHERE NumeroD='N0000001'")
+            Entorno.Ejecutar("Sucursal1", "UPDATE SAITEMFAC SET Precio=60, PriceO=60, TotalItem=120, Costo=40 WHERE NumeroD='N0000001'")
         End Try
     End Sub
 
@@ -128,8 +97,8 @@ Public Class ProcesosTests
     <Fact>
     Public Sub ActualizaLosCostosDeLaCompra()
         Entorno.Preparar()
-        Dim antes = BaseDatos.HacerQuery("SELECT D.Costodolar,D.Dolar,D.Pvpdolar1,P.CostAct,P.CostAnt,P.CostPro FROM SAPROD_10 D INNER JOIN SAPROD P ON P.CodProd=D.CodProd WHERE D.CodProd='P001'", Entorno.Conexion("Sucursal1")).Rows(0).ItemArray.Select(Function(x) CDec(x)).ToArray()
-        Dim p002 = CDec(Valor("SELECT Costodolar FROM SAPROD_10 WHERE CodProd='P002'")), dia = CDec(Valor("SELECT Factor FROM SACONF"))
+        Dim antes = Entorno.Consultar("Sucursal1", "SELECT D.Costodolar,D.Dolar,D.Pvpdolar1,P.CostAct,P.CostAnt,P.CostPro FROM SAPROD_10 D INNER JOIN SAPROD P ON P.CodProd=D.CodProd WHERE D.CodProd='P001'").Rows(0).ItemArray.Select(Function(x) CDec(x)).ToArray()
+        Dim p002 = CDec(Entorno.Valor("Sucursal1", "SELECT Costodolar FROM SAPROD_10 WHERE CodProd='P002'")), dia = CDec(Entorno.Valor("Sucursal1", "SELECT Factor FROM SACONF"))
         Try
             Dim m = Abrir(Of frmActualizaCompra)(Sub(f)
                                                      Assert.Equal("C0000001", f.DataGridView1.CurrentRow.Cells("NumeroD").Value)
@@ -141,16 +110,16 @@ Public Class ProcesosTests
                                                  End Sub)
             Assert.Contains("Compra C0000001 actualizada.", m)
             Dim costo = Math.Round(2.5D * dia, 2)
-            Assert.Equal({2.5D, dia, antes(2), costo, costo, costo}, BaseDatos.HacerQuery("SELECT D.Costodolar,D.Dolar,D.Pvpdolar1,P.CostAct,P.CostAnt,P.CostPro FROM SAPROD_10 D INNER JOIN SAPROD P ON P.CodProd=D.CodProd WHERE D.CodProd='P001'", Entorno.Conexion("Sucursal1")).Rows(0).ItemArray.Select(Function(x) CDec(x)))
-            Assert.Equal(p002, CDec(Valor("SELECT Costodolar FROM SAPROD_10 WHERE CodProd='P002'")))
+            Assert.Equal({2.5D, dia, antes(2), costo, costo, costo}, Entorno.Consultar("Sucursal1", "SELECT D.Costodolar,D.Dolar,D.Pvpdolar1,P.CostAct,P.CostAnt,P.CostPro FROM SAPROD_10 D INNER JOIN SAPROD P ON P.CodProd=D.CodProd WHERE D.CodProd='P001'").Rows(0).ItemArray.Select(Function(x) CDec(x)))
+            Assert.Equal(p002, CDec(Entorno.Valor("Sucursal1", "SELECT Costodolar FROM SAPROD_10 WHERE CodProd='P002'")))
         Finally
-            Ejecutar("UPDATE SAPROD_10 SET Costodolar=" & Str(antes(0)) & ", Dolar=" & Str(antes(1)) & " WHERE CodProd='P001'")
-            Ejecutar("UPDATE SAPROD SET CostAct=" & Str(antes(3)) & ", CostAnt=" & Str(antes(4)) & ", CostPro=" & Str(antes(5)) & " WHERE CodProd='P001'")
+            Entorno.Ejecutar("Sucursal1", "UPDATE SAPROD_10 SET Costodolar=" & Str(antes(0)) & ", Dolar=" & Str(antes(1)) & " WHERE CodProd='P001'")
+            Entorno.Ejecutar("Sucursal1", "UPDATE SAPROD SET CostAct=" & Str(antes(3)) & ", CostAnt=" & Str(antes(4)) & ", CostPro=" & Str(antes(5)) & " WHERE CodProd='P001'")
         End Try
     End Sub
 
     Private Shared Function Cuenta(ByVal tablas As String, ByVal codigo As String) As Integer()
-        Return tablas.Split(" "c).Select(Function(t) CInt(Valor("SELECT COUNT(*) FROM " & t.Split("."c)(0) & " WHERE " & t.Split("."c)(1) & "='" & codigo & "'"))).ToArray()
+        Return tablas.Split(" "c).Select(Function(t) CInt(Entorno.Valor("Sucursal1", "SELECT COUNT(*) FROM " & t.Split("."c)(0) & " WHERE " & t.Split("."c)(1) & "='" & codigo & "'"))).ToArray()
     End Function
 
     ''' <summary>Gives the record chosen by buscar the code nuevo (after trying the taken code ocupado) on form T; returns the messages.</summary>
@@ -178,7 +147,7 @@ Public Class ProcesosTests
             Assert.Equal({1, 1, 1, 1, 1}, antes.Take(5))
             Assert.Equal(antes, Cuenta(tablas, "P903"))
             Assert.All(Cuenta(tablas, "P003"), Sub(n) Assert.Equal(0, n))
-            Assert.Equal("P903", Valor("SELECT CodItem FROM SAITEMFAC WHERE NumeroD='F0000002'"))
+            Assert.Equal("P903", Entorno.Valor("Sucursal1", "SELECT CodItem FROM SAITEMFAC WHERE NumeroD='F0000002'"))
             Assert.Equal(p001, Cuenta(tablas, "P001"))
         Finally
             Cambiar(Of frmBuscarArticulos)("P903", "P003")
@@ -197,7 +166,7 @@ Public Class ProcesosTests
             Assert.Equal({"El código C001 ya existe. Verifique.", "Esta seguro de cambiar el código del cliente C002 MARIA PEREZ a C902?", "Se cambió el código del cliente C002 a C902."}, m)
             Assert.Equal(antes, Cuenta(tablas, "C902"))
             Assert.Equal({0, 0, 0}, Cuenta(tablas, "C002"))
-            Assert.Equal({"C902", "C902"}, {Valor("SELECT CodClie FROM SAFACT WHERE NumeroD='F0000002'"), Valor("SELECT CodClie FROM SAACXC WHERE NumeroD='F0000002'")})
+            Assert.Equal({"C902", "C902"}, {Entorno.Valor("Sucursal1", "SELECT CodClie FROM SAFACT WHERE NumeroD='F0000002'"), Entorno.Valor("Sucursal1", "SELECT CodClie FROM SAACXC WHERE NumeroD='F0000002'")})
             Assert.Equal(c001, Cuenta(tablas, "C001"))
         Finally
             Cambiar(Of frmEditCliente)("C902", "C002")
@@ -216,7 +185,7 @@ Public Class ProcesosTests
             Assert.Equal({"El código PR01 ya existe. Verifique.", "Esta seguro de cambiar el código del proveedor PR01 DISTRIBUIDORA UNO C.A. a PR91?", "Se cambió el código del proveedor PR01 a PR91."}, m)
             Assert.Equal(antes, Cuenta(tablas, "PR91"))
             Assert.Equal({0, 0, 0, 0}, Cuenta(tablas, "PR01"))
-            Assert.Equal({"PR91", "PR91"}, {Valor("SELECT CodProv FROM SACOMP WHERE NumeroD='C0000001'"), Valor("SELECT CodProv FROM SAACXP WHERE NumeroD='C0000001'")})
+            Assert.Equal({"PR91", "PR91"}, {Entorno.Valor("Sucursal1", "SELECT CodProv FROM SACOMP WHERE NumeroD='C0000001'"), Entorno.Valor("Sucursal1", "SELECT CodProv FROM SAACXP WHERE NumeroD='C0000001'")})
         Finally
             Cambiar(Of frmEditProveedor)("PR91", "PR01")
         End Try

@@ -14,28 +14,24 @@ Public Class ReportesFormsTests
     ''' runs ajuste, clicks Procesar, then Cerrar. Returns the table frmReporte bound (Nothing when none
     ''' opened); the messages shown go to mensajes.
     ''' </summary>
-    Private Shared Function Reporte(Of T As {Form, New})(Optional ByVal seq As Integer = 1, Optional ByVal ajuste As Action(Of T) = Nothing,
-                                                         Optional ByVal mensajes As List(Of String) = Nothing) As DataTable
-        Entorno.Preparar()
+    Private Shared Function Reporte(Of T As Form)(Optional ByVal seq As Integer = 1, Optional ByVal ajuste As Action(Of T) = Nothing,
+                                                  Optional ByVal mensajes As List(Of String) = Nothing) As DataTable
         Dim tabla As DataTable = Nothing
-        Using v = New Ventanas().Al(Of T)(
-                Sub(f)
-                    Dim c = Function(n As String) f.Controls.Find(n, True).FirstOrDefault()
-                    If seq > 0 Then CType(c("cmbEmpresa"), ComboBox).SelectedValue = seq
-                    If c("dtpFechaInicial") IsNot Nothing Then CType(c("dtpFechaInicial"), DateTimePicker).Value = Desde
-                    If c("dtpFechaFinal") IsNot Nothing Then CType(c("dtpFechaFinal"), DateTimePicker).Value = Hasta
-                    ajuste?.Invoke(f)
-                    CType(c("cmdProcesar"), Button).PerformClick()
-                    CType(c("cmdCerrar"), Button).PerformClick()
-                End Sub).Al(Of frmReporte)(
+        Dim m = Entorno.Abrir(Of T)(
+            Sub(f)
+                Dim c = Function(n As String) f.Controls.Find(n, True).FirstOrDefault()
+                If seq > 0 Then CType(c("cmbEmpresa"), ComboBox).SelectedValue = seq
+                If c("dtpFechaInicial") IsNot Nothing Then CType(c("dtpFechaInicial"), DateTimePicker).Value = Desde
+                If c("dtpFechaFinal") IsNot Nothing Then CType(c("dtpFechaFinal"), DateTimePicker).Value = Hasta
+                ajuste?.Invoke(f)
+                CType(c("cmdProcesar"), Button).PerformClick()
+                CType(c("cmdCerrar"), Button).PerformClick()
+            End Sub, DialogResult.OK, Sub(v) v.Al(Of frmReporte)(
                 Sub(r)
                     tabla = CType(r.ReportViewer1.LocalReport.DataSources.FirstOrDefault()?.Value, DataTable)
                     r.Close()
-                End Sub)
-            Dim frm As New T
-            frm.ShowDialog()
-            mensajes?.AddRange(v.Mensajes)
-        End Using
+                End Sub))
+        mensajes?.AddRange(m)
         Return tabla
     End Function
 
@@ -141,21 +137,20 @@ Public Class ReportesFormsTests
         ' The seed has no service done by a server, so this test puts one in Sucursal2 (factor 38.50) and takes it out again:
         ' 1 x S001 at 80 by M01, commission 10 % of the line.
         Entorno.Preparar()
-        Dim suc2 = Entorno.Conexion("Sucursal2")
         Dim borrar = "DELETE FROM SAITEMFAC WHERE NumeroD='FS000001' DELETE FROM SAFACT WHERE NumeroD='FS000001' DELETE FROM SASERV WHERE CodServ='S001' DELETE FROM SAMECA WHERE CodMeca='M01'"
-        BaseDatos.NonQuery(borrar, suc2)
+        Entorno.Ejecutar("Sucursal2", borrar)
         Try
-            Assert.False(BaseDatos.NonQuery("INSERT INTO SAMECA (CodMeca, Descrip) VALUES ('M01', 'SERVIDOR UNO') " &
+            Entorno.Ejecutar("Sucursal2", "INSERT INTO SAMECA (CodMeca, Descrip) VALUES ('M01', 'SERVIDOR UNO') " &
                 "INSERT INTO SASERV (CodServ, Descrip, Activo, Costo, Comision, EsPorComi) VALUES ('S001', 'ENTREGA A DOMICILIO', 1, 40, 10, 1) " &
                 "INSERT INTO SAFACT (TipoFac, NumeroD, CodClie, Descrip, Signo, Factor, FechaE, Monto, MtoTotal) VALUES ('A', 'FS000001', 'C001', 'COMERCIAL UNO C.A.', 1, 38.5, '2025-01-25 10:00:00', 80, 80) " &
                 "INSERT INTO SAITEMFAC (TipoFac, NumeroD, NroLinea, CodItem, CodMeca, Descrip1, Cantidad, Precio, TotalItem, Costo, EsServ, FechaE) " &
-                "VALUES ('A', 'FS000001', 1, 'S001', 'M01', 'ENTREGA A DOMICILIO', 1, 80, 80, 40, 1, '2025-01-25 10:00:00')", suc2))
+                "VALUES ('A', 'FS000001', 1, 'S001', 'M01', 'ENTREGA A DOMICILIO', 1, 80, 80, 40, 1, '2025-01-25 10:00:00')")
             Dim linea = Reporte(Of frmReporteComisionServidor)(2).Rows.Cast(Of DataRow).Single()
             Assert.Equal("SERVIDOR UNO", linea("Descrip"))
             Assert.Equal(8D, CDec(linea("ComisionBs")))
             Assert.Equal(0.21D, CDec(linea("ComisionUsd")))
         Finally
-            BaseDatos.NonQuery(borrar, suc2)
+            Entorno.Ejecutar("Sucursal2", borrar)
         End Try
     End Sub
 

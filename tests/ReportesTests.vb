@@ -19,22 +19,20 @@ Public Class ReportesTests
                                     Function(r) r.Cells.Cast(Of DataGridViewCell)().ToDictionary(Function(c) c.OwningColumn.Name, Function(c) CStr(c.Value))).ToList()
                                 rep.Close()
                             End Sub)
-        v.Al(Of frmReporteAuditoria)(Sub(aud)
-                                         If seq IsNot Nothing Then aud.cmbEmpresa.SelectedValue = seq
-                                         aud.dtpFechaInicial.Value = desde
-                                         aud.dtpFechaFinal.Value = hasta
-                                         aud.cmdProcesar.PerformClick()
-                                         aud.cmdCerrar.PerformClick()
-                                     End Sub)
-        Dim Frm As New frmReporteAuditoria
-        Frm.ShowDialog()
+        Entorno.Abrir(Of frmReporteAuditoria)(v, Sub(aud)
+                                                     If seq IsNot Nothing Then aud.cmbEmpresa.SelectedValue = seq
+                                                     aud.dtpFechaInicial.Value = desde
+                                                     aud.dtpFechaFinal.Value = hasta
+                                                     aud.cmdProcesar.PerformClick()
+                                                     aud.cmdCerrar.PerformClick()
+                                                 End Sub)
         Return filas
     End Function
 
     <Fact>
     Public Sub AuditoriaMuestraLasFilasDeLaSucursalEnElRango()
         Entorno.Preparar()
-        Dim seq = CInt(BaseDatos.HacerQuery("SELECT seq FROM sucursales WHERE basededatos='Sucursal1'", ModulePrincipal.CadenaConex).Rows(0)(0))
+        Dim seq = CInt(Entorno.Valor(Entorno.BaseDatosPrincipal, "SELECT seq FROM sucursales WHERE basededatos='Sucursal1'"))
         ModulePrincipal.ConfiguracionEmpresasBD(seq)
         Dim marca = Guid.NewGuid().ToString("N").Substring(0, 10)
         ModulePrincipal.InsertAuditTable("U", "SAPROD", "Precio1", "10", marca, "001", "Producto de prueba")

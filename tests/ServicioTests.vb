@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.IO
 
 ''' <summary>Program 002: the scale file that each tick writes, and the licence refusal.</summary>
@@ -15,16 +14,8 @@ Public Class ServicioTests
         SolreRelServices.ModulePrincipal.LeerArchivoConfiguracionBD()
         Directory.CreateDirectory(Ruta)
         File.Delete(Path.Combine(Ruta, "balanza01.txt"))
-        Using cn As New SqlConnection(Entorno.Conexion(Entorno.BaseDatosPrincipal))
-            cn.Open()
-            Dim cmd As New SqlCommand("DELETE FROM DS_Balanza_Conf WHERE hostname = @h; INSERT INTO DS_Balanza_Conf (ruta, hostname, mac, tipopvp, codbalanza, balanza, separador_decimal, moneda) VALUES (@r, @h, '00:11:22:33:44:55', @t, '01', 'BALANZA DIBAL ( Tickets )', @s, @m)", cn)
-            cmd.Parameters.AddWithValue("@r", Ruta)
-            cmd.Parameters.AddWithValue("@h", hostname)
-            cmd.Parameters.AddWithValue("@t", tipopvp)
-            cmd.Parameters.AddWithValue("@s", separador)
-            cmd.Parameters.AddWithValue("@m", moneda)
-            cmd.ExecuteNonQuery()
-        End Using
+        Entorno.Ejecutar(Entorno.BaseDatosPrincipal, "DELETE FROM DS_Balanza_Conf WHERE hostname = @h; INSERT INTO DS_Balanza_Conf (ruta, hostname, mac, tipopvp, codbalanza, balanza, separador_decimal, moneda) VALUES (@r, @h, '00:11:22:33:44:55', @t, '01', 'BALANZA DIBAL ( Tickets )', @s, @m)",
+                         "@r", Ruta, "@h", hostname, "@t", tipopvp, "@s", separador, "@m", moneda)
     End Sub
 
     <Fact>
@@ -32,13 +23,13 @@ Public Class ServicioTests
         Preparar("BALANZA-USD", "2", "USD", ",")
         Assert.True(SolreRelServices.ServicioBalanzas.GenerarArchivoBalanza("BALANZA-USD"))
         Dim lineas = File.ReadAllLines(Path.Combine(Ruta, "balanza01.txt"))
-        Dim precio = BaseDatos.HacerQuery("SELECT Pvpdolar2 FROM SAPROD_10 WHERE CodProd = 'P002'", Entorno.Conexion("Sucursal1")).Rows(0)(0)
+        Dim precio = Entorno.Valor("Sucursal1", "SELECT Pvpdolar2 FROM SAPROD_10 WHERE CodProd = 'P002'")
         Assert.Contains("P002;HARINA 1KG;" & Format(CDbl(precio), "0.00").Replace(".", ","), lineas)
         Assert.DoesNotContain(lineas, Function(l) l.StartsWith("P004;"))
 
         Preparar("BALANZA-VES", "3", "VES", ".")
         Assert.True(SolreRelServices.ServicioBalanzas.GenerarArchivoBalanza("BALANZA-VES"))
-        precio = BaseDatos.HacerQuery("SELECT Precio3 FROM SAPROD WHERE CodProd = 'P002'", Entorno.Conexion("Sucursal1")).Rows(0)(0)
+        precio = Entorno.Valor("Sucursal1", "SELECT Precio3 FROM SAPROD WHERE CodProd = 'P002'")
         Assert.Contains("P002;HARINA 1KG;" & CDbl(precio).ToString("0.00", Globalization.CultureInfo.InvariantCulture), File.ReadAllLines(Path.Combine(Ruta, "balanza01.txt")))
     End Sub
 
@@ -52,7 +43,7 @@ Public Class ServicioTests
     <Fact>
     Public Sub SinLicenciaElTickNoEscribeNadaYDicePorQue()
         Preparar("BALANZA-USD", "1", "USD", ".")
-        BaseDatos.NonQuery("DELETE FROM SolreRelCon", Entorno.Conexion(Entorno.BaseDatosPrincipal))
+        Entorno.Ejecutar(Entorno.BaseDatosPrincipal, "DELETE FROM SolreRelCon")
         File.Delete("C:\SolreRel\Log_Licencia_Services.txt")
         SolreRelServices.ServicioBalanzas.ProcesarBalanza("BALANZA-USD")
         Assert.False(File.Exists(Path.Combine(Ruta, "balanza01.txt")))

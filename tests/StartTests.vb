@@ -4,23 +4,19 @@ Imports SolreRel
 
 Public Class StartTests
 
-    Private Shared Function Filas(sql As String, Optional bd As String = Entorno.BaseDatosPrincipal) As DataTable
-        Return BaseDatos.HacerQuery(sql, Entorno.Conexion(bd))
-    End Function
-
     <Fact>
     Public Sub LaMigracionDelSplashCreaLasTablasDeLaPrincipalYDeLasSucursales()
         Entorno.Preparar()
-        Assert.Equal(66, Filas("SELECT CodMenu FROM SolreRelMenu").Rows.Count)
-        Assert.NotEqual(0, Filas("SELECT Resp FROM DsPermisoMenu").Rows.Count)
-        Assert.Equal(1, Filas("SELECT COUNT(1) FROM sys.objects WHERE object_id=OBJECT_ID('SP_DsPermisoMenu')").Rows(0)(0))
-        Assert.Equal(1, Filas("SELECT COUNT(1) FROM sys.objects WHERE object_id=OBJECT_ID('SolreRelCon') AND type='U'").Rows(0)(0))
-        Assert.Equal({124, 124}, Filas("SELECT Revision FROM sucursales ORDER BY seq").AsEnumerable().Select(Function(r) CInt(r(0))))
+        Assert.Equal(66, Entorno.Consultar(Entorno.BaseDatosPrincipal, "SELECT CodMenu FROM SolreRelMenu").Rows.Count)
+        Assert.NotEqual(0, Entorno.Consultar(Entorno.BaseDatosPrincipal, "SELECT Resp FROM DsPermisoMenu").Rows.Count)
+        Assert.Equal(1, Entorno.Valor(Entorno.BaseDatosPrincipal, "SELECT COUNT(1) FROM sys.objects WHERE object_id=OBJECT_ID('SP_DsPermisoMenu')"))
+        Assert.Equal(1, Entorno.Valor(Entorno.BaseDatosPrincipal, "SELECT COUNT(1) FROM sys.objects WHERE object_id=OBJECT_ID('SolreRelCon') AND type='U'"))
+        Assert.Equal({124, 124}, Entorno.Consultar(Entorno.BaseDatosPrincipal, "SELECT Revision FROM sucursales ORDER BY seq").AsEnumerable().Select(Function(r) CInt(r(0))))
         For Each sucursal In {"Sucursal1", "Sucursal2"}
-            Assert.Equal(12, Filas("SELECT CodTipoBd FROM SolreRelMoneda", sucursal).Rows.Count)
-            Assert.Equal(Filas("SELECT CodProd FROM SAPROD", sucursal).Rows.Count, Filas("SELECT CodProd FROM SAPROD_10", sucursal).Rows.Count)
-            Assert.Equal(1, Filas("SELECT COUNT(1) FROM sys.objects WHERE object_id=OBJECT_ID('VW_ADM_SAACXP_DS') AND type='V'", sucursal).Rows(0)(0))
-            Assert.Equal(1, Filas("SELECT COUNT(1) FROM sys.objects WHERE object_id=OBJECT_ID('SP_SolreRel_Qry')", sucursal).Rows(0)(0))
+            Assert.Equal(12, Entorno.Consultar(sucursal, "SELECT CodTipoBd FROM SolreRelMoneda").Rows.Count)
+            Assert.Equal(Entorno.Consultar(sucursal, "SELECT CodProd FROM SAPROD").Rows.Count, Entorno.Consultar(sucursal, "SELECT CodProd FROM SAPROD_10").Rows.Count)
+            Assert.Equal(1, Entorno.Valor(sucursal, "SELECT COUNT(1) FROM sys.objects WHERE object_id=OBJECT_ID('VW_ADM_SAACXP_DS') AND type='V'"))
+            Assert.Equal(1, Entorno.Valor(sucursal, "SELECT COUNT(1) FROM sys.objects WHERE object_id=OBJECT_ID('SP_SolreRel_Qry')"))
         Next
     End Sub
 
@@ -77,7 +73,7 @@ Public Class StartTests
             ModulePrincipal.VerificarSerial()
             Assert.Contains("Problemas al VALIDAR LICENCIA", Assert.Single(v.Mensajes))
         End Using
-        Assert.Equal(0, Filas("SELECT Id FROM SolreRelCon").Rows.Count)
+        Assert.Equal(0, Entorno.Consultar(Entorno.BaseDatosPrincipal, "SELECT Id FROM SolreRelCon").Rows.Count)
     End Sub
 
     <Fact>

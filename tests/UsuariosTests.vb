@@ -10,10 +10,6 @@ Imports SolreRel
 ''' </summary>
 Public Class UsuariosTests
 
-    Private Shared Function Filas(ByVal sql As String, Optional ByVal bd As String = Entorno.BaseDatosPrincipal) As DataTable
-        Return BaseDatos.HacerQuery(sql, Entorno.Conexion(bd))
-    End Function
-
     ''' <summary>A main-window menu entry (the window is not shown: its Load is the licence wall).</summary>
     Private Shared Function Menu(ByVal entrada As Func(Of mdiSolreRel, ToolStripMenuItem)) As Action
         Return Sub()
@@ -36,57 +32,23 @@ Public Class UsuariosTests
         End Using
     End Sub
 
-    ''' <summary>Runs an entry that opens a T (frmLoginPermiso answered as 001), runs pasos in it, closes it; returns the messages shown.</summary>
-    Private Shared Function Abrir(Of T As Form)(ByVal entrada As Action, ByVal pasos As Action(Of T)) As List(Of String)
-        Entorno.Preparar()
-        Dim fallo As Exception = Nothing
-        Dim abierta As Boolean = False
-        Using v = New Ventanas(DialogResult.Yes)
-            v.Al(Of frmLoginPermiso)(Sub(f)
-                                         f.txtUsuario.Text = "001"
-                                         f.txtClave.Text = "1234"
-                                         f.btnAceptar.PerformClick()
-                                     End Sub)
-            v.Al(Of T)(Sub(f)
-                           abierta = True
-                           Try
-                               pasos(f)
-                           Catch ex As Exception
-                               fallo = ex
-                           Finally
-                               f.Close()
-                           End Try
-                       End Sub)
-            entrada()
-            If fallo IsNot Nothing Then Throw New Exception(GetType(T).Name, fallo)
-            Assert.True(abierta, GetType(T).Name)
-            Return v.Mensajes
-        End Using
-    End Function
-
-    ''' <summary>Picks a value in a combo as the user does (SelectionChangeCommitted).</summary>
-    Private Shared Sub Elegir(ByVal cmb As ComboBox, ByVal valor As Object)
-        cmb.SelectedValue = valor
-        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cmb, {EventArgs.Empty})
-    End Sub
-
     ''' <summary>VEND01 loses Archivo (1), Cambiar Mes (21) and Fichas (57): the rows mdiSolreRel's load reads say so, and only so.</summary>
     <Fact>
     Public Sub LosPermisosMarcadosSonLosQueLeeElMenu()
         Try
-            Abrir(Of frmPermisoUser)(ControlDeUsuarios, Sub(f)
-                                                            Elegir(f.cmbUsuario, "VEND01")
-                                                            f.chkArchivo.Checked = False
-                                                            f.chk_Pro_Mes_CambiarMes.Checked = False
-                                                            f.chk_Rep_Fichas.Checked = False
-                                                        End Sub)
+            Entorno.Abrir(Of frmPermisoUser)(Sub(f)
+                                                 Entorno.Elegir(f.cmbUsuario, "VEND01")
+                                                 f.chkArchivo.Checked = False
+                                                 f.chk_Pro_Mes_CambiarMes.Checked = False
+                                                 f.chk_Rep_Fichas.Checked = False
+                                             End Sub, entrada:=ControlDeUsuarios)
             ' mdiSolreRel's load: SELECT * FROM DS_MENU_USER_P WHERE CodUsua=..., IdMnu and Enable of each row.
-            Dim dt = Filas("SELECT * FROM DS_MENU_USER_P WHERE CodUsua='VEND01'  ")
+            Dim dt = Entorno.Consultar(Entorno.BaseDatosPrincipal, "SELECT * FROM DS_MENU_USER_P WHERE CodUsua='VEND01'  ")
             Assert.Equal(Enumerable.Range(1, 57), dt.AsEnumerable().Select(Function(r) CInt(r("IdMnu"))).OrderBy(Function(i) i))
             Assert.Equal({1, 21, 57}, dt.AsEnumerable().Where(Function(r) r("Enable") = False).Select(Function(r) CInt(r("IdMnu"))).OrderBy(Function(i) i))
-            Assert.Equal(0, Filas("SELECT * FROM DS_MENU_USER_P WHERE CodUsua<>'VEND01'").Rows.Count)
+            Assert.Equal(0, Entorno.Consultar(Entorno.BaseDatosPrincipal, "SELECT * FROM DS_MENU_USER_P WHERE CodUsua<>'VEND01'").Rows.Count)
         Finally
-            Filas("DELETE FROM DS_MENU_USER_P")
+            Entorno.Ejecutar(Entorno.BaseDatosPrincipal, "DELETE FROM DS_MENU_USER_P")
         End Try
     End Sub
 
@@ -94,20 +56,20 @@ Public Class UsuariosTests
     <Fact>
     Public Sub LosPermisosGuardadosSeVuelvenALeer()
         Try
-            Abrir(Of frmPermisoUser)(ControlDeUsuarios, Sub(f)
-                                                            Assert.DoesNotContain("001", CType(f.cmbUsuario.DataSource, DataTable).AsEnumerable().Select(Function(r) CStr(r("CodUsua"))))
-                                                            Elegir(f.cmbUsuario, "VEND01")
-                                                            f.chk_Rep_Impuesto.Checked = False
-                                                            Assert.Equal({False, False, True}, {f.chk_Rep_Imp_LibroVta.Enabled, f.chk_Rep_Imp_Igtf.Enabled, f.chk_Rep_Comision.Enabled})
-                                                        End Sub)
-            Abrir(Of frmPermisoUser)(ControlDeUsuarios, Sub(f)
-                                                            Assert.False(f.GroupBox1.Enabled)
-                                                            Elegir(f.cmbUsuario, "VEND01")
-                                                            Assert.True(f.GroupBox1.Enabled)
-                                                            Assert.Equal({False, True, True}, {f.chk_Rep_Impuesto.Checked, f.chk_Rep_Imp_LibroVta.Checked, f.chkArchivo.Checked})
-                                                        End Sub)
+            Entorno.Abrir(Of frmPermisoUser)(Sub(f)
+                                                 Assert.DoesNotContain("001", CType(f.cmbUsuario.DataSource, DataTable).AsEnumerable().Select(Function(r) CStr(r("CodUsua"))))
+                                                 Entorno.Elegir(f.cmbUsuario, "VEND01")
+                                                 f.chk_Rep_Impuesto.Checked = False
+                                                 Assert.Equal({False, False, True}, {f.chk_Rep_Imp_LibroVta.Enabled, f.chk_Rep_Imp_Igtf.Enabled, f.chk_Rep_Comision.Enabled})
+                                             End Sub, entrada:=ControlDeUsuarios)
+            Entorno.Abrir(Of frmPermisoUser)(Sub(f)
+                                                 Assert.False(f.GroupBox1.Enabled)
+                                                 Entorno.Elegir(f.cmbUsuario, "VEND01")
+                                                 Assert.True(f.GroupBox1.Enabled)
+                                                 Assert.Equal({False, True, True}, {f.chk_Rep_Impuesto.Checked, f.chk_Rep_Imp_LibroVta.Checked, f.chkArchivo.Checked})
+                                             End Sub, entrada:=ControlDeUsuarios)
         Finally
-            Filas("DELETE FROM DS_MENU_USER_P")
+            Entorno.Ejecutar(Entorno.BaseDatosPrincipal, "DELETE FROM DS_MENU_USER_P")
         End Try
     End Sub
 
@@ -123,31 +85,31 @@ Public Class UsuariosTests
     <Fact>
     Public Sub ElPermisoDelNivelCambiaLoQueRespondePermisoMenu()
         Try
-            Abrir(Of frmRolesUser)(AddressOf MenuDeSistema, Sub(f)
-                                                                Assert.False(ModulePrincipal.permisoMenu("2", "1"))
-                                                                Modulo(f, 2, "Procesos")
-                                                                f.ToolStripMenuItemPermitir.PerformClick()
-                                                                Assert.Equal({True, True, True}, {ModulePrincipal.permisoMenu("2", "1"), ModulePrincipal.permisoMenu("2", "11"), ModulePrincipal.permisoMenu("2", "18")})
-                                                                Assert.Equal(2, Modulo(f, 2, "Toma de Inventario").ImageIndex)
-                                                                f.ToolStripMenuItemNoPermitir.PerformClick()
-                                                                Assert.Equal({True, False}, {ModulePrincipal.permisoMenu("2", "1"), ModulePrincipal.permisoMenu("2", "11")})
-                                                                Assert.Equal(3, Modulo(f, 2, "Toma de Inventario").ImageIndex)
-                                                                Assert.False(ModulePrincipal.permisoMenu("2", "19"))
-                                                            End Sub)
+            Entorno.Abrir(Of frmRolesUser)(Sub(f)
+                                               Assert.False(ModulePrincipal.permisoMenu("2", "1"))
+                                               Modulo(f, 2, "Procesos")
+                                               f.ToolStripMenuItemPermitir.PerformClick()
+                                               Assert.Equal({True, True, True}, {ModulePrincipal.permisoMenu("2", "1"), ModulePrincipal.permisoMenu("2", "11"), ModulePrincipal.permisoMenu("2", "18")})
+                                               Assert.Equal(2, Modulo(f, 2, "Toma de Inventario").ImageIndex)
+                                               f.ToolStripMenuItemNoPermitir.PerformClick()
+                                               Assert.Equal({True, False}, {ModulePrincipal.permisoMenu("2", "1"), ModulePrincipal.permisoMenu("2", "11")})
+                                               Assert.Equal(3, Modulo(f, 2, "Toma de Inventario").ImageIndex)
+                                               Assert.False(ModulePrincipal.permisoMenu("2", "19"))
+                                           End Sub, entrada:=AddressOf MenuDeSistema)
         Finally
-            Filas("UPDATE DsPermisoMenu SET Resp=0 WHERE CodNivel=2")
+            Entorno.Ejecutar(Entorno.BaseDatosPrincipal, "UPDATE DsPermisoMenu SET Resp=0 WHERE CodNivel=2")
         End Try
     End Sub
 
     ''' <summary>Level 1's "Configurar" cannot be changed: a right click refuses instead of offering permit/deny.</summary>
     <Fact>
     Public Sub ElModuloConfigurarDelNivelUnoNoSeModifica()
-        Dim m = Abrir(Of frmRolesUser)(AddressOf MenuDeSistema, Sub(f)
-                                                                    Dim nodo = Modulo(f, 1, "Configurar")
-                                                                    Dim clic As New MouseEventArgs(MouseButtons.Right, 1, nodo.Bounds.X + 2, nodo.Bounds.Y + 2, 0)
-                                                                    GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.TreeView2, {clic})
-                                                                    Assert.False(f.ContextMenuStrip1.Visible)
-                                                                End Sub)
+        Dim m = Entorno.Abrir(Of frmRolesUser)(Sub(f)
+                                                   Dim nodo = Modulo(f, 1, "Configurar")
+                                                   Dim clic As New MouseEventArgs(MouseButtons.Right, 1, nodo.Bounds.X + 2, nodo.Bounds.Y + 2, 0)
+                                                   GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.TreeView2, {clic})
+                                                   Assert.False(f.ContextMenuStrip1.Visible)
+                                               End Sub, entrada:=AddressOf MenuDeSistema)
         Assert.Equal({"No se puede modificar el permiso de este módulo"}, m)
         Assert.True(ModulePrincipal.permisoMenu("1", "5"))
     End Sub
@@ -156,23 +118,23 @@ Public Class UsuariosTests
     <Fact>
     Public Sub ElMesDeTrabajoDeLaSucursalSeGuardaYSeLee()
         Try
-            Dim m = Abrir(Of frmMesTrabajo)(CambiarMes, Sub(f)
-                                                            Elegir(f.cmbEmpresa, 1)
-                                                            Assert.Equal(New Date(2025, 1, 1), f.dtpMesTrabajo.Value.Date)
-                                                            f.dtpMesTrabajo.Value = New Date(2024, 3, 15)
-                                                            f.btnActualizar.PerformClick()
-                                                        End Sub)
+            Dim m = Entorno.Abrir(Of frmMesTrabajo)(Sub(f)
+                                                        Entorno.Elegir(f.cmbEmpresa, 1)
+                                                        Assert.Equal(New Date(2025, 1, 1), f.dtpMesTrabajo.Value.Date)
+                                                        f.dtpMesTrabajo.Value = New Date(2024, 3, 15)
+                                                        f.btnActualizar.PerformClick()
+                                                    End Sub, entrada:=CambiarMes)
             Assert.Equal({"Mes en curso actualizado"}, m)
-            Abrir(Of frmMesTrabajo)(CambiarMes, Sub(f)
-                                                    Elegir(f.cmbEmpresa, 1)
-                                                    Assert.Equal(New Date(2024, 3, 1), f.dtpMesTrabajo.Value.Date)
-                                                End Sub)
-            Assert.Equal("202403", Filas("SELECT MesCurso FROM SACONF", "Sucursal1").Rows(0)(0))
-            Assert.Equal("202501", Filas("SELECT MesCurso FROM SACONF", "Sucursal2").Rows(0)(0))
-            Assert.Equal(1, Filas("SELECT Usuario FROM DsAuditoria WHERE Usuario='001' AND Caso LIKE '%Mes: 202403%'", "Sucursal1").Rows.Count)
+            Entorno.Abrir(Of frmMesTrabajo)(Sub(f)
+                                                Entorno.Elegir(f.cmbEmpresa, 1)
+                                                Assert.Equal(New Date(2024, 3, 1), f.dtpMesTrabajo.Value.Date)
+                                            End Sub, entrada:=CambiarMes)
+            Assert.Equal("202403", Entorno.Valor("Sucursal1", "SELECT MesCurso FROM SACONF"))
+            Assert.Equal("202501", Entorno.Valor("Sucursal2", "SELECT MesCurso FROM SACONF"))
+            Assert.Equal(1, Entorno.Consultar("Sucursal1", "SELECT Usuario FROM DsAuditoria WHERE Usuario='001' AND Caso LIKE '%Mes: 202403%'").Rows.Count)
         Finally
-            Filas("UPDATE SACONF SET MesCurso='202501'", "Sucursal1")
-            Filas("DELETE FROM DsAuditoria WHERE Caso LIKE '%Mes de Trabajo%'", "Sucursal1")
+            Entorno.Ejecutar("Sucursal1", "UPDATE SACONF SET MesCurso='202501'")
+            Entorno.Ejecutar("Sucursal1", "DELETE FROM DsAuditoria WHERE Caso LIKE '%Mes de Trabajo%'")
         End Try
     End Sub
 
@@ -185,19 +147,19 @@ Public Class UsuariosTests
         ' The licence and BCV requests of other tests leave their responses open on this same host (the
         ' mirror is another host in use), which would hold both of its default two connections.
         Net.ServicePointManager.FindServicePoint(New Uri(ModulePrincipal.UrlWeb)).ConnectionLimit = 10
-        Dim datos = If(Environment.GetEnvironmentVariable("SOLREREL_WEB_DATA"), Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "web", "data")))
+        Dim datos = Entorno.DatosWeb()
         Dim destino = Path.Combine(Environment.CurrentDirectory, "ActualizadorSolreRel.exe")
         File.Delete(destino)
         File.WriteAllText(Path.Combine(datos, "ActualizadorSolreRel.exe"), "actualizador de prueba")
         Try
-            Abrir(Of frmNewVersion)(BuscarActualizacion, Sub(f)
-                                                             Assert.Equal(File.ReadAllText(Path.Combine(datos, "version.txt")).Trim(), f.lblNumVersion.Text)
-                                                             Try
-                                                                 f.Button1.PerformClick()
-                                                             Catch ex As System.ComponentModel.Win32Exception
-                                                                 ' The downloaded updater is a Windows program: starting it fails here.
-                                                             End Try
-                                                         End Sub)
+            Entorno.Abrir(Of frmNewVersion)(Sub(f)
+                                                Assert.Equal(File.ReadAllText(Path.Combine(datos, "version.txt")).Trim(), f.lblNumVersion.Text)
+                                                Try
+                                                    f.Button1.PerformClick()
+                                                Catch ex As System.ComponentModel.Win32Exception
+                                                    ' The downloaded updater is a Windows program: starting it fails here.
+                                                End Try
+                                            End Sub, entrada:=BuscarActualizacion)
             Assert.Equal("actualizador de prueba", File.ReadAllText(destino))
         Finally
             File.Delete(Path.Combine(datos, "ActualizadorSolreRel.exe"))

@@ -17,9 +17,7 @@ Public Class UtilitarioTests
             v.Al(Of frmEditCliente)(cerrar).Al(Of frmEditProveedor)(cerrar).Al(Of frmBuscarArticulos)(cerrar)
             v.Al(Of frmLoginPermiso)(Sub(f)
                                          abiertos.Add(f.GetType().Name)
-                                         f.txtUsuario.Text = "001"
-                                         f.txtClave.Text = "1234"
-                                         f.btnAceptar.PerformClick()
+                                         Entorno.Entrar(f)
                                      End Sub)
             v.Al(Of mdiUtilitario)(Sub(u)
                                        Try
