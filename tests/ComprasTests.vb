@@ -18,16 +18,17 @@ Public Class ComprasTests
             "DELETE FROM SAACXP WHERE CodProv IN ('PRT1','PRT2')", "DELETE FROM SAPROV WHERE CodProv IN ('PRT1','PRT2')", "DELETE FROM SAOPER WHERE CodOper = 'OPT1'",
             "INSERT INTO SAPROV (CodProv, Descrip) VALUES ('PRT1', 'PROVEEDOR PRUEBA UNO')", "INSERT INTO SAPROV (CodProv, Descrip) VALUES ('PRT2', 'PROVEEDOR PRUEBA DOS')",
             "INSERT INTO SAOPER (CodOper, Descrip) VALUES ('OPT1', 'OPERACION PRUEBA')"}
-        For n As Integer = 1 To 4
-            sql.Add("INSERT INTO SACOMP (CodSucu, TipoCom, NumeroD, CodProv, Descrip, CodUsua, Signo, Factor, FechaE, FechaI, FechaT, FechaV, Monto, MtoTotal, TExento, EsLibroI) " &
-                    "SELECT CodSucu, TipoCom, 'OCT0000" & n & "', 'PRT1', 'PROVEEDOR PRUEBA UNO', CodUsua, Signo, Factor, '2024-12-10', '2024-12-10', '2024-12-10', '2024-12-17', Monto, MtoTotal, TExento, EsLibroI FROM SACOMP WHERE NumeroD = 'OC000001'")
-            sql.Add("INSERT INTO SAITEMCOM (CodSucu, TipoCom, NumeroD, CodProv, NroLinea, CodItem, CodUbic, Descrip1, Cantidad, Costo, Precio, TotalItem, MtoTax, EsServ, FechaE) " &
-                    "SELECT CodSucu, TipoCom, 'OCT0000" & n & "', 'PRT1', NroLinea + L.N, CodItem, CodUbic, Descrip1, Cantidad, Costo, Precio, TotalItem, MtoTax, EsServ, '2024-12-10' FROM SAITEMCOM, (SELECT 0 AS N UNION ALL SELECT 1) L WHERE NumeroD = 'OC000001'")
-            sql.Add("INSERT INTO SAACXP (CodProv, TipoCxP, NumeroD, NroCtrol, Document, CodUsua, Factor, FechaE, FechaI, FechaV, Monto, MontoNeto, MtoTax, BaseImpo, Saldo, SaldoMEx, EsLibroI) " &
-                    "SELECT 'PRT1', TipoCxP, 'CXT0000" & n & "', NroCtrol, Document, CodUsua, Factor, '2024-12-10', '2024-12-10', '2025-01-09', Monto, MontoNeto, MtoTax, BaseImpo, 0, 0, 0 FROM SAACXP WHERE NumeroD = 'C0000001'")
-        Next
         For Each s In sql
             Entorno.Ejecutar("Sucursal1", s)
+        Next
+        For n As Integer = 1 To 4
+            Entorno.Ejecutar("Sucursal1", "INSERT INTO SACOMP (CodSucu, TipoCom, NumeroD, CodProv, Descrip, CodUsua, Signo, Factor, FechaE, FechaI, FechaT, FechaV, Monto, MtoTotal, TExento, EsLibroI) " &
+                    "SELECT CodSucu, TipoCom, @oc, 'PRT1', 'PROVEEDOR PRUEBA UNO', CodUsua, Signo, Factor, '2024-12-10', '2024-12-10', '2024-12-10', '2024-12-17', Monto, MtoTotal, TExento, EsLibroI FROM SACOMP WHERE NumeroD = 'OC000001' " &
+                    "INSERT INTO SAITEMCOM (CodSucu, TipoCom, NumeroD, CodProv, NroLinea, CodItem, CodUbic, Descrip1, Cantidad, Costo, Precio, TotalItem, MtoTax, EsServ, FechaE) " &
+                    "SELECT CodSucu, TipoCom, @oc, 'PRT1', NroLinea + L.N, CodItem, CodUbic, Descrip1, Cantidad, Costo, Precio, TotalItem, MtoTax, EsServ, '2024-12-10' FROM SAITEMCOM, (SELECT 0 AS N UNION ALL SELECT 1) L WHERE NumeroD = 'OC000001' " &
+                    "INSERT INTO SAACXP (CodProv, TipoCxP, NumeroD, NroCtrol, Document, CodUsua, Factor, FechaE, FechaI, FechaV, Monto, MontoNeto, MtoTax, BaseImpo, Saldo, SaldoMEx, EsLibroI) " &
+                    "SELECT 'PRT1', TipoCxP, @cx, NroCtrol, Document, CodUsua, Factor, '2024-12-10', '2024-12-10', '2025-01-09', Monto, MontoNeto, MtoTax, BaseImpo, 0, 0, 0 FROM SAACXP WHERE NumeroD = 'C0000001'",
+                    "@oc", "OCT0000" & n, "@cx", "CXT0000" & n)
         Next
         preparado = True
     End Sub
@@ -67,7 +68,7 @@ Public Class ComprasTests
     End Function
 
     Private Shared Function Auditoria(ByVal numero As String) As String
-        Return String.Join(" | ", Entorno.Consultar("Sucursal1", "SELECT Caso FROM DsAuditoria WHERE NroDocument = '" & numero & "'").AsEnumerable().Select(Function(r) CStr(r(0))))
+        Return String.Join(" | ", Entorno.Consultar("Sucursal1", "SELECT Caso FROM DsAuditoria WHERE NroDocument = @n", "@n", numero).AsEnumerable().Select(Function(r) CStr(r(0))))
     End Function
 
     <Fact>

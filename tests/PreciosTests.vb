@@ -15,17 +15,18 @@ Public Class PreciosTests
         datos.Dispose()
     End Sub
 
-    ''' <summary>Branch 1's options (sucursales columns): these defaults, each replaced by a "column=value" given.</summary>
-    Private Shared Sub Opciones(ParamArray cambios() As String)
+    ''' <summary>Branch 1's options (sucursales columns): these defaults, each replaced by a column, value pair given.</summary>
+    Private Shared Sub Opciones(ParamArray cambios() As Object)
         Entorno.Preparar()
-        Dim valores As New Dictionary(Of String, String) From {
-            {"coniva", "0"}, {"redondeo", "2"}, {"precio1", "1"}, {"precio2", "1"}, {"precio3", "1"}, {"preciou1", "0"}, {"preciou2", "0"}, {"preciou3", "0"},
-            {"costo", "0"}, {"ActSP", "1"}, {"ActPresupuesto", "0"}, {"ActSAACXC", "0"}, {"ActSAACXP", "0"}, {"notificar_factor", "0"},
-            {"telegram_token", "NULL"}, {"telegram_chat_id_adm", "NULL"}, {"CodTipoBd", "'01'"}}
-        For Each c In cambios
-            valores(c.Split("="c)(0)) = c.Split("="c)(1)
+        Dim valores As New Dictionary(Of String, Object) From {
+            {"coniva", 0}, {"redondeo", 2}, {"precio1", 1}, {"precio2", 1}, {"precio3", 1}, {"preciou1", 0}, {"preciou2", 0}, {"preciou3", 0},
+            {"costo", 0}, {"ActSP", 1}, {"ActPresupuesto", 0}, {"ActSAACXC", 0}, {"ActSAACXP", 0}, {"notificar_factor", 0},
+            {"telegram_token", Nothing}, {"telegram_chat_id_adm", Nothing}, {"CodTipoBd", "01"}}
+        For i = 0 To cambios.Length - 1 Step 2
+            valores(CStr(cambios(i))) = cambios(i + 1)
         Next
-        Entorno.Ejecutar(Entorno.BaseDatosPrincipal, "UPDATE sucursales SET " & String.Join(", ", valores.Select(Function(kv) kv.Key & "=" & kv.Value)) & " WHERE seq=1")
+        Entorno.Ejecutar(Entorno.BaseDatosPrincipal, "UPDATE sucursales SET " & String.Join(", ", valores.Keys.Select(Function(c) c & "=@" & c)) & " WHERE seq=1",
+                         valores.SelectMany(Function(kv) New Object() {"@" & kv.Key, kv.Value}).ToArray())
     End Sub
 
     ''' <summary>Lists branch 1's products, types the factor and clicks Actualizar.</summary>
@@ -41,11 +42,11 @@ Public Class PreciosTests
     End Function
 
     Private Shared Function Pvp(cod As String, n As Integer) As Double
-        Return Entorno.Valor("Sucursal1", "SELECT Pvpdolar" & n & " FROM SAPROD_10 WHERE CodProd='" & cod & "'")
+        Return Entorno.Valor("Sucursal1", "SELECT Pvpdolar" & n & " FROM SAPROD_10 WHERE CodProd=@cod", "@cod", cod)
     End Function
 
     Private Shared Function Precio(cod As String, n As Integer) As Double
-        Return Entorno.Valor("Sucursal1", "SELECT Precio" & n & " FROM SAPROD WHERE CodProd='" & cod & "'")
+        Return Entorno.Valor("Sucursal1", "SELECT Precio" & n & " FROM SAPROD WHERE CodProd=@cod", "@cod", cod)
     End Function
 
     <Fact>
@@ -78,7 +79,7 @@ Public Class PreciosTests
 
     <Fact>
     Public Sub ConPreciosConIvaLosGravadosSeGuardanSinImpuestoYElPrecioSinMarcarQueda()
-        Opciones("coniva=1")
+        Opciones("coniva", 1)
         Dim p2Antes = Precio("P001", 2)
         Dim gravado = Pvp("P001", 1), exento = Pvp("P002", 1)
         Actualizar("50", Sub(f) f.chkPrecio2.Checked = False)
@@ -102,7 +103,7 @@ Public Class PreciosTests
 
     <Fact>
     Public Sub ConTokenDeTelegramElCambioDeTasaLlegaAlChat()
-        Opciones("notificar_factor=1", "telegram_token='TOKEN-PRUEBA'", "telegram_chat_id_adm='555'")
+        Opciones("notificar_factor", 1, "telegram_token", "TOKEN-PRUEBA", "telegram_chat_id_adm", "555")
         SolreRel.My.MySettings.Default("UrlApiTelegram") = "http://127.0.0.1:" & Entorno.PuertoWeb & "/"
         Dim registro = Path.Combine(Entorno.DatosWeb(), "telegram.jsonl")
         Dim antes = If(File.Exists(registro), File.ReadAllLines(registro).Length, 0)
@@ -167,7 +168,7 @@ Public Class PreciosTests
 
     <Fact>
     Public Sub ConCuentasPorCobrarLaEsperaLasPasaALaNuevaTasa()
-        Opciones("ActSAACXC=1")
+        Opciones("ActSAACXC", 1)
         Dim antes = Entorno.Consultar("Sucursal1", "SELECT Saldo,Factor FROM SAACXC WHERE NumeroD='F0000002'").Rows(0)
         Try
             Actualizar("50")
@@ -175,7 +176,7 @@ Public Class PreciosTests
             Assert.Equal(Math.Round(CDbl(antes("Saldo")) / CDbl(antes("Factor")) * 50, 2), CDbl(despues("Saldo")))
             Assert.Equal(50.0, CDbl(despues("Factor")))
         Finally
-            Entorno.Ejecutar("Sucursal1", "UPDATE SAACXC SET Saldo=" & Str(antes("Saldo")) & ", Factor=" & Str(antes("Factor")) & " WHERE NumeroD='F0000002'")
+            Entorno.Ejecutar("Sucursal1", "UPDATE SAACXC SET Saldo=@Saldo, Factor=@Factor WHERE NumeroD='F0000002'", "@Saldo", antes("Saldo"), "@Factor", antes("Factor"))
             Opciones()
         End Try
     End Sub
@@ -219,7 +220,7 @@ Friend Class DatosSucursal1
                                  New Object() {"@Clave", fila(0)}.Concat(columnas.SelectMany(Function(c) New Object() {"@" & c, fila(c)})).ToArray())
             Next
         Next
-        Entorno.Ejecutar("Sucursal1", "DELETE FROM SolreRelTasas WHERE Id > " & ultimaTasa)
-        Entorno.Ejecutar(Entorno.BaseDatosPrincipal, "DELETE FROM DS_HISTORY WHERE Id > " & ultimoHistorial)
+        Entorno.Ejecutar("Sucursal1", "DELETE FROM SolreRelTasas WHERE Id > @Id", "@Id", ultimaTasa)
+        Entorno.Ejecutar(Entorno.BaseDatosPrincipal, "DELETE FROM DS_HISTORY WHERE Id > @Id", "@Id", ultimoHistorial)
     End Sub
 End Class

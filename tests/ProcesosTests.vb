@@ -113,13 +113,13 @@ Public Class ProcesosTests
             Assert.Equal({2.5D, dia, antes(2), costo, costo, costo}, Entorno.Consultar("Sucursal1", "SELECT D.Costodolar,D.Dolar,D.Pvpdolar1,P.CostAct,P.CostAnt,P.CostPro FROM SAPROD_10 D INNER JOIN SAPROD P ON P.CodProd=D.CodProd WHERE D.CodProd='P001'").Rows(0).ItemArray.Select(Function(x) CDec(x)))
             Assert.Equal(p002, CDec(Entorno.Valor("Sucursal1", "SELECT Costodolar FROM SAPROD_10 WHERE CodProd='P002'")))
         Finally
-            Entorno.Ejecutar("Sucursal1", "UPDATE SAPROD_10 SET Costodolar=" & Str(antes(0)) & ", Dolar=" & Str(antes(1)) & " WHERE CodProd='P001'")
-            Entorno.Ejecutar("Sucursal1", "UPDATE SAPROD SET CostAct=" & Str(antes(3)) & ", CostAnt=" & Str(antes(4)) & ", CostPro=" & Str(antes(5)) & " WHERE CodProd='P001'")
+            Entorno.Ejecutar("Sucursal1", "UPDATE SAPROD_10 SET Costodolar=@Costodolar, Dolar=@Dolar WHERE CodProd='P001'", "@Costodolar", antes(0), "@Dolar", antes(1))
+            Entorno.Ejecutar("Sucursal1", "UPDATE SAPROD SET CostAct=@CostAct, CostAnt=@CostAnt, CostPro=@CostPro WHERE CodProd='P001'", "@CostAct", antes(3), "@CostAnt", antes(4), "@CostPro", antes(5))
         End Try
     End Sub
 
     Private Shared Function Cuenta(ByVal tablas As String, ByVal codigo As String) As Integer()
-        Return tablas.Split(" "c).Select(Function(t) CInt(Entorno.Valor("Sucursal1", "SELECT COUNT(*) FROM " & t.Split("."c)(0) & " WHERE " & t.Split("."c)(1) & "='" & codigo & "'"))).ToArray()
+        Return tablas.Split(" "c).Select(Function(t) CInt(Entorno.Valor("Sucursal1", "SELECT COUNT(*) FROM " & t.Split("."c)(0) & " WHERE " & t.Split("."c)(1) & "=@codigo", "@codigo", codigo))).ToArray()
     End Function
 
     ''' <summary>Gives the record chosen by buscar the code nuevo (after trying the taken code ocupado) on form T; returns the messages.</summary>
