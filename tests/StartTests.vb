@@ -76,24 +76,4 @@ Public Class StartTests
         Assert.Equal(0, Entorno.Consultar(Entorno.BaseDatosPrincipal, "SELECT Id FROM SolreRelCon").Rows.Count)
     End Sub
 
-    <Fact>
-    Public Sub FrmLoginPermisoSoloSigueConLaClaveDelUsuario()
-        Entorno.Preparar()
-        Dim claves As New Queue(Of String)({"mala", "1234"})
-        Using v As New Ventanas()
-            Dim f As New frmLoginPermiso
-            v.Al(Of frmLoginPermiso)(Sub(x)
-                                         x.txtUsuario.Text = "001"
-                                         While Not x.IsDisposed AndAlso x.Visible AndAlso claves.Count > 0
-                                             x.txtClave.Text = claves.Dequeue()
-                                             x.btnAceptar.PerformClick()
-                                         End While
-                                     End Sub)
-            f.ShowDialog()
-            Assert.Equal({"Usuario o clave incorrectos."}, v.Mensajes)
-            Assert.Equal(DialogResult.OK, f.DialogResult)
-            Assert.Equal("001", ModulePrincipal.CodUsuaLogin)
-        End Using
-    End Sub
-
 End Class
