@@ -31,6 +31,7 @@ Public Class ConfiguracionTests
                                               End Sub, "mala"))
             Assert.Equal({"Usuario o clave incorrectos."}, v.Mensajes)
             Assert.Equal(1, Configuracion(v, Sub(f) Assert.Equal("", f.cmbConexiones.Text)))
+            Assert.Equal("001", ModulePrincipal.CodUsuaLogin)
         End Using
     End Sub
 
