@@ -144,9 +144,6 @@ Public Class UsuariosTests
         Entorno.Preparar()
         ModulePrincipal.UrlWeb = ModulePrincipal.BuscarUrlConex()
         SolreRel.My.MySettings.Default("UrlActualizador") = ModulePrincipal.UrlWeb & "descargas/ActualizadorSolreRel.exe"
-        ' The licence and BCV requests of other tests leave their responses open on this same host (the
-        ' mirror is another host in use), which would hold both of its default two connections.
-        Net.ServicePointManager.FindServicePoint(New Uri(ModulePrincipal.UrlWeb)).ConnectionLimit = 10
         Dim datos = Entorno.DatosWeb()
         Dim destino = Path.Combine(Environment.CurrentDirectory, "ActualizadorSolreRel.exe")
         File.Delete(destino)

@@ -465,6 +465,7 @@ Module ModulePrincipal
             Dim dataJson
 
             myobjectRegistro_licencia = objReaderMREC.ReadLine()
+            objReaderMREC.Close()
             dataJson = JsonConvert.DeserializeObject(Of Object)(myobjectRegistro_licencia)
             Dim objLicencia As JObject
             Dim Error_Text As String = ""
@@ -605,6 +606,7 @@ Module ModulePrincipal
                     Dim dataJson
 
                     myobjectRegistro_licencia = objReaderMREC.ReadLine()
+                    objReaderMREC.Close()
                     dataJson = JsonConvert.DeserializeObject(Of Object)(myobjectRegistro_licencia)
                     Dim objLicencia As JObject
                     Dim fechaActivacion As String = ""
@@ -684,6 +686,7 @@ Module ModulePrincipal
                 Dim dataJson
 
                 myobjectRegistro_licencia = objReaderMREC.ReadLine()
+                objReaderMREC.Close()
                 dataJson = JsonConvert.DeserializeObject(Of Object)(myobjectRegistro_licencia)
                 Dim objLicencia As JObject
                 Dim fechaActivacion As String = ""

@@ -108,6 +108,7 @@ Partial Public Class frmActualizarPrecios
             ' Only the first line is read, so the whole JSON reply must arrive on one line.
             ' Otherwise parsing throws and ends in the catch below.
             responseFromServer = reader.ReadLine
+            reader.Close()
 
 
             ' Holds the top-level property values in reply order. Index 0 is the status code, 1
