@@ -25,4 +25,25 @@ Module ModuloParametros
         End Using
     End Function
 
+    ''' <summary>
+    ''' Cambiar Códigos: in one transaction on the branch, every "TABLA.Columna" of tablas that holds
+    ''' actual gets nuevo, and a DsAuditoria row records it under TOOLS / CAMBIAR CODIGOS / modulo.
+    ''' </summary>
+    Public Sub CambiarCodigo(ByVal tablas As String(), ByVal actual As String, ByVal nuevo As String, ByVal modulo As String, ByVal entidad As String, ByVal empresa As String)
+        Using cn As New SqlConnection(CadenaConexSucursal)
+            cn.Open()
+            Using tr As SqlTransaction = cn.BeginTransaction()
+                For Each t In tablas
+                    Dim c = t.Split("."c)
+                    NonQueryParam("UPDATE " & c(0) & " SET " & c(1) & "=@Nuevo WHERE " & c(1) & "=@Actual", cn, tr, New SqlParameter("@Nuevo", nuevo), New SqlParameter("@Actual", actual))
+                Next
+                NonQueryParam("INSERT INTO DsAuditoria (Usuario,Estacion,FechaCaso,Caso,NroDocument,NroDocAfect,FechaDoc,Modulo,Empresa) VALUES (@Usuario,@Estacion,GETDATE(),@Caso,@Nuevo,@Actual,GETDATE(),@Modulo,@Empresa)", cn, tr,
+                              New SqlParameter("@Usuario", CodUsuaLogin), New SqlParameter("@Estacion", strHost), New SqlParameter("@Nuevo", nuevo), New SqlParameter("@Actual", actual),
+                              New SqlParameter("@Caso", "Cambio de código del " & entidad & " " & actual & " a " & nuevo & " Empresa: " & empresa),
+                              New SqlParameter("@Modulo", "TOOLS / CAMBIAR CODIGOS / " & modulo), New SqlParameter("@Empresa", empresa))
+                tr.Commit()
+            End Using
+        End Using
+    End Sub
+
 End Module

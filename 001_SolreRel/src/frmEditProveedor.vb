@@ -50,19 +50,7 @@ Public Class frmEditProveedor
         Dim actual As String = CodProvN
         If MessageBox.Show("Esta seguro de cambiar el código del proveedor " & actual & " " & ProveedorN & " a " & nuevo & "?", "Sistema", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
 
-        Using cn As New SqlConnection(CadenaConexSucursal)
-            cn.Open()
-            Using tr As SqlTransaction = cn.BeginTransaction()
-                For Each t In tablas
-                    Dim c = t.Split("."c)
-                    NonQueryParam("UPDATE " & c(0) & " SET " & c(1) & "=@Nuevo WHERE " & c(1) & "=@Actual", cn, tr, New SqlParameter("@Nuevo", nuevo), New SqlParameter("@Actual", actual))
-                Next
-                NonQueryParam("INSERT INTO DsAuditoria (Usuario,Estacion,FechaCaso,Caso,NroDocument,NroDocAfect,FechaDoc,Modulo,Empresa) VALUES (@Usuario,@Estacion,GETDATE(),@Caso,@Nuevo,@Actual,GETDATE(),'TOOLS / CAMBIAR CODIGOS / PROVEEDORES',@Empresa)", cn, tr,
-                              New SqlParameter("@Usuario", CodUsuaLogin), New SqlParameter("@Estacion", strHost), New SqlParameter("@Nuevo", nuevo), New SqlParameter("@Actual", actual),
-                              New SqlParameter("@Caso", "Cambio de código del proveedor " & actual & " a " & nuevo & " Empresa: " & cmbEmpresa.Text), New SqlParameter("@Empresa", cmbEmpresa.Text))
-                tr.Commit()
-            End Using
-        End Using
+        CambiarCodigo(tablas, actual, nuevo, "PROVEEDORES", "proveedor", cmbEmpresa.Text)
         MessageBox.Show("Se cambió el código del proveedor " & actual & " a " & nuevo & ".", "Sistema", MessageBoxButtons.OK, MessageBoxIcon.Information)
         txtCodigoNuevo.Clear()
         Buscar()
