@@ -14,6 +14,8 @@ Public Class frmReporte
     ''' matter only for the report names in BindReporteVentas that pass them as parameters.
     ''' </summary>
     Public sql As String = ""
+    ''' <summary>The values of sql's @parameters; when set, sql runs with them (HacerQueryParam).</summary>
+    Public sqlParametros As System.Data.SqlClient.SqlParameter() = Nothing
     Public nombrereporte As String = ""
     Public conex As String = ""
     Public varNombreExportador As String = ""
@@ -208,7 +210,7 @@ Public Class frmReporte
     Private Sub BindReporteVentas(ByVal sql As String, ByVal NombreReporte As String, ByVal conex As String)
         ' The query runs before the report path is checked and outside the Try below. A failing
         ' query or connection is therefore not caught by this method.
-        Dim Tabla = BaseDatos.HacerQuery(sql, conex).Copy
+        Dim Tabla = If(sqlParametros Is Nothing, BaseDatos.HacerQuery(sql, conex), HacerQueryParam(sql, conex, sqlParametros)).Copy
         ' "DataSet1" must match the dataset name declared inside every .rdlc file opened here.
         ' Every report in this form receives the same single table under that name.
         Dim reportDataSource1 As New Microsoft.Reporting.WinForms.ReportDataSource("DataSet1", Tabla)
