@@ -55,7 +55,7 @@ Public Class Workbooks
     End Property
 
     ''' <summary>A new workbook with one empty sheet, as Excel makes it.</summary>
-    Public Function Add(Optional Template As Object = Nothing) As Workbook
+    Public Function Add() As Workbook
         Dim libro As New Workbook()
         libros.Add(libro)
         Return libro
@@ -142,19 +142,8 @@ Public Class Range
         Return New Range(rango.Range(CStr(Cell1)), Tipo.Celdas)
     End Function
 
-    ''' <summary>
-    ''' The first cell's value. Written to every cell; a cell formatted as text ("@") keeps the value as text,
-    ''' as Excel does.
-    ''' </summary>
-    Public Property Value As Object
-        Get
-            Dim v = rango.FirstCell().Value
-            If v.IsBlank Then Return Nothing
-            If v.IsNumber Then Return v.GetNumber()
-            If v.IsBoolean Then Return v.GetBoolean()
-            If v.IsDateTime Then Return v.GetDateTime()
-            Return v.ToString()
-        End Get
+    ''' <summary>Written to every cell; a cell formatted as text ("@") keeps the value as text, as Excel does.</summary>
+    Public WriteOnly Property Value As Object
         Set(valor As Object)
             For Each celda In rango.Cells()
                 If valor Is Nothing OrElse TypeOf valor Is DBNull Then
@@ -168,23 +157,19 @@ Public Class Range
         End Set
     End Property
 
-    Public Property NumberFormat As Object
-        Get
-            Return rango.FirstCell().Style.NumberFormat.Format
-        End Get
+    Public WriteOnly Property NumberFormat As Object
         Set(formato As Object)
             rango.Style.NumberFormat.Format = CStr(formato)
         End Set
     End Property
 
     ''' <summary>Widths (or heights) to the contents, for the columns (rows) of the range that hold any.</summary>
-    Public Function AutoFit() As Object
+    Public Sub AutoFit()
         If clase = Tipo.Filas Then
             rango.RowsUsed().ToList().ForEach(Sub(f) f.WorksheetRow().AdjustToContents())
         Else
             rango.ColumnsUsed().ToList().ForEach(Sub(c) c.WorksheetColumn().AdjustToContents())
         End If
-        Return True
-    End Function
+    End Sub
 
 End Class

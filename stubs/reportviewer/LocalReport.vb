@@ -1,7 +1,6 @@
 ' Stands in for Microsoft.Reporting.WinForms.LocalReport: a report processed in this process from an .rdlc
 ' file (ReportPath), its data sources and its parameters. SetParameters refuses a name the .rdlc does not
-' declare, as the real one does. Render("Image") draws the parameters and the bound rows as plain pages.
-Imports System.Drawing
+' declare, as the real one does. Render draws no pages: it refuses.
 Imports System.Xml.Linq
 
 Public Class LocalReport
@@ -65,10 +64,6 @@ Public Class LocalReport
         Next
     End Sub
 
-    Public Sub SetParameters(parameter As ReportParameter)
-        SetParameters({parameter})
-    End Sub
-
     ''' <summary>Checks the definition again; the viewer shows the data on its RefreshReport.</summary>
     Public Sub Refresh()
         CargarDefinicion()
@@ -77,63 +72,11 @@ Public Class LocalReport
     ''' <summary>The rows bound to a data set name, as a table (Nothing when none is bound).</summary>
     Friend Function Tabla(nombre As String) As DataTable
         Dim ds = DataSources.FirstOrDefault(Function(d) d.Name = nombre)
-        If ds Is Nothing Then Return Nothing
-        If TypeOf ds.Value Is DataTable Then Return DirectCast(ds.Value, DataTable)
-        If TypeOf ds.Value Is DataView Then Return DirectCast(ds.Value, DataView).ToTable()
-        Return Nothing
+        Return If(ds Is Nothing, Nothing, TryCast(ds.Value, DataTable))
     End Function
 
-    ''' <summary>
-    ''' "Image": one PNG per page (the stand-in draws no EMF; a warning says so), each page listing the
-    ''' parameters and the rows of every declared data set, handed out through createStream.
-    ''' </summary>
+    ''' <summary>Pages are not drawn by this stand-in (frmReporte's Export, the only caller, is never called).</summary>
     Public Sub Render(format As String, deviceInfo As String, createStream As CreateStreamCallback, ByRef warnings As Warning())
-        If Not String.Equals(format, "Image", StringComparison.OrdinalIgnoreCase) Then
-            Throw New NotSupportedException("The rendering extension '" & format & "' is not supported by this stand-in.")
-        End If
-        CargarDefinicion()
-        Dim info = XElement.Parse(If(String.IsNullOrEmpty(deviceInfo), "<DeviceInfo/>", deviceInfo))
-        Dim pulgadas = Function(nombre As String, defecto As Double)
-                           Dim v = CStr(info.Element(nombre))
-                           If String.IsNullOrEmpty(v) Then Return defecto
-                           Return Double.Parse(v.Replace("in", ""), Globalization.CultureInfo.InvariantCulture)
-                       End Function
-        Dim ancho = CInt(pulgadas("PageWidth", 8.5) * 96), alto = CInt(pulgadas("PageHeight", 11) * 96)
-        Dim lineas = LineasTexto()
-        Dim fuente As New Font(FontFamily.GenericMonospace, 8)
-        Dim porPagina = Math.Max(1, (alto - 40) \ 14)
-        Dim pagina = 0
-        Do
-            Using bmp As New Bitmap(ancho, alto), g = Graphics.FromImage(bmp)
-                g.Clear(Color.White)
-                Dim y = 20
-                For Each l In lineas.Skip(pagina * porPagina).Take(porPagina)
-                    g.DrawString(l, fuente, Brushes.Black, 20, y)
-                    y += 14
-                Next
-                Dim s = createStream(IO.Path.GetFileNameWithoutExtension(_reportPath) & "_" & pagina, "png", Nothing, "image/png", False)
-                bmp.Save(s, Imaging.ImageFormat.Png)
-            End Using
-            pagina += 1
-        Loop While pagina * porPagina < lineas.Count
-        warnings = {New Warning With {.Message = "EMF is not available in this stand-in: pages are PNG."}}
+        Throw New NotSupportedException("Rendering is not available in this stand-in.")
     End Sub
-
-    ''' <summary>The parameters and rows as text lines, the plain form the stand-in prints.</summary>
-    Friend Function LineasTexto() As List(Of String)
-        Dim lineas As New List(Of String)
-        For Each p In ParametrosDeclarados
-            lineas.Add(p & ": " & If(Valores.ContainsKey(p), String.Join(", ", Valores(p)), ""))
-        Next
-        For Each nombre In DataSetsDeclarados
-            Dim t = Tabla(nombre)
-            If t Is Nothing Then Continue For
-            lineas.Add("")
-            lineas.Add(String.Join(" | ", t.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName)))
-            For Each r As DataRow In t.Rows
-                lineas.Add(String.Join(" | ", r.ItemArray.Select(Function(v) Convert.ToString(v))))
-            Next
-        Next
-        Return lineas
-    End Function
 End Class

@@ -1,7 +1,7 @@
 ' Stands in for the Microsoft.Reporting.WinForms.ReportViewer control. Renderer: a plain stand-in that shows,
 ' in the window, the report's parameters with their values and the rows bound to its data set (a DataGridView),
-' or the processing error the real viewer would show in its place. Its Imprimir button raises Print and then
-' PrintingBegin (each can be cancelled), and prints the pages Render draws.
+' or the processing error the real viewer would show in its place. Its Imprimir button raises Print and then,
+' unless cancelled, PrintingBegin, and prints nothing.
 Imports System.Drawing
 Imports System.Windows.Forms
 
@@ -14,7 +14,6 @@ Public Class ReportViewer
     Public Property ProcessingMode As ProcessingMode = ProcessingMode.Remote
     Public ReadOnly Property LocalReport As New LocalReport
     Public ReadOnly Property ServerReport As New ServerReport
-    Public ReadOnly Property DisplayMode As DisplayMode = DisplayMode.Normal
 
     Private ReadOnly barra As New FlowLayoutPanel With {.Dock = DockStyle.Top, .AutoSize = True}
     Private WithEvents btnImprimir As New Button With {.Name = "Imprimir", .Text = "Imprimir", .AutoSize = True}
@@ -29,8 +28,8 @@ Public Class ReportViewer
         Controls.Add(barra)
     End Sub
 
+    ''' <summary>The stand-in has one layout for every mode.</summary>
     Public Sub SetDisplayMode(mode As DisplayMode)
-        _DisplayMode = mode
     End Sub
 
     ''' <summary>Processes the local report and shows it: parameters, then the rows of its first data set.</summary>
@@ -51,39 +50,9 @@ Public Class ReportViewer
         End Try
     End Sub
 
-    Private m_paginas As List(Of IO.MemoryStream)
-    Private m_pagina As Integer
-
     Private Sub btnImprimir_Click(sender As Object, e As EventArgs) Handles btnImprimir.Click
-        Dim args As New ReportPrintEventArgs(New Drawing.Printing.PrinterSettings())
+        Dim args As New ReportPrintEventArgs
         RaiseEvent Print(Me, args)
-        If args.Cancel Then Return
-        RaiseEvent PrintingBegin(Me, args)
-        If args.Cancel Then Return
-        Try
-            m_paginas = New List(Of IO.MemoryStream)
-            m_pagina = 0
-            Dim w As Warning() = Nothing
-            LocalReport.Render("Image", Nothing, Function(n, ext, enc, mime, seek)
-                                                     Dim s As New IO.MemoryStream
-                                                     m_paginas.Add(s)
-                                                     Return s
-                                                 End Function, w)
-            Using doc As New Drawing.Printing.PrintDocument With {.PrinterSettings = args.PrinterSettings}
-                AddHandler doc.PrintPage, AddressOf ImprimirPagina
-                doc.Print()
-            End Using
-        Catch ex As Exception
-            If Not IsDisposed Then lblMensaje.Text = ex.Message
-        End Try
-    End Sub
-
-    Private Sub ImprimirPagina(sender As Object, e As Drawing.Printing.PrintPageEventArgs)
-        m_paginas(m_pagina).Position = 0
-        Using img = Image.FromStream(m_paginas(m_pagina))
-            e.Graphics.DrawImage(img, e.PageBounds)
-        End Using
-        m_pagina += 1
-        e.HasMorePages = m_pagina < m_paginas.Count
+        If Not args.Cancel Then RaiseEvent PrintingBegin(Me, args)
     End Sub
 End Class

@@ -37,7 +37,6 @@ End Class
 
 ''' <summary>A warning raised while rendering.</summary>
 Public Class Warning
-    Public Property Message As String
 End Class
 
 Public Delegate Function CreateStreamCallback(name As String, extension As String, encoding As System.Text.Encoding,
@@ -45,11 +44,6 @@ Public Delegate Function CreateStreamCallback(name As String, extension As Strin
 
 Public Class ReportPrintEventArgs
     Inherits System.ComponentModel.CancelEventArgs
-    Public Property PrinterSettings As System.Drawing.Printing.PrinterSettings
-
-    Public Sub New(printerSettings As System.Drawing.Printing.PrinterSettings)
-        Me.PrinterSettings = printerSettings
-    End Sub
 End Class
 
 Public Delegate Sub ReportPrintEventHandler(sender As Object, e As ReportPrintEventArgs)

@@ -113,14 +113,9 @@ class Handler(BaseHTTPRequestHandler):
     def read_form(self):
         length = int(self.headers.get("Content-Length") or 0)
         raw = self.rfile.read(length).decode("utf-8") if length else ""
-        if "json" in (self.headers.get("Content-Type") or ""):
-            try:
-                return {k: str(v) for k, v in json.loads(raw or "{}").items()}
-            except ValueError:
-                return {}
         return {k: v[-1] for k, v in parse_qs(raw, keep_blank_values=True).items()}
 
-    def route(self, method):
+    def route(self):
         url = urlsplit(self.path)
         path = url.path
         query = {k: v[-1] for k, v in parse_qs(url.query, keep_blank_values=True).items()}
@@ -142,8 +137,7 @@ class Handler(BaseHTTPRequestHandler):
             return self.send_json(bcv_answer())
         if name == "sendMessage" and "/bot" in path:
             token = path.split("/bot", 1)[1].rsplit("/", 1)[0]
-            form = self.read_form() if method == "POST" else {}
-            form.update({k: v for k, v in query.items() if k not in form})
+            form = self.read_form()
             if not form.get("chat_id") or "text" not in form:
                 return self.send_json({"ok": False, "error_code": 400,
                                        "description": "Bad Request: chat_id and text are required"}, 400)
@@ -156,11 +150,7 @@ class Handler(BaseHTTPRequestHandler):
                                                           "text": form["text"]}})
         return self.send_json({"error": "not found", "path": path}, 404)
 
-    def do_GET(self):
-        self.route("GET")
-
-    def do_POST(self):
-        self.route("POST")
+    do_GET = do_POST = route
 
 
 def main():
