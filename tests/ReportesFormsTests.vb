@@ -12,11 +12,11 @@ Public Class ReportesFormsTests
     ''' <summary>
     ''' Opens a T (New, then ShowDialog), picks the branch seq (0 leaves the combo as it loads) and the dates,
     ''' runs ajuste, clicks Procesar, then Cerrar. Returns the table frmReporte bound (Nothing when none
-    ''' opened); the messages shown go to mensajes.
+    ''' opened); the messages shown go to mensajes, the parameters the report shows to parametros.
     ''' </summary>
     Private Shared Function Reporte(Of T As Form)(Optional ByVal seq As Integer = 1, Optional ByVal ajuste As Action(Of T) = Nothing,
-                                                  Optional ByVal mensajes As List(Of String) = Nothing) As DataTable
-        Dim tabla As DataTable = Nothing
+                                                  Optional ByVal mensajes As List(Of String) = Nothing, Optional ByRef parametros As String = Nothing) As DataTable
+        Dim tabla As DataTable = Nothing, vistos As String = Nothing
         Dim m = Entorno.Abrir(Of T)(
             Sub(f)
                 Dim c = Function(n As String) f.Controls.Find(n, True).FirstOrDefault()
@@ -29,9 +29,11 @@ Public Class ReportesFormsTests
             End Sub, DialogResult.OK, Sub(v) v.Al(Of frmReporte)(
                 Sub(r)
                     tabla = CType(r.ReportViewer1.LocalReport.DataSources.FirstOrDefault()?.Value, DataTable)
+                    vistos = r.ReportViewer1.Controls.Find("Parametros", True)(0).Text
                     r.Close()
                 End Sub))
         mensajes?.AddRange(m)
+        parametros = vistos
         Return tabla
     End Function
 
@@ -163,9 +165,14 @@ Public Class ReportesFormsTests
 
     <Fact>
     Public Sub TransaccionesCredito()
-        Dim t = Reporte(Of frmReporteTransaccionesCredito)()
+        ' Opened first in a session, it still shows the currency codes of the branch (type 01, BOLIVAR - DOLAR).
+        ModulePrincipal.SiglasIsoBase = ""
+        ModulePrincipal.SiglasIsoRef = ""
+        Dim parametros As String = Nothing
+        Dim t = Reporte(Of frmReporteTransaccionesCredito)(1, Nothing, Nothing, parametros)
         Assert.Equal("F0000002", t.Rows.Cast(Of DataRow).Single()("NumeroD"))
         Assert.Equal(17.4D, CDec(t.Rows(0)("CreditoUsd")))
+        Assert.Contains("SiglasBase: VES   SiglasRef: USD", parametros)
     End Sub
 
     <Fact>

@@ -25,6 +25,23 @@ Module ModuloParametros
         End Using
     End Function
 
+    ''' <summary>The values of a report form's query: @FechaInicial and @FechaFinal, the days its pickers show, then otros.</summary>
+    Public Function ParametrosFechas(ByVal inicial As DateTimePicker, Optional ByVal final As DateTimePicker = Nothing, Optional ByVal otros As SqlParameter() = Nothing) As SqlParameter()
+        Dim p As New List(Of SqlParameter) From {New SqlParameter("@FechaInicial", inicial.Value.Date)}
+        If final IsNot Nothing Then p.Add(New SqlParameter("@FechaFinal", final.Value.Date))
+        If otros IsNot Nothing Then p.AddRange(otros)
+        Return p.ToArray()
+    End Function
+
+    ''' <summary>SiglasIsoBase and SiglasIsoRef of the currency type (CodTipoBd) of branch seq, once ConfiguracionEmpresasBD has chosen it.</summary>
+    Public Sub SiglasSucursal(ByVal seq As Integer)
+        Dim dt As DataTable = HacerQueryParam("SELECT CodTipoBd FROM sucursales WHERE seq=@Seq", CadenaConex, New SqlParameter("@Seq", seq))
+        If dt.Rows.Count > 0 Then
+            SiglasIsoBase = BuscarTipoMonedaBd("SiglasIsoBase", dt.Rows(0)("CodTipoBd"))
+            SiglasIsoRef = BuscarTipoMonedaBd("SiglasIsoRef", dt.Rows(0)("CodTipoBd"))
+        End If
+    End Sub
+
     ''' <summary>
     ''' Cambiar Códigos: in one transaction on the branch, every "TABLA.Columna" of tablas that holds
     ''' actual gets nuevo, and a DsAuditoria row records it under TOOLS / CAMBIAR CODIGOS / modulo.

@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 Public Class frmCierreSimplitPOS
 
     Private Sub frmCierreSimplitPOS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -31,14 +29,14 @@ Public Class frmCierreSimplitPOS
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.WaitCursor
 
             Dim frm As New frmReporte
-            Dim rango As String = "cast(SAFACT.FechaE as Date) BETWEEN cast('" & FechaMysql(dtpFechaInicial.Text) & "' as Date) AND cast('" & FechaMysql(dtpFechaFinal.Text) & "' as Date)"
+            Dim rango As String = "cast(SAFACT.FechaE as Date) BETWEEN cast(@FechaInicial as Date) AND cast(@FechaFinal as Date)"
 
             ' The payment totals of the range go to the report as three parallel lists, one line per payment method.
             Dim dttpagos As DataTable = HacerQueryParam("SELECT TaSpIPaVtaV2.Descrip, ROUND(IsNull(SUM(TaSpIPaVtaV2.Monto * SAFACT.Signo),0),2) AS TotalBs, " & _
                 "ROUND(IsNull(SUM(COALESCE(TaSpIPaVtaV2.Monto / NULLIF(SAFACT.Factor, 0), 0) * SAFACT.Signo),0),2) AS TotalUsd FROM TaSpIPaVtaV2 INNER JOIN SAFACT ON " & _
-                "SAFACT.TipoFac = TaSpIPaVtaV2.TipoFac AND SAFACT.NumeroD = TaSpIPaVtaV2.NumeroD WHERE cast(SAFACT.FechaE as Date) BETWEEN @Desde AND @Hasta " & _
+                "SAFACT.TipoFac = TaSpIPaVtaV2.TipoFac AND SAFACT.NumeroD = TaSpIPaVtaV2.NumeroD WHERE " & rango & " " & _
                 "AND TaSpIPaVtaV2.TipoFac IN ('A','B','C','D') GROUP BY TaSpIPaVtaV2.Descrip ORDER BY TaSpIPaVtaV2.Descrip", CadenaConexSucursal,
-                New SqlParameter("@Desde", dtpFechaInicial.Value.Date), New SqlParameter("@Hasta", dtpFechaFinal.Value.Date))
+                ParametrosFechas(dtpFechaInicial, dtpFechaFinal))
             For Each fila As DataRow In dttpagos.Rows
                 frm.varFormasPago &= fila("Descrip") & vbCrLf
                 frm.varFormasPagoBs &= Format(fila("TotalBs"), "N2") & vbCrLf
@@ -55,6 +53,7 @@ Public Class frmCierreSimplitPOS
                 "INNER JOIN VW_ADM_INSTANCIAS AS V ON V.CODINST = SAPROD.CodInst AND V.TIPOINS = 0 " & _
                 "WHERE (SAPROD.Activo = '1') AND " & rango & " AND (SAITEMFAC.TipoFac IN ('A', 'B', 'C', 'D')) " & _
                 "GROUP BY SAITEMFAC.CodItem, SAITEMFAC.Descrip1, SAFACT.Factor, SAITEMFAC.Costo, SAFACT.Signo, SAITEMFAC.Precio ORDER BY Descrip1"
+            frm.sqlParametros = ParametrosFechas(dtpFechaInicial, dtpFechaFinal)
             frm.conex = CadenaConexSucursal
             frm.NombreEmpresa = cmbEmpresa.Text
             frm.varfechainicial = dtpFechaInicial.Text

@@ -37,8 +37,9 @@ Public Class frmReporteComisionServidor
                 "IT.TotalItem * SR.Comision / 100 ELSE IT.Cantidad * SR.Comision END) / NULLIF(FA.Factor, 0), 0) * FA.Signo, 2) AS ComisionUsd FROM " & _
                 "SAITEMFAC AS IT WITH (NOLOCK) LEFT OUTER JOIN SAMECA AS ME ON ME.CodMeca = IT.CodMeca LEFT OUTER JOIN SASERV AS SR ON SR.CodServ = " & _
                 "IT.CodItem LEFT OUTER JOIN SAFACT AS FA ON FA.TipoFac = IT.TipoFac AND FA.NumeroD = IT.NumeroD LEFT OUTER JOIN SAIPAVTA AS IP ON IP.TipoFac " & _
-                "= IT.TipoFac AND IP.NumeroD = IT.NumeroD WHERE IT.CodMeca IS NOT NULL AND IT.TipoFac IN ('A','B') AND cast(FA.FechaE as Date) BETWEEN cast('" & FechaMysql(dtpFechaInicial.Text) & _
-                "' as Date) AND cast('" & FechaMysql(dtpFechaFinal.Text) & "' as Date) ORDER BY ME.Descrip, IT.NumeroD"
+                "= IT.TipoFac AND IP.NumeroD = IT.NumeroD WHERE IT.CodMeca IS NOT NULL AND IT.TipoFac IN ('A','B') AND cast(FA.FechaE as Date) BETWEEN cast(@FechaInicial as Date)" & _
+                " AND cast(@FechaFinal as Date) ORDER BY ME.Descrip, IT.NumeroD"
+            frm.sqlParametros = ParametrosFechas(dtpFechaInicial, dtpFechaFinal)
             frm.conex = CadenaConexSucursal
             frm.NombreEmpresa = cmbEmpresa.Text
             frm.varfechainicial = dtpFechaInicial.Text

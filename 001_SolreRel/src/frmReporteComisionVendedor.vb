@@ -33,8 +33,8 @@ Public Class frmReporteComisionVendedor
             frm.sql = "SELECT 'Venta' AS TipoComi, FA.CodVend, FA.NumeroD AS Doc, FA.FechaE, FA.NumeroD, FA.NumeroD as NumeroFac, FA.CodClie, FA.Descrip AS " & _
                 "Cliente, FA.Signo * FA.Monto AS MontoNeto, FA.Signo * FA.MtoComiVta AS Comision, ROUND(COALESCE(FA.MtoComiVta / NULLIF(FA.Monto, 0) * 100, " & _
                 "0), 2) AS Pcomision, SAVEND.Descrip AS Vendedor, FA.Factor FROM SAFACT AS FA INNER JOIN SAVEND ON SAVEND.CodVend = FA.CodVend WHERE " & _
-                "FA.TipoFac IN ('A','B') AND cast(FA.FechaE as Date) BETWEEN cast('" & FechaMysql(dtpFechaInicial.Text) & "' as Date) AND cast('" & FechaMysql(dtpFechaFinal.Text) & _
-                "' as Date) ORDER BY TipoComi, FA.FechaE"
+                "FA.TipoFac IN ('A','B') AND cast(FA.FechaE as Date) BETWEEN cast(@FechaInicial as Date) AND cast(@FechaFinal as Date) ORDER BY TipoComi, FA.FechaE"
+            frm.sqlParametros = ParametrosFechas(dtpFechaInicial, dtpFechaFinal)
             frm.conex = CadenaConexSucursal
             frm.NombreEmpresa = cmbEmpresa.Text
             frm.varfechainicial = dtpFechaInicial.Text

@@ -33,8 +33,8 @@ Public Class frmReporteCompras
             frm.sql = "SELECT Format(FechaE, 'dd/MM/yy') AS FechaT, TipoCom AS TipoFac, NumeroD, NumeroN AS NumeroR, Descrip AS Cliente, Factor AS Tasa, TExento " & _
                 "AS Exento, TGravable AS BaseImponible, MtoTax AS Impuesto, TGravable + TExento + MtoTax AS Total, TGravable AS BaseImponibleBs, MtoTax AS " & _
                 "ImpuestoBs, TGravable + TExento + MtoTax AS TotalBs, CodProv AS CodVend, DesctoP, Descto1, Descto2, Signo,CodOper FROM SACOMP WHERE TipoCom " & _
-                "IN ('H','I','J','K') AND cast(FechaE as Date) BETWEEN cast('" & FechaMysql(dtpFechaInicial.Text) & "' as Date) AND cast('" & FechaMysql(dtpFechaFinal.Text) & _
-                "' as Date) ORDER BY FechaE"
+                "IN ('H','I','J','K') AND cast(FechaE as Date) BETWEEN cast(@FechaInicial as Date) AND cast(@FechaFinal as Date) ORDER BY FechaE"
+            frm.sqlParametros = ParametrosFechas(dtpFechaInicial, dtpFechaFinal)
             frm.conex = CadenaConexSucursal
             frm.NombreEmpresa = cmbEmpresa.Text
             frm.varfechainicial = dtpFechaInicial.Text

@@ -22,6 +22,7 @@ Public Class frmReporteCuentasXPagar
     Private Sub cmdProcesar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProcesar.Click
         If cmbEmpresa.SelectedValue > 0 Then
             ConfiguracionEmpresasBD(cmbEmpresa.SelectedValue)
+            SiglasSucursal(cmbEmpresa.SelectedValue)
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.WaitCursor
 

@@ -1,3 +1,5 @@
+Imports System.Data.SqlClient
+
 Public Class frmReporteFacturas
 
     Private Sub frmReporteFacturas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -25,17 +27,11 @@ Public Class frmReporteFacturas
     Private Sub cmdProcesar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProcesar.Click
         If cmbEmpresa.SelectedValue > 0 Then
             ConfiguracionEmpresasBD(cmbEmpresa.SelectedValue)
+            SiglasSucursal(cmbEmpresa.SelectedValue)
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.WaitCursor
 
             Dim frm As New frmReporte
-            ' Each checked box adds its document type; with none checked the list holds only '' and no row matches.
-            Dim tipos As String = "''"
-            If chkFac.Checked Then tipos &= ",'A'"
-            If chkDev.Checked Then tipos &= ",'B'"
-            If chkNev.Checked Then tipos &= ",'C'"
-            If chkDne.Checked Then tipos &= ",'D'"
-
             frm.nombrereporte = "Informe_FacturasNotas"
             frm.sql = "SELECT Format(FA.FechaE,'dd/MM/yyyy HH:mm:ss') AS FechaT, FA.TipoFac, CONCAT(CASE FA.TipoFac WHEN 'A' THEN 'FAC' WHEN 'B' THEN 'DEV' WHEN " & _
                 "'C' THEN 'NEV' ELSE 'DNE' END, FA.NumeroD) AS NumeroD, FA.NumeroR, FA.NumeroF, FA.NumeroP, FA.NumeroC, FA.CodVend, FA.CodOper, FA.CodEsta, " & _
@@ -49,8 +45,10 @@ Public Class frmReporteFacturas
                 "MtoTotalRef, FA.Signo * COALESCE((FA.Monto - (FA.CostoPrd + FA.CostoSrv)) / NULLIF(FA.Factor, 0), 0) AS UtilidadRef, COALESCE((FA.Monto - " & _
                 "(FA.CostoPrd + FA.CostoSrv)) / NULLIF(FA.Monto, 0) * 100, 0) AS PorUtil, CASE WHEN EXISTS (SELECT 1 FROM SAITEMFAC SI WHERE SI.TipoFac = " & _
                 "'A' AND SI.OTipo = FA.TipoFac AND SI.ONumero = FA.NumeroD) THEN 'SI' ELSE 'NO' END AS Facturada FROM SAFACT AS FA WITH (NOLOCK) WHERE " & _
-                "cast(FA.FechaE as Date) BETWEEN cast('" & FechaMysql(dtpFechaInicial.Text) & "' as Date) AND cast('" & FechaMysql(dtpFechaFinal.Text) & "' " & _
-                "as Date) AND FA.TipoFac IN (" & tipos & ") ORDER BY FA.NroUnico ASC"
+                "cast(FA.FechaE as Date) BETWEEN cast(@FechaInicial as Date) AND cast(@FechaFinal as Date) AND FA.TipoFac IN (@Fac, @Dev, @Nev, @Dne) ORDER BY FA.NroUnico ASC"
+            ' An unchecked box sends '' as its document type, which no row has.
+            frm.sqlParametros = ParametrosFechas(dtpFechaInicial, dtpFechaFinal, {New SqlParameter("@Fac", If(chkFac.Checked, "A", "")),
+                New SqlParameter("@Dev", If(chkDev.Checked, "B", "")), New SqlParameter("@Nev", If(chkNev.Checked, "C", "")), New SqlParameter("@Dne", If(chkDne.Checked, "D", ""))})
             frm.conex = CadenaConexSucursal
             frm.NombreEmpresa = cmbEmpresa.Text
             frm.varfechainicial = dtpFechaInicial.Text

@@ -33,8 +33,9 @@ Public Class frmReporteIGTF
             frm.sql = "SELECT Format(SAFACT.FechaE,'dd/MM/yy hh:mm:ss') As FechaE, SAFACT.Descrip as Cliente,SATAXVTA.TipoFac As " & _
                 "Tipo,SATAXVTA.NumeroD,(SATAXVTA.Monto*SAFACT.Signo) As MontoBs,SATAXVTA.MtoTax as Porcentaje,(SATAXVTA.TGravable*SAFACT.Signo) as " & _
                 "BaseImponibleBs FROM SATAXVTA JOIN SAFACT ON (SAFACT.TipoFac=SATAXVTA.TipoFac AND SAFACT.NumeroD=SATAXVTA.NumeroD) WHERE " & _
-                "SATAXVTA.CodTaxs='IGTF' AND SATAXVTA.TipoFac IN ('A','B') AND cast(SAFACT.FechaE As Date) BETWEEN cast('" & FechaMysql(dtpFechaInicial.Text) & _
-                " 00:00:00' As Date) AND cast('" & FechaMysql(dtpFechaFinal.Text) & " 23:59:59' As Date) ORDER BY FechaE ASC"
+                "SATAXVTA.CodTaxs='IGTF' AND SATAXVTA.TipoFac IN ('A','B') AND cast(SAFACT.FechaE As Date) BETWEEN cast(@FechaInicial As Date)" & _
+                " AND cast(@FechaFinal As Date) ORDER BY FechaE ASC"
+            frm.sqlParametros = ParametrosFechas(dtpFechaInicial, dtpFechaFinal)
             frm.conex = CadenaConexSucursal
             frm.NombreEmpresa = cmbEmpresa.Text
             frm.varfechainicial = dtpFechaInicial.Text

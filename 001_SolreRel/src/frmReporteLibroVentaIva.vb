@@ -30,8 +30,8 @@ Public Class frmReporteLibroVentaIva
 
             Dim frm As New frmReporte
             frm.nombrereporte = "Informe_LibroVtaIva"
-            frm.sql = "SELECT * FROM VW_ADM_DS_LIBROIVAVENTAS WHERE cast(Fecha as Date) BETWEEN cast('" & FechaMysql(dtpFechaInicial.Text) & "' as Date) AND cast('" & FechaMysql(dtpFechaFinal.Text) & _
-                "' as Date) ORDER BY Fecha, Numero"
+            frm.sql = "SELECT * FROM VW_ADM_DS_LIBROIVAVENTAS WHERE cast(Fecha as Date) BETWEEN cast(@FechaInicial as Date) AND cast(@FechaFinal as Date) ORDER BY Fecha, Numero"
+            frm.sqlParametros = ParametrosFechas(dtpFechaInicial, dtpFechaFinal)
             frm.conex = CadenaConexSucursal
             frm.NombreEmpresa = cmbEmpresa.Text
             frm.varfechainicial = dtpFechaInicial.Text

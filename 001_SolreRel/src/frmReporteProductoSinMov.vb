@@ -32,8 +32,9 @@ Public Class frmReporteProductoSinMov
             frm.nombrereporte = "Informe_Prod_Sin_Mov"
             frm.sql = "SELECT CodProd, Descrip, Refere, Existen, CostAct AS Costo, Precio1, Precio2, Precio3, 0 AS VtaDia, Pedido FROM SAPROD WHERE Activo = '1' " & _
                 "AND CodProd NOT IN (SELECT SAITEMFAC.CodItem FROM SAITEMFAC INNER JOIN SAFACT ON (SAITEMFAC.TipoFac=SAFACT.TipoFac AND SAITEMFAC.NumeroD = " & _
-                "SAFACT.NumeroD) WHERE SAFACT.TipoFac IN ('A','B','C','D') AND cast(SAFACT.FechaE as Date) BETWEEN cast('" & FechaMysql(dtpFechaInicial.Text) & _
-                "' as Date) AND cast('" & FechaMysql(dtpFechaFinal.Text) & "' as Date)) ORDER BY Descrip"
+                "SAFACT.NumeroD) WHERE SAFACT.TipoFac IN ('A','B','C','D') AND cast(SAFACT.FechaE as Date) BETWEEN cast(@FechaInicial as Date)" & _
+                " AND cast(@FechaFinal as Date)) ORDER BY Descrip"
+            frm.sqlParametros = ParametrosFechas(dtpFechaInicial, dtpFechaFinal)
             frm.conex = CadenaConexSucursal
             frm.NombreEmpresa = cmbEmpresa.Text
             frm.varfechainicial = dtpFechaInicial.Text

@@ -35,9 +35,10 @@ Public Class frmReporteProductosComprados
                 "COUNT(SAITEMCOM.CodItem) as Total,((SAITEMCOM.Costo/SACOMP.Factor) * SACOMP.Signo) as CostoUsd FROM SAITEMCOM INNER JOIN SACOMP ON " & _
                 "(SAITEMCOM.TipoCom=SACOMP.TipoCom AND SAITEMCOM.NumeroD = SACOMP.NumeroD) LEFT JOIN SAPROD ON (SAPROD.CodProd=SAITEMCOM.CodItem) LEFT JOIN " & _
                 "SASERV ON (SASERV.CodServ=SAITEMCOM.CodItem) LEFT JOIN SAINSTA ON (SAINSTA.CodInst=SAPROD.CodInst OR SAINSTA.CodInst=SASERV.CodInst) WHERE " & _
-                "SAPROD.Activo='1' AND SACOMP.TipoCom IN ('H','I','J','K') AND cast(SACOMP.FechaE as Date) BETWEEN cast('" & FechaMysql(dtpFechaInicial.Text) & _
-                "' as Date) AND cast('" & FechaMysql(dtpFechaFinal.Text) & "' as Date) group by " & _
+                "SAPROD.Activo='1' AND SACOMP.TipoCom IN ('H','I','J','K') AND cast(SACOMP.FechaE as Date) BETWEEN cast(@FechaInicial as Date)" & _
+                " AND cast(@FechaFinal as Date) group by " & _
                 "SAITEMCOM.CodItem,SAITEMCOM.Descrip1,SAPROD.Marca,SAITEMCOM.EsServ,SAITEMCOM.Costo,SACOMP.Factor,SACOMP.Signo order by Cantidad Desc"
+            frm.sqlParametros = ParametrosFechas(dtpFechaInicial, dtpFechaFinal)
             frm.conex = CadenaConexSucursal
             frm.NombreEmpresa = cmbEmpresa.Text
             frm.varfechainicial = dtpFechaInicial.Text

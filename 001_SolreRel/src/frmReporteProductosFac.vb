@@ -42,11 +42,12 @@ Public Class frmReporteProductosFac
                 "SAFACT.Signo)))),0),2) as Utilidad, round(IsNull(SUM((((SAITEMFAC.TotalItem / SAFACT.Factor) * SAFACT.Signo)-(((SAITEMFAC.Costo * " & _
                 "SAITEMFAC.Cantidad)/ SAFACT.Factor) * SAFACT.Signo))),0),2) as UtilidadUsd, '0' as PUtilidad FROM SAITEMFAC INNER JOIN SAFACT ON " & _
                 "(SAITEMFAC.TipoFac=SAFACT.TipoFac AND SAITEMFAC.NumeroD = SAFACT.NumeroD) LEFT JOIN SAPROD ON (SAPROD.CodProd=SAITEMFAC.CodItem) LEFT JOIN " & _
-                "SASERV ON (SASERV.CodServ=SAITEMFAC.CodItem) WHERE (SAPROD.Activo='1' OR SASERV.Activo='1') AND cast(SAFACT.FechaE as Date) BETWEEN cast('" & FechaMysql(dtpFechaInicial.Text) & _
-                "' as Date) AND cast('" & FechaMysql(dtpFechaFinal.Text) & "' as Date) AND SAITEMFAC.TipoFac IN ('A','B') AND SAITEMFAC.TotalItem > 0 group " & _
+                "SASERV ON (SASERV.CodServ=SAITEMFAC.CodItem) WHERE (SAPROD.Activo='1' OR SASERV.Activo='1') AND cast(SAFACT.FechaE as Date) BETWEEN cast(@FechaInicial as Date)" & _
+                " AND cast(@FechaFinal as Date) AND SAITEMFAC.TipoFac IN ('A','B') AND SAITEMFAC.TotalItem > 0 group " & _
                 "by " & _
                 "SAITEMFAC.CodItem,SAITEMFAC.Descrip1,SAPROD.Marca,SAPROD.Existen,SAITEMFAC.EsServ,SAITEMFAC.Costo,SAFACT.Factor,SAITEMFAC.Precio,SAFACT.Signo " & _
                 "order by Cantidad Desc"
+            frm.sqlParametros = ParametrosFechas(dtpFechaInicial, dtpFechaFinal)
             frm.conex = CadenaConexSucursal
             frm.NombreEmpresa = cmbEmpresa.Text
             frm.varfechainicial = dtpFechaInicial.Text

@@ -25,6 +25,7 @@ Public Class frmReporteProductosFacturados
     Private Sub cmdProcesar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProcesar.Click
         If cmbEmpresa.SelectedValue > 0 Then
             ConfiguracionEmpresasBD(cmbEmpresa.SelectedValue)
+            SiglasSucursal(cmbEmpresa.SelectedValue)
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.WaitCursor
 
@@ -41,9 +42,10 @@ Public Class frmReporteProductosFacturados
                 "AS DesctoFac, COALESCE((SAFACT.Descto1 + SAFACT.Descto2) / NULLIF(SAFACT.Factor, 0), 0) * SAFACT.Signo AS DesctoFacREF, SAFACT.CodUsua, " & _
                 "SAFACT.CodEsta, SAITEMFAC.CodVend FROM SAITEMFAC INNER JOIN SAFACT ON (SAITEMFAC.TipoFac=SAFACT.TipoFac AND SAITEMFAC.NumeroD = " & _
                 "SAFACT.NumeroD) LEFT JOIN SAPROD ON (SAPROD.CodProd=SAITEMFAC.CodItem) LEFT JOIN SASERV ON (SASERV.CodServ=SAITEMFAC.CodItem) LEFT JOIN " & _
-                "SAINSTA ON (SAINSTA.CodInst=SAPROD.CodInst OR SAINSTA.CodInst=SASERV.CodInst) WHERE cast(SAFACT.FechaE as Date) BETWEEN cast('" & FechaMysql(dtpFechaInicial.Text) & _
-                "' as Date) AND cast('" & FechaMysql(dtpFechaFinal.Text) & "' as Date) AND SAITEMFAC.TipoFac IN ('A','B','C','D') ORDER BY SAFACT.FechaE, " & _
+                "SAINSTA ON (SAINSTA.CodInst=SAPROD.CodInst OR SAINSTA.CodInst=SASERV.CodInst) WHERE cast(SAFACT.FechaE as Date) BETWEEN cast(@FechaInicial as Date)" & _
+                " AND cast(@FechaFinal as Date) AND SAITEMFAC.TipoFac IN ('A','B','C','D') ORDER BY SAFACT.FechaE, " & _
                 "SAITEMFAC.NumeroD"
+            frm.sqlParametros = ParametrosFechas(dtpFechaInicial, dtpFechaFinal)
             frm.conex = CadenaConexSucursal
             frm.NombreEmpresa = cmbEmpresa.Text
             frm.varfechainicial = dtpFechaInicial.Text

@@ -33,8 +33,9 @@ Public Class frmReporteReposicionInventario
                 "P.Minimo) AS Diferencia, (P.Maximo - (P.Existen + P.Pedido - P.Compro)) AS Faltante, P.CostAct, (P.Maximo - (P.Existen + P.Pedido - " & _
                 "P.Compro)) * P.CostAct AS CostoPedido, 0 AS CantSer, 0 AS CantPar FROM SAPROD P LEFT JOIN (SELECT SAITEMFAC.CodItem, SUM(SAITEMFAC.Cantidad " & _
                 "* SAFACT.Signo) AS Cantidad FROM SAITEMFAC INNER JOIN SAFACT ON (SAITEMFAC.TipoFac=SAFACT.TipoFac AND SAITEMFAC.NumeroD = SAFACT.NumeroD) " & _
-                "WHERE SAFACT.TipoFac IN ('A','B','C','D') AND cast(SAFACT.FechaE as Date) >= cast('" & FechaMysql(dtpFechaInicial.Text) & "' as Date) GROUP " & _
+                "WHERE SAFACT.TipoFac IN ('A','B','C','D') AND cast(SAFACT.FechaE as Date) >= cast(@FechaInicial as Date) GROUP " & _
                 "BY SAITEMFAC.CodItem) V ON V.CodItem = P.CodProd WHERE P.Activo = '1' ORDER BY P.Descrip"
+            frm.sqlParametros = ParametrosFechas(dtpFechaInicial)
             frm.conex = CadenaConexSucursal
             frm.NombreEmpresa = cmbEmpresa.Text
             frm.varfechainicial = dtpFechaInicial.Text

@@ -33,8 +33,9 @@ Public Class frmReporteReposicionInventarioAnual
                 "IsNull(SAINSTA.Descrip, '') AS Categoria, P.Minimo AS stockMin, P.Maximo AS stockMax, P.Pedido AS EnTransito, ROUND(IsNull(V.Cantidad, 0) / " & _
                 "12.0, 2) AS stockIdeal FROM SAPROD P LEFT JOIN SAINSTA ON SAINSTA.CodInst = P.CodInst LEFT JOIN (SELECT SAITEMFAC.CodItem, " & _
                 "SUM(SAITEMFAC.Cantidad * SAFACT.Signo) AS Cantidad FROM SAITEMFAC INNER JOIN SAFACT ON (SAITEMFAC.TipoFac=SAFACT.TipoFac AND " & _
-                "SAITEMFAC.NumeroD = SAFACT.NumeroD) WHERE SAFACT.TipoFac IN ('A','B','C','D') AND cast(SAFACT.FechaE as Date) >= cast('" & FechaMysql(dtpFechaInicial.Text) & _
-                "' as Date) GROUP BY SAITEMFAC.CodItem) V ON V.CodItem = P.CodProd WHERE P.Activo = '1' ORDER BY P.Descrip"
+                "SAITEMFAC.NumeroD = SAFACT.NumeroD) WHERE SAFACT.TipoFac IN ('A','B','C','D') AND cast(SAFACT.FechaE as Date) >= cast(@FechaInicial as Date)" & _
+                " GROUP BY SAITEMFAC.CodItem) V ON V.CodItem = P.CodProd WHERE P.Activo = '1' ORDER BY P.Descrip"
+            frm.sqlParametros = ParametrosFechas(dtpFechaInicial)
             frm.conex = CadenaConexSucursal
             frm.NombreEmpresa = cmbEmpresa.Text
             frm.varfechainicial = dtpFechaInicial.Text

@@ -36,10 +36,11 @@ Public Class frmReporteReposicionQuincenal
                 "SAFACT.Signo))-((SAPROD_10.Costodolar)*(SUM(SAITEMFAC.Cantidad * SAFACT.Signo)))) as UtilidadUsd, SAPROD.Existen,SAPROD.Pedido As " & _
                 "EnTransito FROM SAITEMFAC INNER JOIN SAFACT ON (SAITEMFAC.TipoFac=SAFACT.TipoFac AND SAITEMFAC.NumeroD = SAFACT.NumeroD) LEFT JOIN SAPROD " & _
                 "ON (SAPROD.CodProd=SAITEMFAC.CodItem) LEFT JOIN SAPROD_10 ON (SAPROD_10.CodProd=SAITEMFAC.CodItem) WHERE SAITEMFAC.TotalItem > 0 AND " & _
-                "SAITEMFAC.EsServ=0 AND SAITEMFAC.TipoFac IN ('A','B','C','D') AND cast(SAFACT.FechaE as Date) BETWEEN cast('" & FechaMysql(dtpFechaInicial.Text) & _
-                "' as Date) AND cast('" & FechaMysql(dtpFechaFinal.Text) & "' as Date) group by " & _
+                "SAITEMFAC.EsServ=0 AND SAITEMFAC.TipoFac IN ('A','B','C','D') AND cast(SAFACT.FechaE as Date) BETWEEN cast(@FechaInicial as Date)" & _
+                " AND cast(@FechaFinal as Date) group by " & _
                 "SAITEMFAC.CodItem,SAITEMFAC.Descrip1,SAPROD.Minimo,SAITEMFAC.EsServ,SAPROD_10.Costodolar,SAPROD.Existen,SAPROD.Pedido ORDER BY UtilidadUsd " & _
                 "Asc"
+            frm.sqlParametros = ParametrosFechas(dtpFechaInicial, dtpFechaFinal)
             frm.conex = CadenaConexSucursal
             frm.NombreEmpresa = cmbEmpresa.Text
             frm.varfechainicial = dtpFechaInicial.Text

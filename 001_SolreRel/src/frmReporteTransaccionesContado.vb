@@ -25,6 +25,7 @@ Public Class frmReporteTransaccionesContado
     Private Sub cmdProcesar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProcesar.Click
         If cmbEmpresa.SelectedValue > 0 Then
             ConfiguracionEmpresasBD(cmbEmpresa.SelectedValue)
+            SiglasSucursal(cmbEmpresa.SelectedValue)
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.WaitCursor
 
@@ -34,8 +35,9 @@ Public Class frmReporteTransaccionesContado
                 "TaSpIPaVtaV2.Descrip AS FormaPago, TaSpIPaVtaV2.NroLote, '' AS Refere, SAFACT.Factor, ROUND(TaSpIPaVtaV2.Monto * SAFACT.Signo, 2) AS " & _
                 "TotalBs, ROUND(COALESCE(TaSpIPaVtaV2.Monto / NULLIF(SAFACT.Factor, 0), 0) * SAFACT.Signo, 2) AS TotalUsd, 'NO' AS Facturada FROM SAFACT " & _
                 "INNER JOIN TaSpIPaVtaV2 ON (SAFACT.TipoFac = TaSpIPaVtaV2.TipoFac AND SAFACT.NumeroD = TaSpIPaVtaV2.NumeroD) WHERE SAFACT.TipoFac IN " & _
-                "('A','B','C','D') AND SAFACT.Contado > 0 AND cast(SAFACT.FechaE as Date) BETWEEN cast('" & FechaMysql(dtpFechaInicial.Text) & "' as Date) " & _
-                "AND cast('" & FechaMysql(dtpFechaFinal.Text) & "' as Date) ORDER BY SAFACT.FechaE, SAFACT.NumeroD"
+                "('A','B','C','D') AND SAFACT.Contado > 0 AND cast(SAFACT.FechaE as Date) BETWEEN cast(@FechaInicial as Date) " & _
+                "AND cast(@FechaFinal as Date) ORDER BY SAFACT.FechaE, SAFACT.NumeroD"
+            frm.sqlParametros = ParametrosFechas(dtpFechaInicial, dtpFechaFinal)
             frm.conex = CadenaConexSucursal
             frm.NombreEmpresa = cmbEmpresa.Text
             frm.varfechainicial = dtpFechaInicial.Text

@@ -25,14 +25,16 @@ Public Class frmReporteTransaccionesCredito
     Private Sub cmdProcesar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProcesar.Click
         If cmbEmpresa.SelectedValue > 0 Then
             ConfiguracionEmpresasBD(cmbEmpresa.SelectedValue)
+            SiglasSucursal(cmbEmpresa.SelectedValue)
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.WaitCursor
 
             Dim frm As New frmReporte
             frm.nombrereporte = "Informe_TransaccionesCredito"
             frm.sql = "SELECT TipoFac, NumeroD, CodClie, Descrip, MtoTotal, Contado, Credito, ROUND(COALESCE(Credito / NULLIF(Factor, 0), 0), 2) AS CreditoUsd, " & _
-                "Factor, FechaE FROM SAFACT WHERE TipoFac IN ('A','C') AND Credito > 0 AND cast(FechaE as Date) BETWEEN cast('" & FechaMysql(dtpFechaInicial.Text) & _
-                "' as Date) AND cast('" & FechaMysql(dtpFechaFinal.Text) & "' as Date) ORDER BY FechaE"
+                "Factor, FechaE FROM SAFACT WHERE TipoFac IN ('A','C') AND Credito > 0 AND cast(FechaE as Date) BETWEEN cast(@FechaInicial as Date)" & _
+                " AND cast(@FechaFinal as Date) ORDER BY FechaE"
+            frm.sqlParametros = ParametrosFechas(dtpFechaInicial, dtpFechaFinal)
             frm.conex = CadenaConexSucursal
             frm.NombreEmpresa = cmbEmpresa.Text
             frm.varfechainicial = dtpFechaInicial.Text
