@@ -94,6 +94,7 @@ Public Class FichasTests
             Assert.Equal(115.5D, CDec(Entorno.Valor("Sucursal2", "SELECT Precio1 FROM SAPROD WHERE CodProd='HJ001'")))
             Assert.Equal(77D, CDec(Entorno.Valor("Sucursal2", "SELECT CostAct FROM SAPROD WHERE CodProd='HJ001'")))
             Assert.Equal(3D, CDec(Entorno.Valor("Sucursal2", "SELECT Pvpdolar1 FROM SAPROD_10 WHERE CodProd='HJ001'")))
+            Assert.Equal("001", Entorno.Valor("Sucursal2", "SELECT CodUsua FROM SAPROD_10 WHERE CodProd='HJ001'"))
             Assert.Equal(0D, CDec(Entorno.Valor("Sucursal2", "SELECT Existen FROM SAEXIS WHERE CodProd='HJ001' AND CodUbic='01'")))
             Assert.Equal("IVA", Entorno.Valor("Sucursal2", "SELECT CodTaxs FROM SATAXPRD WHERE CodProd='HJ001'"))
             Assert.Equal(1, CInt(Entorno.Valor("Sucursal2", "SELECT EsExento FROM SAPROD WHERE CodProd='HJ002'")))

@@ -32,7 +32,7 @@ Public Class UsuariosTests
         End Using
     End Sub
 
-    ''' <summary>VEND01 loses Archivo (1), Cambiar Mes (21) and Fichas (57): the rows mdiSolreRel's load reads say so, and only so.</summary>
+    ''' <summary>VEND01 loses Archivo (1), Cambiar Mes (21) and Fichas (57): the rows mdiSolreRel's load reads on the next start say so, and only so.</summary>
     <Fact>
     Public Sub LosPermisosMarcadosSonLosQueLeeElMenu()
         Try
@@ -42,7 +42,8 @@ Public Class UsuariosTests
                                                  f.chk_Pro_Mes_CambiarMes.Checked = False
                                                  f.chk_Rep_Fichas.Checked = False
                                              End Sub, entrada:=ControlDeUsuarios)
-            ' mdiSolreRel's load: SELECT * FROM DS_MENU_USER_P WHERE CodUsua=..., IdMnu and Enable of each row.
+            ' The next start: the splash's migration, then mdiSolreRel's load reads IdMnu and Enable of the user's rows.
+            Application.Run(New SplashPreciosDs())
             Dim dt = Entorno.Consultar(Entorno.BaseDatosPrincipal, "SELECT * FROM DS_MENU_USER_P WHERE CodUsua='VEND01'  ")
             Assert.Equal(Enumerable.Range(1, 57), dt.AsEnumerable().Select(Function(r) CInt(r("IdMnu"))).OrderBy(Function(i) i))
             Assert.Equal({1, 21, 57}, dt.AsEnumerable().Where(Function(r) r("Enable") = False).Select(Function(r) CInt(r("IdMnu"))).OrderBy(Function(i) i))

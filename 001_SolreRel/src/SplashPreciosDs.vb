@@ -474,10 +474,9 @@ Public NotInheritable Class SplashPreciosDs
                             ALTER TABLE [dbo].[DS_Balanza_Conf] ADD moneda varchar(3) NOT null default 'USD';
                     ", CadenaConex)
 
-                    ' These are dropped on every start; once the tables are gone, the statements
-                    ' simply fail.
+                    ' This is dropped on every start; once the table is gone, the statement
+                    ' simply fails. DS_MENU_USER_P keeps the permissions frmPermisoUser saves.
                     BaseDatos.NonQuery("DROP TABLE DS_MENU_USER", CadenaConex)
-                    BaseDatos.NonQuery("DROP TABLE DS_MENU_USER_P", CadenaConex)
 
                     If Not ExisteTabla("SolreRelMenu", CadenaConex) Then
                         ' Descrip is the primary key, so two menu entries cannot share a caption,

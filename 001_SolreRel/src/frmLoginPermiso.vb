@@ -28,6 +28,7 @@ Public Class frmLoginPermiso
         End If
 
         CodUsuaLogin = dt.Rows(0)("CodUsua").ToString()
+        CodUsua = CodUsuaLogin
         DescripLogin = dt.Rows(0)("Descrip").ToString()
         Me.DialogResult = DialogResult.OK
     End Sub

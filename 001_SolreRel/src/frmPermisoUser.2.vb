@@ -62,9 +62,8 @@ Partial Public Class frmPermisoUser
     End Function
 
     ''' <summary>
-    ''' Shows the chosen user's permissions. The splash drops DS_MENU_USER_P on every start, so the table
-    ''' is made again when missing, and a user without rows gets one per menu, enabled (as the main
-    ''' window treats a user it finds no rows for).
+    ''' Shows the chosen user's permissions. The table is made when missing, and a user without rows
+    ''' gets one per menu, enabled (as the main window treats a user it finds no rows for).
     ''' </summary>
     Private Sub cmbUsuario_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cmbUsuario.SelectionChangeCommitted
         Cursor.Current = Cursors.WaitCursor
