@@ -79,7 +79,7 @@ Module ModulePrincipal
 
     Public BDIva As String = ""
     Public BDIvaCosto As String = ""
-    Public BDUSD As String = ""
+    Public BDUSD As String = "0"
 
     Public ActCompraChk As String = ""
     Public ActProrrateoCompraChk As String = ""

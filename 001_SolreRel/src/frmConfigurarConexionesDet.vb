@@ -188,10 +188,8 @@ Public Class frmConfigurarConexionesDet
             ' updated.
             If txtId.Text = "" Then
                 Dim Retorno As Boolean
-                ' sivanova gets "0" while no branch has set BDUSD yet (it starts as ""), since
-                ' CargarGrid reads the column as a Boolean.
                 Retorno = BaseDatos.NonQuery("INSERT INTO sucursales (sucursal,servidor,basededatos,clave,ip,usuario,local,principal,soloconsulta,sivanova,coniva,precio1,precio2,precio3) " & _
-                                      "VALUES ('" & Replace(txtEmpresa.Text, "'", "''") & "','" & Replace(txtServer.Text, "'", "''") & "','" & Replace(txtBd.Text, "'", "''") & "','" & Replace(txtPassword.Text, "'", "''") & "','127.0.0.1','" & Replace(txtUser.Text, "'", "''") & "','S','S','S','" & IIf(BDUSD = "1", "1", "0") & "','0','1','1','1') ", CadenaConex)
+                                      "VALUES ('" & Replace(txtEmpresa.Text, "'", "''") & "','" & Replace(txtServer.Text, "'", "''") & "','" & Replace(txtBd.Text, "'", "''") & "','" & Replace(txtPassword.Text, "'", "''") & "','127.0.0.1','" & Replace(txtUser.Text, "'", "''") & "','S','S','S','" & BDUSD & "','0','1','1','1') ", CadenaConex)
                 If Retorno = False Then
 
                     'CADENA DE CREACION SolreRel_Moneda
