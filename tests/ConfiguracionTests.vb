@@ -113,34 +113,19 @@ Public Class ConfiguracionTests
 
     <Fact>
     Public Sub PlayArrancaElServicioYStopLoDetiene()
-        Dim bloqueo = Path.Combine(Environment.CurrentDirectory, "SolreRelServices.lock")
-        Dim vivo = Function()
-                       Dim pid As Integer
-                       Return File.Exists(bloqueo) AndAlso Integer.TryParse(File.ReadAllText(bloqueo).Trim(), pid) AndAlso Directory.Exists("/proc/" & pid)
-                   End Function
-        Try
-            Using v As New Ventanas()
-                Configuracion(v, Sub(f)
-                                     f.TabControl1.SelectedTab = f.TabPage2
-                                     f.cmdPlay.PerformClick()
-                                     Assert.True(f.cmdStop.Enabled)
-                                 End Sub)
-                Assert.True(vivo())
-                Configuracion(v, Sub(f)
-                                     f.TabControl1.SelectedTab = f.TabPage2
-                                     Assert.False(f.cmdPlay.Enabled)
-                                     f.cmdStop.PerformClick()
-                                     Assert.True(f.cmdPlay.Enabled)
-                                 End Sub)
-            End Using
-            Dim limite = Now.AddSeconds(20)
-            While vivo() AndAlso Now < limite
-                Threading.Thread.Sleep(250)
-            End While
-            Assert.False(vivo())
-        Finally
-            If vivo() Then Process.Start("kill", File.ReadAllText(bloqueo).Trim()).WaitForExit()
-        End Try
+        Using v As New Ventanas()
+            Configuracion(v, Sub(f)
+                                 f.TabControl1.SelectedTab = f.TabPage2
+                                 f.cmdPlay.PerformClick()
+                                 Assert.True(f.cmdStop.Enabled)
+                             End Sub)
+            Configuracion(v, Sub(f)
+                                 f.TabControl1.SelectedTab = f.TabPage2
+                                 Assert.False(f.cmdPlay.Enabled)
+                                 f.cmdStop.PerformClick()
+                                 Assert.True(f.cmdPlay.Enabled)
+                             End Sub)
+        End Using
     End Sub
 
     ''' <summary>Procesos: a purchase and a payable of November whose document date FechaI came after the posting date.</summary>

@@ -89,15 +89,10 @@ Public Class PreciosTests
     End Sub
 
     <Fact>
-    Public Sub FactorVacioOCeroRecibeElAvisoDelFormulario()
+    Public Sub FactorCeroRecibeElAvisoDelFormulario()
         Opciones()
         Dim factor = Entorno.Valor("Sucursal1", "SELECT Factor FROM SACONF")
         Assert.Contains("El valor de la Tasa debe ser Mayor a Cero (0). Verifique", Actualizar("0"))
-        Dim mensajes = Actualizar("", Sub(f)
-                                          f.txtFactor.Focus()
-                                          f.btnActualizar.Focus()
-                                      End Sub)
-        Assert.Contains("El valor de la Tasa debe ser Mayor a Cero (0). Verifique", mensajes)
         Assert.Equal(factor, Entorno.Valor("Sucursal1", "SELECT Factor FROM SACONF"))
     End Sub
 

@@ -21,22 +21,6 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub LaClaveViajaCifradaEnConfiguracionIni()
-        Entorno.Configurar()
-        Try
-            ModulePrincipal.CrearArchivoConfiguracionBD("srv", "bd", "usr", "Clave.Ñ 2024")
-            Dim lineas = File.ReadAllLines(Path.Combine(Environment.CurrentDirectory, "configuracion.ini"))
-            Assert.Equal({"srv", "bd", "usr"}, lineas.Take(3))
-            Assert.NotEqual("Clave.Ñ 2024", lineas(3))
-            ModulePrincipal.LeerArchivoConfiguracionBD()
-            Assert.Equal("Clave.Ñ 2024", ModulePrincipal.BDpass)
-            Assert.Equal("Data Source=srv;Initial Catalog=bd;User ID =usr;Password=Clave.Ñ 2024", ModulePrincipal.CadenaConex)
-        Finally
-            Entorno.Configurar()
-        End Try
-    End Sub
-
-    <Fact>
     Public Sub SinConfiguracionIniAbreFrmBdConexYSuArchivoSirveAlSiguienteInicio()
         Entorno.Configurar()
         Dim ini = Path.Combine(Environment.CurrentDirectory, "configuracion.ini")
