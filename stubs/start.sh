@@ -32,7 +32,7 @@ failed=0
 say() { echo "start.sh: $*"; }
 warn() { echo "start.sh: WARNING: $*" >&2; failed=1; }
 
-# Runs a command as the postgres user (sessions and CI run as root).
+# Runs a command as the postgres user (CI runs as root).
 as_postgres() {
     if [ "$(id -u)" = 0 ]; then su postgres -c "$*"; else PGPASSWORD=$PG_PASSWORD PGHOST=127.0.0.1 PGUSER=postgres bash -c "$*"; fi
 }
