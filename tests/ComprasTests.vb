@@ -168,7 +168,7 @@ Public Class ComprasTests
     Public Sub ImprimirAbreElReporteConElDocumento()
         Dim numeros As New List(Of String)
         Using v = ConBusquedas().Al(Of frmReporte)(Sub(r)
-                                                       numeros.Add(CStr(CType(r.ReportViewer1.LocalReport.DataSources(0).Value, DataTable).Rows(0)("NumeroD")))
+                                                       numeros.Add(String.Join(" ", CType(r.ReportViewer1.LocalReport.DataSources(0).Value, DataTable).AsEnumerable().Select(Function(d) CStr(d("NumeroD")))))
                                                        r.Close()
                                                    End Sub)
             Documento(Of frmEditSaComp)(v, "O/C", "OCT00004", Sub(f) f.btnImprimir.PerformClick())

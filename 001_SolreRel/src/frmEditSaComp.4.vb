@@ -222,7 +222,8 @@ Partial Public Class frmEditSaComp
         frm.nombrereporte = "Informe_ComprasNotas"
         frm.sql = "SELECT Format(FechaE, 'dd/MM/yy') AS FechaT, TipoCom AS TipoFac, NumeroD, NumeroN AS NumeroR, Descrip AS Cliente, Factor AS Tasa, TExento " &
             "AS Exento, TGravable AS BaseImponible, MtoTax AS Impuesto, TGravable + TExento + MtoTax AS Total, TGravable AS BaseImponibleBs, MtoTax AS " &
-            "ImpuestoBs, TGravable + TExento + MtoTax AS TotalBs, CodProv AS CodVend, DesctoP, Descto1, Descto2, Signo,CodOper FROM SACOMP WHERE NroUnico=" & CInt(txtNroUnico.Text)
+            "ImpuestoBs, TGravable + TExento + MtoTax AS TotalBs, CodProv AS CodVend, DesctoP, Descto1, Descto2, Signo,CodOper FROM SACOMP WHERE NroUnico=@NroUnico"
+        frm.sqlParametros = {New SqlParameter("@NroUnico", CInt(txtNroUnico.Text))}
         frm.conex = CadenaConexSucursal
         frm.NombreEmpresa = cmbEmpresa.Text
         frm.varfechainicial = dtpFechaDoc.Text

@@ -171,7 +171,8 @@ Partial Public Class frmEditSaacxp
         frm.nombrereporte = "Informe_EstadoCxP"
         frm.sql = "SELECT SAACXP.NroUnico,Format(SAACXP.FechaE,'dd/MM/yyyy') As FechaE,SAPROV.Descrip As " &
             "Proveedor,SAACXP.NumeroD,SAACXP.Factor,SAACXP.Monto,SAACXP.Saldo,SAACXP.MontoMEx,SAACXP.SaldoMEx FROM SAACXP INNER JOIN SAPROV ON " &
-            "(SAPROV.CodProv=SAACXP.CodProv) WHERE SAACXP.NroUnico=" & CInt(txtNroUnico.Text)
+            "(SAPROV.CodProv=SAACXP.CodProv) WHERE SAACXP.NroUnico=@NroUnico"
+        frm.sqlParametros = {New SqlParameter("@NroUnico", CInt(txtNroUnico.Text))}
         frm.conex = CadenaConexSucursal
         frm.NombreEmpresa = cmbEmpresa.Text
         frm.varSiglasIsoBase = SiglasIsoBase
