@@ -26,6 +26,41 @@ Module ModuloParametros
     End Function
 
     ''' <summary>
+    ''' Recalcular CxC / CxP (frmRecalculaCxC, frmRecalculaCxP): after the checks and the user's yes,
+    ''' frmEspera's pass (1 receivables, 2 payables; its label shows aviso in colorAviso) takes the chosen
+    ''' branch's balances to tasa, and a DsAuditoria row records it under PROCESOS / siglas / RECALCULAR
+    ''' siglas. cuentas ("Cobrar", "Pagar") names the accounts in the messages.
+    ''' </summary>
+    Public Sub RecalcularCuentas(ByVal cmbEmpresa As ComboBox, ByVal tasa As String, ByVal pase As Integer, ByVal cuentas As String, ByVal siglas As String, ByVal aviso As String, ByVal colorAviso As Color)
+        If Not cmbEmpresa.SelectedValue > 0 Then
+            MessageBox.Show("Debe seleccionar una empresa. Verifique.", "SolreRel", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+        If Not IsNumeric(tasa) OrElse CDbl(tasa) <= 0 Then
+            MessageBox.Show("El valor de la Tasa debe ser Mayor a Cero (0). Verifique", "Sistemas", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
+        If MessageBox.Show("Esta seguro de recalcular las Cuentas por " & cuentas & " a la tasa " & tasa & "?", "Sistema", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
+
+        ConfiguracionEmpresasBD(cmbEmpresa.SelectedValue)
+        ' frmEspera closes itself only when its pass ran; it shows the error otherwise.
+        TasaAct = CDbl(tasa)
+        Dim esy As New frmEspera
+        esy.valorf = pase
+        esy.lblAct.Text = aviso
+        esy.lblAct.ForeColor = colorAviso
+        esy.ShowDialog()
+
+        Using cn As New SqlConnection(CadenaConexSucursal)
+            cn.Open()
+            NonQueryParam("INSERT INTO DsAuditoria (Usuario,Estacion,FechaCaso,Caso,NroDocument,NroDocAfect,FechaDoc,Modulo,Empresa) VALUES (@Usuario,@Estacion,GETDATE(),@Caso,'0','0',GETDATE(),@Modulo,@Empresa)", cn, Nothing,
+                          New SqlParameter("@Usuario", CodUsuaLogin), New SqlParameter("@Estacion", strHost), New SqlParameter("@Modulo", "PROCESOS / " & siglas.ToUpper() & " / RECALCULAR " & siglas.ToUpper()),
+                          New SqlParameter("@Caso", "Recalcular " & siglas & " Empresa: " & cmbEmpresa.Text & " Tasa: " & tasa), New SqlParameter("@Empresa", cmbEmpresa.Text))
+        End Using
+        MessageBox.Show("Cuentas por " & cuentas & " recalculadas a la tasa " & tasa & ".", "Sistema", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    ''' <summary>
     ''' Cambiar Códigos: in one transaction on the branch, every "TABLA.Columna" of tablas that holds
     ''' actual gets nuevo, and a DsAuditoria row records it under TOOLS / CAMBIAR CODIGOS / modulo.
     ''' </summary>
