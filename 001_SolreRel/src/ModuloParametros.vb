@@ -61,6 +61,133 @@ Module ModuloParametros
     End Sub
 
     ''' <summary>
+    ''' What frmEditSaComp and frmEditSaacxp share, on the controls the form hands over: the form opens
+    ''' with the branch list and nothing chosen; the chosen branch becomes CadenaConexSucursal, where every
+    ''' later step works; a type then opens the search of suppliers; CargarDocumentos lists a supplier's
+    ''' documents from vista; BuscarOperacion and Modificar serve the edit buttons.
+    ''' </summary>
+    Public Class BusquedaDocumentos
+        Private ReadOnly forma As Form, vista As String, txtNroDocumento As TextBox, dtpFechaInicial As DateTimePicker, dtpFechaFinal As DateTimePicker
+        Private ReadOnly dgProveedor As DataGridView, DataGridView1 As DataGridView, grbEditar As GroupBox, botones As Button()
+        Private WithEvents cmbEmpresa As ComboBox, cmbTipoDocumento As ComboBox, txtBusqueda As TextBox
+
+        ''' <summary>tipos are the TipoDoc names vista gives the form's documents; botones act on the document shown.</summary>
+        Public Sub New(ByVal forma As Form, ByVal vista As String, ByVal tipos As Object(), ByVal cmbEmpresa As ComboBox, ByVal cmbTipoDocumento As ComboBox, ByVal txtBusqueda As TextBox,
+                       ByVal txtNroDocumento As TextBox, ByVal dtpFechaInicial As DateTimePicker, ByVal dtpFechaFinal As DateTimePicker, ByVal dgProveedor As DataGridView,
+                       ByVal DataGridView1 As DataGridView, ByVal grbEditar As GroupBox, ByVal botones As Button())
+            Me.forma = forma
+            Me.vista = vista
+            Me.cmbEmpresa = cmbEmpresa
+            Me.cmbTipoDocumento = cmbTipoDocumento
+            Me.txtBusqueda = txtBusqueda
+            Me.txtNroDocumento = txtNroDocumento
+            Me.dtpFechaInicial = dtpFechaInicial
+            Me.dtpFechaFinal = dtpFechaFinal
+            Me.dgProveedor = dgProveedor
+            Me.DataGridView1 = DataGridView1
+            Me.grbEditar = grbEditar
+            Me.botones = botones
+            cmbEmpresa.DataSource = BaseDatos.HacerQuery("SELECT seq,sucursal FROM sucursales WHERE TipoConex='1' ORDER BY sucursal", CadenaConex)
+            cmbEmpresa.DisplayMember = "sucursal"
+            cmbEmpresa.ValueMember = "seq"
+            cmbEmpresa.SelectedValue = 0
+            cmbTipoDocumento.Items.AddRange(tipos)
+            dgProveedor.AutoGenerateColumns = False
+            DataGridView1.AutoGenerateColumns = False
+        End Sub
+
+        Private Sub cmbEmpresa_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cmbEmpresa.SelectionChangeCommitted
+            If cmbEmpresa.SelectedValue > 0 Then
+                ConfiguracionEmpresasBD(cmbEmpresa.SelectedValue)
+                If BaseDatos.ProbarConexion(CadenaConexSucursal) = False Then
+                    MessageBox.Show("Problemas de Comunicación con la BD. Verifique en conexión.", "Informe de Sistemas", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
+                End If
+                cmbTipoDocumento.Enabled = True
+                dgProveedor.DataSource = Nothing
+                DataGridView1.DataSource = Nothing
+            End If
+        End Sub
+
+        Private Sub cmbTipoDocumento_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cmbTipoDocumento.SelectionChangeCommitted
+            txtBusqueda.Enabled = True
+            txtNroDocumento.Enabled = True
+            dtpFechaInicial.Enabled = True
+            dtpFechaFinal.Enabled = True
+            DataGridView1.Enabled = True
+            CargarProveedores()
+        End Sub
+
+        ''' <summary>Suppliers whose code or name holds the search text; entering one loads its documents.</summary>
+        Private Sub CargarProveedores()
+            dgProveedor.DataSource = HacerQueryParam("SELECT CodProv,Descrip FROM SAPROV WHERE CodProv LIKE @Buscar OR Descrip LIKE @Buscar ORDER BY Descrip", CadenaConexSucursal,
+                                                     New SqlParameter("@Buscar", "%" & txtBusqueda.Text & "%"))
+        End Sub
+
+        Private Sub txtBusqueda_TextChanged(sender As Object, e As EventArgs) Handles txtBusqueda.TextChanged
+            CargarProveedores()
+        End Sub
+
+        Private Sub txtBusqueda_KeyDown(sender As Object, e As KeyEventArgs) Handles txtBusqueda.KeyDown
+            If e.KeyCode = Keys.Enter Then
+                CargarProveedores()
+                e.Handled = True
+            End If
+        End Sub
+
+        ''' <summary>
+        ''' The supplier's documents of the chosen type, posted within the dates, whose number holds
+        ''' txtNroDocumento. With none, the edit fields are emptied, so btnGuardar finds no document.
+        ''' </summary>
+        Public Sub CargarDocumentos(ByVal codProv As String)
+            DataGridView1.DataSource = HacerQueryParam("SELECT * FROM " & vista & " WHERE CodProv=@CodProv AND TipoDoc=@TipoDoc AND NumeroD LIKE @NumeroD AND CAST(FechaE AS DATE) BETWEEN @Desde AND @Hasta ORDER BY FechaE", CadenaConexSucursal,
+                                                       New SqlParameter("@CodProv", codProv), New SqlParameter("@TipoDoc", cmbTipoDocumento.Text), New SqlParameter("@NumeroD", "%" & txtNroDocumento.Text & "%"),
+                                                       New SqlParameter("@Desde", dtpFechaInicial.Value.Date), New SqlParameter("@Hasta", dtpFechaFinal.Value.Date))
+            Dim hay As Boolean = DataGridView1.Rows.Count > 0
+            For Each boton As Button In botones
+                boton.Enabled = hay
+            Next
+            If Not hay Then
+                For Each caja As TextBox In grbEditar.Controls.OfType(Of TextBox)().Concat(forma.Controls.OfType(Of TextBox)())
+                    caja.Text = ""
+                Next
+            End If
+        End Sub
+
+        ''' <summary>The operation picked in frmBuscarOperaciones goes to codigo and nombre.</summary>
+        Public Sub BuscarOperacion(ByVal codigo As TextBox, ByVal nombre As TextBox)
+            Dim ofrmBuscarOperaciones As New frmBuscarOperaciones
+            ofrmBuscarOperaciones.ShowDialog()
+            If ofrmBuscarOperaciones.DialogResult = Windows.Forms.DialogResult.OK Then
+                codigo.Text = ofrmBuscarOperaciones.CodOperSearch
+                nombre.Text = ofrmBuscarOperaciones.OperacionSearch
+            End If
+        End Sub
+
+        ''' <summary>
+        ''' Runs escribir (the document's statements and its audit row) in one transaction on the branch
+        ''' database and tells whether document tipo was updated; then recargar shows the documents again.
+        ''' </summary>
+        Public Sub Modificar(ByVal tipo As String, ByVal escribir As Action(Of SqlConnection, SqlTransaction), ByVal recargar As Action)
+            Cursor.Current = Cursors.WaitCursor
+            Try
+                Using cn As New SqlConnection(CadenaConexSucursal)
+                    cn.Open()
+                    Using tr As SqlTransaction = cn.BeginTransaction()
+                        escribir(cn, tr)
+                        tr.Commit()
+                    End Using
+                End Using
+                MessageBox.Show("Documento " & tipo & " actualizado con exito", "SolreRel", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Catch ex As SqlException
+                MessageBox.Show("Error al actualizar el documento " & tipo & ": " & ex.Message, "SolreRel", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
+            recargar()
+            Cursor.Current = Cursors.Default
+        End Sub
+    End Class
+
+    ''' <summary>
     ''' Cambiar Códigos: in one transaction on the branch, every "TABLA.Columna" of tablas that holds
     ''' actual gets nuevo, and a DsAuditoria row records it under TOOLS / CAMBIAR CODIGOS / modulo.
     ''' </summary>

@@ -4,80 +4,23 @@ Partial Public Class frmEditSaComp
     Inherits Form
 
     ''' <summary>
-    ''' Opens with the branch list and nothing chosen. The document types are the TipoDoc names of
-    ''' the migration's view VW_ADM_SACOMP_DS, the ones btnGuardar knows.
+    ''' The branch, supplier and document look-ups (BusquedaDocumentos). The document types are the
+    ''' TipoDoc names of the migration's view VW_ADM_SACOMP_DS, the ones btnGuardar knows.
     ''' </summary>
+    Private busqueda As BusquedaDocumentos
+
     Private Sub frmEditSaComp_Load(sender As Object, e As EventArgs) Handles Me.Load
-        cmbEmpresa.DataSource = BaseDatos.HacerQuery("SELECT seq,sucursal FROM sucursales WHERE TipoConex='1' ORDER BY sucursal", CadenaConex)
-        cmbEmpresa.DisplayMember = "sucursal"
-        cmbEmpresa.ValueMember = "seq"
-        cmbEmpresa.SelectedValue = 0
-        cmbTipoDocumento.Items.AddRange(New Object() {"COTZ", "O/C", "N/E", "DEV N/E", "ESP"})
-        dgProveedor.AutoGenerateColumns = False
-        DataGridView1.AutoGenerateColumns = False
+        busqueda = New BusquedaDocumentos(Me, "VW_ADM_SACOMP_DS", {"COTZ", "O/C", "N/E", "DEV N/E", "ESP"}, cmbEmpresa, cmbTipoDocumento, txtBusqueda,
+                                          txtNroDocumento, dtpFechaInicial, dtpFechaFinal, dgProveedor, DataGridView1, grbEditar, {btnEditar, btnBorra, btnCambiarProv, btnImprimir})
     End Sub
 
     Private Sub btnCerrar_Click(sender As Object, e As EventArgs) Handles btnCerrar.Click
         Me.Close()
     End Sub
 
-    ''' <summary>The chosen branch becomes CadenaConexSucursal, where every later step works.</summary>
-    Private Sub cmbEmpresa_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cmbEmpresa.SelectionChangeCommitted
-        If cmbEmpresa.SelectedValue > 0 Then
-            ConfiguracionEmpresasBD(cmbEmpresa.SelectedValue)
-            If BaseDatos.ProbarConexion(CadenaConexSucursal) = False Then
-                MessageBox.Show("Problemas de Comunicación con la BD. Verifique en conexión.", "Informe de Sistemas", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Exit Sub
-            End If
-            cmbTipoDocumento.Enabled = True
-            dgProveedor.DataSource = Nothing
-            DataGridView1.DataSource = Nothing
-        End If
-    End Sub
-
-    Private Sub cmbTipoDocumento_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cmbTipoDocumento.SelectionChangeCommitted
-        txtBusqueda.Enabled = True
-        txtNroDocumento.Enabled = True
-        dtpFechaInicial.Enabled = True
-        dtpFechaFinal.Enabled = True
-        DataGridView1.Enabled = True
-        CargarProveedores()
-    End Sub
-
-    ''' <summary>Suppliers whose code or name holds the search text; entering one loads its documents.</summary>
-    Private Sub CargarProveedores()
-        dgProveedor.DataSource = HacerQueryParam("SELECT CodProv,Descrip FROM SAPROV WHERE CodProv LIKE @Buscar OR Descrip LIKE @Buscar ORDER BY Descrip", CadenaConexSucursal,
-                                                 New SqlParameter("@Buscar", "%" & txtBusqueda.Text & "%"))
-    End Sub
-
-    Private Sub txtBusqueda_TextChanged(sender As Object, e As EventArgs) Handles txtBusqueda.TextChanged
-        CargarProveedores()
-    End Sub
-
-    Private Sub txtBusqueda_KeyDown(sender As Object, e As KeyEventArgs) Handles txtBusqueda.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            CargarProveedores()
-            e.Handled = True
-        End If
-    End Sub
-
-    ''' <summary>
-    ''' The supplier's documents of the chosen type, posted within the dates, whose number holds
-    ''' txtNroDocumento. With none, the edit fields are emptied, so btnGuardar finds no document.
-    ''' </summary>
+    ''' <summary>The handlers here and btnGuardar (frmEditSaComp.2.vb) load the supplier's documents through this.</summary>
     Private Sub cargarDocumentos(ByVal codProv As String)
-        DataGridView1.DataSource = HacerQueryParam("SELECT * FROM VW_ADM_SACOMP_DS WHERE CodProv=@CodProv AND TipoDoc=@TipoDoc AND NumeroD LIKE @NumeroD AND CAST(FechaE AS DATE) BETWEEN @Desde AND @Hasta ORDER BY FechaE", CadenaConexSucursal,
-                                                   New SqlParameter("@CodProv", codProv), New SqlParameter("@TipoDoc", cmbTipoDocumento.Text), New SqlParameter("@NumeroD", "%" & txtNroDocumento.Text & "%"),
-                                                   New SqlParameter("@Desde", dtpFechaInicial.Value.Date), New SqlParameter("@Hasta", dtpFechaFinal.Value.Date))
-        Dim hay As Boolean = DataGridView1.Rows.Count > 0
-        For Each boton As Button In New Button() {btnEditar, btnBorra, btnCambiarProv, btnImprimir}
-            boton.Enabled = hay
-        Next
-        If Not hay Then
-            For Each caja As TextBox In grbEditar.Controls.OfType(Of TextBox)().Concat(Controls.OfType(Of TextBox)())
-                caja.Text = ""
-            Next
-        End If
+        busqueda.CargarDocumentos(codProv)
     End Sub
 
     Private Sub dgProveedor_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles dgProveedor.CellEnter
@@ -158,12 +101,7 @@ Partial Public Class frmEditSaComp
     End Sub
 
     Private Sub btnCodOper_Click(sender As Object, e As EventArgs) Handles btnCodOper.Click
-        Dim ofrmBuscarOperaciones As New frmBuscarOperaciones
-        ofrmBuscarOperaciones.ShowDialog()
-        If ofrmBuscarOperaciones.DialogResult = Windows.Forms.DialogResult.OK Then
-            txtCodOper.Text = ofrmBuscarOperaciones.CodOperSearch
-            txtOperacion.Text = ofrmBuscarOperaciones.OperacionSearch
-        End If
+        busqueda.BuscarOperacion(txtCodOper, txtOperacion)
     End Sub
 
     ''' <summary>Moves the document and its items to the supplier picked in frmBuscarProveedores.</summary>
@@ -189,30 +127,19 @@ Partial Public Class frmEditSaComp
 
     ''' <summary>
     ''' Runs the items statement, then the header statement, and writes the audit row, in one
-    ''' transaction on the branch database; then reloads the supplier's documents.
+    ''' transaction on the branch database (BusquedaDocumentos.Modificar); then reloads the
+    ''' supplier's documents.
     ''' </summary>
     Private Sub Modificar(ByVal sqlItems As String, ByVal sqlDocumento As String, ByVal caso As String, ByVal ParamArray extra() As SqlParameter)
-        Cursor.Current = Cursors.WaitCursor
         ' Each statement gets its own copies: a SqlParameter belongs to one command.
         Dim parametros = Function() New SqlParameter() {New SqlParameter("@CodProv", txtCodProv.Text), New SqlParameter("@NumeroD", txtNroDocAct.Text), New SqlParameter("@NroUnico", CInt(txtNroUnico.Text))}.Concat(extra.Select(Function(p) New SqlParameter(p.ParameterName, p.Value))).ToArray()
-        Try
-            Using cn As New SqlConnection(CadenaConexSucursal)
-                cn.Open()
-                Using tr As SqlTransaction = cn.BeginTransaction()
-                    NonQueryParam(sqlItems, cn, tr, parametros())
-                    NonQueryParam(sqlDocumento, cn, tr, parametros())
-                    NonQueryParam("INSERT INTO DsAuditoria (Usuario,Estacion,FechaCaso,Caso,NroDocument,NroDocAfect,FechaDoc,Modulo,Empresa) VALUES (@Usuario,@Estacion,GETDATE(),@Caso,@NroDocument,@NroDocument,@FechaDoc,'TOOLS / COMPRAS / DOCUMENTOS',@Empresa)", cn, tr,
-                                  New SqlParameter("@Usuario", CodUsuaLogin), New SqlParameter("@Estacion", strHost), New SqlParameter("@Caso", caso),
-                                  New SqlParameter("@NroDocument", txtNroDocAct.Text), New SqlParameter("@FechaDoc", dtpFechaDoc.Value), New SqlParameter("@Empresa", cmbEmpresa.Text))
-                    tr.Commit()
-                End Using
-            End Using
-            MessageBox.Show("Documento " & txtTipoDoc.Text & " actualizado con exito", "SolreRel", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        Catch ex As SqlException
-            MessageBox.Show("Error al actualizar el documento " & txtTipoDoc.Text & ": " & ex.Message, "SolreRel", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        End Try
-        dgProveedor_CellEnter(Me, Nothing)
-        Cursor.Current = Cursors.Default
+        busqueda.Modificar(txtTipoDoc.Text, Sub(cn, tr)
+                                                NonQueryParam(sqlItems, cn, tr, parametros())
+                                                NonQueryParam(sqlDocumento, cn, tr, parametros())
+                                                NonQueryParam("INSERT INTO DsAuditoria (Usuario,Estacion,FechaCaso,Caso,NroDocument,NroDocAfect,FechaDoc,Modulo,Empresa) VALUES (@Usuario,@Estacion,GETDATE(),@Caso,@NroDocument,@NroDocument,@FechaDoc,'TOOLS / COMPRAS / DOCUMENTOS',@Empresa)", cn, tr,
+                                                              New SqlParameter("@Usuario", CodUsuaLogin), New SqlParameter("@Estacion", strHost), New SqlParameter("@Caso", caso),
+                                                              New SqlParameter("@NroDocument", txtNroDocAct.Text), New SqlParameter("@FechaDoc", dtpFechaDoc.Value), New SqlParameter("@Empresa", cmbEmpresa.Text))
+                                            End Sub, Sub() dgProveedor_CellEnter(Me, Nothing))
     End Sub
 
     ''' <summary>The purchases report window (Informe_ComprasNotas) with this one document.</summary>

@@ -4,80 +4,23 @@ Partial Public Class frmEditSaacxp
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Opens with the branch list and nothing chosen. The document types are the TipoDoc names the
-    ''' migration's view VW_ADM_SAACXP_DS gives the payables.
+    ''' The branch, supplier and document look-ups (BusquedaDocumentos). The document types are the
+    ''' TipoDoc names the migration's view VW_ADM_SAACXP_DS gives the payables.
     ''' </summary>
+    Private busqueda As BusquedaDocumentos
+
     Private Sub frmEditSaacxp_Load(sender As Object, e As EventArgs) Handles Me.Load
-        cmbEmpresa.DataSource = BaseDatos.HacerQuery("SELECT seq,sucursal FROM sucursales WHERE TipoConex='1' ORDER BY sucursal", CadenaConex)
-        cmbEmpresa.DisplayMember = "sucursal"
-        cmbEmpresa.ValueMember = "seq"
-        cmbEmpresa.SelectedValue = 0
-        cmbTipoDocumento.Items.AddRange(New Object() {"FAC", "N/C", "N/D ADM", "N/D DEV", "AJU", "PAG", "ADE", "GIR", "CUO", "RetIVA", "RetISLR", "RetMun"})
-        dgProveedor.AutoGenerateColumns = False
-        DataGridView1.AutoGenerateColumns = False
+        busqueda = New BusquedaDocumentos(Me, "VW_ADM_SAACXP_DS", {"FAC", "N/C", "N/D ADM", "N/D DEV", "AJU", "PAG", "ADE", "GIR", "CUO", "RetIVA", "RetISLR", "RetMun"}, cmbEmpresa, cmbTipoDocumento, txtBusqueda,
+                                          txtNroDocumento, dtpFechaInicial, dtpFechaFinal, dgProveedor, DataGridView1, grbEditar, {btnEditar, btnBorra, btnCambiarProv, btnImprimir})
     End Sub
 
     Private Sub btnCerrar_Click(sender As Object, e As EventArgs) Handles btnCerrar.Click
         Me.Close()
     End Sub
 
-    ''' <summary>The chosen branch becomes CadenaConexSucursal, where every later step works.</summary>
-    Private Sub cmbEmpresa_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cmbEmpresa.SelectionChangeCommitted
-        If cmbEmpresa.SelectedValue > 0 Then
-            ConfiguracionEmpresasBD(cmbEmpresa.SelectedValue)
-            If BaseDatos.ProbarConexion(CadenaConexSucursal) = False Then
-                MessageBox.Show("Problemas de Comunicación con la BD. Verifique en conexión.", "Informe de Sistemas", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Exit Sub
-            End If
-            cmbTipoDocumento.Enabled = True
-            dgProveedor.DataSource = Nothing
-            DataGridView1.DataSource = Nothing
-        End If
-    End Sub
-
-    Private Sub cmbTipoDocumento_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cmbTipoDocumento.SelectionChangeCommitted
-        txtBusqueda.Enabled = True
-        txtNroDocumento.Enabled = True
-        dtpFechaInicial.Enabled = True
-        dtpFechaFinal.Enabled = True
-        DataGridView1.Enabled = True
-        CargarProveedores()
-    End Sub
-
-    ''' <summary>Suppliers whose code or name holds the search text; entering one loads its documents.</summary>
-    Private Sub CargarProveedores()
-        dgProveedor.DataSource = HacerQueryParam("SELECT CodProv,Descrip FROM SAPROV WHERE CodProv LIKE @Buscar OR Descrip LIKE @Buscar ORDER BY Descrip", CadenaConexSucursal,
-                                                 New SqlParameter("@Buscar", "%" & txtBusqueda.Text & "%"))
-    End Sub
-
-    Private Sub txtBusqueda_TextChanged(sender As Object, e As EventArgs) Handles txtBusqueda.TextChanged
-        CargarProveedores()
-    End Sub
-
-    Private Sub txtBusqueda_KeyDown(sender As Object, e As KeyEventArgs) Handles txtBusqueda.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            CargarProveedores()
-            e.Handled = True
-        End If
-    End Sub
-
-    ''' <summary>
-    ''' The supplier's payables of the chosen type, posted within the dates, whose number holds
-    ''' txtNroDocumento. With none, the edit fields are emptied, so btnGuardar finds no document.
-    ''' </summary>
+    ''' <summary>frmEditSaacxp.vb's handlers load the supplier's documents through this.</summary>
     Private Sub cargarDocumentos(ByVal codProv As String)
-        DataGridView1.DataSource = HacerQueryParam("SELECT * FROM VW_ADM_SAACXP_DS WHERE CodProv=@CodProv AND TipoDoc=@TipoDoc AND NumeroD LIKE @NumeroD AND CAST(FechaE AS DATE) BETWEEN @Desde AND @Hasta ORDER BY FechaE", CadenaConexSucursal,
-                                                   New SqlParameter("@CodProv", codProv), New SqlParameter("@TipoDoc", cmbTipoDocumento.Text), New SqlParameter("@NumeroD", "%" & txtNroDocumento.Text & "%"),
-                                                   New SqlParameter("@Desde", dtpFechaInicial.Value.Date), New SqlParameter("@Hasta", dtpFechaFinal.Value.Date))
-        Dim hay As Boolean = DataGridView1.Rows.Count > 0
-        For Each boton As Button In New Button() {btnEditar, btnBorra, btnCambiarProv, btnImprimir}
-            boton.Enabled = hay
-        Next
-        If Not hay Then
-            For Each caja As TextBox In grbEditar.Controls.OfType(Of TextBox)().Concat(Controls.OfType(Of TextBox)())
-                caja.Text = ""
-            Next
-        End If
+        busqueda.CargarDocumentos(codProv)
     End Sub
 
     Private Sub btnCodUsua_Click(sender As Object, e As EventArgs) Handles btnCodUsua.Click
@@ -90,12 +33,7 @@ Partial Public Class frmEditSaacxp
     End Sub
 
     Private Sub btnCodOper_Click(sender As Object, e As EventArgs) Handles btnCodOper.Click
-        Dim ofrmBuscarOperaciones As New frmBuscarOperaciones
-        ofrmBuscarOperaciones.ShowDialog()
-        If ofrmBuscarOperaciones.DialogResult = Windows.Forms.DialogResult.OK Then
-            txtCodOper.Text = ofrmBuscarOperaciones.CodOperSearch
-            txtOperacion.Text = ofrmBuscarOperaciones.OperacionSearch
-        End If
+        busqueda.BuscarOperacion(txtCodOper, txtOperacion)
     End Sub
 
     ''' <summary>
@@ -140,28 +78,16 @@ Partial Public Class frmEditSaacxp
 
     ''' <summary>
     ''' Runs the statement on the payable NroUnico and writes the audit row in one transaction on
-    ''' the branch database, then reloads the supplier's payables.
+    ''' the branch database (BusquedaDocumentos.Modificar), then reloads the supplier's payables.
     ''' </summary>
     Private Sub Modificar(ByVal sql As String, ByVal caso As String, ByVal ParamArray parametros() As SqlParameter)
-        Cursor.Current = Cursors.WaitCursor
-        Try
-            Using cn As New SqlConnection(CadenaConexSucursal)
-                cn.Open()
-                Using tr As SqlTransaction = cn.BeginTransaction()
-                    NonQueryParam(sql, cn, tr, parametros.Concat({New SqlParameter("@NroUnico", CInt(txtNroUnico.Text))}).ToArray())
-                    NonQueryParam("INSERT INTO DsAuditoria (Usuario,Estacion,FechaCaso,Caso,NroDocument,NroDocAfect,FechaDoc,Modulo,Empresa) VALUES (@Usuario,@Estacion,GETDATE(),@Caso,@NroDocument,@NroDocAfect,@FechaDoc,'TOOLS / COMPRAS / CXP',@Empresa)", cn, tr,
-                                  New SqlParameter("@Usuario", CodUsuaLogin), New SqlParameter("@Estacion", strHost), New SqlParameter("@Caso", caso),
-                                  New SqlParameter("@NroDocument", txtNroDocAct.Text), New SqlParameter("@NroDocAfect", txtNroDoc.Text),
-                                  New SqlParameter("@FechaDoc", dtpFechaDoc.Value), New SqlParameter("@Empresa", cmbEmpresa.Text))
-                    tr.Commit()
-                End Using
-            End Using
-            MessageBox.Show("Documento " & txtTipoDoc.Text & " actualizado con exito", "SolreRel", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        Catch ex As SqlException
-            MessageBox.Show("Error al actualizar el documento " & txtTipoDoc.Text & ": " & ex.Message, "SolreRel", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        End Try
-        dgProveedor_CellEnter(Me, Nothing)
-        Cursor.Current = Cursors.Default
+        busqueda.Modificar(txtTipoDoc.Text, Sub(cn, tr)
+                                                NonQueryParam(sql, cn, tr, parametros.Concat({New SqlParameter("@NroUnico", CInt(txtNroUnico.Text))}).ToArray())
+                                                NonQueryParam("INSERT INTO DsAuditoria (Usuario,Estacion,FechaCaso,Caso,NroDocument,NroDocAfect,FechaDoc,Modulo,Empresa) VALUES (@Usuario,@Estacion,GETDATE(),@Caso,@NroDocument,@NroDocAfect,@FechaDoc,'TOOLS / COMPRAS / CXP',@Empresa)", cn, tr,
+                                                              New SqlParameter("@Usuario", CodUsuaLogin), New SqlParameter("@Estacion", strHost), New SqlParameter("@Caso", caso),
+                                                              New SqlParameter("@NroDocument", txtNroDocAct.Text), New SqlParameter("@NroDocAfect", txtNroDoc.Text),
+                                                              New SqlParameter("@FechaDoc", dtpFechaDoc.Value), New SqlParameter("@Empresa", cmbEmpresa.Text))
+                                            End Sub, Sub() dgProveedor_CellEnter(Me, Nothing))
     End Sub
 
     ''' <summary>The payables report window (Informe_EstadoCxP) with this one document.</summary>
