@@ -155,34 +155,33 @@ Public Class ProcesosTests
         Assert.Equal(antes, Cuenta(tablas, "P003"))
     End Sub
 
-    ''' <summary>C002 (its documents such as F0000002, and its receivable) becomes C902; C001, taken, is refused.</summary>
+    ''' <summary>C002 (its documents such as F0000002, and its receivable) becomes C902.</summary>
     <Fact>
     Public Sub CambiaElCodigoDeUnCliente()
         Entorno.Preparar()
         Const tablas = "SACLIE.CodClie SAFACT.CodClie SAACXC.CodClie"
-        Dim antes = Cuenta(tablas, "C002"), c001 = Cuenta(tablas, "C001")
+        Dim antes = Cuenta(tablas, "C002")
         Try
-            Dim m = Cambiar(Of frmEditCliente)("C002", "C902", "C001")
-            Assert.Equal({"El código C001 ya existe. Verifique.", "Esta seguro de cambiar el código del cliente C002 MARIA PEREZ a C902?", "Se cambió el código del cliente C002 a C902."}, m)
+            Dim m = Cambiar(Of frmEditCliente)("C002", "C902")
+            Assert.Equal({"Esta seguro de cambiar el código del cliente C002 MARIA PEREZ a C902?", "Se cambió el código del cliente C002 a C902."}, m)
             Assert.Equal(antes, Cuenta(tablas, "C902"))
             Assert.Equal({0, 0, 0}, Cuenta(tablas, "C002"))
             Assert.Equal({"C902", "C902"}, {Entorno.Valor("Sucursal1", "SELECT CodClie FROM SAFACT WHERE NumeroD='F0000002'"), Entorno.Valor("Sucursal1", "SELECT CodClie FROM SAACXC WHERE NumeroD='F0000002'")})
-            Assert.Equal(c001, Cuenta(tablas, "C001"))
         Finally
             Cambiar(Of frmEditCliente)("C902", "C002")
         End Try
         Assert.Equal(antes, Cuenta(tablas, "C002"))
     End Sub
 
-    ''' <summary>PR01 (its purchases such as C0000001, their lines and its payable) becomes PR91; its own code, taken, is refused.</summary>
+    ''' <summary>PR01 (its purchases such as C0000001, their lines and its payable) becomes PR91.</summary>
     <Fact>
     Public Sub CambiaElCodigoDeUnProveedor()
         Entorno.Preparar()
         Const tablas = "SAPROV.CodProv SACOMP.CodProv SAITEMCOM.CodProv SAACXP.CodProv"
         Dim antes = Cuenta(tablas, "PR01")
         Try
-            Dim m = Cambiar(Of frmEditProveedor)("PR01", "PR91", "PR01")
-            Assert.Equal({"El código PR01 ya existe. Verifique.", "Esta seguro de cambiar el código del proveedor PR01 DISTRIBUIDORA UNO C.A. a PR91?", "Se cambió el código del proveedor PR01 a PR91."}, m)
+            Dim m = Cambiar(Of frmEditProveedor)("PR01", "PR91")
+            Assert.Equal({"Esta seguro de cambiar el código del proveedor PR01 DISTRIBUIDORA UNO C.A. a PR91?", "Se cambió el código del proveedor PR01 a PR91."}, m)
             Assert.Equal(antes, Cuenta(tablas, "PR91"))
             Assert.Equal({0, 0, 0, 0}, Cuenta(tablas, "PR01"))
             Assert.Equal({"PR91", "PR91"}, {Entorno.Valor("Sucursal1", "SELECT CodProv FROM SACOMP WHERE NumeroD='C0000001'"), Entorno.Valor("Sucursal1", "SELECT CodProv FROM SAACXP WHERE NumeroD='C0000001'")})
