@@ -53,22 +53,14 @@ Public Module BasesPg
         End SyncLock
     End Sub
 
-    Public Sub Borrar(nombre As String)
-        Using c = Mantenimiento(), cm As New NpgsqlCommand($"DROP DATABASE IF EXISTS ""{NombrePg(nombre)}"" WITH (FORCE)", c)
-            cm.ExecuteNonQuery()
-        End Using
-    End Sub
-
     ''' <summary>The stand-in's own objects: the case-insensitive collation for text columns, the bit
-    ''' domain, the text domain of variables (compared as text columns are), the spellings of names, SCOPE_IDENTITY and the queue of AFTER triggers.</summary>
+    ''' domain, the text domain of variables (compared as text columns are), the spellings of names and the queue of AFTER triggers.</summary>
     Private Const Preparacion As String = "
 CREATE COLLATION IF NOT EXISTS ci (provider = icu, locale = 'und-u-ks-level2', deterministic = false);
 CREATE DOMAIN tbit AS smallint;
 CREATE DOMAIN tci AS text COLLATE ci;
 CREATE TABLE ss_nombres (clave text PRIMARY KEY, nombre text NOT NULL);
 CREATE SEQUENCE ss_disparos;
-CREATE FUNCTION ss_lastval() RETURNS bigint LANGUAGE plpgsql AS $$
-BEGIN RETURN lastval(); EXCEPTION WHEN others THEN RETURN NULL; END $$;
 CREATE FUNCTION ss_disparo() RETURNS trigger LANGUAGE plpgsql AS $$
 DECLARE n bigint; activos text := coalesce(current_setting('ss.activos', true), '');
 BEGIN
@@ -77,8 +69,6 @@ BEGIN
   CREATE TEMP TABLE IF NOT EXISTS ss_cola(n bigint, nombre text, ins text, del text);
   IF TG_OP = 'INSERT' THEN
     EXECUTE format('CREATE TEMP TABLE ss_ins_%s AS SELECT * FROM ss_nuevas; CREATE TEMP TABLE ss_del_%s AS SELECT * FROM ss_nuevas WITH NO DATA', n, n);
-  ELSIF TG_OP = 'DELETE' THEN
-    EXECUTE format('CREATE TEMP TABLE ss_del_%s AS SELECT * FROM ss_viejas; CREATE TEMP TABLE ss_ins_%s AS SELECT * FROM ss_viejas WITH NO DATA', n, n);
   ELSE
     EXECUTE format('CREATE TEMP TABLE ss_ins_%s AS SELECT * FROM ss_nuevas; CREATE TEMP TABLE ss_del_%s AS SELECT * FROM ss_viejas', n, n);
   END IF;

@@ -96,22 +96,22 @@ Public Class Conexion
         If tamPaquete >= 512 AndAlso tamPaquete <= 32767 Then canal.TamPaquete = tamPaquete
         Dim w As New EscritorTds
         If Not String.Equals(usuario, Programa.Usuario, StringComparison.OrdinalIgnoreCase) OrElse clave <> Programa.Clave Then
-            w.Mensaje(True, 18456, 14, $"Login failed for user '{usuario}'.", "", 1)
+            w.Mensaje(18456, 14, $"Login failed for user '{usuario}'.", "", 1)
             w.Done(&HFD, 2, 0)
             canal.Enviar(4, w.ToArray())
             Return False
         End If
         Try
             If Not BasesPg.Existe(baseDatos) Then
-                w.Mensaje(True, 4060, 11, $"Cannot open database ""{baseDatos}"" requested by the login. The login failed.", "", 1)
-                w.Mensaje(True, 18456, 14, $"Login failed for user '{usuario}'.", "", 1)
+                w.Mensaje(4060, 11, $"Cannot open database ""{baseDatos}"" requested by the login. The login failed.", "", 1)
+                w.Mensaje(18456, 14, $"Login failed for user '{usuario}'.", "", 1)
                 w.Done(&HFD, 2, 0)
                 canal.Enviar(4, w.ToArray())
                 Return False
             End If
             sesion = New Sesion(canal, baseDatos)
         Catch ex As Exception
-            w.Mensaje(True, 4060, 11, $"Cannot open database ""{baseDatos}"": {ex.Message}", "", 1)
+            w.Mensaje(4060, 11, $"Cannot open database ""{baseDatos}"": {ex.Message}", "", 1)
             w.Done(&HFD, 2, 0)
             canal.Enviar(4, w.ToArray())
             Return False

@@ -22,11 +22,7 @@ Partial Public Class Sesion
             Case TypeOf st Is SetVariableStatement
                 Dim s = CType(st, SetVariableStatement)
                 Dim v = BuscarVar(s.Variable.Name, m)
-                Dim valor = Evaluar(s.Expression, m)
-                If s.AssignmentKind <> AssignmentKind.Equals Then
-                    valor = Evaluar(s.Expression, m, "@v_" & s.Variable.Name.Substring(1).ToLowerInvariant() & " " & Operador(s.AssignmentKind) & " ")
-                End If
-                v.Valor = Convertir(valor, v)
+                v.Valor = Convertir(Evaluar(s.Expression, m), v)
             Case TypeOf st Is IfStatement
                 Dim s = CType(st, IfStatement)
                 If Condicion(s.Predicate, m) Then
@@ -37,15 +33,8 @@ Partial Public Class Sesion
             Case TypeOf st Is WhileStatement
                 Dim s = CType(st, WhileStatement)
                 While Condicion(s.Predicate, m)
-                    Try
-                        Ejecutar(s.Statement, m)
-                    Catch ex As BreakExc
-                        Exit While
-                    Catch ex As ContinueExc
-                    End Try
+                    Ejecutar(s.Statement, m)
                 End While
-            Case TypeOf st Is BreakStatement : Throw New BreakExc
-            Case TypeOf st Is ContinueStatement : Throw New ContinueExc
             Case TypeOf st Is ReturnStatement
                 Dim s = CType(st, ReturnStatement)
                 Throw New RetornoExc With {.Valor = If(s.Expression Is Nothing, 0, CInt(Convertir(Evaluar(s.Expression, m), New Variable With {.Tipo = "int"})))}
@@ -60,12 +49,10 @@ Partial Public Class Sesion
                     m.ErrNum = ex.Numero : m.ErrMsg = ex.Message
                     EjecutarLista(s.CatchStatements.Statements, m)
                 End Try
-            Case TypeOf st Is PrintStatement
-                Salida.Mensaje(False, 0, 0, Convert.ToString(Evaluar(CType(st, PrintStatement).Expression, m)), "", 1)
             Case TypeOf st Is PredicateSetStatement
                 Dim s = CType(st, PredicateSetStatement)
                 If (s.Options And SetOptions.NoCount) <> 0 Then NoCount = s.IsOn
-            Case TypeOf st Is SetTransactionIsolationLevelStatement, TypeOf st Is SetIdentityInsertStatement, TypeOf st Is SetOnOffStatement
+            Case TypeOf st Is SetTransactionIsolationLevelStatement
             Case TypeOf st Is SetCommandStatement
                 For Each c In CType(st, SetCommandStatement).Commands
                     If TypeOf c Is GeneralSetCommand AndAlso CType(c, GeneralSetCommand).CommandType = GeneralSetCommandType.DateFormat Then
@@ -85,27 +72,10 @@ Partial Public Class Sesion
                 If TranCount = 0 Then Throw New ErrorSql(3903, "The ROLLBACK TRANSACTION request has no corresponding BEGIN TRANSACTION.")
                 TranCount = 0
                 Pgx("ROLLBACK") : EnvTransaccion(False, 10)
-            Case TypeOf st Is SaveTransactionStatement
-            Case TypeOf st Is UseStatement
-                Dim n = CType(st, UseStatement).DatabaseName.Value
-                If Not BasesPg.Existe(n) Then Throw New ErrorSql(911, $"Database '{n}' does not exist. Make sure that the name is entered correctly.")
-                Dim viejo = Base
-                Abrir(n)
-                Salida.EnvChange(1, n, viejo)
             Case TypeOf st Is CreateDatabaseStatement
                 Dim n = CType(st, CreateDatabaseStatement).DatabaseName.Value
                 If BasesPg.Existe(n) Then Throw New ErrorSql(1801, $"Database '{n}' already exists. Choose a different database name.")
                 BasesPg.Crear(n)
-            Case TypeOf st Is DropDatabaseStatement
-                Dim s = CType(st, DropDatabaseStatement)
-                For Each d In s.Databases
-                    If Not BasesPg.Existe(d.Value) Then
-                        If s.IsIfExists Then Continue For
-                        Throw New ErrorSql(3701, $"Cannot drop the database '{d.Value}', because it does not exist or you do not have permission.")
-                    End If
-                    If d.Value.Equals(Base, StringComparison.OrdinalIgnoreCase) Then Throw New ErrorSql(3702, $"Cannot drop database ""{d.Value}"" because it is currently in use.")
-                    BasesPg.Borrar(d.Value)
-                Next
             Case TypeOf st Is ExecuteStatement
                 EjecutarExec(CType(st, ExecuteStatement), m)
             Case TypeOf st Is DeclareCursorStatement
@@ -133,26 +103,12 @@ Partial Public Class Sesion
             Case TypeOf st Is CloseCursorStatement
             Case TypeOf st Is DeallocateCursorStatement
                 m.Cursores.Remove(CType(st, DeallocateCursorStatement).Cursor.Name.Value)
-            Case TypeOf st Is RaiseErrorStatement
-                Dim s = CType(st, RaiseErrorStatement)
-                Throw New ErrorSql(50000, Convert.ToString(Evaluar(s.FirstParameter, m)))
-            Case TypeOf st Is ThrowStatement
-                Dim s = CType(st, ThrowStatement)
-                If s.ErrorNumber Is Nothing Then Throw New ErrorSql(CInt(If(TypeOf m.ErrNum Is DBNull, 50000, m.ErrNum)), Convert.ToString(m.ErrMsg))
-                Throw New ErrorSql(CInt(Evaluar(s.ErrorNumber, m)), Convert.ToString(Evaluar(s.Message, m)))
             Case TypeOf st Is ProcedureStatementBody
                 GuardarProcedimiento(CType(st, ProcedureStatementBody))
                 Done(m, 0, 0)
             Case TypeOf st Is TriggerStatementBody
                 GuardarDisparador(CType(st, TriggerStatementBody))
                 Done(m, 0, 0)
-            Case TypeOf st Is DropProcedureStatement
-                Dim s = CType(st, DropProcedureStatement)
-                For Each o In s.Objects
-                    If Modificar("DELETE FROM sys.tsql_modules WHERE lower(name::text) = lower(@n) AND type = 'P'", o.BaseIdentifier.Value) = 0 AndAlso Not s.IsIfExists Then
-                        Throw New ErrorSql(3701, $"Cannot drop the procedure '{o.BaseIdentifier.Value}', because it does not exist or you do not have permission.", 11)
-                    End If
-                Next
             Case TypeOf st Is DropTriggerStatement
                 Dim s = CType(st, DropTriggerStatement)
                 For Each o In s.Objects
@@ -173,16 +129,6 @@ Partial Public Class Sesion
                 EjecutarSql(st, m)
         End Select
     End Sub
-
-    Private Shared Function Operador(k As AssignmentKind) As String
-        Select Case k
-            Case AssignmentKind.AddEquals : Return "+"
-            Case AssignmentKind.SubtractEquals : Return "-"
-            Case AssignmentKind.MultiplyEquals : Return "*"
-            Case AssignmentKind.DivideEquals : Return "/"
-            Case Else : Return "+"
-        End Select
-    End Function
 
     Private Sub EnvTransaccion(empieza As Boolean, Optional tipo As Integer = 8)
         If empieza Then
@@ -205,10 +151,9 @@ Partial Public Class Sesion
         Dim v As New Variable With {.Tipo = dt.Name.BaseIdentifier.Value.ToLowerInvariant()}
         Dim p = TryCast(dt, ParameterizedDataTypeReference)
         If p IsNot Nothing Then
-            If (v.Tipo = "decimal" OrElse v.Tipo = "numeric") Then v.Escala = If(p.Parameters.Count > 1, CInt(p.Parameters(1).Value), 0)
+            If v.Tipo = "decimal" Then v.Escala = If(p.Parameters.Count > 1, CInt(p.Parameters(1).Value), 0)
             If p.Parameters.Count > 0 AndAlso Not TypeOf p.Parameters(0) Is MaxLiteral AndAlso v.Tipo.Contains("char") Then v.Largo = CInt(p.Parameters(0).Value)
         End If
-        If v.Tipo = "money" Then v.Escala = 4
         Return v
     End Function
 
@@ -217,20 +162,16 @@ Partial Public Class Sesion
         Dim ci = Globalization.CultureInfo.InvariantCulture
         Try
             Select Case v.Tipo
-                Case "int", "integer" : Return CInt(Math.Truncate(Convert.ToDecimal(valor, ci)))
-                Case "bigint" : Return CLng(Math.Truncate(Convert.ToDecimal(valor, ci)))
-                Case "smallint", "tinyint" : Return CShort(Math.Truncate(Convert.ToDecimal(valor, ci)))
-                Case "bit" : Return CShort(If(TypeOf valor Is Boolean, If(CBool(valor), 1, 0), If(Convert.ToDecimal(valor, ci) <> 0, 1, 0)))
-                Case "decimal", "numeric", "money", "smallmoney", "dec"
+                Case "int" : Return CInt(Math.Truncate(Convert.ToDecimal(valor, ci)))
+                Case "smallint" : Return CShort(Math.Truncate(Convert.ToDecimal(valor, ci)))
+                Case "decimal"
                     Dim d = Convert.ToDecimal(valor, ci)
                     Return If(v.Escala >= 0, Math.Round(d, Math.Min(v.Escala, 28), MidpointRounding.AwayFromZero), d)
-                Case "float" : Return Convert.ToDouble(valor, ci)
-                Case "real" : Return Convert.ToSingle(valor, ci)
-                Case "varchar", "nvarchar", "char", "nchar", "text", "ntext", "sysname"
+                Case "varchar", "nvarchar", "sysname"
                     Dim s = If(TypeOf valor Is DateTime, CDate(valor).ToString("MMM d yyyy h:mmtt", ci), Convert.ToString(valor, ci))
                     If v.Largo > 0 AndAlso s.Length > v.Largo Then s = s.Substring(0, v.Largo)
                     Return s
-                Case "datetime", "datetime2", "smalldatetime", "date"
+                Case "datetime"
                     If TypeOf valor Is DateTime Then Return valor
                     Return DateTime.Parse(Convert.ToString(valor, ci), ci)
                 Case Else : Return valor
@@ -240,13 +181,13 @@ Partial Public Class Sesion
         End Try
     End Function
 
-    Private Function Evaluar(e As ScalarExpression, m As Marco, Optional prefijo As String = "") As Object
+    Private Function Evaluar(e As ScalarExpression, m As Marco) As Object
         If TypeOf e Is IntegerLiteral Then Return CInt(CType(e, IntegerLiteral).Value)
-        If TypeOf e Is StringLiteral AndAlso prefijo = "" Then Return CType(e, StringLiteral).Value
+        If TypeOf e Is StringLiteral Then Return CType(e, StringLiteral).Value
         If TypeOf e Is NullLiteral Then Return DBNull.Value
-        If TypeOf e Is VariableReference AndAlso prefijo = "" Then Return BuscarVar(CType(e, VariableReference).Name, m).Valor
+        If TypeOf e Is VariableReference Then Return BuscarVar(CType(e, VariableReference).Name, m).Valor
         Dim tr = NuevoTraductor(e, m)
-        Dim filas = Correr("SELECT " & prefijo & "(" & tr.Texto(e) & ")", tr, m, False)
+        Dim filas = Correr("SELECT (" & tr.Texto(e) & ")", tr, m, False)
         Return If(filas Is Nothing OrElse filas.Count = 0, DBNull.Value, filas(0)(0))
     End Function
 
@@ -273,7 +214,7 @@ Partial Public Class Sesion
     ' ---------- statements for PostgreSQL ----------
 
     Private Shared Function EsDml(st As TSqlStatement) As Boolean
-        Return TypeOf st Is InsertStatement OrElse TypeOf st Is UpdateStatement OrElse TypeOf st Is DeleteStatement OrElse TypeOf st Is MergeStatement
+        Return TypeOf st Is InsertStatement OrElse TypeOf st Is UpdateStatement OrElse TypeOf st Is DeleteStatement
     End Function
 
     Private Sub EjecutarSql(st As TSqlStatement, m As Marco)
@@ -292,7 +233,7 @@ Partial Public Class Sesion
             If abrir Then implicita = False : Pgx("COMMIT")
             If dml Then
                 Done(m, If(NoCount, 0, &H10), filasSt, If(TypeOf st Is InsertStatement, &HC3, If(TypeOf st Is DeleteStatement, &HC4, &HC5)))
-            ElseIf Not TypeOf st Is SelectStatement OrElse CType(st, SelectStatement).Into IsNot Nothing Then
+            ElseIf Not TypeOf st Is SelectStatement Then
                 EsquemaCambiado()
                 Done(m, 0, 0)
             End If
@@ -329,11 +270,6 @@ Partial Public Class Sesion
             Case TypeOf st Is ViewStatementBody
                 CrearVista(CType(st, ViewStatementBody), tr, m)
                 Return Nothing
-            Case TypeOf st Is CreateIndexStatement
-                Dim t = tr.Texto(st)
-                t = Text.RegularExpressions.Regex.Replace(t, "\bWITH\s*\([^)]*\)", "", Text.RegularExpressions.RegexOptions.IgnoreCase)
-                t = Text.RegularExpressions.Regex.Replace(t, "\bON\s+""?primary""?\s*;?\s*$", "", Text.RegularExpressions.RegexOptions.IgnoreCase)
-                Return t
             Case TypeOf st Is DropTableStatement
                 Return tr.Texto(st).TrimEnd(";"c, " "c) & " CASCADE"
             Case Else
@@ -345,9 +281,6 @@ Partial Public Class Sesion
         Dim q = st.QueryExpression
         While TypeOf q Is BinaryQueryExpression
             q = CType(q, BinaryQueryExpression).FirstQueryExpression
-        End While
-        While TypeOf q Is QueryParenthesisExpression
-            q = CType(q, QueryParenthesisExpression).QueryExpression
         End While
         Dim spec = TryCast(q, QuerySpecification)
         nombres = New Dictionary(Of String, String)
@@ -369,17 +302,9 @@ Partial Public Class Sesion
         End If
         Dim sb As New StringBuilder
         For i = st.FirstTokenIndex To st.LastTokenIndex
-            If st.Into IsNot Nothing AndAlso i >= st.Into.FirstTokenIndex - 2 AndAlso i <= st.Into.LastTokenIndex Then
-                If st.ScriptTokenStream(i).TokenType = TSqlTokenType.Into OrElse i >= st.Into.FirstTokenIndex Then Continue For
-            End If
             sb.Append(tr.Texto(i, i))
-            If st.Into Is Nothing AndAlso extra.ContainsKey(i) Then sb.Append(extra(i))
+            If extra.ContainsKey(i) Then sb.Append(extra(i))
         Next
-        If st.Into IsNot Nothing Then
-            Dim nombre = st.Into.BaseIdentifier.Value
-            RegistrarNombres(nombres.Values)
-            Return $"CREATE {If(nombre.StartsWith("#"), "TEMP ", "")}TABLE {Traductor.Nombre(nombre)} AS {sb}"
-        End If
         Return sb.ToString()
     End Function
 
@@ -402,7 +327,6 @@ Partial Public Class Sesion
                                                                  valores.Append($", ({valor}) AS ss_v{i}")
                                                                  valor = "ss_q.ss_v" & i
                                                              End If
-                                                             If a.AssignmentKind <> AssignmentKind.Equals Then valor = If(alias_ IsNot Nothing, "ss_u.", "") & col & " " & Operador(a.AssignmentKind) & " (" & valor & ")"
                                                              Return col & " = " & valor
                                                          End Function))
         If u.FromClause Is Nothing Then Return $"UPDATE {tr.Texto(u.Target)} SET {sets}{where}"
@@ -411,20 +335,14 @@ Partial Public Class Sesion
         Return $"UPDATE {tabla} AS ss_u SET {sets} FROM (SELECT {alias_}.ctid AS ss_ctid{valores} FROM {desde}{where}) AS ss_q WHERE ss_u.ctid = ss_q.ss_ctid"
     End Function
 
-    ''' <summary>DELETE t FROM t JOIN ...: as UPDATE above, the rows go by a query on that FROM alone.</summary>
+    ''' <summary>DELETE t WHERE ... and DELETE FROM t WHERE ..., both as DELETE FROM t WHERE ....</summary>
     Private Function SqlDelete(st As DeleteStatement, tr As Traductor) As String
         Dim d = st.DeleteSpecification
-        Dim destino = TryCast(d.Target, NamedTableReference)
         Dim where = If(d.WhereClause Is Nothing, "", " WHERE " & tr.Texto(d.WhereClause.SearchCondition))
-        If d.FromClause Is Nothing Then Return $"DELETE FROM {tr.Texto(d.Target)}{where}"
-        Dim tabla As String = Nothing, alias_ As String = Nothing
-        ResolverDestino(destino, d.FromClause, tr, tabla, alias_)
-        Dim desde = tr.Texto(d.FromClause.TableReferences(0).FirstTokenIndex, d.FromClause.LastTokenIndex)
-        If alias_ Is Nothing Then Return $"DELETE FROM {tr.Texto(d.Target)} USING {desde}{where}"
-        Return $"DELETE FROM {tabla} AS ss_u USING (SELECT {alias_}.ctid AS ss_ctid FROM {desde}{where}) AS ss_q WHERE ss_u.ctid = ss_q.ss_ctid"
+        Return $"DELETE FROM {tr.Texto(d.Target)}{where}"
     End Function
 
-    ''' <summary>Finds the table reference in FROM that the UPDATE/DELETE target names (by alias or table name).</summary>
+    ''' <summary>Finds the table reference in FROM that the UPDATE target names (by alias or table name).</summary>
     Private Sub ResolverDestino(destino As NamedTableReference, from As FromClause, tr As Traductor, ByRef tabla As String, ByRef alias_ As String)
         If destino Is Nothing Then Return
         Dim nombre = destino.SchemaObject.BaseIdentifier.Value
@@ -439,8 +357,6 @@ Partial Public Class Sesion
                      ElseIf TypeOf t Is JoinTableReference Then
                          buscar(CType(t, JoinTableReference).FirstTableReference)
                          buscar(CType(t, JoinTableReference).SecondTableReference)
-                     ElseIf TypeOf t Is JoinParenthesisTableReference Then
-                         buscar(CType(t, JoinParenthesisTableReference).Join)
                      End If
                  End Sub
         For Each t In from.TableReferences

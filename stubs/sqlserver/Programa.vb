@@ -17,8 +17,6 @@ Module Programa
             Select Case args(i)
                 Case "--run", "--db" : i += 1
                 Case "--port" : Puerto = CInt(args(i + 1))
-                Case "--pg" : CadenaPg = args(i + 1)
-                Case "--sql" : DirSql = args(i + 1)
             End Select
         Next
         Try

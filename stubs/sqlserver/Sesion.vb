@@ -20,7 +20,6 @@ End Class
 
 Public Class Cursor
     Public Consulta As SelectStatement
-    Public Tokens As IList(Of TSqlParserToken)
     Public Filas As List(Of Object())
     Public Pos As Integer
 End Class
@@ -38,10 +37,6 @@ End Class
 
 Friend Class RetornoExc : Inherits Exception
     Public Valor As Integer
-End Class
-Friend Class BreakExc : Inherits Exception
-End Class
-Friend Class ContinueExc : Inherits Exception
 End Class
 
 Partial Public Class Sesion
@@ -142,7 +137,6 @@ Partial Public Class Sesion
         canal.Enviar(4, b)
     End Sub
 
-    Private Shared ReadOnly Traza As Boolean = Environment.GetEnvironmentVariable("SOLREREL_SQL_TRACE") = "1"
     Private lineaActual As Integer = 1
     Private sentenciaActual As String = ""
     Private errores As List(Of (Integer, String))
@@ -164,7 +158,7 @@ Partial Public Class Sesion
     Private Sub Informar(ex As ErrorSql, m As Marco)
         errores?.Add((lineaActual, $"Msg {ex.Numero}: {ex.Message}"))
         If errores Is Nothing Then Console.Error.WriteLine($"[{Base}] Msg {ex.Numero}: {ex.Message}{vbLf}    in: {Left(sentenciaActual, 400)}")
-        Salida.Mensaje(True, ex.Numero, ex.Clase, ex.Message, "", lineaActual)
+        Salida.Mensaje(ex.Numero, ex.Clase, ex.Message, "", lineaActual)
         UltError = ex.Numero
         Done(New Marco With {.EnProc = m IsNot Nothing AndAlso m.EnProc}, 2, 0)
     End Sub
@@ -238,13 +232,10 @@ Partial Public Class Sesion
         End If
         Dim valor As Object = DBNull.Value, tipo = NpgsqlTypes.NpgsqlDbType.Integer
         Select Case nombre
-            Case "s_rowcount" : valor = CInt(Filas)
             Case "s_error" : valor = UltError
             Case "s_fetch_status" : valor = FetchStatus
-            Case "s_trancount" : valor = TranCount
             Case "s_error_number" : valor = m.ErrNum
             Case "s_error_message" : valor = m.ErrMsg : tipo = NpgsqlTypes.NpgsqlDbType.Text
-            Case "s_db_name" : valor = Base : tipo = NpgsqlTypes.NpgsqlDbType.Text
             Case Else : tipo = NpgsqlTypes.NpgsqlDbType.Unknown
         End Select
         Return New NpgsqlParameter(nombre, tipo) With {.Value = valor}
@@ -252,18 +243,14 @@ Partial Public Class Sesion
 
     Public Shared Function TipoNpgsql(tipo As String) As NpgsqlTypes.NpgsqlDbType
         Select Case tipo
-            Case "int", "integer" : Return NpgsqlTypes.NpgsqlDbType.Integer
+            Case "int" : Return NpgsqlTypes.NpgsqlDbType.Integer
             Case "bigint" : Return NpgsqlTypes.NpgsqlDbType.Bigint
             Case "smallint", "tinyint", "bit" : Return NpgsqlTypes.NpgsqlDbType.Smallint
-            Case "decimal", "numeric", "money", "smallmoney", "dec" : Return NpgsqlTypes.NpgsqlDbType.Numeric
+            Case "decimal" : Return NpgsqlTypes.NpgsqlDbType.Numeric
             Case "float" : Return NpgsqlTypes.NpgsqlDbType.Double
             Case "real" : Return NpgsqlTypes.NpgsqlDbType.Real
-            Case "varchar", "nvarchar", "char", "nchar", "text", "ntext", "sysname", "xml" : Return NpgsqlTypes.NpgsqlDbType.Text
-            Case "datetime", "datetime2", "smalldatetime" : Return NpgsqlTypes.NpgsqlDbType.Timestamp
-            Case "date" : Return NpgsqlTypes.NpgsqlDbType.Date
-            Case "time" : Return NpgsqlTypes.NpgsqlDbType.Time
-            Case "uniqueidentifier" : Return NpgsqlTypes.NpgsqlDbType.Uuid
-            Case "varbinary", "binary", "image" : Return NpgsqlTypes.NpgsqlDbType.Bytea
+            Case "varchar", "nvarchar", "sysname" : Return NpgsqlTypes.NpgsqlDbType.Text
+            Case "datetime" : Return NpgsqlTypes.NpgsqlDbType.Timestamp
             Case Else : Return NpgsqlTypes.NpgsqlDbType.Unknown
         End Select
     End Function
@@ -272,7 +259,6 @@ Partial Public Class Sesion
     ''' the last result set are returned. Errors come back as SQL Server errors.</summary>
     Private Function Correr(sql As String, tr As Traductor, m As Marco, enviar As Boolean, Optional nombres As Dictionary(Of String, String) = Nothing) As List(Of Object())
         Dim filasRes As List(Of Object()) = Nothing
-        If Traza Then Console.Error.WriteLine("PG> " & sql)
         Dim punto = EnTransaccion()
         If punto Then Pgx("SAVEPOINT ss_p")
         Try
@@ -424,16 +410,12 @@ Partial Public Class Sesion
                     End If
                 Case "integer" : c.Tipo = TipoTds.Entero : c.Largo = 4
                 Case "bigint" : c.Tipo = TipoTds.Entero : c.Largo = 8
-                Case "boolean" : c.Tipo = TipoTds.Bit : c.Largo = 1
                 Case "numeric"
                     c.Tipo = TipoTds.Decimal
                     If mods.Success Then c.Precision = CByte(Math.Min(38, CInt(mods.Groups(1).Value))) : c.Escala = CByte(If(mods.Groups(2).Success, CInt(mods.Groups(2).Value), 0)) Else c.Escala = 255
                 Case "double precision" : c.Tipo = TipoTds.Flotante : c.Largo = 8
-                Case "real" : c.Tipo = TipoTds.Flotante : c.Largo = 4
                 Case "timestamp without time zone", "timestamp with time zone" : c.Tipo = TipoTds.FechaHora
-                Case "date" : c.Tipo = TipoTds.Fecha
                 Case "bytea" : c.Tipo = TipoTds.Binario
-                Case "uuid" : c.Tipo = TipoTds.Guid
                 Case "character varying", "character"
                     c.Tipo = TipoTds.Texto
                     If mods.Success Then c.Largo = CInt(mods.Groups(1).Value)
@@ -450,7 +432,6 @@ Partial Public Class Sesion
             Case TipoTds.Texto
                 Dim v = rd.GetValue(i)
                 If TypeOf v Is String Then Return v
-                If TypeOf v Is TimeSpan Then Return CType(v, TimeSpan).ToString()
                 Return Convert.ToString(v, Globalization.CultureInfo.InvariantCulture)
             Case TipoTds.Decimal
                 Try
@@ -462,8 +443,6 @@ Partial Public Class Sesion
                 Dim v = rd.GetValue(i)
                 If TypeOf v Is DateTimeOffset Then Return CType(v, DateTimeOffset).LocalDateTime
                 Return CDate(v)
-            Case TipoTds.Fecha
-                Return rd.GetFieldValue(Of DateTime)(i)
             Case Else
                 Return rd.GetValue(i)
         End Select

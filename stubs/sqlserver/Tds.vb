@@ -9,9 +9,7 @@ Public Enum TipoTds
     [Decimal]   ' DECIMALN
     Texto       ' NVARCHAR(n) or NVARCHAR(MAX) (PLP)
     FechaHora   ' DATETIMN
-    Fecha       ' DATEN
     Binario     ' BIGVARBINARY
-    Guid        ' GUIDTYPE
 End Enum
 
 Public Class ColumnaTds
@@ -138,11 +136,12 @@ Public Class EscritorTds
                        End Sub)
     End Sub
 
-    Public Sub Mensaje(esError As Boolean, numero As Integer, clase As Integer, texto As String, proc As String, linea As Integer)
-        ConLargo(If(esError, &HAA, &HAB), Sub(t)
-                                              t.I32(numero) : t.Byte1(1) : t.Byte1(clase)
-                                              t.UsVarchar(texto) : t.BVarchar("SOLREREL-STANDIN") : t.BVarchar(proc) : t.I32(linea)
-                                          End Sub)
+    ''' <summary>ERROR token.</summary>
+    Public Sub Mensaje(numero As Integer, clase As Integer, texto As String, proc As String, linea As Integer)
+        ConLargo(&HAA, Sub(t)
+                           t.I32(numero) : t.Byte1(1) : t.Byte1(clase)
+                           t.UsVarchar(texto) : t.BVarchar("SOLREREL-STANDIN") : t.BVarchar(proc) : t.I32(linea)
+                       End Sub)
     End Sub
 
     ''' <summary>DONE (&HFD), DONEPROC (&HFE) or DONEINPROC (&HFF).</summary>
@@ -162,9 +161,7 @@ Public Class EscritorTds
             Case TipoTds.Decimal : Byte1(&H6A) : Byte1(17) : Byte1(c.Precision) : Byte1(c.Escala)
             Case TipoTds.Texto : Byte1(&HE7) : U16(If(c.Largo > 0 AndAlso c.Largo <= 4000, c.Largo * 2, &HFFFF)) : Bytes(Colacion)
             Case TipoTds.FechaHora : Byte1(&H6F) : Byte1(8)
-            Case TipoTds.Fecha : Byte1(&H28)
             Case TipoTds.Binario : Byte1(&HA5) : U16(If(c.Largo > 0 AndAlso c.Largo <= 8000, c.Largo, &HFFFF))
-            Case TipoTds.Guid : Byte1(&H24) : Byte1(16)
         End Select
     End Sub
 
@@ -184,11 +181,6 @@ Public Class EscritorTds
         Next
     End Sub
 
-    Public Sub ReturnValue(ordinal As Integer, nombre As String, c As ColumnaTds, v As Object)
-        Byte1(&HAC) : U16(ordinal) : BVarchar(nombre) : Byte1(1) : I32(0) : U16(&H9)
-        TipoInfo(c) : Valor(c, v)
-    End Sub
-
     Public Sub Valor(c As ColumnaTds, v As Object)
         Dim nulo = v Is Nothing OrElse TypeOf v Is DBNull
         Select Case c.Tipo
@@ -196,18 +188,16 @@ Public Class EscritorTds
                 If nulo Then Byte1(0) : Return
                 Byte1(c.Largo)
                 Select Case c.Largo
-                    Case 1 : Byte1(CInt(v))
                     Case 2 : w.Write(CShort(v))
                     Case 4 : w.Write(CInt(v))
                     Case Else : w.Write(CLng(v))
                 End Select
             Case TipoTds.Bit
                 If nulo Then Byte1(0) : Return
-                Byte1(1) : Byte1(If(ABool(v), 1, 0))
+                Byte1(1) : Byte1(If(Convert.ToDecimal(v) <> 0, 1, 0))
             Case TipoTds.Flotante
                 If nulo Then Byte1(0) : Return
-                Byte1(c.Largo)
-                If c.Largo = 4 Then w.Write(CSng(v)) Else w.Write(CDbl(v))
+                Byte1(8) : w.Write(CDbl(v))
             Case TipoTds.Decimal
                 If nulo Then Byte1(0) : Return
                 Dim d As Decimal = CDec(v)
@@ -234,10 +224,6 @@ Public Class EscritorTds
                 Dim tics = CLng(Math.Round((f - f.Date).TotalMilliseconds * 0.3))
                 If tics >= 25920000 Then tics = 25919999
                 Byte1(8) : I32(dias) : I32(CInt(tics))
-            Case TipoTds.Fecha
-                If nulo Then Byte1(0) : Return
-                Dim dias = CInt((CDate(v).Date - New DateTime(1, 1, 1)).TotalDays)
-                Byte1(3) : Byte1(dias And 255) : Byte1((dias >> 8) And 255) : Byte1((dias >> 16) And 255)
             Case TipoTds.Binario
                 Dim b = If(nulo, Nothing, CType(v, Byte()))
                 If c.Largo > 0 AndAlso c.Largo <= 8000 Then
@@ -246,9 +232,6 @@ Public Class EscritorTds
                 Else
                     Plp(b)
                 End If
-            Case TipoTds.Guid
-                If nulo Then Byte1(0) : Return
-                Byte1(16) : Bytes(CType(v, System.Guid).ToByteArray())
         End Select
     End Sub
 
@@ -258,11 +241,6 @@ Public Class EscritorTds
         If b.Length > 0 Then I32(b.Length) : Bytes(b)
         I32(0)
     End Sub
-
-    Public Shared Function ABool(v As Object) As Boolean
-        If TypeOf v Is Boolean Then Return CBool(v)
-        Return Convert.ToDecimal(v) <> 0
-    End Function
 
     Private Shared Function Escalar(d As Decimal, escala As Integer) As Numerics.BigInteger
         Dim r = Math.Round(d, Math.Min(escala, 28), MidpointRounding.AwayFromZero)

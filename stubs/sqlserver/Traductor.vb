@@ -131,8 +131,6 @@ Public Class Traductor
                 If ant >= 0 AndAlso (Tokens(ant).TokenType = TSqlTokenType.Identifier OrElse Tokens(ant).TokenType = TSqlTokenType.QuotedIdentifier) AndAlso
                    SinComillas(Tokens(ant).Text).Equals("dbo", StringComparison.OrdinalIgnoreCase) AndAlso Not reemplazo.ContainsKey(ant) Then Return ""
                 Return "."
-            Case TSqlTokenType.UnicodeStringLiteral
-                Return t.Text.Substring(1)
             Case TSqlTokenType.Variable
                 Return Variable(t.Text)
             Case TSqlTokenType.Clustered, TSqlTokenType.NonClustered
@@ -144,16 +142,9 @@ Public Class Traductor
 
     Private Function Variable(texto As String) As String
         If texto.StartsWith("@@") Then
-            Select Case texto.ToLowerInvariant()
-                Case "@@identity" : Return "ss_lastval()"
-                Case "@@spid" : Return "pg_backend_pid()"
-                Case "@@version" : Return "'Microsoft SQL Server 2019 (SolreRel stand-in on PostgreSQL)'"
-                Case "@@servername" : Return "'SOLREREL'"
-                Case Else
-                    Dim p = "s_" & texto.Substring(2).ToLowerInvariant()
-                    Parametros.Add(p)
-                    Return "@" & p
-            End Select
+            Dim p = "s_" & texto.Substring(2).ToLowerInvariant()
+            Parametros.Add(p)
+            Return "@" & p
         End If
         Dim n = "v_" & texto.Substring(1).ToLowerInvariant()
         Parametros.Add(n)
@@ -180,48 +171,27 @@ Public Class Traductor
         Dim col = If(columna, " COLLATE ci", "")
         Select Case nombre
             Case "int", "integer" : Return "integer"
-            Case "bigint" : Return "bigint"
-            Case "smallint", "tinyint" : Return "smallint"
             Case "bit" : Return "tbit"
-            Case "decimal", "numeric", "dec"
+            Case "decimal"
                 If ps.Count = 0 Then Return "numeric(18,0)"
                 Return $"numeric({ps(0)},{If(ps.Count > 1, ps(1), "0")})"
-            Case "money" : Return "numeric(19,4)"
-            Case "smallmoney" : Return "numeric(10,4)"
-            Case "float" : Return "double precision"
-            Case "real" : Return "real"
             Case "varchar", "nvarchar"
                 If ps.Count = 0 OrElse ps(0) = "max" Then Return "text" & col
                 Return $"varchar({ps(0)})" & col
-            Case "char", "nchar"
-                If ps.Count = 0 Then Return "char(1)" & col
-                Return $"char({ps(0)})" & col
-            Case "text", "ntext", "xml", "sql_variant" : Return "text" & col
-            Case "sysname" : Return "varchar(128)" & col
-            Case "datetime", "datetime2" : Return "timestamp(3)"
-            Case "smalldatetime" : Return "timestamp(0)"
-            Case "date" : Return "date"
-            Case "time" : Return "time"
-            Case "datetimeoffset" : Return "timestamptz"
-            Case "uniqueidentifier" : Return "uuid"
-            Case "image", "varbinary", "binary", "timestamp", "rowversion" : Return "bytea"
+            Case "datetime" : Return "timestamp(3)"
+            Case "image" : Return "bytea"
             Case Else : Return nombre
         End Select
     End Function
 
     Private Shared Function EsTipoTexto(dt As DataTypeReference) As Boolean
         Dim n = dt.Name.BaseIdentifier.Value.ToLowerInvariant()
-        Return {"varchar", "nvarchar", "char", "nchar", "text", "ntext", "sysname"}.Contains(n)
+        Return n = "varchar" OrElse n = "nvarchar"
     End Function
 
     ' ---------- edits found in the tree ----------
 
     Public Overrides Sub Visit(node As SqlDataTypeReference)
-        Borrar(node.FirstTokenIndex, node.LastTokenIndex)
-        Reemplazar(node.FirstTokenIndex, TipoPg(node))
-        Bloquear(node.FirstTokenIndex, node.LastTokenIndex)
-    End Sub
-    Public Overrides Sub Visit(node As UserDataTypeReference)
         Borrar(node.FirstTokenIndex, node.LastTokenIndex)
         Reemplazar(node.FirstTokenIndex, TipoPg(node))
         Bloquear(node.FirstTokenIndex, node.LastTokenIndex)
@@ -272,9 +242,8 @@ Public Class Traductor
 
     Public Overrides Sub Visit(node As FunctionCall)
         Dim n = node.FunctionName.Value.ToLowerInvariant()
-        Dim i = node.FunctionName.FirstTokenIndex
         Select Case n
-            Case "dateadd", "datediff", "datepart", "datename"
+            Case "datepart"
                 If node.Parameters.Count > 0 AndAlso Not TypeOf node.Parameters(0) Is StringLiteral AndAlso node.Parameters(0).FirstTokenIndex = node.Parameters(0).LastTokenIndex Then
                     Dim p = node.Parameters(0)
                     Borrar(p.FirstTokenIndex, p.LastTokenIndex)
@@ -283,27 +252,10 @@ Public Class Traductor
                 End If
             Case "replace"
                 If node.Parameters.Count > 0 Then Envolver(node.Parameters(0))
-            Case "charindex"
-                If node.Parameters.Count > 1 Then Envolver(node.Parameters(1))
-            Case "error_number", "error_message", "error_severity", "error_state", "error_line", "error_procedure"
+            Case "error_number", "error_message"
                 Borrar(node.FirstTokenIndex, node.LastTokenIndex)
                 Reemplazar(node.FirstTokenIndex, "@s_" & n)
                 Parametros.Add("s_" & n)
-            Case "scope_identity"
-                Borrar(node.FirstTokenIndex, node.LastTokenIndex)
-                Reemplazar(node.FirstTokenIndex, "ss_lastval()")
-            Case "newid" : Reemplazar(i, "gen_random_uuid")
-            Case "db_id"
-                If node.Parameters.Count = 1 Then
-                    Reemplazar(i, $"(SELECT oid::int FROM pg_catalog.pg_database WHERE datname = 'p{Puerto}_' || lower")
-                    Despues(node.LastTokenIndex, ")")
-                End If
-            Case "db_name"
-                If node.Parameters.Count = 0 Then
-                    Borrar(node.FirstTokenIndex, node.LastTokenIndex)
-                    Reemplazar(node.FirstTokenIndex, "@s_db_name")
-                    Parametros.Add("s_db_name")
-                End If
         End Select
     End Sub
 
@@ -342,9 +294,6 @@ Public Class Traductor
     End Sub
 
     Public Overrides Sub Visit(node As ConvertCall)
-        Convertir(node, node.DataType, node.Parameter, node.Style)
-    End Sub
-    Public Overrides Sub Visit(node As TryConvertCall)
         Convertir(node, node.DataType, node.Parameter, node.Style)
     End Sub
 
@@ -394,17 +343,5 @@ Public Class Traductor
                 End If
             Next
         Next
-    End Sub
-
-    Public Overrides Sub Visit(node As UnqualifiedJoin)
-        Dim i = node.FirstTableReference.LastTokenIndex + 1
-        Dim j = node.SecondTableReference.FirstTokenIndex - 1
-        Select Case node.UnqualifiedJoinType
-            Case UnqualifiedJoinType.CrossApply
-                Borrar(i, j) : Reemplazar(i, " CROSS JOIN LATERAL ")
-            Case UnqualifiedJoinType.OuterApply
-                Borrar(i, j) : Reemplazar(i, " LEFT JOIN LATERAL ")
-                Despues(node.SecondTableReference.LastTokenIndex, " ON TRUE")
-        End Select
     End Sub
 End Class
