@@ -375,7 +375,7 @@ Namespace DsDatosLocalTableAdapters
                 " SACLIE.Descrip AS Cliente, SAACXC.NumeroD, SAACXC.Factor, SAACXC.Monto, SAACXC." & _ 
                 "Saldo, SAACXC.MontoMEx, SAACXC.SaldoMEx"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            SAACXC INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         SACLIE ON SAC"& _ 
                 "LIE.CodClie = SAACXC.CodClie"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (SAACXC.TipoCxc = '10') AND (SAACXC.Saldo > 0) AN"& _ 
-                "D (SAACXC.CodClie = 'G-200003030')"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY FechaE"
+                "D (SAACXC.CodClie = 'G-200003030')"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY SAACXC.FechaE"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         
