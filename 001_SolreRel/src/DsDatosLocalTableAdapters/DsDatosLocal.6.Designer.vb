@@ -163,7 +163,7 @@ Namespace DsDatosLocalTableAdapters
             Me._commandCollection(0).CommandText = "SELECT        Format(FechaE, 'dd/MM/yy hh:mm:ss') + (CASE WHEN DATEPART(HH, Fech" & _
                 "aE) >= 12 THEN ' pm' ELSE ' am' END) AS FechaT, TipoFac, NumeroD, NumeroF, Numero" & _
                 "R, Descrip AS Cliente, Factor AS Tasa, " & vbCrLf & "                         TGravabl" & _
-                "e / Factor AS BaseImponibleUsd, MtoTax AS Impuesto, MtoTotal / Factor AS TotalUsd" & _
+                "e / Factor AS BaseImponibleUsd, MtoTax / Factor AS Impuesto, MtoTotal / Factor AS TotalUsd" & _
                 ", TExento AS ExentoBs, TGravable AS BaseImponibleBs, MtoTax AS ImpuestoBs, MtoTo" & _
                 "tal AS TotalBs" & vbCrLf & "FROM            SAFACT" & vbCrLf & "WHERE        (TipoFac" & _
                 " = 'S')" & vbCrLf & "ORDER BY FechaE"
