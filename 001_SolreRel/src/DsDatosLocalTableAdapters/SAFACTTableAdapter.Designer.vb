@@ -175,10 +175,10 @@ Namespace DsDatosLocalTableAdapters
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [SAFACT] ([TipoFac], [NumeroD], [NumeroF], [NumeroR], [Descrip], [Fac"& _ 
-                "tor], [MtoTax], [TExento], [TGravable], [MtoTax], [MtoTotal], [CodSucu]) VALUES ("& _ 
+                "tor], [MtoTax], [TExento], [TGravable], [MtoTotal], [CodSucu]) VALUES ("& _ 
                 "@TipoFac, @NumeroD, @NumeroF, @NumeroR, @Cliente, @Tasa, @Impuesto, @ExentoBs, @"& _ 
-                "BaseImponibleBs, @ImpuestoBs, @TotalBs, @CodSucu);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Format(FechaE, '"& _ 
-                "dd/MM/yy hh:mm:ss') + (CASE WHEN DATEPART(HH , FechaE) > 12 THEN ' pm' ELSE ' am'"& _ 
+                "BaseImponibleBs, @TotalBs, @CodSucu);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Format(FechaE, '"& _ 
+                "dd/MM/yy hh:mm:ss') + (CASE WHEN DATEPART(HH , FechaE) >= 12 THEN ' pm' ELSE ' am'"& _ 
                 " END) AS FechaT, TipoFac, NumeroD, NumeroF, NumeroR, Descrip AS Cliente, Factor "& _ 
                 "AS Tasa, TGravable / Factor AS BaseImponibleUsd, MtoTax AS Impuesto, MtoTotal / "& _ 
                 "Factor AS TotalUsd, TExento AS ExentoBs, TGravable AS BaseImponibleBs, MtoTax AS"& _ 
@@ -201,8 +201,8 @@ Namespace DsDatosLocalTableAdapters
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE [SAFACT] SET [TipoFac] = @TipoFac, [NumeroD] = @NumeroD, [NumeroF] = @Nume"& _ 
                 "roF, [NumeroR] = @NumeroR, [Descrip] = @Cliente, [Factor] = @Tasa, [MtoTax] = @I"& _ 
-                "mpuesto, [TExento] = @ExentoBs, [TGravable] = @BaseImponibleBs, [MtoTax] = @Impu"& _ 
-                "estoBs, [MtoTotal] = @TotalBs, [CodSucu] = @CodSucu WHERE (([TipoFac] = @Origina"& _ 
+                "mpuesto, [TExento] = @ExentoBs, [TGravable] = @BaseImponibleBs, "& _ 
+                "[MtoTotal] = @TotalBs, [CodSucu] = @CodSucu WHERE (([TipoFac] = @Origina"& _ 
                 "l_TipoFac) AND ([NumeroD] = @Original_NumeroD) AND ((@IsNull_NumeroF = 1 AND [Nu"& _ 
                 "meroF] IS NULL) OR ([NumeroF] = @Original_NumeroF)) AND ((@IsNull_NumeroR = 1 AN"& _ 
                 "D [NumeroR] IS NULL) OR ([NumeroR] = @Original_NumeroR)) AND ((@IsNull_Cliente ="& _ 
@@ -211,7 +211,7 @@ Namespace DsDatosLocalTableAdapters
                 "ntoBs) AND ([TGravable] = @Original_BaseImponibleBs) AND ([MtoTax] = @Original_I"& _ 
                 "mpuestoBs) AND ([MtoTotal] = @Original_TotalBs) AND ([CodSucu] = @Original_CodSu"& _ 
                 "cu));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Format(FechaE, 'dd/MM/yy hh:mm:ss') + (CASE WHEN DATEPART(H"& _ 
-                "H , FechaE) > 12 THEN ' pm' ELSE ' am' END) AS FechaT, TipoFac, NumeroD, NumeroF"& _ 
+                "H , FechaE) >= 12 THEN ' pm' ELSE ' am' END) AS FechaT, TipoFac, NumeroD, NumeroF"& _ 
                 ", NumeroR, Descrip AS Cliente, Factor AS Tasa, TGravable / Factor AS BaseImponib"& _ 
                 "leUsd, MtoTax AS Impuesto, MtoTotal / Factor AS TotalUsd, TExento AS ExentoBs, T"& _ 
                 "Gravable AS BaseImponibleBs, MtoTax AS ImpuestoBs, MtoTotal AS TotalBs, CodSucu "& _ 
@@ -260,7 +260,7 @@ Namespace DsDatosLocalTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT Format(FechaE, 'dd/MM/yy hh:mm:ss') + (CASE WHEN DATEPART(HH , FechaE) > 1"& _ 
+            Me._commandCollection(0).CommandText = "SELECT Format(FechaE, 'dd/MM/yy hh:mm:ss') + (CASE WHEN DATEPART(HH , FechaE) >= 1"& _ 
                 "2 THEN ' pm' ELSE ' am' END) AS FechaT, TipoFac, NumeroD, NumeroF, NumeroR, Desc"& _ 
                 "rip AS Cliente, Factor AS Tasa, TGravable / Factor AS BaseImponibleUsd, MtoTax A"& _ 
                 "S Impuesto, MtoTotal / Factor AS TotalUsd, TExento AS ExentoBs, TGravable AS Bas"& _ 
