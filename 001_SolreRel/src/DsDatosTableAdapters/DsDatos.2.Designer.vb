@@ -150,13 +150,13 @@ Namespace DsDatosTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT Format(SAFACT.FechaE,'dd/MM/yy hh:mm:ss') As FechaE, SAFACT.Descrip as Cl"& _ 
+            Me._commandCollection(0).CommandText = "SELECT Format(SAFACT.FechaE,'dd/MM/yy HH:mm:ss') As FechaE, SAFACT.Descrip as Cl"& _ 
                 "iente,SATAXVTA.TipoFac As Tipo,SATAXVTA.NumeroD,(SATAXVTA.Monto*SAFACT.Signo) As"& _ 
                 " MontoBs,SATAXVTA.MtoTax as Porcentaje,(SATAXVTA.TGravable*SAFACT.Signo) as BaseI"& _ 
                 "mponibleBs FROM SATAXVTA JOIN SAFACT ON (SAFACT.TipoFac=SATAXVTA.TipoFac AND SAF"& _ 
                 "ACT.NumeroD=SATAXVTA.NumeroD) WHERE SATAXVTA.CodTaxs='IGTF' AND SATAXVTA.TipoFac"& _ 
                 " IN ('A','B') AND cast(SAFACT.FechaE As Date) BETWEEN cast('2021-11-30 00:00:00'"& _ 
-                " As Date) AND cast('2021-11-30 23:59:59' As Date) ORDER BY FechaE ASC"
+                " As Date) AND cast('2021-11-30 23:59:59' As Date) ORDER BY SAFACT.FechaE ASC"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         
