@@ -196,7 +196,7 @@ Namespace DsDatosTableAdapters
                 " THEN 'Consumidor final' WHEN 2 THEN 'Exportacion' WHEN 3 THEN 'Interno' WHEN 4 T"& _ 
                 "HEN 'Contribuyente especial' END) AS DescrTipoClie, F.CodOper, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                 "& _ 
                 "        (CASE WHEN F.TipoFac = 'A' THEN 'FAC' ELSE (CASE IsNull"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                             ((SELECT  "& _ 
-                "      CORRELUNC"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                                 FROM            SACONF), 0) WHEN 1 THEN 'N/C' ELSE 'DEV' END"& _ 
+                "      CORRELUNC"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                                 FROM            SACONF WHERE (CodSucu = '00000')), 0) WHEN 1 THEN 'N/C' ELSE 'DEV' END"& _ 
                 ") END) AS TIPODOC, F.NumeroD AS NumeroDOC, F.NumeroR AS FactAfectada, F.NroCtrol,"& _ 
                 " F.Signo * ((F.Monto + F.Fletes) - (F.Descto1 + F.Descto2)) "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         AS TOTALVENTAS, F.Signo"& _ 
                 " * ((F.Monto + F.Fletes + F.MtoTax) - (F.Descto1 + F.Descto2)) AS TOTALVENTASCONI"& _ 
@@ -298,8 +298,7 @@ Namespace DsDatosTableAdapters
                 "ND) * Isnull"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                             ((SELECT        TOP 1 t .Monto"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"  "& _ 
                 "                               FROM            SATAXCXC T WITH (NOLOCK)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                                 WHER"& _ 
                 "E        t .codtaxs = 'IGTF' AND t .nroppal = f.nrounico), 0) ELSE 0 END) AS Expr"& _ 
-                "6, (CASE WHEN C.TipoCli <> 1 THEN (CASE WHEN f.TipoCxc IN ('10', '20') THEN 1 WHEN"& _ 
-                " f.TipoCxc IN ('31') "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         THEN - 1 WHEN f.TipoCxc IN ('81') THEN 0 END) * "& _ 
+                "6, (CASE WHEN C.TipoCli <> 1 THEN "& _ 
                 "Isnull"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                             ((SELECT        TOP 1 T .MtoTax"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"   "& _ 
                 "                              FROM            SATAXCXC T WITH (NOLOCK)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                                 WHER"& _ 
                 "E        t .codtaxs = 'IGTF' AND t .nroppal = f.nrounico), 0) ELSE 0 END) AS Expr"& _ 
@@ -312,8 +311,7 @@ Namespace DsDatosTableAdapters
                 "HEN 0 END) * Isnull"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                             ((SELECT        TOP 1 t .Monto"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                 "& _ 
                 "                FROM            SATAXCXC T WITH (NOLOCK)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                                 WHERE        t .cod"& _ 
                 "taxs = 'IGTF' AND t .nroppal = f.nrounico), 0) ELSE 0 END) AS Expr9, (CASE WHEN C"& _ 
-                ".tipocli = 1 THEN (CASE WHEN f.TipoCxc IN ('10', '20') THEN 1 WHEN f.TipoCxc IN ("& _ 
-                "'31') THEN - 1 WHEN f.TipoCxc IN ('81') "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         THEN 0 END) * Isnull"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"      "& _ 
+                ".tipocli = 1 THEN Isnull"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"      "& _ 
                 "                       ((SELECT        TOP 1 t .MtoTax"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                                 FROM            SATA"& _ 
                 "XCXC T WITH (NOLOCK)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                                 WHERE        t .codtaxs = 'IGTF' AND t .nro"& _ 
                 "ppal = f.nrounico), 0) ELSE 0 END) AS Expr10, (CASE WHEN C.tipocli <> 1 THEN (CAS"& _ 
@@ -326,8 +324,7 @@ Namespace DsDatosTableAdapters
                 "N ('81') THEN 0 END) * Isnull"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                             ((SELECT        TOP 1 t .Monto"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&" "& _ 
                 "                                FROM            SATAXCXC T WITH (NOLOCK)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                                 WH"& _ 
                 "ERE        t .codtaxs = 'IVA' AND t .nroppal = f.nrounico), 0) ELSE 0 END) AS Expr"& _ 
-                "12, (CASE WHEN C.TipoCli <> 1 THEN (CASE WHEN f.TipoCxc IN ('10', '20') THEN 1 WH"& _ 
-                "EN f.TipoCxc IN ('31') "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         THEN - 1 WHEN f.TipoCxc IN ('81') THEN 0 END) *"& _ 
+                "12, (CASE WHEN C.TipoCli <> 1 THEN"& _ 
                 " Isnull"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                             ((SELECT        TOP 1 T .MtoTax"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"   "& _ 
                 "                              FROM            SATAXCXC T WITH (NOLOCK)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                                 WHER"& _ 
                 "E        t .codtaxs = 'IVA' AND t .nroppal = f.nrounico), 0) ELSE 0 END) AS Expr1"& _ 
@@ -340,8 +337,7 @@ Namespace DsDatosTableAdapters
                 "EN 0 END) * Isnull"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                             ((SELECT        TOP 1 t .Monto"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                   "& _ 
                 "              FROM            SATAXCXC T WITH (NOLOCK)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                                 WHERE        t .cod"& _ 
                 "taxs = 'IVA' AND t .nroppal = f.nrounico), 0) ELSE 0 END) AS Expr15, (CASE WHEN C"& _ 
-                ".tipocli = 1 THEN (CASE WHEN f.TipoCxc IN ('10', '20') THEN 1 WHEN f.TipoCxc IN ("& _ 
-                "'31') THEN - 1 WHEN f.TipoCxc IN ('81') "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         THEN 0 END) * Isnull"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"      "& _ 
+                ".tipocli = 1 THEN Isnull"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"      "& _ 
                 "                       ((SELECT        TOP 1 t .MtoTax"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                                 FROM            SATA"& _ 
                 "XCXC T WITH (NOLOCK)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                                 WHERE        t .codtaxs = 'IVA' AND t .nro"& _ 
                 "ppal = f.nrounico), 0) ELSE 0 END) AS Expr16, F.RetenIVA * (CASE WHEN f.TipoCxc I"& _ 
