@@ -1068,6 +1068,7 @@ Module ModulePrincipal
             Case 31 : varValor = " " & varValor
             Case 32 : varValor = "" & varValor
         End Select
+        If Len(varValor) = 31 Then varValor = " " & varValor
         Return varValor
     End Function
 
@@ -1106,6 +1107,7 @@ Module ModulePrincipal
             Case 31 : varValor = varValor + " "
             Case 32 : varValor = "" & varValor
         End Select
+        If Len(varValor) = 31 Then varValor = varValor + " "
         Return varValor
     End Function
 
