@@ -168,7 +168,7 @@ Partial Public Class frmActualizarPrecios
                 ' An item type is required because it decides which query and which category type
                 ' (0 or 1) are used.
                 MessageBox.Show("Debe seleccionar Producto o Servicio. Verifique.", "Sistema", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                cmbEmpresa.Focus()
+                cmbTipo.Focus()
             End If 'Me.cmbTipo.SelectedValue > 0
         Else
             MessageBox.Show("Debe seleccionar una Empresa. Verifique.", "Sistema", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
