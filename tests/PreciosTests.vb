@@ -132,6 +132,25 @@ Public Class PreciosTests
     End Sub
 
     <Fact>
+    Public Sub ElBotonBcvGuardaUnaTasaDeMilOMas()
+        Opciones()
+        Dim tasas = Path.Combine(Entorno.DatosWeb(), "tasas.json")
+        File.WriteAllText(tasas, "{""USD"": 1234.5, ""EUR"": 1300.25}")
+        SolreRel.My.MySettings.Default("UrlTasaBcv") = "http://127.0.0.1:" & Entorno.PuertoWeb & "/getTasaBCVWs"
+        Dim mensajes = Entorno.Abrir(Of frmActualizarPrecios)(Sub(f)
+                                                                  Entorno.Elegir(f.cmbEmpresa, 1)
+                                                                  Entorno.Elegir(f.cmbTipo, 1)
+                                                                  f.btnConsultar.PerformClick()
+                                                                  f.cmdBcv.PerformClick()
+                                                              End Sub, DialogResult.No)
+        File.Delete(tasas)
+        Assert.StartsWith("Tasa actualizada con valores del BCV.", Assert.Single(mensajes))
+        Dim hoy = Entorno.Consultar("Sucursal1", "SELECT Usd,Eur FROM SolreRelTasas WHERE CAST(Fecha as Date) = CAST(GETDATE() As Date)")
+        Assert.Equal(1234.5, CDbl(Assert.Single(hoy.Rows.Cast(Of DataRow))("Usd")))
+        Assert.Equal(1300.25, CDbl(hoy.Rows(0)("Eur")))
+    End Sub
+
+    <Fact>
     Public Sub ElHistorialMuestraLasTasasDeLaSucursal()
         Opciones()
         Entorno.Ejecutar("Sucursal1", "INSERT INTO SolreRelTasas (Usd,Eur,Fecha) VALUES (39.5,42.1,'2024-12-31 09:00:00')")

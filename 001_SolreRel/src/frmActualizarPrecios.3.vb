@@ -100,15 +100,18 @@ Partial Public Class frmActualizarPrecios
             Dim request As WebRequest = WebRequest.Create(urlAddress)
             ' The system proxy is used, so the request follows the machine's proxy settings.
             request.Proxy = WebRequest.GetSystemWebProxy()
-            Dim dataStream As Stream = request.GetResponse().GetResponseStream()
-            Dim reader As StreamReader = New StreamReader(dataStream)
             Dim responseFromServer As String = ""
             Dim contador As Integer = 0
 
             ' Only the first line is read, so the whole JSON reply must arrive on one line.
             ' Otherwise parsing throws and ends in the catch below.
-            responseFromServer = reader.ReadLine
-            reader.Close()
+            Using response As WebResponse = request.GetResponse()
+                Using dataStream As Stream = response.GetResponseStream()
+                    Using reader As StreamReader = New StreamReader(dataStream)
+                        responseFromServer = reader.ReadLine
+                    End Using
+                End Using
+            End Using
 
 
             ' Holds the top-level property values in reply order. Index 0 is the status code, 1
@@ -185,9 +188,9 @@ Partial Public Class frmActualizarPrecios
                 ' inserted. The comma becomes a point for the SQL literal. For example, under a
                 ' comma-decimal culture 36,5 is formatted as "36,5000" and written as '36.5000'.
                 If dtEmpresa.Rows.Count > 0 Then
-                    NonQuery("UPDATE SolreRelTasas SET Usd='" & Replace(FormatNumber(TasaUSD, 4), ",", ".") & "', Eur='" & Replace(FormatNumber(TasaEUR, 4), ",", ".") & "', Fecha=GETDATE() WHERE CAST(Fecha as Date) = CAST(GETDATE() As Date) ", CadenaConexSucursal)
+                    NonQuery("UPDATE SolreRelTasas SET Usd='" & Replace(FormatNumber(TasaUSD, 4, , , TriState.False), ",", ".") & "', Eur='" & Replace(FormatNumber(TasaEUR, 4, , , TriState.False), ",", ".") & "', Fecha=GETDATE() WHERE CAST(Fecha as Date) = CAST(GETDATE() As Date) ", CadenaConexSucursal)
                 Else
-                    NonQuery("INSERT INTO SolreRelTasas (Usd,Eur,Fecha) VALUES ('" & Replace(FormatNumber(TasaUSD, 4), ",", ".") & "','" & Replace(FormatNumber(TasaEUR, 4), ",", ".") & "',GETDATE()) ", CadenaConexSucursal)
+                    NonQuery("INSERT INTO SolreRelTasas (Usd,Eur,Fecha) VALUES ('" & Replace(FormatNumber(TasaUSD, 4, , , TriState.False), ",", ".") & "','" & Replace(FormatNumber(TasaEUR, 4, , , TriState.False), ",", ".") & "',GETDATE()) ", CadenaConexSucursal)
                 End If
 
                 If MessageBox.Show("Tasa actualizada con valores del BCV. Desea Imprimir el Formato de la SUNDDE establecido en el Artículo 46 numeral 5 de la LEY ORGÁNICA DE PRECIOS JUSTOS? ", "SolreRel", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
@@ -201,9 +204,11 @@ Partial Public Class frmActualizarPrecios
                     Dim archivoRTM As String = directorioRTM & "formato_sundde_cry.rtm"
 
 
-                    ' The encrypted copy is rebuilt from the fixed template path before every
-                    ' decryption.
-                    Encryptor.EncryptFile("C:\VBNET\SolreRel\Reportes\rtm\formato_sundde.rtm", archivoRTM)
+                    ' The encrypted copy is rebuilt from the fixed template path, when that path
+                    ' exists, before every decryption.
+                    If System.IO.File.Exists("C:\VBNET\SolreRel\Reportes\rtm\formato_sundde.rtm") Then
+                        Encryptor.EncryptFile("C:\VBNET\SolreRel\Reportes\rtm\formato_sundde.rtm", archivoRTM)
+                    End If
                     Encryptor.DecryptFile(archivoRTM, archivoFinal)
                     Dim paramnameArrayDs2 As String = "'1'"
                     ImprimirRPT_Ds2(CadenaConexReportPpal, 3, archivoFinal, "Pantalla", 1, ":SUNDDE", paramnameArrayDs2, "=", "'Screen'")
