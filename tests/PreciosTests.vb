@@ -181,6 +181,23 @@ Public Class PreciosTests
     End Sub
 
     <Fact>
+    Public Sub ConLotesElLoteTomaLosPreciosNuevosYNoLosUnitariosSinMarcar()
+        Opciones()
+        Dim lote = Entorno.Consultar("Sucursal1", "SELECT Precio1,Precio2,Precio3,PrecioU1 FROM SALOTE WHERE CodProd='P003'").Rows(0)
+        Entorno.Ejecutar("Sucursal1", "UPDATE SAPROD_10 SET PvpdolarU1=5 WHERE CodProd='P003'")
+        Try
+            Actualizar("45", Sub(f) f.chkLotes.Checked = True)
+            Dim despues = Entorno.Consultar("Sucursal1", "SELECT Precio1,PrecioU1 FROM SALOTE WHERE CodProd='P003'").Rows(0)
+            Assert.Equal(Precio("P003", 1), CDbl(despues("Precio1")))
+            Assert.Equal(CDbl(lote("PrecioU1")), CDbl(despues("PrecioU1")))
+        Finally
+            Entorno.Ejecutar("Sucursal1", "UPDATE SAPROD_10 SET PvpdolarU1=0 WHERE CodProd='P003'")
+            Entorno.Ejecutar("Sucursal1", "UPDATE SALOTE SET Precio1=@Precio1, Precio2=@Precio2, Precio3=@Precio3, PrecioU1=@PrecioU1 WHERE CodProd='P003'",
+                             "@Precio1", lote("Precio1"), "@Precio2", lote("Precio2"), "@Precio3", lote("Precio3"), "@PrecioU1", lote("PrecioU1"))
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ConCuentasPorCobrarLaEsperaLasPasaALaNuevaTasa()
         Opciones("ActSAACXC", 1)
         Dim antes = Entorno.Consultar("Sucursal1", "SELECT Saldo,Factor FROM SAACXC WHERE NumeroD='F0000002'").Rows(0)

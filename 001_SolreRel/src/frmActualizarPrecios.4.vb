@@ -173,9 +173,9 @@ Partial Public Class frmActualizarPrecios
                             Dim ActlogLote As Integer = 0
 
                             ' A row is skipped, and not counted, when every one of these
-                            ' sources is zero or negative. Pcosto and the offer columns are
-                            ' not part of this test.
-                            If costoAnt > 0 Or PpRecio1I > 0 Or PpRecio2I > 0 Or PpRecio3I > 0 Or PPrecioU > 0 Or PPrecioU2 > 0 Or PPrecioU3 > 0 Or Precio1Ant > 0 Or Precio2Ant > 0 Or Precio3Ant > 0 Then
+                            ' sources is zero or negative. The offer columns are not part of
+                            ' this test.
+                            If costoAnt > 0 Or PpRecio1I > 0 Or PpRecio2I > 0 Or PpRecio3I > 0 Or PPrecioU > 0 Or PPrecioU2 > 0 Or PPrecioU3 > 0 Or Precio1Ant > 0 Or Precio2Ant > 0 Or Precio3Ant > 0 Or Pcosto > 0 Then
                                 ' cmbTipo 1 works on SAPROD and 2 on SASERV. Actlogda10 and
                                 ' Actlogspr pick which batched statement is built later.
                                 If cmbTipo.SelectedValue = 1 Then
@@ -380,7 +380,7 @@ Partial Public Class frmActualizarPrecios
                                             If ActSP_Chk = "0" Then
                                                 BaseDatos.NonQuery("UPDATE SAPROD SET PrecioU='" & Replace(PPrecioU, ",", ".") & "' WHERE CodProd='" & TextoSql(DataGridView1.Rows(i).Cells(0).Value) & "'  ", CadenaConexSucursal)
                                                 If chkLotes.Checked Then
-                                                    BaseDatos.NonQuery("UPDATE SALOTE SET PrecioU='" & Replace(PPrecioU, ",", ".") & "' WHERE CodProd='" & TextoSql(DataGridView1.Rows(i).Cells(0).Value) & "' ", CadenaConexSucursal)
+                                                    BaseDatos.NonQuery("UPDATE SALOTE SET PrecioU1='" & Replace(PPrecioU, ",", ".") & "' WHERE CodProd='" & TextoSql(DataGridView1.Rows(i).Cells(0).Value) & "' ", CadenaConexSucursal)
                                                 End If
                                             End If
                                         End If
@@ -693,7 +693,7 @@ Partial Public Class frmActualizarPrecios
                                         ' Lot fragments go to a separate SALOTE statement, so
                                         ' they track their own comma in Cadcoma2.
                                         If ActlogLote = 1 Then
-                                            If PPrecioU > 0 Then
+                                            If ActlogPrecioU = 1 And PPrecioU > 0 Then
                                                 CadPrecioUL1 = Cadcoma2 & " PrecioU1 = '" & Replace(PPrecioU, ",", ".") & "'"
                                                 Cadcoma2 = ","
 
@@ -701,25 +701,39 @@ Partial Public Class frmActualizarPrecios
                                                 CadPrecioUL1 = ""
                                             End If
 
-                                            If PPrecioU2 > 0 Then
+                                            If ActlogPrecioU2 = 1 And PPrecioU2 > 0 Then
                                                 CadPrecioUL2 = Cadcoma2 & " PrecioU2 = '" & Replace(PPrecioU2, ",", ".") & "'"
                                                 Cadcoma2 = ","
                                             Else
                                                 CadPrecioUL2 = ""
                                             End If
 
-                                            If PPrecioU3 > 0 Then
+                                            If ActlogPrecioU3 = 1 And PPrecioU3 > 0 Then
                                                 CadpPrecioUL3 = Cadcoma2 & " PrecioU3 = '" & Replace(PPrecioU3, ",", ".") & "'"
                                                 Cadcoma2 = ","
                                             Else
                                                 CadpPrecioUL3 = ""
                                             End If
 
+                                            Dim CadPreciosL As String = ""
+                                            If Actlogda10 = 1 And ActlogPrecio1Act = 1 And Precio1Act > 0 Then
+                                                CadPreciosL = CadPreciosL & Cadcoma2 & " Precio1 = '" & Replace(Precio1Act, ",", ".") & "'"
+                                                Cadcoma2 = ","
+                                            End If
+                                            If Actlogda10 = 1 And ActlogPrecio2Act = 1 And Precio2Act > 0 Then
+                                                CadPreciosL = CadPreciosL & Cadcoma2 & " Precio2 = '" & Replace(Precio2Act, ",", ".") & "'"
+                                                Cadcoma2 = ","
+                                            End If
+                                            If Actlogda10 = 1 And ActlogPrecio3Act = 1 And Precio3Act > 0 Then
+                                                CadPreciosL = CadPreciosL & Cadcoma2 & " Precio3 = '" & Replace(Precio3Act, ",", ".") & "'"
+                                                Cadcoma2 = ","
+                                            End If
+
                                             ' The statement is built only when there is at least
                                             ' one fragment, so an empty SET is never produced.
-                                            If CadPrecioUL1 <> "" Or CadPrecioUL2 <> "" Or CadpPrecioUL3 <> "" Then
+                                            If CadPrecioUL1 <> "" Or CadPrecioUL2 <> "" Or CadpPrecioUL3 <> "" Or CadPreciosL <> "" Then
 
-                                                upoliquidolote = "UPDATE SALOTE SET " & CadPrecioUL1 & CadPrecioUL2 & CadpPrecioUL3 & "  WHERE CodProd = '" & TextoSql(DataGridView1.Rows(i).Cells(0).Value) & "' ;"
+                                                upoliquidolote = "UPDATE SALOTE SET " & CadPrecioUL1 & CadPrecioUL2 & CadpPrecioUL3 & CadPreciosL & "  WHERE CodProd = '" & TextoSql(DataGridView1.Rows(i).Cells(0).Value) & "' ;"
 
                                             End If
                                         End If
@@ -859,7 +873,11 @@ Partial Public Class frmActualizarPrecios
 
                                     ' This runs for every row that reaches this branch, even
                                     ' when no price was written, and the row is counted.
-                                    BaseDatos.NonQuery("UPDATE SAPROD_10 SET Dolar= '" & Replace(factor, ",", ".") & "', Fecha=GETDATE(), CodUsua = '" & TextoSql(UsuarioSaint) & "'   WHERE CodProd = '" & TextoSql(DataGridView1.Rows(i).Cells(0).Value) & "' ", CadenaConexSucursal)
+                                    If cmbTipo.SelectedValue = 1 Then
+                                        BaseDatos.NonQuery("UPDATE SAPROD_10 SET Dolar= '" & Replace(factor, ",", ".") & "', Fecha=GETDATE(), CodUsua = '" & TextoSql(UsuarioSaint) & "'   WHERE CodProd = '" & TextoSql(DataGridView1.Rows(i).Cells(0).Value) & "' ", CadenaConexSucursal)
+                                    Else
+                                        BaseDatos.NonQuery("UPDATE SASERV_10 SET Dolar= '" & Replace(factor, ",", ".") & "', Fecha=GETDATE(), CodUsua = '" & TextoSql(UsuarioSaint) & "'   WHERE CodServ = '" & TextoSql(DataGridView1.Rows(i).Cells(0).Value) & "' ", CadenaConexSucursal)
+                                    End If
                                     ActLog = ActLog + 1
 
                                 End If
