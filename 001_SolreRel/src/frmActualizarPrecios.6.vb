@@ -174,7 +174,7 @@ Partial Public Class frmActualizarPrecios
                 Cursor.Current = Cursors.Default
             Else
                 MessageBox.Show("Debe seleccionar Producto o Servicio. Verifique.", "Sistema", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                cmbEmpresa.Focus()
+                cmbTipo.Focus()
                 Exit Sub
             End If
         Else
