@@ -68,7 +68,7 @@ Partial Public Class frmActualizarPrecios
                     Dim bnd_incluyelotes As Integer = 0
 
                     ' Aqui se hace la actualizacion por SKU, por cada linea del grid que esté marcada
-                    If Ctx.Frm.CostoDolar > 0 Or Ctx.Frm.Precio1Dolar > 0 Or Ctx.Frm.Precio2Dolar > 0 Or Ctx.Frm.Precio3Dolar > 0 Or Ctx.Frm.PrecioU1 > 0 Or Ctx.Frm.PrecioU2 > 0 Or Ctx.Frm.PrecioU3 > 0 Or Ctx.Frm.Precio1Base > 0 Or Ctx.Frm.Precio2Base > 0 Or Ctx.Frm.Precio3Base > 0 Then
+                    If Ctx.Frm.CostoDolar > 0 Or Ctx.Frm.Precio1Dolar > 0 Or Ctx.Frm.Precio2Dolar > 0 Or Ctx.Frm.Precio3Dolar > 0 Or Ctx.Frm.PrecioU1 > 0 Or Ctx.Frm.PrecioU2 > 0 Or Ctx.Frm.PrecioU3 > 0 Or Ctx.Frm.Precio1Base > 0 Or Ctx.Frm.Precio2Base > 0 Or Ctx.Frm.Precio3Base > 0 Or Ctx.Frm.CostoBase > 0 Then
                         If TipoActualizacion = 1 Then
                             bndp = 1
                             bnds = 0
@@ -79,6 +79,7 @@ Partial Public Class frmActualizarPrecios
                         End If
                         If Ctx.Frm.frmA.chkLotes.Checked = True Then bnd_incluyelotes = 1
                         If SiglasIsoBase = "VES" Then
+                            Ctx.Frm.CostoCalc = 0 : Ctx.Frm.Precio1Calc = 0 : Ctx.Frm.Precio2Calc = 0 : Ctx.Frm.Precio3Calc = 0
                             If var_chkCostos = True Or var_chkCostoPro = True Or var_chkCostoAnt = True Then
                                 If Ctx.Frm.CostoDolar > 0 Then
                                     If BDIvaCosto = "1" Then ' Si los costos de la base de datos están grabados con iva incluido
@@ -90,7 +91,7 @@ Partial Public Class frmActualizarPrecios
                                     Else
                                         Ctx.Frm.CostoCalc = Ctx.Frm.CostoDolar * Ctx.Frm.Tasa
                                     End If
-                                    bndCosto = 1
+                                    If var_chkCostos = True Then bndCosto = 1
                                     Ctx.Frm.CostoCalc = FormatNumber(Ctx.Frm.CostoCalc, FormatoNumerico, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
                                 End If
                             End If
@@ -490,7 +491,7 @@ Partial Public Class frmActualizarPrecios
                                         VarSTLItemPLC = ""
                                     End If
 
-                                    If Ctx.Frm.PrecioU1 > 0 Then
+                                    If bndU1 = 1 And Ctx.Frm.PrecioU1 > 0 Then
                                         VarSTLItemPlu = sepLote & " PrecioU1 = '" & Replace(CStr(Ctx.Frm.PrecioU1), ",", ".") & "'"
                                         sepLote = ","
                                     Else
@@ -518,14 +519,14 @@ Partial Public Class frmActualizarPrecios
                                         VarSTLItemPLU3 = ""
                                     End If
 
-                                    If Ctx.Frm.PrecioU2 > 0 Then
+                                    If bndU2 = 1 And Ctx.Frm.PrecioU2 > 0 Then
                                         VarSTLItemPLU4 = sepLote & " PrecioU2 = '" & Replace(CStr(Ctx.Frm.PrecioU2), ",", ".") & "'"
                                         sepLote = ","
                                     Else
                                         VarSTLItemPLU4 = ""
                                     End If
 
-                                    If Ctx.Frm.PrecioU3 > 0 Then
+                                    If bndU3 = 1 And Ctx.Frm.PrecioU3 > 0 Then
                                         VarSTLItemPLU5 = sepLote & " PrecioU3 = '" & Replace(CStr(Ctx.Frm.PrecioU3), ",", ".") & "'"
                                         sepLote = ","
                                     Else
@@ -662,7 +663,11 @@ Partial Public Class frmActualizarPrecios
                                 End If
                             End If
 
-                            NonQuery("UPDATE SAPROD_10 SET Dolar= '" & Replace(CStr(Ctx.Frm.Tasa), ",", ".") & "', Fecha=GETDATE(), CodUsua = '" & TextoSql(UsuarioSaint) & "'   WHERE CodProd = '" & TextoSql(Ctx.Frm.frmA.DataGridView1.Rows(i).Cells(0).Value) & "' ", CadenaConexSucursal)
+                            If Ctx.Frm.frmA.cmbTipo.SelectedValue = 1 Then
+                                NonQuery("UPDATE SAPROD_10 SET Dolar= '" & Replace(CStr(Ctx.Frm.Tasa), ",", ".") & "', Fecha=GETDATE(), CodUsua = '" & TextoSql(UsuarioSaint) & "'   WHERE CodProd = '" & TextoSql(Ctx.Frm.frmA.DataGridView1.Rows(i).Cells(0).Value) & "' ", CadenaConexSucursal)
+                            Else
+                                NonQuery("UPDATE SASERV_10 SET Dolar= '" & Replace(CStr(Ctx.Frm.Tasa), ",", ".") & "', Fecha=GETDATE(), CodUsua = '" & TextoSql(UsuarioSaint) & "'   WHERE CodServ = '" & TextoSql(Ctx.Frm.frmA.DataGridView1.Rows(i).Cells(0).Value) & "' ", CadenaConexSucursal)
+                            End If
                             Ctx.Frm.Contador = Ctx.Frm.Contador + 1
                         End If
                     End If
