@@ -121,6 +121,27 @@ Public Class FichasTests
     End Sub
 
     <Fact>
+    Public Sub CargaMasivaDeServiciosSinDepositoLosCrea()
+        Entorno.Preparar()
+        Dim r = Hoja("servicios", 20, Producto("HS001", "IVA", 2, 3))
+        Try
+            Dim mensajes = Entorno.Abrir(Of frmCargaMasiva)(Sub(f)
+                                                                Entorno.Elegir(f.cmbEmpresa, 2)
+                                                                f.cmbTipo.SelectedValue = 2
+                                                                ElegirArchivo(r)
+                                                                f.btnBuscarArchivo.PerformClick()
+                                                                f.btnProcesar.PerformClick()
+                                                            End Sub)
+            Assert.Contains("Total Procesados: 1 de 1", mensajes)
+            Assert.Equal(115.5D, CDec(Entorno.Valor("Sucursal2", "SELECT Precio1 FROM SASERV WHERE CodServ='HS001'")))
+        Finally
+            For Each tabla In {"SATAXSRV", "SASERV_10", "SASERV"}
+                Entorno.Ejecutar("Sucursal2", "DELETE FROM " & tabla & " WHERE CodServ LIKE 'HS%'")
+            Next
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub CargaMasivaRechazaUnaHojaSinSusColumnas()
         Entorno.Preparar()
         Dim c = Cargar(2, Hoja("corta", 5, {"HJ020", "REF", 1, "CORTA", ""}), procesar:=False)

@@ -61,7 +61,7 @@ Partial Public Class frmCargaMasiva
                 Dim CodTaxs As String = ""
                 Dim Refere As String = ""
                 Dim Instancia As Integer = 0
-                Dim CodUbic As String = cmbDeposito.SelectedValue.ToString
+                Dim CodUbic As String = Convert.ToString(cmbDeposito.SelectedValue)
                 Dim Descrip1 As String = ""
                 Dim Descrip2 As String = ""
                 Dim Descrip3 As String = ""
@@ -352,7 +352,7 @@ Partial Public Class frmCargaMasiva
                             If versionSaintSuc < 9070205 Then
                                 BaseDatos.NonQuery("UPDATE SAPROD SET Descrip='" & Descrip1 & "',Descrip2='" & Descrip2 & "', Descrip3='" & Descrip3 & "',CodInst='" & Instancia & "',Precio1='" & Replace(PrecioBs1, ",", ".") & "' ,Precio2='" & Replace(PrecioBs2, ",", ".") & "',Precio3='" & Replace(PrecioBs3, ",", ".") & "',PrecioU='" & Replace(PrecioUBs1, ",", ".") & "',PrecioU2='" & Replace(PrecioUBs2, ",", ".") & "',PrecioU3='" & Replace(PrecioUBs3, ",", ".") & "',CostAct='" & Replace(CostoBs, ",", ".") & "' WHERE CodProd = '" & CodProd & "' ", CadenaConexSucursal)
                             Else
-                                BaseDatos.NonQuery("UPDATE SAPROD SET Descrip='" & Descrip1 & "',Descrip2='" & Descrip2 & "', Descrip3='" & Descrip3 & "',CodInst='" & Instancia & "',Precio1='" & Replace(PrecioBs1, ",", ".") & "' ,Precio2='" & Replace(PrecioBs2, ",", ".") & "',Precio3='" & Replace(PrecioBs3, ",", ".") & "',PrecioU='" & Replace(PrecioUBs1, ",", ".") & "',PrecioU2='" & Replace(PrecioUBs2, ",", ".") & "',PrecioU3='" & Replace(PrecioUBs3, ",", ".") & "',CostAct='" & Replace(CostoBs, ",", ".") & "',PrecioI1 = '" & Replace(Precio1, ",", ".") & "',PrecioI2 = '" & Replace(Precio2, ",", ".") & "',PrecioI3 = '" & Replace(Precio3, ",", ".") & "'  WHERE CodProd = '" & CodProd & "' ", CadenaConexSucursal)
+                                BaseDatos.NonQuery("UPDATE SAPROD SET Descrip='" & Descrip1 & "',Descrip2='" & Descrip2 & "', Descrip3='" & Descrip3 & "',CodInst='" & Instancia & "',Precio1='" & Replace(PrecioBs1, ",", ".") & "' ,Precio2='" & Replace(PrecioBs2, ",", ".") & "',Precio3='" & Replace(PrecioBs3, ",", ".") & "',PrecioU='" & Replace(PrecioUBs1, ",", ".") & "',PrecioU2='" & Replace(PrecioUBs2, ",", ".") & "',PrecioU3='" & Replace(PrecioUBs3, ",", ".") & "',CostAct='" & Replace(CostoBs, ",", ".") & "',PrecioI1 = '" & Replace(Precio1, ",", ".") & "',PrecioI2 = '" & Replace(Precio2, ",", ".") & "',PrecioI3 = '" & Replace(Precio3, ",", ".") & "',PrecioIU1 = '" & Replace(PrecioU1, ",", ".") & "',PrecioIU2 = '" & Replace(PrecioU2, ",", ".") & "',PrecioIU3 = '" & Replace(PrecioU3, ",", ".") & "'  WHERE CodProd = '" & CodProd & "' ", CadenaConexSucursal)
                             End If
 
 
