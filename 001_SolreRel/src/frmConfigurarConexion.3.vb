@@ -128,7 +128,7 @@ Partial Public Class frmConfigurarConexion
                 "INSERT INTO SAACXC " &
                 "([codclie],[numerod],[nroctrol],[codsucu],[codusua],[codesta],[tipocxc],[document],[fechat],[fechai],[fechae],[fechav],[monto],[montoneto],[saldo],[factor],[mtotax],[saldoorg],[orgtax],[baseimpo],[codoper],[codvend],[montomex],[saldomex],[notas1],[notas2],[notas3]) " &
                 "VALUES (@codclie,'NE'+@numerod,@nroctrl,@codsucu,@codusua,@codesta,'10','NE'+@numerod,getdate(),@fechai,@fechae,@fechav,@credito,@tgravable,@credito,@factor,@mtotax,@credito,@mtotax,@tgravable,@codoper,@codvend,@montomex,@montomex,@notas1,@notas2,@notas3); " &
-                "SET @nrounicocxc=ident_current('SAACXC'); " &
+                "SET @nrounicocxc=SCOPE_IDENTITY(); " &
                 "IF (@mtotax > 0) " &
                 "BEGIN " &
                 "INSERT INTO SATAXCXC([codsucu],[nroppal],[codtaxs],[mtotax],[monto],[tgravable]) " &
@@ -190,8 +190,8 @@ Partial Public Class frmConfigurarConexion
     End Sub
 
     ''' <summary>
-    ''' This handler runs when rbConIva is checked and again when it is unchecked, and it does not
-    ''' read rbConIva.Checked.
+    ''' This handler runs when rbConIva is checked and again when it is unchecked, and it reads
+    ''' rbConIva.Checked only to store the flag while receivable posting is off.
     ''' </summary>
     Private Sub rbConIva_CheckedChanged(sender As Object, e As EventArgs) Handles rbConIva.CheckedChanged
         Cursor.Current = Cursors.WaitCursor
@@ -258,7 +258,7 @@ Partial Public Class frmConfigurarConexion
                     "@montomex,@montomex,@notas1,@notas2,@notas3); " &
                     "IF (@mtotax > 0) " &
                     "BEGIN " &
-                    "SET @nrounicocxc=ident_current('saacxc');	" &
+                    "SET @nrounicocxc=SCOPE_IDENTITY();	" &
                     "INSERT INTO sataxcxc ([codsucu],[nroppal],[codtaxs],[mtotax],[monto],[tgravable]) " &
                     "VALUES (@codsucu,@nrounicocxc,'iva',round(@mtotax/@tgravable*100,2),@mtotax,@tgravable); " &
                     "END " &
@@ -268,8 +268,8 @@ Partial Public Class frmConfigurarConexion
             Else
                 ' With receivable posting off, the trigger is left untouched and only the flag is
                 ' stored.
-                ActNeIvaChk = "0"
-                BaseDatos.NonQuery("UPDATE sucursales SET ActNeIva='0' " &
+                ActNeIvaChk = If(rbConIva.Checked, "1", "0")
+                BaseDatos.NonQuery("UPDATE sucursales SET ActNeIva='" & ActNeIvaChk & "' " &
                                    " WHERE seq ='" & CInt(cmbConexiones.SelectedValue) & "' ", CadenaConex)
             End If
         End If
@@ -277,8 +277,8 @@ Partial Public Class frmConfigurarConexion
     End Sub
 
     ''' <summary>
-    ''' This handler runs when rbSinIva is checked and again when it is unchecked, and it does not
-    ''' read rbSinIva.Checked.
+    ''' This handler runs when rbSinIva is checked and again when it is unchecked, and it reads
+    ''' rbSinIva.Checked only to store the flag while receivable posting is off.
     ''' </summary>
     Private Sub rbSinIva_CheckedChanged(sender As Object, e As EventArgs) Handles rbSinIva.CheckedChanged
         Cursor.Current = Cursors.WaitCursor
@@ -346,7 +346,7 @@ Partial Public Class frmConfigurarConexion
                     "@montomex,@montomex,@notas1,@notas2,@notas3); " &
                     "IF (@mtotax > 0) " &
                     "BEGIN " &
-                    "SET @nrounicocxc=ident_current('saacxc');	" &
+                    "SET @nrounicocxc=SCOPE_IDENTITY();	" &
                     "INSERT INTO sataxcxc ([codsucu],[nroppal],[codtaxs],[mtotax],[monto],[tgravable]) " &
                     "VALUES (@codsucu,@nrounicocxc,'iva',round(@mtotax/@tgravable*100,2),@mtotax,@tgravable); " &
                     "END " &
@@ -356,8 +356,8 @@ Partial Public Class frmConfigurarConexion
             Else
                 ' With receivable posting off, the trigger is left untouched and only the flag is
                 ' stored.
-                ActNeIvaChk = "1"
-                BaseDatos.NonQuery("UPDATE sucursales SET ActNeIva='1' " &
+                ActNeIvaChk = If(rbSinIva.Checked, "0", "1")
+                BaseDatos.NonQuery("UPDATE sucursales SET ActNeIva='" & ActNeIvaChk & "' " &
                                    " WHERE seq ='" & CInt(cmbConexiones.SelectedValue) & "' ", CadenaConex)
             End If
         End If

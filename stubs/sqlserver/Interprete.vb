@@ -228,6 +228,7 @@ Partial Public Class Sesion
         Try
             Correr(sql, tr, m, True, nombres)
             Dim filasSt = Filas
+            If TypeOf st Is InsertStatement AndAlso filasSt > 0 Then GuardarIdentidad(CType(st, InsertStatement), m)
             If dml Then ProcesarDisparadores(m)
             Filas = filasSt
             If abrir Then implicita = False : Pgx("COMMIT")
@@ -240,6 +241,19 @@ Partial Public Class Sesion
         Catch ex As Exception
             If abrir Then implicita = False : Pgx("ROLLBACK")
             Throw
+        End Try
+    End Sub
+
+    ''' <summary>For SCOPE_IDENTITY(): after an insert into a table with an identity column, the value
+    ''' this session last took from that column's sequence.</summary>
+    Private Sub GuardarIdentidad(st As InsertStatement, m As Marco)
+        Dim t = TryCast(st.InsertSpecification.Target, NamedTableReference)
+        If t Is Nothing Then Return
+        Dim n = Traductor.Nombre(t.SchemaObject.BaseIdentifier.Value).Replace("'", "''")
+        Try
+            Dim f = Correr($"SELECT currval(pg_get_serial_sequence('{n}', attname)) FROM pg_attribute WHERE attrelid = to_regclass('{n}') AND attidentity <> ''", Nothing, m, False)
+            If f IsNot Nothing AndAlso f.Count > 0 AndAlso Not IsDBNull(f(0)(0)) Then m.Identidad = f(0)(0)
+        Catch ex As ErrorSql
         End Try
     End Sub
 

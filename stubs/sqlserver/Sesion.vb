@@ -33,6 +33,8 @@ Public Class Marco
     Public Silencio As Boolean
     Public EnTry As Integer
     Public ErrNum As Object = DBNull.Value, ErrMsg As Object = DBNull.Value
+    ''' <summary>SCOPE_IDENTITY(): the identity value of this scope's last insert into a table that has one.</summary>
+    Public Identidad As Object = DBNull.Value
 End Class
 
 Friend Class RetornoExc : Inherits Exception
@@ -236,6 +238,7 @@ Partial Public Class Sesion
             Case "s_fetch_status" : valor = FetchStatus
             Case "s_error_number" : valor = m.ErrNum
             Case "s_error_message" : valor = m.ErrMsg : tipo = NpgsqlTypes.NpgsqlDbType.Text
+            Case "s_scope_identity" : valor = m.Identidad : tipo = NpgsqlTypes.NpgsqlDbType.Bigint
             Case Else : tipo = NpgsqlTypes.NpgsqlDbType.Unknown
         End Select
         Return New NpgsqlParameter(nombre, tipo) With {.Value = valor}

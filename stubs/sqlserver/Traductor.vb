@@ -252,7 +252,7 @@ Public Class Traductor
                 End If
             Case "replace"
                 If node.Parameters.Count > 0 Then Envolver(node.Parameters(0))
-            Case "error_number", "error_message"
+            Case "error_number", "error_message", "scope_identity"
                 Borrar(node.FirstTokenIndex, node.LastTokenIndex)
                 Reemplazar(node.FirstTokenIndex, "@s_" & n)
                 Parametros.Add("s_" & n)
