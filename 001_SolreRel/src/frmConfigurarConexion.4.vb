@@ -155,12 +155,13 @@ Partial Public Class frmConfigurarConexion
         If chkBD.Checked = True Then
           ModulePrincipal.BDUSD = "1"
           BaseDatos.NonQuery("UPDATE sucursales SET sivanova='1'  WHERE seq ='" & cmbConexiones.SelectedValue & "' ", ModulePrincipal.CadenaConex)
-          ' Checking disables the price trigger on SAPROD. Unchecking only resets the sivanova
-          ' flag and leaves the trigger as it is.
+          ' Checking disables the price trigger on SAPROD. Unchecking resets the sivanova
+          ' flag and enables the trigger again.
           BaseDatos.NonQuery("DISABLE TRIGGER TGR_DS_SAPROD_ACT_PVP ON SAPROD", ModulePrincipal.CadenaConexSucursal)
         Else
           ModulePrincipal.BDUSD = "0"
           BaseDatos.NonQuery("UPDATE sucursales SET sivanova='0'  WHERE seq ='" & cmbConexiones.SelectedValue & "' ", ModulePrincipal.CadenaConex)
+          BaseDatos.NonQuery("ENABLE TRIGGER TGR_DS_SAPROD_ACT_PVP ON SAPROD", ModulePrincipal.CadenaConexSucursal)
         End If
         Cursor.Current = Cursors.Default
       Else
