@@ -101,7 +101,14 @@ Partial Public Class frmConfigurarConexion
             End If
 
             'Esperar a que el estado del servicio se ponga en corriendo
-            serv.WaitForStatus(ServiceControllerStatus.Running)
+            serv.Refresh()
+            Do While serv.Status <> ServiceControllerStatus.Running
+                If serv.Status = ServiceControllerStatus.Stopped Then
+                    Throw New InvalidOperationException("El servicio se detuvo durante el inicio.")
+                End If
+                Thread.Sleep(500)
+                serv.Refresh()
+            Loop
             serv.Close()
             ' While the service runs, the settings controls are locked so the configuration cannot
             ' change under it.
@@ -115,8 +122,8 @@ Partial Public Class frmConfigurarConexion
             Me.cmbSeparadorDecimal.Enabled = False
             Me.cmbMoneda.Enabled = False
         Catch ex As Exception
-            ' The exception is discarded without a message; only the stopped-state layout is
-            ' restored.
+            ' The error is shown, and the stopped-state layout is restored.
+            MessageBox.Show(ex.Message, "Informe de Sistemas", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.cmdPlay.Enabled = True
             Me.cmdStop.Enabled = False
             Me.cmdBuscarArchivo.Enabled = True
@@ -135,11 +142,15 @@ Partial Public Class frmConfigurarConexion
         Cursor.Current = Cursors.WaitCursor
         Dim serv As ServiceController = New ServiceController("SolreRelServices")
         Try
-            ' Errors from Stop are ignored, and the method does not wait for Stopped. The controls
-            ' below are unlocked whether or not the service actually stopped.
+            ' If Stop fails, the error is shown and the controls stay locked. The method does not
+            ' wait for Stopped.
             serv.Stop()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Informe de Sistemas", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Cursor.Current = Cursors.Default
+            Exit Sub
+        Finally
+            serv.Close()
         End Try
 
         Me.cmdBuscarArchivo.Enabled = True

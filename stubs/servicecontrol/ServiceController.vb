@@ -56,6 +56,13 @@ Public Class ServiceController
         Using p As Process = Process.Start(psi)
             p.WaitForExit()
         End Using
+        ' mono-service goes to the background at once. As StartService does, return only once the
+        ' service's process is up (its pid is in the lock file), at most 30 seconds.
+        Dim limite As Date = Now.AddSeconds(30)
+        While Pid() = 0
+            If Now > limite Then Throw New InvalidOperationException("El servicio " & nombre & " no respondió al inicio.")
+            Threading.Thread.Sleep(100)
+        End While
     End Sub
 
     Public Sub [Stop]()
@@ -73,6 +80,10 @@ Public Class ServiceController
             If Now > limite Then Throw New System.ServiceProcess.TimeoutException("El servicio " & nombre & " no llegó a " & desiredStatus.ToString())
             Threading.Thread.Sleep(250)
         End While
+    End Sub
+
+    ''' <summary>Status is read afresh on each call, so there is nothing to refresh.</summary>
+    Public Sub Refresh()
     End Sub
 
     Public Sub Close()
