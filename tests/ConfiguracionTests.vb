@@ -128,6 +128,31 @@ Public Class ConfiguracionTests
         End Using
     End Sub
 
+    ''' <summary>Prorrateo on: a supplier's purchase (H) and order (J) with the same number each get their own deductible amount.</summary>
+    <Fact>
+    Public Sub ElProrrateoGuardaElMontoDeducibleDeCadaDocumento()
+        Dim deducible = Function(tipo As String) Entorno.Consultar("Sucursal2", "SELECT [Monto Deducible] FROM SACOMP_11 WHERE NumeroD = 'PRO00001' AND TipoCom = @t", "@t", tipo).AsEnumerable().Select(Function(r) CDec(r(0))).ToArray()
+        Try
+            Using v As New Ventanas()
+                Configuracion(v, Sub(f)
+                                     Entorno.Elegir(f.cmbConexiones, 2)
+                                     f.chkProrrateo.Checked = True
+                                     For Each item In {"'H', 'PRO00001', 'PR01', 1, 16", "'J', 'PRO00001', 'PR01', 1, 8"}
+                                         Entorno.Ejecutar("Sucursal2", "INSERT INTO SAITEMCOM (TipoCom, NumeroD, CodProv, NroLinea, MtoTax, EsServ) VALUES (" & item & ", 1)")
+                                     Next
+                                     f.chkProrrateo.Checked = False
+                                 End Sub)
+            End Using
+            Assert.Equal({16D}, deducible("H"))
+            Assert.Equal({8D}, deducible("J"))
+        Finally
+            For Each s In {"IF OBJECT_ID('CREDITOS_FISCALES_PARCIALES', 'TR') IS NOT NULL DROP TRIGGER CREDITOS_FISCALES_PARCIALES",
+                           "DELETE FROM SAITEMCOM WHERE NumeroD = 'PRO00001'", "DELETE FROM SACOMP_11 WHERE NumeroD = 'PRO00001'"}
+                Entorno.Ejecutar("Sucursal2", s)
+            Next
+        End Try
+    End Sub
+
     ''' <summary>Procesos: a purchase and a payable of November whose document date FechaI came after the posting date.</summary>
     <Fact>
     Public Sub LasFechasInvertidasDeComprasSeCuentanYSeIntercambian()

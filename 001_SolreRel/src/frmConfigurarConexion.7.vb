@@ -34,12 +34,15 @@ Partial Public Class frmConfigurarConexion
                                 @CODSUCU  VARCHAR(5),
                                 @MONTO    DECIMAL(28,4);
 
-                            SELECT 
-                                @CODPROV = CodProv,
-                                @NUMEROD = NumeroD,
-                                @TIPOCOM = TipoCom,
-                                @CODSUCU = CodSucu
-                            FROM inserted;
+                            DECLARE DOCS CURSOR LOCAL FAST_FORWARD FOR
+                                SELECT DISTINCT CodProv, NumeroD, TipoCom, CodSucu
+                                FROM inserted;
+
+                            OPEN DOCS;
+                            FETCH NEXT FROM DOCS INTO @CODPROV, @NUMEROD, @TIPOCOM, @CODSUCU;
+
+                            WHILE @@FETCH_STATUS = 0
+                            BEGIN
 
                             SELECT @MONTO = ISNULL(SUM(MtoTax), 0)
                             FROM SAITEMCOM
@@ -49,25 +52,35 @@ Partial Public Class frmConfigurarConexion
                               AND CodSucu = @CODSUCU
                               AND EsServ  = 1; 
 
-                            IF @MONTO = 0 OR @MONTO IS NULL
-                                RETURN;
-
+                            IF NOT (@MONTO = 0 OR @MONTO IS NULL)
+                            BEGIN
                             IF EXISTS (
                                 SELECT 1 FROM SACOMP_11
                                 WHERE CodProv = @CODPROV
                                   AND NumeroD = @NUMEROD
+                                  AND TipoCom = @TIPOCOM
+                                  AND CodSucu = @CODSUCU
                             )
                             BEGIN
                                 UPDATE SACOMP_11
                                 SET [Monto Deducible] = @MONTO
                                 WHERE CodProv = @CODPROV
-                                  AND NumeroD = @NUMEROD;
+                                  AND NumeroD = @NUMEROD
+                                  AND TipoCom = @TIPOCOM
+                                  AND CodSucu = @CODSUCU;
                             END
                             ELSE
                             BEGIN
                                 INSERT INTO SACOMP_11 (CodSucu, TipoCom, NumeroD, CodProv, [Habilitar Prorrateo], [Monto Deducible])
                                 VALUES (@CODSUCU, @TIPOCOM, @NUMEROD, @CODPROV, 1, @MONTO);
                             END
+                            END
+
+                            FETCH NEXT FROM DOCS INTO @CODPROV, @NUMEROD, @TIPOCOM, @CODSUCU;
+                            END
+
+                            CLOSE DOCS;
+                            DEALLOCATE DOCS;
 
                         END
                 ", CadenaConexSucursal)
