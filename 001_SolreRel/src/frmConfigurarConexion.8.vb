@@ -144,7 +144,7 @@ Partial Public Class frmConfigurarConexion
                 & "Signo * (Monto - (CostoPrd + CostoSrv)) AS Monto_Utili, " _
                 & "Signo * COALESCE ((Monto - (CostoPrd + CostoSrv)) / NULLIF (Monto, 0) * 100, 0) AS Monto_PorUtil, " _
                 & "Signo * COALESCE ((Monto - (MtoComiVta + MtoComiVtaD)) / NULLIF (Monto, 0) * 100, 0) AS Monto_PorComi, " _
-                & "Signo * COALESCE ((Contado - (MtoComiCob + MtoComiCobD)) / NULLIF (Contado * 100, 0), 0) AS Monto_PorComiCob, " _
+                & "Signo * COALESCE ((Contado - (MtoComiCob + MtoComiCobD)) / NULLIF (Contado, 0) * 100, 0) AS Monto_PorComiCob, " _
                 & "Signo * MtoComiVta AS MtoComiVta, Signo * MtoComiCob AS MtoComiCob, Signo * MtoComiVtaD AS MtoComiVtaD, " _
                 & "Signo * MtoComiCobD AS MtoComiCobD, Signo * (MtoComiVta + MtoComiVtaD) AS TotMtoComiVta, Signo * (MtoComiCob + MtoComiCobD) AS TotMtoComiCob, " _
                 & "CodUbic, OrdenC, CodOper, DetalChq, NGiros, NMeses, NroCtrol, Notas1, Notas2, Notas3, Notas4, Notas5, Notas6, Notas7, Notas8, Notas9, Notas10," _
@@ -242,6 +242,7 @@ Partial Public Class frmConfigurarConexion
 
                     'Visbilidad final Zorrito
                     Dim Curr As String = Environment.CurrentDirectory & "\"
+                    Dim imgAnterior As Image = PictureBox1.Image
                     If dt.Rows(0).Item("NeVisible") Then
                         ' Paths are built from the process working directory, not the executable's
                         ' folder. Image.FromFile throws when the file is missing and keeps the
@@ -250,6 +251,7 @@ Partial Public Class frmConfigurarConexion
                     Else
                         PictureBox1.Image = Image.FromFile(Curr & "ZorroDown.png")
                     End If
+                    If imgAnterior IsNot Nothing Then imgAnterior.Dispose()
 
                     'User Depositar
                     If IsDBNull(dt.Rows(0).Item("CodUserDepo")) Then
