@@ -26,8 +26,8 @@ Public Class frmConfigurarConexionesDet
         ' Rows are read by column name, so the table must have every column named below. If one is
         ' missing, Item throws as soon as the first row is read.
         dt = BaseDatos.HacerQuery(cmd, CadenaConex).Copy
+        DataGridView1.Rows.Clear()
         If (dt.Rows.Count > 0) Then
-            DataGridView1.Rows.Clear()
             For i As Integer = 0 To dt.Rows.Count - 1 Step +1
                 ' Both branches fill the same 22 cells in the designer's column order. The first
                 ' row is also selected so that CurrentRow points at it. Later rows are addressed
@@ -275,7 +275,7 @@ Public Class frmConfigurarConexionesDet
                 ' Only these five columns change. The flags, ip and price columns written by the
                 ' insert keep their values. The password is rewritten from the field, so clearing
                 ' that field stores an empty password.
-                BaseDatos.NonQuery("UPDATE 
+                If BaseDatos.NonQuery("UPDATE 
                                     sucursales SET
                                     sucursal = '" & Replace(txtEmpresa.Text, "'", "''") & "',
                                     servidor = '" & Replace(txtServer.Text, "'", "''") & "',
@@ -284,11 +284,14 @@ Public Class frmConfigurarConexionesDet
                                     usuario = '" & Replace(txtUser.Text, "'", "''") & "'
                                 WHERE
                                     seq = '" & Replace(txtId.Text, "'", "''") & "'    
-                                ", CadenaConex)
+                                ", CadenaConex) = False Then
 
-                ' The update's result is not read, and this message is shown regardless.
-                MessageBox.Show("Registro actualizado con exito...", "Sistemas", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                Limpiar()
+                    ' The update's result decides which message is shown.
+                    MessageBox.Show("Registro actualizado con exito...", "Sistemas", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    Limpiar()
+                Else
+                    MessageBox.Show("Ocurrio un error al actualizar el registro.", "Sistemas", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                End If
 
             End If
         End If
