@@ -73,6 +73,8 @@ Public Class ComprasTests
 
     <Fact>
     Public Sub UnaCompraEditadaSeGuardaConSusItemsYSuAuditoria()
+        Preparar()
+        Entorno.Ejecutar("Sucursal1", "UPDATE SACOMP SET Notas1 = 'ENTREGAR EN ALMACEN' WHERE NumeroD = 'OCT00001'")
         Using v = ConBusquedas()
             Documento(Of frmEditSaComp)(v, "O/C", "OCT00001", Sub(f)
                                                                   f.btnEditar.PerformClick()
@@ -86,8 +88,8 @@ Public Class ComprasTests
                                                               End Sub)
             Assert.Equal("Documento Orden de Compra actualizado con exito", v.Mensajes.Last())
         End Using
-        Dim doc = Entorno.Consultar("Sucursal1", "SELECT NroCtrol, CodOper, CodUsua, FechaE, FechaV FROM SACOMP WHERE NumeroD = 'OCT00091'").Rows.Cast(Of DataRow).Single()
-        Assert.Equal({"00-0009191", "OPT1", "VEND01"}, {doc("NroCtrol"), doc("CodOper"), doc("CodUsua")})
+        Dim doc = Entorno.Consultar("Sucursal1", "SELECT NroCtrol, CodOper, CodUsua, FechaE, FechaV, Notas1 FROM SACOMP WHERE NumeroD = 'OCT00091'").Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"00-0009191", "OPT1", "VEND01", "ENTREGAR EN ALMACEN"}, {doc("NroCtrol"), doc("CodOper"), doc("CodUsua"), doc("Notas1")})
         Assert.Equal({New Date(2024, 12, 13), New Date(2024, 12, 22)}, {CDate(doc("FechaE")).Date, CDate(doc("FechaV")).Date})
         Assert.Equal(2, Entorno.Consultar("Sucursal1", "SELECT NroLinea FROM SAITEMCOM WHERE NumeroD = 'OCT00091' AND CodProv = 'PRT1'").Rows.Count)
         Assert.Equal(0, Entorno.Consultar("Sucursal1", "SELECT NroLinea FROM SAITEMCOM WHERE NumeroD = 'OCT00001'").Rows.Count)

@@ -42,8 +42,8 @@ Partial Public Class frmEditSaComp
                 ' with the same key in between. Dates are passed as yyyyMMdd HH:mm:ss text, and
                 ' SET DATEFORMAT YMD keeps them read year, month, day. SET into a VARCHAR(n)
                 ' variable cuts longer text without raising an error, so a number over 20
-                ' characters is stored shortened and @NUMERRORS stays 0. Every save overwrites
-                ' Notas1 to Notas10 with empty strings. A document is located by NumeroD plus
+                ' characters is stored shortened and @NUMERRORS stays 0. Empty note variables
+                ' leave Notas1 to Notas10 as stored. A document is located by NumeroD plus
                 ' CodProv plus TipoCom. Both the header UPDATE and the SAITEMCOM UPDATE match on
                 ' the old number @NumDocA, so item rows follow their header to the new number.
                 Qry = "SET DATEFORMAT YMD
@@ -100,7 +100,7 @@ Partial Public Class frmEditSaComp
                                 UPDATE SACOMP SET 
                                             NumeroD=@NumDocN, NroCtrol=@NroCtrol, FechaE=@FechaE, FechaV=@FechaV, 
                                             CodOper=@CodOper, CodUsua=@CodUsua, OrdenC=@OrdenC,
-                                            Notas1=@Notas1,Notas2=@Notas2,Notas3=@Notas3,Notas4=@Notas4,Notas5=@Notas5,Notas6=@Notas6,Notas7=@Notas7,Notas8=@Notas8,Notas9=@Notas9,Notas10=@Notas10
+                                            Notas1=ISNULL(NULLIF(@Notas1,''),Notas1),Notas2=ISNULL(NULLIF(@Notas2,''),Notas2),Notas3=ISNULL(NULLIF(@Notas3,''),Notas3),Notas4=ISNULL(NULLIF(@Notas4,''),Notas4),Notas5=ISNULL(NULLIF(@Notas5,''),Notas5),Notas6=ISNULL(NULLIF(@Notas6,''),Notas6),Notas7=ISNULL(NULLIF(@Notas7,''),Notas7),Notas8=ISNULL(NULLIF(@Notas8,''),Notas8),Notas9=ISNULL(NULLIF(@Notas9,''),Notas9),Notas10=ISNULL(NULLIF(@Notas10,''),Notas10)
                                     WHERE NumeroD=@NumDocA AND CodProv=@CodProv AND TipoCom=@TipoCom
                                             SET @NUMERRORS=@NUMERRORS+@@ERROR                 
                                 UPDATE SAITEMCOM SET 
@@ -190,7 +190,7 @@ Partial Public Class frmEditSaComp
                                 UPDATE SACOMP SET 
                                             NumeroD=@NumDocN, NroCtrol=@NroCtrol, FechaE=@FechaE, FechaV=@FechaV, 
                                             CodOper=@CodOper, CodUsua=@CodUsua, OrdenC=@OrdenC,
-                                            Notas1=@Notas1,Notas2=@Notas2,Notas3=@Notas3,Notas4=@Notas4,Notas5=@Notas5,Notas6=@Notas6,Notas7=@Notas7,Notas8=@Notas8,Notas9=@Notas9,Notas10=@Notas10
+                                            Notas1=ISNULL(NULLIF(@Notas1,''),Notas1),Notas2=ISNULL(NULLIF(@Notas2,''),Notas2),Notas3=ISNULL(NULLIF(@Notas3,''),Notas3),Notas4=ISNULL(NULLIF(@Notas4,''),Notas4),Notas5=ISNULL(NULLIF(@Notas5,''),Notas5),Notas6=ISNULL(NULLIF(@Notas6,''),Notas6),Notas7=ISNULL(NULLIF(@Notas7,''),Notas7),Notas8=ISNULL(NULLIF(@Notas8,''),Notas8),Notas9=ISNULL(NULLIF(@Notas9,''),Notas9),Notas10=ISNULL(NULLIF(@Notas10,''),Notas10)
                                     WHERE NumeroD=@NumDocA AND CodProv=@CodProv AND TipoCom=@TipoCom
                                             SET @NUMERRORS=@NUMERRORS+@@ERROR                 
                                 UPDATE SAITEMCOM SET 
@@ -273,7 +273,7 @@ Partial Public Class frmEditSaComp
                                 UPDATE SACOMP SET 
                                             NumeroD=@NumDocN, NroCtrol=@NroCtrol, FechaE=@FechaE, FechaV=@FechaV, 
                                             CodOper=@CodOper, CodUsua=@CodUsua, OrdenC=@OrdenC,
-                                            Notas1=@Notas1,Notas2=@Notas2,Notas3=@Notas3,Notas4=@Notas4,Notas5=@Notas5,Notas6=@Notas6,Notas7=@Notas7,Notas8=@Notas8,Notas9=@Notas9,Notas10=@Notas10
+                                            Notas1=ISNULL(NULLIF(@Notas1,''),Notas1),Notas2=ISNULL(NULLIF(@Notas2,''),Notas2),Notas3=ISNULL(NULLIF(@Notas3,''),Notas3),Notas4=ISNULL(NULLIF(@Notas4,''),Notas4),Notas5=ISNULL(NULLIF(@Notas5,''),Notas5),Notas6=ISNULL(NULLIF(@Notas6,''),Notas6),Notas7=ISNULL(NULLIF(@Notas7,''),Notas7),Notas8=ISNULL(NULLIF(@Notas8,''),Notas8),Notas9=ISNULL(NULLIF(@Notas9,''),Notas9),Notas10=ISNULL(NULLIF(@Notas10,''),Notas10)
                                     WHERE NumeroD=@NumDocA AND CodProv=@CodProv AND TipoCom=@TipoCom
                                             SET @NUMERRORS=@NUMERRORS+@@ERROR                 
                                 UPDATE SAITEMCOM SET 
@@ -350,7 +350,7 @@ Partial Public Class frmEditSaComp
                                 UPDATE SACOMP SET 
                                             NumeroD=@NumDocN, NroCtrol=@NroCtrol, FechaE=@FechaE, FechaV=@FechaV, 
                                             CodOper=@CodOper, CodUsua=@CodUsua, OrdenC=@OrdenC,
-                                            Notas1=@Notas1,Notas2=@Notas2,Notas3=@Notas3,Notas4=@Notas4,Notas5=@Notas5,Notas6=@Notas6,Notas7=@Notas7,Notas8=@Notas8,Notas9=@Notas9,Notas10=@Notas10
+                                            Notas1=ISNULL(NULLIF(@Notas1,''),Notas1),Notas2=ISNULL(NULLIF(@Notas2,''),Notas2),Notas3=ISNULL(NULLIF(@Notas3,''),Notas3),Notas4=ISNULL(NULLIF(@Notas4,''),Notas4),Notas5=ISNULL(NULLIF(@Notas5,''),Notas5),Notas6=ISNULL(NULLIF(@Notas6,''),Notas6),Notas7=ISNULL(NULLIF(@Notas7,''),Notas7),Notas8=ISNULL(NULLIF(@Notas8,''),Notas8),Notas9=ISNULL(NULLIF(@Notas9,''),Notas9),Notas10=ISNULL(NULLIF(@Notas10,''),Notas10)
                                     WHERE NumeroD=@NumDocA AND CodProv=@CodProv AND TipoCom=@TipoCom
                                             SET @NUMERRORS=@NUMERRORS+@@ERROR                 
                                 UPDATE SAITEMCOM SET 
@@ -427,7 +427,7 @@ Partial Public Class frmEditSaComp
                                 UPDATE SACOMP SET 
                                             NumeroD=@NumDocN, NroCtrol=@NroCtrol, FechaE=@FechaE, FechaV=@FechaV, 
                                             CodOper=@CodOper, CodUsua=@CodUsua, OrdenC=@OrdenC,
-                                            Notas1=@Notas1,Notas2=@Notas2,Notas3=@Notas3,Notas4=@Notas4,Notas5=@Notas5,Notas6=@Notas6,Notas7=@Notas7,Notas8=@Notas8,Notas9=@Notas9,Notas10=@Notas10
+                                            Notas1=ISNULL(NULLIF(@Notas1,''),Notas1),Notas2=ISNULL(NULLIF(@Notas2,''),Notas2),Notas3=ISNULL(NULLIF(@Notas3,''),Notas3),Notas4=ISNULL(NULLIF(@Notas4,''),Notas4),Notas5=ISNULL(NULLIF(@Notas5,''),Notas5),Notas6=ISNULL(NULLIF(@Notas6,''),Notas6),Notas7=ISNULL(NULLIF(@Notas7,''),Notas7),Notas8=ISNULL(NULLIF(@Notas8,''),Notas8),Notas9=ISNULL(NULLIF(@Notas9,''),Notas9),Notas10=ISNULL(NULLIF(@Notas10,''),Notas10)
                                     WHERE NumeroD=@NumDocA AND CodProv=@CodProv AND TipoCom=@TipoCom
                                             SET @NUMERRORS=@NUMERRORS+@@ERROR                 
                                 UPDATE SAITEMCOM SET 
