@@ -27,8 +27,8 @@ Partial Public Class frmEditSaacxp
         btnGuardar.Enabled = False
         chkEsLibroI.Enabled = False
 
-        ' Cells 18 to 22 come from the first selected row rather than the row at index, so this
-        ' guard is needed before SelectedRows(0) is read.
+        ' Fields are filled only while at least one row is selected; every cell is read from the
+        ' row at index.
         If DataGridView1.SelectedRows.Count > 0 Then
             ' Cells assigned directly need a value that converts to String; DBNull there throws
             ' InvalidCastException. Cells read with ToString turn DBNull into an empty string.
@@ -48,14 +48,14 @@ Partial Public Class frmEditSaacxp
             Dim newFact As String = FormatNumber(DataGridView1.Rows(index).Cells(15).Value, 2)
             Dim newSaldo As String = FormatNumber(DataGridView1.Rows(index).Cells(16).Value, 2)
             Dim newSaldoRef As String = FormatNumber(DataGridView1.Rows(index).Cells(17).Value, 2)
-            Dim newUnico As String = DataGridView1.SelectedRows(0).Cells(18).Value
+            Dim newUnico As String = DataGridView1.Rows(index).Cells(18).Value
 
-            Dim newcodP As String = DataGridView1.SelectedRows(0).Cells(19).Value.ToString
-            Dim newNumem As String = DataGridView1.SelectedRows(0).Cells(20).Value.ToString
-            Dim newFormato As String = DataGridView1.SelectedRows(0).Cells(21).Value.ToString
+            Dim newcodP As String = DataGridView1.Rows(index).Cells(19).Value.ToString
+            Dim newNumem As String = DataGridView1.Rows(index).Cells(20).Value.ToString
+            Dim newFormato As String = DataGridView1.Rows(index).Cells(21).Value.ToString
             ' Converted to Boolean on assignment below; only "True", "False" or numeric text is
             ' accepted, anything else throws.
-            Dim newLi As String = DataGridView1.SelectedRows(0).Cells(22).Value
+            Dim newLi As String = DataGridView1.Rows(index).Cells(22).Value
 
             ' The O fields keep the values as read. Editing never unlocks them, so they still hold
             ' the loaded document after the visible fields change.
