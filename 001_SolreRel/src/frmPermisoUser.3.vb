@@ -51,6 +51,7 @@ Partial Public Class frmPermisoUser
             chk_Rep_Inv_MovUnidades.Enabled = True
             chk_Rep_Inv_ListadoProd.Enabled = True
             chk_Rep_Inv_CostoExisten.Enabled = True
+            chk_Rep_Inv_RepProd.Enabled = True
             chk_Rep_Inv_Farmacia.Enabled = True
             chk_Rep_Inv_Far_ProductosLotes.Enabled = True
             chk_Rep_Inv_Far_ReposicionAnual.Enabled = True
@@ -71,6 +72,7 @@ Partial Public Class frmPermisoUser
             chk_Rep_Comi_Serv.Enabled = True
 
             chk_Rep_TasaCambio.Enabled = True
+            chk_Rep_Fichas.Enabled = True
         Else
             NonQuery("UPDATE DS_MENU_USER_P SET Enable='0' WHERE IdMnu='22' AND CodUsua='" & cmbUsuario.SelectedValue & "' ", CadenaConex)
             chk_Rep_Ventas.Enabled = False
@@ -91,6 +93,7 @@ Partial Public Class frmPermisoUser
             chk_Rep_Inv_MovUnidades.Enabled = False
             chk_Rep_Inv_ListadoProd.Enabled = False
             chk_Rep_Inv_CostoExisten.Enabled = False
+            chk_Rep_Inv_RepProd.Enabled = False
             chk_Rep_Inv_Farmacia.Enabled = False
             chk_Rep_Inv_Far_ProductosLotes.Enabled = False
             chk_Rep_Inv_Far_ReposicionAnual.Enabled = False
@@ -111,6 +114,7 @@ Partial Public Class frmPermisoUser
             chk_Rep_Comi_Serv.Enabled = False
 
             chk_Rep_TasaCambio.Enabled = False
+            chk_Rep_Fichas.Enabled = False
         End If
         Cursor.Current = Cursors.Default
     End Sub
