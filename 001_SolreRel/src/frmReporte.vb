@@ -384,7 +384,7 @@ Public Class frmReporte
                     Dim p4 As New Microsoft.Reporting.WinForms.ReportParameter("Order", OrderBy)
                     Dim p5 As New Microsoft.Reporting.WinForms.ReportParameter("DescuentoGlobal", varDescuentoGlobal)
                     Dim p6 As New Microsoft.Reporting.WinForms.ReportParameter("DescuentoGlobalUsd", varDescuentoGlobalUsd)
-                    Dim ReporteParametros() As Microsoft.Reporting.WinForms.ReportParameter = {p0, p1, p2, p3, p4}
+                    Dim ReporteParametros() As Microsoft.Reporting.WinForms.ReportParameter = {p0, p1, p2, p3, p4, p5, p6}
                     Me.ReportViewer1.LocalReport.SetParameters(ReporteParametros)
                     Me.ReportViewer1.LocalReport.DataSources.Add(reportDataSource1)
                     Me.ReportViewer1.LocalReport.Refresh()
@@ -869,6 +869,7 @@ Public Class frmReporte
         ' white.
         ev.Graphics.FillRectangle(System.Drawing.Brushes.White, adj)
         ev.Graphics.DrawImage(pageImage, adj)
+        pageImage.Dispose()
         ' Each call reads the stream at m_currentPageIndex, so the index must be 0 when a print
         ' job starts. Nothing in this form sets it back to 0 after a job.
         m_currentPageIndex += 1
