@@ -61,6 +61,7 @@ Public Class frmReporteAuditoria
             frm.varfechafinal = dtpFechaFinal.Text & " " & dtpHoraFinal.Text
 
             frm.ShowDialog()
+            frm.Dispose()
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 
