@@ -102,6 +102,22 @@ Public Class UsuariosTests
         End Try
     End Sub
 
+    ''' <summary>A level added since the last start, its name with a hyphen: the screen gives it its rows and its module tree, and its permission changes.</summary>
+    <Fact>
+    Public Sub UnNivelNuevoConGuionRecibeSusPermisos()
+        Entorno.Preparar()
+        Entorno.Ejecutar(Entorno.BaseDatosPrincipal, "INSERT INTO SSNIVL (CodNivl, Descrip) VALUES (3, 'CAJA - TIENDA')")
+        Try
+            Entorno.Abrir(Of frmRolesUser)(Sub(f)
+                                               Modulo(f, 3, "Procesos")
+                                               f.ToolStripMenuItemPermitir.PerformClick()
+                                           End Sub, entrada:=AddressOf MenuDeSistema)
+            Assert.True(ModulePrincipal.permisoMenu("3", "1"))
+        Finally
+            Entorno.Ejecutar(Entorno.BaseDatosPrincipal, "DELETE FROM SSNIVL WHERE CodNivl=3; DELETE FROM DsPermisoMenu WHERE CodNivel=3")
+        End Try
+    End Sub
+
     ''' <summary>Level 1's "Configurar" cannot be changed: a right click refuses instead of offering permit/deny.</summary>
     <Fact>
     Public Sub ElModuloConfigurarDelNivelUnoNoSeModifica()

@@ -28,8 +28,8 @@ Public Class frmRolesUser
                   END;
                   CLOSE cur_back 
                   DEALLOCATE cur_back;
-				  INSERT DsPermisoMenu  SELECT  * FROM TempDsPermisoMenu WHERE CodMenu NOT IN (SELECT CodMenu FROM DsPermisoMenu)
-				  INSERT DsPermisoMenu  SELECT  * FROM TempDsPermisoMenu WHERE CodNivel NOT IN (SELECT CodNivel FROM DsPermisoMenu GROUP BY CodNivel)
+				  INSERT DsPermisoMenu (CodNivel,CodMenu,Resp) SELECT CodNivel,CodMenu,Resp FROM TempDsPermisoMenu WHERE CodMenu NOT IN (SELECT CodMenu FROM DsPermisoMenu)
+				  INSERT DsPermisoMenu (CodNivel,CodMenu,Resp) SELECT CodNivel,CodMenu,Resp FROM TempDsPermisoMenu WHERE CodNivel NOT IN (SELECT CodNivel FROM DsPermisoMenu GROUP BY CodNivel)
 				  DELETE DsPermisoMenu WHERE CodMenu IN (SELECT CodMenu FROM DsPermisoMenu WHERE CodMenu NOT IN(SELECT CodMenu FROM TempDsPermisoMenu GROUP BY CodMenu) GROUP BY CodMenu)
 				  DELETE DsPermisoMenu WHERE CodNivel IN (SELECT CodNivel FROM DsPermisoMenu WHERE CodNivel NOT IN(SELECT CodNivel FROM TempDsPermisoMenu GROUP BY CodNivel) GROUP BY CodNivel)
 				  DROP TABLE TempDsPermisoMenu
@@ -111,14 +111,13 @@ Public Class frmRolesUser
             Dim ella As Object = e.Node.Tag
 
             Dim textolimpio As String = e.Node.Text
-            ' User nodes are written as "code - name", so a hyphen marks the node as a user and
-            ' stops the build. Only text without a hyphen is treated as a level.
-            Dim limpio As String() = textolimpio.Split("-")
-            If limpio.Count > 1 Then
+            ' User nodes sit one level below the level nodes, so a node at depth 2 is a user and
+            ' stops the build. Only nodes at depth 1 are treated as levels.
+            If e.Node.Level > 1 Then
                 lblGrupoNivel.Text = "Grupo de Nivel"
                 Return
             End If
-            lblGrupoNivel.Text = "Grupo " & limpio(0)
+            lblGrupoNivel.Text = "Grupo " & textolimpio
 
             Dim diccionario As Dictionary(Of String, Object)
             diccionario = New Dictionary(Of String, Object)
