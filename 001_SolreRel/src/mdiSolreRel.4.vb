@@ -39,11 +39,13 @@ Partial Public Class mdiSolreRel
                             If File.Exists(wp & "ActualizadorSolreRel.exe") Then
                                 System.Diagnostics.Process.Start(wp & "ActualizadorSolreRel.exe")
                                 Application.Exit()
+                                Exit Sub
                             End If
                         End If
                         Cursor.Current = Cursors.Default
                     Else
                         Application.Exit()
+                        Exit Sub
                     End If
                 End If
             End If
