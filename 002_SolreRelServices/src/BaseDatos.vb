@@ -42,12 +42,13 @@ Public Class BaseDatos
     Public Shared Function NonQuery(ByVal sql As String, ByVal CadenaConex As String) As Boolean
         Dim resultado As Boolean = False
         Try
-            Dim cn As New SqlConnection(CadenaConex)
-            Dim oCmdGen As New SqlCommand(sql, cn)
-            oCmdGen.CommandText = sql
-            cn.Open()
-            oCmdGen.ExecuteNonQuery()
-            cn.Close()
+            Using cn As New SqlConnection(CadenaConex)
+                Dim oCmdGen As New SqlCommand(sql, cn)
+                oCmdGen.CommandText = sql
+                cn.Open()
+                oCmdGen.ExecuteNonQuery()
+                cn.Close()
+            End Using
         Catch ex As Exception
             resultado = True
         End Try
