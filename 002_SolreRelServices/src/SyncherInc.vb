@@ -52,7 +52,7 @@ Module SyncherInc
             If InStr(validos, caracter) > 0 Then
                 newstring = newstring & caracter
             Else
-                newstring = newstring & "%" & Hex(Asc(caracter))
+                newstring = newstring & "%" & Hex(Asc(caracter)).PadLeft(2, "0"c)
             End If
         Next
         Return newstring
