@@ -30,11 +30,11 @@ Public Class frmReporteIGTF
 
             Dim frm As New frmReporte
             frm.nombrereporte = "ReporteIGTF"
-            frm.sql = "SELECT Format(SAFACT.FechaE,'dd/MM/yy hh:mm:ss') As FechaE, SAFACT.Descrip as Cliente,SATAXVTA.TipoFac As " & _
+            frm.sql = "SELECT Format(SAFACT.FechaE,'dd/MM/yy HH:mm:ss') As FechaE, SAFACT.Descrip as Cliente,SATAXVTA.TipoFac As " & _
                 "Tipo,SATAXVTA.NumeroD,(SATAXVTA.Monto*SAFACT.Signo) As MontoBs,SATAXVTA.MtoTax as Porcentaje,(SATAXVTA.TGravable*SAFACT.Signo) as " & _
                 "BaseImponibleBs FROM SATAXVTA JOIN SAFACT ON (SAFACT.TipoFac=SATAXVTA.TipoFac AND SAFACT.NumeroD=SATAXVTA.NumeroD) WHERE " & _
                 "SATAXVTA.CodTaxs='IGTF' AND SATAXVTA.TipoFac IN ('A','B') AND cast(SAFACT.FechaE As Date) BETWEEN cast(@FechaInicial As Date)" & _
-                " AND cast(@FechaFinal As Date) ORDER BY FechaE ASC"
+                " AND cast(@FechaFinal As Date) ORDER BY SAFACT.FechaE ASC"
             frm.sqlParametros = ParametrosFechas(dtpFechaInicial, dtpFechaFinal)
             frm.conex = CadenaConexSucursal
             frm.NombreEmpresa = cmbEmpresa.Text
