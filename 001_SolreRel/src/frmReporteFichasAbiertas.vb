@@ -28,7 +28,7 @@ Public Class frmReporteFichasAbiertas
             Dim frm As New frmReporte
             frm.nombrereporte = "Informe_Ficha"
             frm.sql = "SELECT Format(FechaE, 'dd/MM/yy hh:mm:ss') + (CASE WHEN DATEPART(HH, FechaE) >= 12 THEN ' pm' ELSE ' am' END) AS FechaT, TipoFac, NumeroD, " & _
-                "NumeroF, NumeroR, Descrip AS Cliente, Factor AS Tasa, TGravable / Factor AS BaseImponibleUsd, MtoTax AS Impuesto, MtoTotal / Factor AS " & _
+                "NumeroF, NumeroR, Descrip AS Cliente, Factor AS Tasa, TGravable / Factor AS BaseImponibleUsd, MtoTax / Factor AS Impuesto, MtoTotal / Factor AS " & _
                 "TotalUsd, TExento AS ExentoBs, TGravable AS BaseImponibleBs, MtoTax AS ImpuestoBs, MtoTotal AS TotalBs FROM SAFACT WHERE (TipoFac = 'S') " & _
                 "ORDER BY FechaE"
             frm.conex = CadenaConexSucursal
