@@ -20,6 +20,20 @@ Public Class StartTests
         Next
     End Sub
 
+    ''' <summary>A purchase's stored currency-update options (SACOMP_10) outlive the branch's next migration pass (a new revision).</summary>
+    <Fact>
+    Public Sub LasOpcionesGuardadasDeUnaCompraSobrevivenALaSiguienteMigracion()
+        Entorno.Preparar()
+        Entorno.Ejecutar("Sucursal2", "INSERT INTO SACOMP_10 (CodSucu, TipoCom, NumeroD, CodProv, Actualiza_Costos, Factor) VALUES ('00000', 'H', 'S10-0001', 'PR01', 1, 40)")
+        Try
+            Entorno.Ejecutar(Entorno.BaseDatosPrincipal, "UPDATE sucursales SET Revision = 0 WHERE seq = 2")
+            Application.Run(New SplashPreciosDs())
+            Assert.Equal(1, Entorno.Consultar("Sucursal2", "SELECT NumeroD FROM SACOMP_10 WHERE NumeroD = 'S10-0001'").Rows.Count)
+        Finally
+            Entorno.Ejecutar("Sucursal2", "DELETE FROM SACOMP_10 WHERE NumeroD = 'S10-0001'")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub SinConfiguracionIniAbreFrmBdConexYSuArchivoSirveAlSiguienteInicio()
         Entorno.Configurar()

@@ -831,9 +831,9 @@ Public NotInheritable Class SplashPreciosDs
                                 ' the pass continues.
                                 NonQueryDDL("CREATE INDEX idx_saitemfac_Otipo_Onumero ON SAITEMFAC (Otipo,Onumero);", CadenaConexProbar)
 
-                                ' Dropped and recreated on every pass, so SACOMP_10 is always
-                                ' empty afterwards.
-                                NonQueryDDL("IF OBJECT_ID('dbo.SACOMP_10') IS NOT NULL DROP TABLE dbo.SACOMP_10; CREATE TABLE [dbo].[SACOMP_10]([CodSucu] [varchar](5) NOT NULL,[TipoCom] [varchar](1) NOT NULL,[NumeroD] [varchar](30) NOT NULL,[CodProv] [varchar](30) NOT NULL,[Actualiza_Costos] [smallint] NULL,[Actualiza_Precio1] [smallint] NULL,[Actualiza_Precio2] [smallint] NULL,[Actualiza_Precio3] [smallint] NULL,[Actualiza_PrecioBs] [smallint] NULL,[Factor] [decimal](28,3) default '0' NOT NULL,[ConIva] [smallint] not null default '0', CONSTRAINT [SACOMP_10_IX0] PRIMARY KEY CLUSTERED ([CodSucu] ASC,[TipoCom] ASC,[NumeroD] ASC,[CodProv] ASC)WITH (PAD_INDEX = OFF, STATISTICS_NORECOMPUTE = OFF, IGNORE_DUP_KEY = OFF, ALLOW_ROW_LOCKS = ON, ALLOW_PAGE_LOCKS = ON) ON [PRIMARY]) ON [PRIMARY]", CadenaConexProbar)
+                                ' Created only when missing, so a later pass keeps the stored rows
+                                ' and the trigger TGR_DS_SACOMP on SACOMP_10.
+                                NonQueryDDL("IF OBJECT_ID('dbo.SACOMP_10') IS NULL CREATE TABLE [dbo].[SACOMP_10]([CodSucu] [varchar](5) NOT NULL,[TipoCom] [varchar](1) NOT NULL,[NumeroD] [varchar](30) NOT NULL,[CodProv] [varchar](30) NOT NULL,[Actualiza_Costos] [smallint] NULL,[Actualiza_Precio1] [smallint] NULL,[Actualiza_Precio2] [smallint] NULL,[Actualiza_Precio3] [smallint] NULL,[Actualiza_PrecioBs] [smallint] NULL,[Factor] [decimal](28,3) default '0' NOT NULL,[ConIva] [smallint] not null default '0', CONSTRAINT [SACOMP_10_IX0] PRIMARY KEY CLUSTERED ([CodSucu] ASC,[TipoCom] ASC,[NumeroD] ASC,[CodProv] ASC)WITH (PAD_INDEX = OFF, STATISTICS_NORECOMPUTE = OFF, IGNORE_DUP_KEY = OFF, ALLOW_ROW_LOCKS = ON, ALLOW_PAGE_LOCKS = ON) ON [PRIMARY]) ON [PRIMARY]", CadenaConexProbar)
                                 If Not ExisteTabla("SACOMP_11", CadenaConexProbar) Then
                                     ' The column names contain spaces and must be bracketed
                                     ' wherever they are used.
