@@ -62,6 +62,7 @@ Public Class frmCierreSimplitPOS
             frm.varSiglasIsoRef = SiglasIsoRef
 
             frm.ShowDialog()
+            frm.Dispose()
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 

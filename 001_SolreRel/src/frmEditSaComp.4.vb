@@ -156,6 +156,7 @@ Partial Public Class frmEditSaComp
         frm.varfechainicial = dtpFechaDoc.Text
         frm.varfechafinal = dtpFechaDoc.Text
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
 End Class

@@ -104,6 +104,7 @@ Partial Public Class frmEditSaacxp
         frm.varSiglasIsoBase = SiglasIsoBase
         frm.varSiglasIsoRef = SiglasIsoRef
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
 End Class

@@ -47,6 +47,7 @@ Public Class frmReporteComisionServidor
             frm.varservidor = "Todos"
 
             frm.ShowDialog()
+            frm.Dispose()
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 

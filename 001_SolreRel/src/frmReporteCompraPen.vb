@@ -42,6 +42,7 @@ Public Class frmReporteCompraPen
             frm.varReporte = "Transacciones Pendientes"
 
             frm.ShowDialog()
+            frm.Dispose()
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 

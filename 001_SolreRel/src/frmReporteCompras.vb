@@ -41,6 +41,7 @@ Public Class frmReporteCompras
             frm.varfechafinal = dtpFechaFinal.Text
 
             frm.ShowDialog()
+            frm.Dispose()
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 

@@ -36,6 +36,7 @@ Public Class frmReporteCostoExistencias
             frm.NombreEmpresa = cmbEmpresa.Text
 
             frm.ShowDialog()
+            frm.Dispose()
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 

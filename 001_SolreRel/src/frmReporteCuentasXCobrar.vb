@@ -37,6 +37,7 @@ Public Class frmReporteCuentasXCobrar
             frm.varSiglasIsoRef = SiglasIsoRef
 
             frm.ShowDialog()
+            frm.Dispose()
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 

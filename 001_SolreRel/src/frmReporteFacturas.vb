@@ -61,6 +61,7 @@ Public Class frmReporteFacturas
             frm.varSiglasIsoRef = SiglasIsoRef
 
             frm.ShowDialog()
+            frm.Dispose()
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 

@@ -35,6 +35,7 @@ Public Class frmReporteFichasAbiertas
             frm.NombreEmpresa = cmbEmpresa.Text
 
             frm.ShowDialog()
+            frm.Dispose()
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 

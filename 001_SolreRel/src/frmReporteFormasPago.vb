@@ -48,6 +48,7 @@ Public Class frmReporteFormasPago
             frm.varSiglasIsoRef = SiglasIsoRef
 
             frm.ShowDialog()
+            frm.Dispose()
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 

@@ -42,6 +42,7 @@ Public Class frmReporteIGTF
             frm.varfechafinal = dtpFechaFinal.Text
 
             frm.ShowDialog()
+            frm.Dispose()
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 

@@ -38,6 +38,7 @@ Public Class frmReporteLibroVentaIva
             frm.varfechafinal = dtpFechaFinal.Text
 
             frm.ShowDialog()
+            frm.Dispose()
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 

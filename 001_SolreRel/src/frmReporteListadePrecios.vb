@@ -34,6 +34,7 @@ Public Class frmReporteListadePrecios
             frm.NombreEmpresa = cmbEmpresa.Text
 
             frm.ShowDialog()
+            frm.Dispose()
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 

@@ -51,6 +51,7 @@ Public Class frmReporteMovUnidades
             frm.OrderBy = "Documento"
 
             frm.ShowDialog()
+            frm.Dispose()
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 

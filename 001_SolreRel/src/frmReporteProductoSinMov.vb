@@ -42,6 +42,7 @@ Public Class frmReporteProductoSinMov
             frm.varVendedor = "Todos"
 
             frm.ShowDialog()
+            frm.Dispose()
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 

@@ -33,6 +33,7 @@ Public Class frmReporteProductos
             frm.NombreEmpresa = cmbEmpresa.Text
 
             frm.ShowDialog()
+            frm.Dispose()
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 

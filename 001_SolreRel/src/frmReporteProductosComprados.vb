@@ -47,6 +47,7 @@ Public Class frmReporteProductosComprados
             frm.OrderBy = "Cantidad"
 
             frm.ShowDialog()
+            frm.Dispose()
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 

@@ -56,6 +56,7 @@ Public Class frmReporteProductosFac
             frm.OrderBy = "Cantidad"
 
             frm.ShowDialog()
+            frm.Dispose()
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 

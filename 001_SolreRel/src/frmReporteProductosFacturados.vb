@@ -56,6 +56,7 @@ Public Class frmReporteProductosFacturados
             frm.varSiglasIsoRef = SiglasIsoRef
 
             frm.ShowDialog()
+            frm.Dispose()
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 

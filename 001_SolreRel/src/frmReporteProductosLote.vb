@@ -39,6 +39,7 @@ Public Class frmReporteProductosLote
             frm.varFiltroReporte = "Todos"
 
             frm.ShowDialog()
+            frm.Dispose()
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 

@@ -43,6 +43,7 @@ Public Class frmReporteReposicionInventarioAnual
             frm.OrderBy = "Descripcion"
 
             frm.ShowDialog()
+            frm.Dispose()
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 

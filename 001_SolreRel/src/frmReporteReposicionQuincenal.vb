@@ -49,6 +49,7 @@ Public Class frmReporteReposicionQuincenal
             frm.OrderBy = "Utilidad"
 
             frm.ShowDialog()
+            frm.Dispose()
 
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 
