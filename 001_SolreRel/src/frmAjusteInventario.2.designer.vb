@@ -1,4 +1,0 @@
-Partial Class frmAjusteInventario
-    Inherits System.Windows.Forms.Form
-
-End Class
