@@ -8,10 +8,8 @@ Public Class frmCierreSimplitPOS
     End Sub
 
     Private Sub CargarCombo()
-        Dim dttsucursal As New DataTable
-        dttsucursal = BaseDatos.HacerQuery("SELECT seq,sucursal FROM sucursales WHERE TipoConex='1' ORDER BY sucursal", CadenaConex)
         With cmbEmpresa
-            .DataSource = dttsucursal
+            .DataSource = BaseDatos.HacerQuery("SELECT seq,sucursal FROM sucursales WHERE TipoConex='1' ORDER BY sucursal", CadenaConex)
             .DisplayMember = "sucursal"
             .ValueMember = "seq"
             .SelectedValue = 0

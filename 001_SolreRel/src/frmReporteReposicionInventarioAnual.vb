@@ -7,10 +7,8 @@ Public Class frmReporteReposicionInventarioAnual
     End Sub
 
     Private Sub CargarCombo()
-        Dim dttsucursal As New DataTable
-        dttsucursal = BaseDatos.HacerQuery("SELECT seq,sucursal FROM sucursales WHERE TipoConex='1' ORDER BY sucursal", CadenaConex)
         With cmbEmpresa
-            .DataSource = dttsucursal
+            .DataSource = BaseDatos.HacerQuery("SELECT seq,sucursal FROM sucursales WHERE TipoConex='1' ORDER BY sucursal", CadenaConex)
             .DisplayMember = "sucursal"
             .ValueMember = "seq"
             .SelectedValue = 0
