@@ -209,7 +209,7 @@ Partial Public Class frmAjusteInventario
 
     ' Digits, point and backspace only.
     Private Sub txtPrecio_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtPrecio1.KeyPress, txtPrecio2.KeyPress, txtPrecio3.KeyPress, txtPrecioU1.KeyPress, txtPrecioU2.KeyPress, txtPrecioU3.KeyPress
-        e.Handled = InStr("0123456789." & ChrW(8), e.KeyChar) = 0
+        e.Handled = InStr("0123456789." & ChrW(Keys.Back), e.KeyChar) = 0
     End Sub
 
 End Class
