@@ -1,12 +1,11 @@
 Option Strict Off
 Option Explicit On
 
-'Piezas de DsDatosLocal que no estan en ningun fragmento del Designer, escritas desde quienes las
-'llaman y el patron de las tablas vecinas: los delegados ...RowChangeEventHandler de las tablas que
-'declaran eventos; la tabla Fichas (desde FichasRow y el mapeo/SQL de FichasTableAdapter, como
-'SAFACTDataTable); los constructores, las propiedades ...Column e InitVars de FACNOTSIMPLITDataTable
-'(sus columnas estan en su InitClass); y las clases ...RowChangeEvent que levantan las tablas
-'Informe_Productos_Normal, SAFACT, FACNOTSIMPLIT, Auditoria y ListaUnificada.
+'Piezas de DsDatosLocal escritas a mano, que el Designer no trae: los delegados ...RowChangeEventHandler
+'de las tablas que declaran eventos; la tabla Fichas (con las columnas de FichasRow y de
+'FichasTableAdapter, como SAFACTDataTable); los constructores, las propiedades ...Column e InitVars de
+'FACNOTSIMPLITDataTable (sus columnas estan en su InitClass); y las clases ...RowChangeEvent que
+'levantan las tablas Informe_Productos_Normal, SAFACT, FACNOTSIMPLIT, Auditoria y ListaUnificada.
 Partial Public Class DsDatosLocal
     Public Delegate Sub AuditoriaRowChangeEventHandler(ByVal sender As Object, ByVal e As AuditoriaRowChangeEvent)
     Public Delegate Sub CierreSimplitRowChangeEventHandler(ByVal sender As Object, ByVal e As CierreSimplitRowChangeEvent)
