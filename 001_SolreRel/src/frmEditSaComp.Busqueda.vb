@@ -18,7 +18,7 @@ Partial Public Class frmEditSaComp
         Me.Close()
     End Sub
 
-    ''' <summary>The handlers here and btnGuardar (frmEditSaComp.2.vb) load the supplier's documents through this.</summary>
+    ''' <summary>The handlers here and btnGuardar (frmEditSaComp.Guardar.vb) load the supplier's documents through this.</summary>
     Private Sub cargarDocumentos(ByVal codProv As String)
         busqueda.CargarDocumentos(codProv)
     End Sub

@@ -1,4 +1,0 @@
-Partial Class frmEditSaacxp
-    Inherits System.Windows.Forms.Form
-
-End Class
