@@ -2,10 +2,10 @@ Partial Public Class frmActualizarPrecios
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' State of the worker af (ActualizarPreciosAAA): the form and the row it is on (Ctx), the text
+    ''' State of the worker ActualizadorPrecios (ActualizarPrecios): the form and the row it is on (Ctx), the text
     ''' it reports (Progreso), the item type (1 products, 2 services), the decimals and the row count.
     ''' </summary>
-    Partial Friend NotInheritable Class af
+    Partial Friend NotInheritable Class ActualizadorPrecios
         Friend Ctx As New Contexto
         Friend Progreso As New EstadoProgreso
         Friend TipoActualizacion As Integer = 1

@@ -15,12 +15,12 @@ Imports SpSaint
 Partial Public Class frmActualizarPrecios
     Inherits System.Windows.Forms.Form
 
-    Partial Friend NotInheritable Class af
+    Partial Friend NotInheritable Class ActualizadorPrecios
 
-        Friend Sub ActualizarPreciosAAA()
+        Friend Sub ActualizarPrecios()
             Progreso.MensajeActual = "Procesando actualización..."
 
-            Dim batchUpdaternh As BatchUpdater = New BatchUpdater(CadenaConexSucursal)
+            Dim batchUpdater As BatchUpdater = New BatchUpdater(CadenaConexSucursal)
             Dim plan As New StringBuilder()
             Dim sqla, sqls, sqlc, sqld, SqlIvaM, sqsol, sqlmd, sqlmd01, sqlmd02, sqlmd03, SqlMdIi, sqlPreSer, Sqls01, sqlCIU1, sqlCIU2, sqlCIU3, SqlOfe, Sqlofe1, Sqlofe1v, SqlPreMl, SqlMtoTaxItem, SqlPreCosAnt, SqlMdIiP, SqlPrecios As String
 
@@ -566,23 +566,23 @@ Partial Public Class frmActualizarPrecios
                                 End If
 
                                 If SqlProducto <> "" Then
-                                    batchUpdaternh.AgregarQuery(SqlProducto)
+                                    batchUpdater.AgregarQuery(SqlProducto)
                                 End If
 
                                 If SqlDolar <> "" Then
-                                    batchUpdaternh.AgregarQuery(SqlDolar)
+                                    batchUpdater.AgregarQuery(SqlDolar)
                                 End If
 
                                 If SqlLotes <> "" Then
-                                    batchUpdaternh.AgregarQuery(SqlLotes)
+                                    batchUpdater.AgregarQuery(SqlLotes)
                                 End If
 
                                 If SqlActOfer <> "" Then
-                                    batchUpdaternh.AgregarQuery(SqlActOfer)
+                                    batchUpdater.AgregarQuery(SqlActOfer)
                                 End If
 
                                 If SqlTasaOtras <> "" Then
-                                    batchUpdaternh.AgregarQuery(SqlTasaOtras)
+                                    batchUpdater.AgregarQuery(SqlTasaOtras)
                                 End If
                                 Ctx.Frm.Contador = Ctx.Frm.Contador + 1
                             End If
@@ -688,7 +688,7 @@ Partial Public Class frmActualizarPrecios
                 Progreso.MensajeActual = "Procesando actualización..." & percent.ToString & "% Completado"
                 Application.DoEvents()
             Next
-            batchUpdaternh.Flush()
+            batchUpdater.Flush()
 
             sqla = "" : sqls = "" : sqlc = "" : sqld = "" : SqlIvaM = "" : sqsol = "" : sqlmd = "" : sqlmd01 = ""
             sqlmd02 = "" : sqlmd03 = "" : SqlMdIi = "" : sqlPreSer = "" : Sqls01 = "" : sqlCIU1 = "" : sqlCIU2 = "" : sqlCIU3 = ""
