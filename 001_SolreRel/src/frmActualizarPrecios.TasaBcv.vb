@@ -33,9 +33,9 @@ Partial Public Class frmActualizarPrecios
     ' Validar solo Números.
     Private Sub txtFactor_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtFactor.KeyPress
 
-        ' Only digits, the point and backspace (ChrW(8)) are accepted; every other key is
+        ' Only digits, the point and backspace (ChrW(Keys.Back)) are accepted; every other key is
         ' swallowed.
-        If InStr("0123456789." & ChrW(8), e.KeyChar) <> 0 Then
+        If InStr("0123456789." & ChrW(Keys.Back), e.KeyChar) <> 0 Then
             e.Handled = False 'No se gestionará la pulsación
         Else
             e.Handled = True
