@@ -229,10 +229,10 @@ Partial Public Class frmActualizarPrecios
 
                                             ActlogCostoAct = 1
                                             ' FormatNumber rounds to the decimals picked in
-                                            ' cmbRendodeo and returns text, which is parsed back
+                                            ' cmbRedondeo and returns text, which is parsed back
                                             ' into the Double. The stored value carries that
                                             ' rounding: 310.3448 with 2 decimals becomes 310.34.
-                                            costoAct = FormatNumber(costoAct, CInt(cmbRendodeo.SelectedValue))
+                                            costoAct = FormatNumber(costoAct, CInt(cmbRedondeo.SelectedValue))
                                             If ActSP_Chk = "0" Then
                                                 If cmbTipo.SelectedValue = 1 Then
                                                     ' In immediate mode CostAct, CostAnt and CostPro all
@@ -265,7 +265,7 @@ Partial Public Class frmActualizarPrecios
                                                 ActlogPrecioI1I = 1
                                             End If
 
-                                            Precio1Act = FormatNumber(Precio1Act, CInt(cmbRendodeo.SelectedValue))
+                                            Precio1Act = FormatNumber(Precio1Act, CInt(cmbRedondeo.SelectedValue))
                                             If ActSP_Chk = "0" Then
                                                 If cmbTipo.SelectedValue = 1 Then
                                                     BaseDatos.NonQuery("UPDATE SAPROD SET Precio1='" & Replace(Precio1Act, ",", ".") & "' WHERE CodProd='" & TextoSql(DataGridView1.Rows(i).Cells(0).Value) & "'  ", CadenaConexSucursal)
@@ -307,7 +307,7 @@ Partial Public Class frmActualizarPrecios
                                                 ActlogPrecioI2I = 1
                                             End If
 
-                                            Precio2Act = FormatNumber(Precio2Act, CInt(cmbRendodeo.SelectedValue))
+                                            Precio2Act = FormatNumber(Precio2Act, CInt(cmbRedondeo.SelectedValue))
                                             If ActSP_Chk = "0" Then
                                                 If cmbTipo.SelectedValue = 1 Then
                                                     BaseDatos.NonQuery("UPDATE SAPROD SET Precio2='" & Replace(Precio2Act, ",", ".") & "' WHERE CodProd='" & TextoSql(DataGridView1.Rows(i).Cells(0).Value) & "'  ", CadenaConexSucursal)
@@ -342,7 +342,7 @@ Partial Public Class frmActualizarPrecios
                                                 ActlogPrecioI3I = 1
                                             End If
 
-                                            Precio3Act = FormatNumber(Precio3Act, CInt(cmbRendodeo.SelectedValue))
+                                            Precio3Act = FormatNumber(Precio3Act, CInt(cmbRedondeo.SelectedValue))
                                             If ActSP_Chk = "0" Then
                                                 If cmbTipo.SelectedValue = 1 Then
                                                     BaseDatos.NonQuery("UPDATE SAPROD SET Precio3='" & Replace(Precio3Act, ",", ".") & "' WHERE CodProd='" & TextoSql(DataGridView1.Rows(i).Cells(0).Value) & "'  ", CadenaConexSucursal)
@@ -376,7 +376,7 @@ Partial Public Class frmActualizarPrecios
                                             End If
 
                                             ActlogPrecioU = 1
-                                            PPrecioU = FormatNumber(PPrecioU, CInt(cmbRendodeo.SelectedValue))
+                                            PPrecioU = FormatNumber(PPrecioU, CInt(cmbRedondeo.SelectedValue))
                                             If ActSP_Chk = "0" Then
                                                 BaseDatos.NonQuery("UPDATE SAPROD SET PrecioU='" & Replace(PPrecioU, ",", ".") & "' WHERE CodProd='" & TextoSql(DataGridView1.Rows(i).Cells(0).Value) & "'  ", CadenaConexSucursal)
                                                 If chkLotes.Checked Then
@@ -397,7 +397,7 @@ Partial Public Class frmActualizarPrecios
                                                 PPrecioU2 = PPrecioU2 * factor
                                             End If
                                             ActlogPrecioU2 = 1
-                                            PPrecioU2 = FormatNumber(PPrecioU2, CInt(cmbRendodeo.SelectedValue))
+                                            PPrecioU2 = FormatNumber(PPrecioU2, CInt(cmbRedondeo.SelectedValue))
                                             If ActSP_Chk = "0" Then
                                                 BaseDatos.NonQuery("UPDATE SAPROD SET PrecioU2='" & Replace(PPrecioU2, ",", ".") & "' WHERE CodProd='" & TextoSql(DataGridView1.Rows(i).Cells(0).Value) & "'  ", CadenaConexSucursal)
                                                 If chkLotes.Checked Then
@@ -418,7 +418,7 @@ Partial Public Class frmActualizarPrecios
                                                 PPrecioU3 = PPrecioU3 * factor
                                             End If
                                             ActlogPrecioU3 = 1
-                                            PPrecioU3 = FormatNumber(PPrecioU3, CInt(cmbRendodeo.SelectedValue))
+                                            PPrecioU3 = FormatNumber(PPrecioU3, CInt(cmbRedondeo.SelectedValue))
                                             If ActSP_Chk = "0" Then
                                                 BaseDatos.NonQuery("UPDATE SAPROD SET PrecioU3='" & Replace(PPrecioU3, ",", ".") & "' WHERE CodProd='" & TextoSql(DataGridView1.Rows(i).Cells(0).Value) & "'  ", CadenaConexSucursal)
                                                 If chkLotes.Checked Then
@@ -445,7 +445,7 @@ Partial Public Class frmActualizarPrecios
                                                 PpOfertaB = PpOfertaB * factor
                                             End If
 
-                                            PpOfertaB = FormatNumber(PpOfertaB, CInt(cmbRendodeo.SelectedValue))
+                                            PpOfertaB = FormatNumber(PpOfertaB, CInt(cmbRedondeo.SelectedValue))
                                             Dim Dtoferta As New DataTable
                                             ' Style 23 gives yyyy-mm-dd text, so the string
                                             ' comparison orders like dates, and offers that
@@ -490,7 +490,7 @@ Partial Public Class frmActualizarPrecios
                                                 PpOfertaA = PpOfertaA * factor
                                             End If
 
-                                            PpOfertaA = FormatNumber(PpOfertaA, CInt(cmbRendodeo.SelectedValue))
+                                            PpOfertaA = FormatNumber(PpOfertaA, CInt(cmbRedondeo.SelectedValue))
                                             Dim Dtoferta As New DataTable
                                             Dim strOferta As String = "SELECT SAITEO.CodItem,SAOFER.NumeroD,CONVERT(varchar,SAOFER.FechaV,23) As FechaV,SAOFER.Respon as TipoPvp FROM SAOFER WITH (NOLOCK) INNER JOIN SAITEO ON (SAITEO.NumeroD=SAOFER.NumeroD)   WHERE SAITEO.CodItem = '" & TextoSql(DataGridView1.Rows(i).Cells(0).Value) & "' AND SAOFER.Respon = '2' AND SAITEO.TipoOfe=0 AND SAITEO.Medida=1 AND CONVERT(varchar,SAOFER.FechaV,23) >= CONVERT(varchar,GETDATE(),23) "
                                             Dtoferta = BaseDatos.HacerQuery(strOferta, CadenaConexSucursal).Copy()
@@ -512,7 +512,7 @@ Partial Public Class frmActualizarPrecios
                                                 PpOferta = PpOferta * factor
                                             End If
 
-                                            PpOferta = FormatNumber(PpOferta, CInt(cmbRendodeo.SelectedValue))
+                                            PpOferta = FormatNumber(PpOferta, CInt(cmbRedondeo.SelectedValue))
                                             Dim Dtoferta As New DataTable
                                             Dim strOferta As String = "SELECT SAITEO.CodItem,SAOFER.NumeroD,CONVERT(varchar,SAOFER.FechaV,23) As FechaV,SAOFER.Respon as TipoPvp FROM SAOFER WITH (NOLOCK) INNER JOIN SAITEO ON (SAITEO.NumeroD=SAOFER.NumeroD)   WHERE SAITEO.CodItem = '" & TextoSql(DataGridView1.Rows(i).Cells(0).Value) & "' AND SAOFER.Respon = '3' AND SAITEO.TipoOfe=0 AND SAITEO.Medida=1 AND CONVERT(varchar,SAOFER.FechaV,23) >= CONVERT(varchar,GETDATE(),23) "
                                             Dtoferta = BaseDatos.HacerQuery(strOferta, CadenaConexSucursal).Copy()

@@ -33,7 +33,7 @@ Partial Class frmActualizarPrecios
     Friend WithEvents lblTipoBd As System.Windows.Forms.Label
     Friend WithEvents txtFactorSympli As System.Windows.Forms.TextBox
     Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents cmbRendodeo As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbRedondeo As System.Windows.Forms.ComboBox
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Panel6 As System.Windows.Forms.Panel
@@ -123,7 +123,7 @@ Partial Class frmActualizarPrecios
         Me.Label10 = New System.Windows.Forms.Label()
         Me.numericDecimal = New System.Windows.Forms.NumericUpDown()
         Me.Label6 = New System.Windows.Forms.Label()
-        Me.cmbRendodeo = New System.Windows.Forms.ComboBox()
+        Me.cmbRedondeo = New System.Windows.Forms.ComboBox()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.txtFactorSympli = New System.Windows.Forms.TextBox()
         Me.Label7 = New System.Windows.Forms.Label()
@@ -525,7 +525,7 @@ Partial Class frmActualizarPrecios
         Me.grpActualizar.Controls.Add(Me.Label7)
         Me.grpActualizar.Controls.Add(Me.txtFactorSympli)
         Me.grpActualizar.Controls.Add(Me.Label8)
-        Me.grpActualizar.Controls.Add(Me.cmbRendodeo)
+        Me.grpActualizar.Controls.Add(Me.cmbRedondeo)
         Me.grpActualizar.Controls.Add(Me.Label6)
         Me.grpActualizar.Controls.Add(Me.numericDecimal)
         Me.grpActualizar.Controls.Add(Me.Label10)
@@ -585,14 +585,14 @@ Partial Class frmActualizarPrecios
         Me.Label6.Text = "Redondeo:"
         Me.Label6.Name = "Label6"
         '
-        'cmbRendodeo
+        'cmbRedondeo
         '
-        Me.cmbRendodeo.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.cmbRendodeo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cmbRendodeo.FormattingEnabled = True
-        Me.cmbRendodeo.Location = New System.Drawing.Point(255, 38)
-        Me.cmbRendodeo.Size = New System.Drawing.Size(110, 21)
-        Me.cmbRendodeo.Name = "cmbRendodeo"
+        Me.cmbRedondeo.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.cmbRedondeo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbRedondeo.FormattingEnabled = True
+        Me.cmbRedondeo.Location = New System.Drawing.Point(255, 38)
+        Me.cmbRedondeo.Size = New System.Drawing.Size(110, 21)
+        Me.cmbRedondeo.Name = "cmbRedondeo"
         '
         'Label8
         '

@@ -10,9 +10,9 @@ Partial Public Class frmActualizarPrecios
         frm.ShowDialog()
     End Sub
 
-    Private Sub cmbRendodeo_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cmbRendodeo.SelectionChangeCommitted
+    Private Sub cmbRedondeo_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cmbRedondeo.SelectionChangeCommitted
         Cursor.Current = Cursors.WaitCursor
-        Redondeo = CInt(cmbRendodeo.SelectedValue)
+        Redondeo = CInt(cmbRedondeo.SelectedValue)
         ' Saves the rounding choice on the sucursales row whose seq is the selected company, after
         ' storing it in Redondeo.
         NonQuery("UPDATE sucursales SET redondeo='" & Redondeo & "' WHERE seq='" & cmbEmpresa.SelectedValue & "' ", CStr(CadenaConex))
@@ -121,7 +121,7 @@ Partial Public Class frmActualizarPrecios
 
         chkBD.Checked = False
 
-        cmbRendodeo.SelectedValue = 0
+        cmbRedondeo.SelectedValue = 0
         btnConsultar.Enabled = False
         DataGridView1.Rows.Clear()
         grpActualizar.Enabled = False

@@ -28,10 +28,10 @@ Partial Public Class frmActualizarPrecios
         For d As Integer = 0 To 5
             dtRedondeo.Rows.Add(d, d & " Decimales")
         Next
-        cmbRendodeo.DataSource = dtRedondeo
-        cmbRendodeo.DisplayMember = "Descrip"
-        cmbRendodeo.ValueMember = "Id"
-        cmbRendodeo.SelectedValue = Redondeo
+        cmbRedondeo.DataSource = dtRedondeo
+        cmbRedondeo.DisplayMember = "Descrip"
+        cmbRedondeo.ValueMember = "Id"
+        cmbRedondeo.SelectedValue = Redondeo
     End Sub
 
     Private Sub frmActualizarPrecios_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
@@ -84,7 +84,7 @@ Partial Public Class frmActualizarPrecios
                 BDUSD = IIf(CBool(fila("sivanova")), "1", "0")
                 chkBD.Checked = (BDUSD = "1")
                 Redondeo = CInt(fila("redondeo"))
-                cmbRendodeo.SelectedValue = Redondeo
+                cmbRedondeo.SelectedValue = Redondeo
                 numericDecimal.Value = CInt(fila("decimalesFactor"))
                 SiglasIsoBase = BuscarTipoMonedaBd("SiglasIsoBase", fila("CodTipoBd"))
                 SiglasIsoRef = BuscarTipoMonedaBd("SiglasIsoRef", fila("CodTipoBd"))

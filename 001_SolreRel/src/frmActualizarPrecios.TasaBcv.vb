@@ -59,7 +59,7 @@ Partial Public Class frmActualizarPrecios
         chkExistencia.Checked = False
         chkExistencia.Enabled = False
         chkBD.Checked = False
-        cmbRendodeo.SelectedValue = 0
+        cmbRedondeo.SelectedValue = 0
         btnConsultar.Enabled = False
         DataGridView1.Rows.Clear()
         grpActualizar.Enabled = False
