@@ -37,7 +37,7 @@ Partial Class mdiSolreRel
         Me.ExportarFichaDeProductosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ImportarFichaDeProductosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ComprasToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CtualizarComprasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ActualizarComprasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator22 = New System.Windows.Forms.ToolStripSeparator()
         Me.CXCToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RecalcularCxCToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -376,16 +376,16 @@ Partial Class mdiSolreRel
         '
         'ComprasToolStripMenuItem1
         '
-        Me.ComprasToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CtualizarComprasToolStripMenuItem})
+        Me.ComprasToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ActualizarComprasToolStripMenuItem})
         Me.ComprasToolStripMenuItem1.Name = "ComprasToolStripMenuItem1"
         Me.ComprasToolStripMenuItem1.Size = New System.Drawing.Size(180, 22)
         Me.ComprasToolStripMenuItem1.Text = "Compras"
         '
-        'CtualizarComprasToolStripMenuItem
+        'ActualizarComprasToolStripMenuItem
         '
-        Me.CtualizarComprasToolStripMenuItem.Name = "CtualizarComprasToolStripMenuItem"
-        Me.CtualizarComprasToolStripMenuItem.Size = New System.Drawing.Size(185, 22)
-        Me.CtualizarComprasToolStripMenuItem.Text = "- Actualizar Compras"
+        Me.ActualizarComprasToolStripMenuItem.Name = "ActualizarComprasToolStripMenuItem"
+        Me.ActualizarComprasToolStripMenuItem.Size = New System.Drawing.Size(185, 22)
+        Me.ActualizarComprasToolStripMenuItem.Text = "- Actualizar Compras"
         '
         'ToolStripSeparator22
         '

@@ -258,9 +258,9 @@ Partial Public Class mdiSolreRel
                         '**** Menu >>Actualizar Compras
                         If dt.Rows(Filas)("IdMnu") = 15 Then
                             If dt.Rows(Filas)("Enable") = True Then
-                                CtualizarComprasToolStripMenuItem.Enabled = True
+                                ActualizarComprasToolStripMenuItem.Enabled = True
                             Else
-                                CtualizarComprasToolStripMenuItem.Enabled = False
+                                ActualizarComprasToolStripMenuItem.Enabled = False
                             End If
                         End If
                         '**** Menu >>CUENTAS POR COBRAR

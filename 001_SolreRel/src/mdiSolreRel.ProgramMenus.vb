@@ -331,7 +331,7 @@ Partial Public Class mdiSolreRel
         End If
     End Sub
 
-    Private Sub CtualizarComprasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CtualizarComprasToolStripMenuItem.Click
+    Private Sub ActualizarComprasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ActualizarComprasToolStripMenuItem.Click
         Dim frm As New frmActualizaCompra
         frm.ShowDialog()
     End Sub

@@ -20,7 +20,7 @@ Partial Public Class mdiSolreRel
     Friend WithEvents ReposiciónInventarioAnualToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ControlDeUsuariosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ComprasToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CtualizarComprasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ActualizarComprasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CXCToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RecalcularCxCToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CXPToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
