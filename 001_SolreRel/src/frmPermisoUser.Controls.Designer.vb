@@ -35,7 +35,7 @@ Partial Class frmPermisoUser
     Friend WithEvents chk_Rep_Inv_ReposicionInvQ As System.Windows.Forms.CheckBox
     Friend WithEvents chk_Rep_Inv_ReposicionInv As System.Windows.Forms.CheckBox
     Friend WithEvents chk_Rep_Inventario As System.Windows.Forms.CheckBox
-    Friend WithEvents chk_Rep_Com_TrabnsaccionesPen As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Rep_Com_TransaccionesPen As System.Windows.Forms.CheckBox
     Friend WithEvents chk_Rep_Com_ProductosCompra As System.Windows.Forms.CheckBox
     Friend WithEvents chk_Rep_Com_ComprasNotas As System.Windows.Forms.CheckBox
     Friend WithEvents chk_Rep_Compras As System.Windows.Forms.CheckBox

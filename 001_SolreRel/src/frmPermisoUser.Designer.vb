@@ -36,7 +36,7 @@ Partial Class frmPermisoUser
         Me.chk_Rep_Inv_ReposicionInvQ = New System.Windows.Forms.CheckBox()
         Me.chk_Rep_Inv_ReposicionInv = New System.Windows.Forms.CheckBox()
         Me.chk_Rep_Inventario = New System.Windows.Forms.CheckBox()
-        Me.chk_Rep_Com_TrabnsaccionesPen = New System.Windows.Forms.CheckBox()
+        Me.chk_Rep_Com_TransaccionesPen = New System.Windows.Forms.CheckBox()
         Me.chk_Rep_Com_ProductosCompra = New System.Windows.Forms.CheckBox()
         Me.chk_Rep_Com_ComprasNotas = New System.Windows.Forms.CheckBox()
         Me.chk_Rep_Compras = New System.Windows.Forms.CheckBox()
@@ -131,7 +131,7 @@ Partial Class frmPermisoUser
         Me.GroupBox1.Controls.Add(Me.chk_Rep_Inv_ReposicionInvQ)
         Me.GroupBox1.Controls.Add(Me.chk_Rep_Inv_ReposicionInv)
         Me.GroupBox1.Controls.Add(Me.chk_Rep_Inventario)
-        Me.GroupBox1.Controls.Add(Me.chk_Rep_Com_TrabnsaccionesPen)
+        Me.GroupBox1.Controls.Add(Me.chk_Rep_Com_TransaccionesPen)
         Me.GroupBox1.Controls.Add(Me.chk_Rep_Com_ProductosCompra)
         Me.GroupBox1.Controls.Add(Me.chk_Rep_Com_ComprasNotas)
         Me.GroupBox1.Controls.Add(Me.chk_Rep_Compras)
@@ -446,16 +446,16 @@ Partial Class frmPermisoUser
         Me.chk_Rep_Inventario.Text = "Inventario"
         Me.chk_Rep_Inventario.UseVisualStyleBackColor = True
         '
-        'chk_Rep_Com_TrabnsaccionesPen
+        'chk_Rep_Com_TransaccionesPen
         '
-        Me.chk_Rep_Com_TrabnsaccionesPen.AutoSize = True
-        Me.chk_Rep_Com_TrabnsaccionesPen.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.chk_Rep_Com_TrabnsaccionesPen.Location = New System.Drawing.Point(318, 275)
-        Me.chk_Rep_Com_TrabnsaccionesPen.Name = "chk_Rep_Com_TrabnsaccionesPen"
-        Me.chk_Rep_Com_TrabnsaccionesPen.Size = New System.Drawing.Size(152, 17)
-        Me.chk_Rep_Com_TrabnsaccionesPen.TabIndex = 31
-        Me.chk_Rep_Com_TrabnsaccionesPen.Text = "Transacciones Pendientes"
-        Me.chk_Rep_Com_TrabnsaccionesPen.UseVisualStyleBackColor = True
+        Me.chk_Rep_Com_TransaccionesPen.AutoSize = True
+        Me.chk_Rep_Com_TransaccionesPen.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.chk_Rep_Com_TransaccionesPen.Location = New System.Drawing.Point(318, 275)
+        Me.chk_Rep_Com_TransaccionesPen.Name = "chk_Rep_Com_TransaccionesPen"
+        Me.chk_Rep_Com_TransaccionesPen.Size = New System.Drawing.Size(152, 17)
+        Me.chk_Rep_Com_TransaccionesPen.TabIndex = 31
+        Me.chk_Rep_Com_TransaccionesPen.Text = "Transacciones Pendientes"
+        Me.chk_Rep_Com_TransaccionesPen.UseVisualStyleBackColor = True
         '
         'chk_Rep_Com_ProductosCompra
         '

@@ -53,7 +53,7 @@ Partial Public Class frmPermisoUser
             chk_Pro_Inv_Exportar, chk_Pro_Inv_Importar, chk_Pro_Com, chk_Pro_Com_ActCompras, chk_Pro_CxC, chk_Pro_CxC_Recalcular,
             chk_Pro_CxP, chk_Pro_CxP_Recalcular, chk_Pro_Mes, chk_Pro_Mes_CambiarMes,
             chk_Reportes, chk_Rep_Ventas, chk_Rep_Vta_FacturasNotas, chk_Rep_Vta_ItemsFac, chk_Rep_Vta_VentasDiariasUtil, chk_Rep_Vta_FormasPago,
-            chk_Rep_Vta_ResumenGerencial, chk_Rep_Compras, chk_Rep_Com_ComprasNotas, chk_Rep_Com_ProductosCompra, chk_Rep_Com_TrabnsaccionesPen,
+            chk_Rep_Vta_ResumenGerencial, chk_Rep_Compras, chk_Rep_Com_ComprasNotas, chk_Rep_Com_ProductosCompra, chk_Rep_Com_TransaccionesPen,
             chk_Rep_Inventario, chk_Rep_Inv_ReposicionInv, chk_Rep_Inv_ReposicionInvQ, chk_Rep_Inv_MovUnidades, chk_Rep_Inv_ListadoProd,
             chk_Rep_Inv_CostoExisten, chk_Rep_Inv_RepProd, chk_Rep_Inv_Farmacia, chk_Rep_Inv_Far_ProductosLotes, chk_Rep_Inv_Far_ReposicionAnual,
             chk_Rep_Transacciones, chk_Rep_Tra_TraContado, chk_Rep_TraCredito, chk_Rep_Tra_CxC, chk_Rep_TraCxP,

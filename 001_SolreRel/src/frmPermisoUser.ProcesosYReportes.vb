@@ -43,7 +43,7 @@ Partial Public Class frmPermisoUser
             chk_Rep_Compras.Enabled = True
             chk_Rep_Com_ComprasNotas.Enabled = True
             chk_Rep_Com_ProductosCompra.Enabled = True
-            chk_Rep_Com_TrabnsaccionesPen.Enabled = True
+            chk_Rep_Com_TransaccionesPen.Enabled = True
 
             chk_Rep_Inventario.Enabled = True
             chk_Rep_Inv_ReposicionInv.Enabled = True
@@ -85,7 +85,7 @@ Partial Public Class frmPermisoUser
             chk_Rep_Compras.Enabled = False
             chk_Rep_Com_ComprasNotas.Enabled = False
             chk_Rep_Com_ProductosCompra.Enabled = False
-            chk_Rep_Com_TrabnsaccionesPen.Enabled = False
+            chk_Rep_Com_TransaccionesPen.Enabled = False
 
             chk_Rep_Inventario.Enabled = False
             chk_Rep_Inv_ReposicionInv.Enabled = False
@@ -196,12 +196,12 @@ Partial Public Class frmPermisoUser
             NonQuery("UPDATE DS_MENU_USER_P SET Enable='1' WHERE IdMnu='29' AND CodUsua='" & cmbUsuario.SelectedValue & "' ", CadenaConex)
             chk_Rep_Com_ComprasNotas.Enabled = True
             chk_Rep_Com_ProductosCompra.Enabled = True
-            chk_Rep_Com_TrabnsaccionesPen.Enabled = True
+            chk_Rep_Com_TransaccionesPen.Enabled = True
         Else
             NonQuery("UPDATE DS_MENU_USER_P SET Enable='0' WHERE IdMnu='29' AND CodUsua='" & cmbUsuario.SelectedValue & "' ", CadenaConex)
             chk_Rep_Com_ComprasNotas.Enabled = False
             chk_Rep_Com_ProductosCompra.Enabled = False
-            chk_Rep_Com_TrabnsaccionesPen.Enabled = False
+            chk_Rep_Com_TransaccionesPen.Enabled = False
         End If
         Cursor.Current = Cursors.Default
     End Sub
@@ -225,9 +225,9 @@ Partial Public Class frmPermisoUser
         End If
         Cursor.Current = Cursors.Default
     End Sub
-    Private Sub chk_Rep_Com_TrabnsaccionesPen_CheckedChanged(sender As Object, e As EventArgs) Handles chk_Rep_Com_TrabnsaccionesPen.CheckedChanged
+    Private Sub chk_Rep_Com_TransaccionesPen_CheckedChanged(sender As Object, e As EventArgs) Handles chk_Rep_Com_TransaccionesPen.CheckedChanged
         Cursor.Current = Cursors.WaitCursor
-        If chk_Rep_Com_TrabnsaccionesPen.Checked = True Then
+        If chk_Rep_Com_TransaccionesPen.Checked = True Then
             NonQuery("UPDATE DS_MENU_USER_P SET Enable='1' WHERE IdMnu='32' AND CodUsua='" & cmbUsuario.SelectedValue & "' ", CadenaConex)
         Else
             NonQuery("UPDATE DS_MENU_USER_P SET Enable='0' WHERE IdMnu='32' AND CodUsua='" & cmbUsuario.SelectedValue & "' ", CadenaConex)
