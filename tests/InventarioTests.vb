@@ -66,6 +66,7 @@ Public Class InventarioTests
         Dim pvp1 = Dolares("Pvpdolar1"), pvp2 = Dolares("Pvpdolar2")
         Assert.Contains("El rango de utilidad es del 1 al 99 en Precio 1.", Ajustar(2, "150").Item1)
         Assert.Contains("El rango de utilidad es del 1 al 99 en Precio 2.", Ajustar(2, "10", "150").Item1)
+        Assert.Contains("El rango de utilidad es del 1 al 99 en Precio 1.", Ajustar(2, "1,5").Item1)
         Assert.Equal(pvp1, Dolares("Pvpdolar1"))
         Assert.Equal(pvp2, Dolares("Pvpdolar2"))
     End Sub
