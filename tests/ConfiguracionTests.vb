@@ -182,4 +182,29 @@ Public Class ConfiguracionTests
         Next
     End Sub
 
+    ''' <summary>With the margin per instance on, a margin written for a third-level instance (path of 15 characters) reaches its own subtree and not its sibling's.</summary>
+    <Fact>
+    Public Sub ElMargenDeUnaInstanciaLlegaSoloASuRama()
+        Using v As New Ventanas(DialogResult.Yes)
+            Try
+                Configuracion(v, Sub(f)
+                                     Entorno.Elegir(f.cmbConexiones, 2)
+                                     f.chkUtilidadDepartamento.Checked = True
+                                 End Sub)
+                For Each i In {"3, 'CHARCUTERIA', 1, 0, 2", "4, 'JAMONES', 3, 0, 3", "5, 'QUESOS', 3, 0, 3"}
+                    Entorno.Ejecutar("Sucursal2", "INSERT INTO SAINSTA (CodInst, Descrip, InsPadre, TipoIns, Nivel) VALUES (" & i & ")")
+                Next
+                Entorno.Ejecutar("Sucursal2", "INSERT INTO SAINSTA_10 (CodInst, Utilidad) VALUES ('4', 30)")
+                Assert.Equal({"4"}, Entorno.Consultar("Sucursal2", "SELECT CodInst FROM SAINSTA_10 WHERE Utilidad = 30").AsEnumerable().Select(Function(r) CStr(r(0))))
+            Finally
+                Configuracion(v, Sub(f)
+                                     Entorno.Elegir(f.cmbConexiones, 2)
+                                     f.chkUtilidadDepartamento.Checked = False
+                                 End Sub)
+                Entorno.Ejecutar("Sucursal2", "DELETE FROM SAINSTA_10")
+                Entorno.Ejecutar("Sucursal2", "DELETE FROM SAINSTA WHERE CodInst > 2")
+            End Try
+        End Using
+    End Sub
+
 End Class

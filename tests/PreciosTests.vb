@@ -212,6 +212,16 @@ Public Class PreciosTests
         End Try
     End Sub
 
+    ''' <summary>The migration's SP_Ds_UpdateSaprodSaserv leaves a lot's price 1 and unit price 3 alone when their flags are off (P003's lot L0001: 600.00 and 0).</summary>
+    <Fact>
+    Public Sub ElProcedimientoDePreciosNoTocaLosPreciosDelLoteSinMarcar()
+        Entorno.Preparar()
+        Dim lote = Entorno.Consultar("Sucursal1", "BEGIN TRAN EXEC SP_Ds_UpdateSaprodSaserv @CodItem='P003',@isSaprod=1,@isSaserv=0,@isCosto=0,@CostoAct=0,@isPrecio1=0,@Precio1=0,@PrecioI1=0,@isPrecio2=0,@Precio2=0,@PrecioI2=0,@isPrecio3=0,@Precio3=0,@PrecioI3=0," &
+                                       "@isPrecioU1=0,@PrecioU1=0,@isPrecioU2=0,@PrecioU2=0,@isPrecioU3=0,@PrecioU3=5,@isPrecioI1=0,@isPrecioI2=0,@isPrecioI3=0,@isPrecioOferta=0,@PrecioOferta=0,@isLote=1,@FactorX=40,@Usuario='001' " &
+                                       "SELECT Precio1, PrecioU3 FROM SALOTE WHERE CodProd='P003' ROLLBACK").Rows(0)
+        Assert.Equal({600D, 0D}, {CDec(lote(0)), CDec(lote(1))})
+    End Sub
+
 End Class
 
 ''' <summary>

@@ -17,20 +17,24 @@ Public Class StartTests
             Assert.Equal(Entorno.Consultar(sucursal, "SELECT CodProd FROM SAPROD").Rows.Count, Entorno.Consultar(sucursal, "SELECT CodProd FROM SAPROD_10").Rows.Count)
             Assert.Equal(1, Entorno.Valor(sucursal, "SELECT COUNT(1) FROM sys.objects WHERE object_id=OBJECT_ID('VW_ADM_SAACXP_DS') AND type='V'"))
             Assert.Equal(1, Entorno.Valor(sucursal, "SELECT COUNT(1) FROM sys.objects WHERE object_id=OBJECT_ID('SP_SolreRel_Qry')"))
+            Assert.Equal(16D, CDec(Entorno.Valor(sucursal, "SELECT Monto FROM SATAXSRV WHERE CodServ='301040223' AND CodTaxs='IVA'")))
         Next
     End Sub
 
-    ''' <summary>A purchase's stored currency-update options (SACOMP_10) outlive the branch's next migration pass (a new revision).</summary>
+    ''' <summary>A purchase's stored currency-update options (SACOMP_10) and an instance's margin (SAINSTA_10) outlive the branch's next migration pass (a new revision).</summary>
     <Fact>
     Public Sub LasOpcionesGuardadasDeUnaCompraSobrevivenALaSiguienteMigracion()
         Entorno.Preparar()
         Entorno.Ejecutar("Sucursal2", "INSERT INTO SACOMP_10 (CodSucu, TipoCom, NumeroD, CodProv, Actualiza_Costos, Factor) VALUES ('00000', 'H', 'S10-0001', 'PR01', 1, 40)")
+        Entorno.Ejecutar("Sucursal2", "INSERT INTO SAINSTA_10 (CodInst, Utilidad) VALUES ('1', 25)")
         Try
             Entorno.Ejecutar(Entorno.BaseDatosPrincipal, "UPDATE sucursales SET Revision = 0 WHERE seq = 2")
             Application.Run(New SplashPreciosDs())
             Assert.Equal(1, Entorno.Consultar("Sucursal2", "SELECT NumeroD FROM SACOMP_10 WHERE NumeroD = 'S10-0001'").Rows.Count)
+            Assert.Equal(1, Entorno.Consultar("Sucursal2", "SELECT CodInst FROM SAINSTA_10 WHERE CodInst = '1' AND Utilidad = 25").Rows.Count)
         Finally
             Entorno.Ejecutar("Sucursal2", "DELETE FROM SACOMP_10 WHERE NumeroD = 'S10-0001'")
+            Entorno.Ejecutar("Sucursal2", "DELETE FROM SAINSTA_10")
         End Try
     End Sub
 
